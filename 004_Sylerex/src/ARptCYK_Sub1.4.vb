@@ -1,0 +1,3 @@
+Partial Public Class ARptCYK_Sub1
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+End Class

@@ -1,0 +1,80 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class ARptET_Sub_HRope_S1_3
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    Friend WithEvents txtT1To02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To10 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To11 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To12 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To14 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To15 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To16 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To17 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To18 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox45 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip01 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip10 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip11 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip12 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip14 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip15 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip16 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip17 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip18 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox66 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd01 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd10 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd11 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd12 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd13 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd14 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd15 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd16 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd17 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd18 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd19 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd20 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd21 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox88 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse01 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse02 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse03 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse04 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse05 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse06 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse07 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse08 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse09 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse10 As DataDynamics.ActiveReports.TextBox
+End Class

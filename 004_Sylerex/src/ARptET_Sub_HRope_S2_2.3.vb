@@ -1,0 +1,692 @@
+Partial Public Class ARptET_Sub_HRope_S2_2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart10()
+        Me.txtT1Dip27.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip27.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip27.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip27.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip27.Height = 0.1496063!
+        Me.txtT1Dip27.Left = 3.78125!
+        Me.txtT1Dip27.Name = "txtT1Dip27"
+        Me.txtT1Dip27.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip27.Text = Nothing
+        Me.txtT1Dip27.Top = 2.269398!
+        Me.txtT1Dip27.Width = 0.472441!
+        '
+        'txtT1Dip28
+        '
+        Me.txtT1Dip28.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip28.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip28.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip28.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip28.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip28.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip28.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip28.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip28.Height = 0.1496063!
+        Me.txtT1Dip28.Left = 4.270833!
+        Me.txtT1Dip28.Name = "txtT1Dip28"
+        Me.txtT1Dip28.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip28.Text = Nothing
+        Me.txtT1Dip28.Top = 2.269398!
+        Me.txtT1Dip28.Width = 0.472441!
+        '
+        'txtT1Dip29
+        '
+        Me.txtT1Dip29.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip29.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip29.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip29.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip29.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip29.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip29.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip29.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip29.Height = 0.1496063!
+        Me.txtT1Dip29.Left = 4.760416!
+        Me.txtT1Dip29.Name = "txtT1Dip29"
+        Me.txtT1Dip29.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip29.Text = Nothing
+        Me.txtT1Dip29.Top = 2.269398!
+        Me.txtT1Dip29.Width = 0.472441!
+        '
+        'txtT1Dip30
+        '
+        Me.txtT1Dip30.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip30.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip30.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip30.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip30.Height = 0.1496063!
+        Me.txtT1Dip30.Left = 5.25!
+        Me.txtT1Dip30.Name = "txtT1Dip30"
+        Me.txtT1Dip30.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip30.Text = Nothing
+        Me.txtT1Dip30.Top = 2.269398!
+        Me.txtT1Dip30.Width = 0.472441!
+        '
+        'txtT1Dip31
+        '
+        Me.txtT1Dip31.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip31.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip31.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip31.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip31.Height = 0.1496063!
+        Me.txtT1Dip31.Left = 5.739583!
+        Me.txtT1Dip31.Name = "txtT1Dip31"
+        Me.txtT1Dip31.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip31.Text = Nothing
+        Me.txtT1Dip31.Top = 2.269398!
+        Me.txtT1Dip31.Width = 0.472441!
+        '
+        'txtT1Dip32
+        '
+        Me.txtT1Dip32.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip32.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip32.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip32.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip32.Height = 0.1496063!
+        Me.txtT1Dip32.Left = 6.229167!
+        Me.txtT1Dip32.Name = "txtT1Dip32"
+        Me.txtT1Dip32.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip32.Text = Nothing
+        Me.txtT1Dip32.Top = 2.269398!
+        Me.txtT1Dip32.Width = 0.472441!
+        '
+        'txtT1Dip33
+        '
+        Me.txtT1Dip33.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip33.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip33.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip33.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip33.Height = 0.1496063!
+        Me.txtT1Dip33.Left = 6.71875!
+        Me.txtT1Dip33.Name = "txtT1Dip33"
+        Me.txtT1Dip33.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip33.Text = Nothing
+        Me.txtT1Dip33.Top = 2.269398!
+        Me.txtT1Dip33.Width = 0.472441!
+        '
+        'txtT1Dip34
+        '
+        Me.txtT1Dip34.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip34.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip34.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip34.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip34.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip34.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip34.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip34.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip34.Height = 0.1496063!
+        Me.txtT1Dip34.Left = 7.208333!
+        Me.txtT1Dip34.Name = "txtT1Dip34"
+        Me.txtT1Dip34.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip34.Text = Nothing
+        Me.txtT1Dip34.Top = 2.269398!
+        Me.txtT1Dip34.Width = 0.472441!
+        '
+        'txtT1Dip35
+        '
+        Me.txtT1Dip35.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip35.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip35.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip35.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip35.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip35.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip35.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip35.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip35.Height = 0.1496063!
+        Me.txtT1Dip35.Left = 7.697917!
+        Me.txtT1Dip35.Name = "txtT1Dip35"
+        Me.txtT1Dip35.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip35.Text = Nothing
+        Me.txtT1Dip35.Top = 2.269398!
+        Me.txtT1Dip35.Width = 0.472441!
+        '
+        'txtT1Dip36
+        '
+        Me.txtT1Dip36.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip36.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip36.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip36.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip36.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip36.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip36.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip36.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip36.Height = 0.1496063!
+        Me.txtT1Dip36.Left = 8.1875!
+        Me.txtT1Dip36.Name = "txtT1Dip36"
+        Me.txtT1Dip36.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip36.Text = Nothing
+        Me.txtT1Dip36.Top = 2.269398!
+        Me.txtT1Dip36.Width = 0.472441!
+        '
+        'txtT1Dip37
+        '
+        Me.txtT1Dip37.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip37.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip37.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip37.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip37.Height = 0.1496063!
+        Me.txtT1Dip37.Left = 8.677085!
+        Me.txtT1Dip37.Name = "txtT1Dip37"
+        Me.txtT1Dip37.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip37.Text = Nothing
+        Me.txtT1Dip37.Top = 2.269398!
+        Me.txtT1Dip37.Width = 0.472441!
+        '
+        'txtT1Dip38
+        '
+        Me.txtT1Dip38.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip38.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip38.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip38.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip38.Height = 0.1496063!
+        Me.txtT1Dip38.Left = 9.166668!
+        Me.txtT1Dip38.Name = "txtT1Dip38"
+        Me.txtT1Dip38.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip38.Text = Nothing
+        Me.txtT1Dip38.Top = 2.269398!
+        Me.txtT1Dip38.Width = 0.472441!
+        '
+        'txtT1Dip39
+        '
+        Me.txtT1Dip39.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip39.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip39.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip39.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip39.Height = 0.1496063!
+        Me.txtT1Dip39.Left = 9.656251!
+        Me.txtT1Dip39.Name = "txtT1Dip39"
+        Me.txtT1Dip39.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip39.Text = Nothing
+        Me.txtT1Dip39.Top = 2.269398!
+        Me.txtT1Dip39.Width = 0.472441!
+        '
+        'txtT1Dip40
+        '
+        Me.txtT1Dip40.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Dip40.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip40.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Dip40.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip40.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Dip40.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip40.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Dip40.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Dip40.Height = 0.1496063!
+        Me.txtT1Dip40.Left = 10.14583!
+        Me.txtT1Dip40.Name = "txtT1Dip40"
+        Me.txtT1Dip40.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1Dip40.Text = Nothing
+        Me.txtT1Dip40.Top = 2.269398!
+        Me.txtT1Dip40.Width = 0.472441!
+        '
+        'TextBox434
+        '
+        Me.TextBox434.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox434.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox434.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox434.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox434.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox434.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox434.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox434.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox434.Height = 0.1496063!
+        Me.TextBox434.Left = 0!
+        Me.TextBox434.Name = "TextBox434"
+        Me.TextBox434.Style = "ddo-char-set: 128; text-align: right; font-family: ＭＳ 明朝; "
+        Me.TextBox434.Text = "DIP"
+        Me.TextBox434.Top = 2.269398!
+        Me.TextBox434.Width = 0.472441!
+        '
+        'txtT2Tsd22
+        '
+        Me.txtT2Tsd22.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd22.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd22.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd22.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd22.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd22.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd22.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd22.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd22.Height = 0.1496063!
+        Me.txtT2Tsd22.Left = 0.6041667!
+        Me.txtT2Tsd22.Name = "txtT2Tsd22"
+        Me.txtT2Tsd22.Style = "text-align: center; "
+        Me.txtT2Tsd22.Text = Nothing
+        Me.txtT2Tsd22.Top = 2.441921!
+        Me.txtT2Tsd22.Width = 0.472441!
+        '
+        'txtT2Tsd23
+        '
+        Me.txtT2Tsd23.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd23.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd23.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd23.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd23.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd23.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd23.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd23.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd23.Height = 0.1496063!
+        Me.txtT2Tsd23.Left = 1.09375!
+        Me.txtT2Tsd23.Name = "txtT2Tsd23"
+        Me.txtT2Tsd23.Style = "text-align: center; "
+        Me.txtT2Tsd23.Text = Nothing
+        Me.txtT2Tsd23.Top = 2.441921!
+        Me.txtT2Tsd23.Width = 0.472441!
+        '
+        'txtT2Tsd24
+        '
+        Me.txtT2Tsd24.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd24.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd24.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd24.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd24.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd24.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd24.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd24.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd24.Height = 0.1496063!
+        Me.txtT2Tsd24.Left = 1.583333!
+        Me.txtT2Tsd24.Name = "txtT2Tsd24"
+        Me.txtT2Tsd24.Style = "text-align: center; "
+        Me.txtT2Tsd24.Text = Nothing
+        Me.txtT2Tsd24.Top = 2.441921!
+        Me.txtT2Tsd24.Width = 0.472441!
+        '
+        'txtT2Tsd25
+        '
+        Me.txtT2Tsd25.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd25.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd25.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd25.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd25.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd25.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd25.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd25.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd25.Height = 0.1496063!
+        Me.txtT2Tsd25.Left = 2.072917!
+        Me.txtT2Tsd25.Name = "txtT2Tsd25"
+        Me.txtT2Tsd25.Style = "text-align: center; "
+        Me.txtT2Tsd25.Text = Nothing
+        Me.txtT2Tsd25.Top = 2.441921!
+        Me.txtT2Tsd25.Width = 0.472441!
+        '
+        'txtT2Tsd26
+        '
+        Me.txtT2Tsd26.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd26.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd26.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd26.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd26.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd26.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd26.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd26.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd26.Height = 0.1496063!
+        Me.txtT2Tsd26.Left = 2.5625!
+        Me.txtT2Tsd26.Name = "txtT2Tsd26"
+        Me.txtT2Tsd26.Style = "text-align: center; "
+        Me.txtT2Tsd26.Text = Nothing
+        Me.txtT2Tsd26.Top = 2.441921!
+        Me.txtT2Tsd26.Width = 0.472441!
+        '
+        'txtT2Tsd27
+        '
+        Me.txtT2Tsd27.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd27.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd27.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd27.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd27.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd27.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd27.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd27.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd27.Height = 0.1496063!
+        Me.txtT2Tsd27.Left = 3.052083!
+        Me.txtT2Tsd27.Name = "txtT2Tsd27"
+        Me.txtT2Tsd27.Style = "text-align: center; "
+        Me.txtT2Tsd27.Text = Nothing
+        Me.txtT2Tsd27.Top = 2.441921!
+        Me.txtT2Tsd27.Width = 0.472441!
+        '
+        'txtT2Tsd28
+        '
+        Me.txtT2Tsd28.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd28.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd28.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd28.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd28.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd28.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd28.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd28.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd28.Height = 0.1496063!
+        Me.txtT2Tsd28.Left = 3.541667!
+        Me.txtT2Tsd28.Name = "txtT2Tsd28"
+        Me.txtT2Tsd28.Style = "text-align: center; "
+        Me.txtT2Tsd28.Text = Nothing
+        Me.txtT2Tsd28.Top = 2.441921!
+        Me.txtT2Tsd28.Width = 0.472441!
+        '
+        'txtT2Tsd29
+        '
+        Me.txtT2Tsd29.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd29.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd29.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd29.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd29.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd29.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd29.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd29.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd29.Height = 0.1496063!
+        Me.txtT2Tsd29.Left = 4.03125!
+        Me.txtT2Tsd29.Name = "txtT2Tsd29"
+        Me.txtT2Tsd29.Style = "text-align: center; "
+        Me.txtT2Tsd29.Text = Nothing
+        Me.txtT2Tsd29.Top = 2.441921!
+        Me.txtT2Tsd29.Width = 0.472441!
+        '
+        'txtT2Tsd30
+        '
+        Me.txtT2Tsd30.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd30.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd30.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd30.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd30.Height = 0.1496063!
+        Me.txtT2Tsd30.Left = 4.520833!
+        Me.txtT2Tsd30.Name = "txtT2Tsd30"
+        Me.txtT2Tsd30.Style = "text-align: center; "
+        Me.txtT2Tsd30.Text = Nothing
+        Me.txtT2Tsd30.Top = 2.441921!
+        Me.txtT2Tsd30.Width = 0.472441!
+        '
+        'txtT2Tsd31
+        '
+        Me.txtT2Tsd31.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd31.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd31.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd31.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd31.Height = 0.1496063!
+        Me.txtT2Tsd31.Left = 5.010417!
+        Me.txtT2Tsd31.Name = "txtT2Tsd31"
+        Me.txtT2Tsd31.Style = "text-align: center; "
+        Me.txtT2Tsd31.Text = Nothing
+        Me.txtT2Tsd31.Top = 2.441921!
+        Me.txtT2Tsd31.Width = 0.472441!
+        '
+        'txtT2Tsd32
+        '
+        Me.txtT2Tsd32.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd32.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd32.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd32.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd32.Height = 0.1496063!
+        Me.txtT2Tsd32.Left = 5.5!
+        Me.txtT2Tsd32.Name = "txtT2Tsd32"
+        Me.txtT2Tsd32.Style = "text-align: center; "
+        Me.txtT2Tsd32.Text = Nothing
+        Me.txtT2Tsd32.Top = 2.441921!
+        Me.txtT2Tsd32.Width = 0.472441!
+        '
+        'txtT2Tsd33
+        '
+        Me.txtT2Tsd33.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd33.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd33.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd33.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd33.Height = 0.1496063!
+        Me.txtT2Tsd33.Left = 5.989583!
+        Me.txtT2Tsd33.Name = "txtT2Tsd33"
+        Me.txtT2Tsd33.Style = "text-align: center; "
+        Me.txtT2Tsd33.Text = Nothing
+        Me.txtT2Tsd33.Top = 2.441921!
+        Me.txtT2Tsd33.Width = 0.472441!
+        '
+        'txtT2Tsd34
+        '
+        Me.txtT2Tsd34.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd34.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd34.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd34.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd34.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd34.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd34.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd34.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd34.Height = 0.1496063!
+        Me.txtT2Tsd34.Left = 6.479167!
+        Me.txtT2Tsd34.Name = "txtT2Tsd34"
+        Me.txtT2Tsd34.Style = "text-align: center; "
+        Me.txtT2Tsd34.Text = Nothing
+        Me.txtT2Tsd34.Top = 2.441921!
+        Me.txtT2Tsd34.Width = 0.472441!
+        '
+        'txtT2Tsd35
+        '
+        Me.txtT2Tsd35.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd35.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd35.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd35.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd35.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd35.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd35.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd35.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd35.Height = 0.1496063!
+        Me.txtT2Tsd35.Left = 6.96875!
+        Me.txtT2Tsd35.Name = "txtT2Tsd35"
+        Me.txtT2Tsd35.Style = "text-align: center; "
+        Me.txtT2Tsd35.Text = Nothing
+        Me.txtT2Tsd35.Top = 2.441921!
+        Me.txtT2Tsd35.Width = 0.472441!
+        '
+        'txtT2Tsd36
+        '
+        Me.txtT2Tsd36.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd36.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd36.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd36.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd36.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd36.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd36.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd36.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd36.Height = 0.1496063!
+        Me.txtT2Tsd36.Left = 7.458333!
+        Me.txtT2Tsd36.Name = "txtT2Tsd36"
+        Me.txtT2Tsd36.Style = "text-align: center; "
+        Me.txtT2Tsd36.Text = Nothing
+        Me.txtT2Tsd36.Top = 2.441921!
+        Me.txtT2Tsd36.Width = 0.472441!
+        '
+        'txtT2Tsd37
+        '
+        Me.txtT2Tsd37.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd37.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd37.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd37.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd37.Height = 0.1496063!
+        Me.txtT2Tsd37.Left = 7.947917!
+        Me.txtT2Tsd37.Name = "txtT2Tsd37"
+        Me.txtT2Tsd37.Style = "text-align: center; "
+        Me.txtT2Tsd37.Text = Nothing
+        Me.txtT2Tsd37.Top = 2.441921!
+        Me.txtT2Tsd37.Width = 0.472441!
+        '
+        'txtT2Tsd38
+        '
+        Me.txtT2Tsd38.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd38.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd38.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd38.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd38.Height = 0.1496063!
+        Me.txtT2Tsd38.Left = 8.4375!
+        Me.txtT2Tsd38.Name = "txtT2Tsd38"
+        Me.txtT2Tsd38.Style = "text-align: center; "
+        Me.txtT2Tsd38.Text = Nothing
+        Me.txtT2Tsd38.Top = 2.441921!
+        Me.txtT2Tsd38.Width = 0.472441!
+        '
+        'txtT2Tsd39
+        '
+        Me.txtT2Tsd39.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd39.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd39.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd39.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd39.Height = 0.1496063!
+        Me.txtT2Tsd39.Left = 8.927083!
+        Me.txtT2Tsd39.Name = "txtT2Tsd39"
+        Me.txtT2Tsd39.Style = "text-align: center; "
+        Me.txtT2Tsd39.Text = Nothing
+        Me.txtT2Tsd39.Top = 2.441921!
+        Me.txtT2Tsd39.Width = 0.472441!
+        '
+        'txtT2Tsd40
+        '
+        Me.txtT2Tsd40.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd40.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd40.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd40.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd40.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd40.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd40.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd40.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd40.Height = 0.1496063!
+        Me.txtT2Tsd40.Left = 9.416667!
+        Me.txtT2Tsd40.Name = "txtT2Tsd40"
+        Me.txtT2Tsd40.Style = "text-align: center; "
+        Me.txtT2Tsd40.Text = Nothing
+        Me.txtT2Tsd40.Top = 2.441921!
+        Me.txtT2Tsd40.Width = 0.472441!
+        '
+        'txtT2Tsd41
+        '
+        Me.txtT2Tsd41.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd41.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd41.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd41.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd41.Height = 0.1496063!
+        Me.txtT2Tsd41.Left = 9.90625!
+        Me.txtT2Tsd41.Name = "txtT2Tsd41"
+        Me.txtT2Tsd41.Style = "text-align: center; "
+        Me.txtT2Tsd41.Text = Nothing
+        Me.txtT2Tsd41.Top = 2.441921!
+        Me.txtT2Tsd41.Width = 0.472441!
+        '
+        'txtT2Tsd42
+        '
+        Me.txtT2Tsd42.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tsd42.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd42.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tsd42.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd42.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tsd42.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd42.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tsd42.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tsd42.Height = 0.1496063!
+        Me.txtT2Tsd42.Left = 10.39583!
+        Me.txtT2Tsd42.Name = "txtT2Tsd42"
+        Me.txtT2Tsd42.Style = "text-align: center; "
+        Me.txtT2Tsd42.Text = Nothing
+        Me.txtT2Tsd42.Top = 2.441921!
+        Me.txtT2Tsd42.Width = 0.472441!
+        '
+        'TextBox456
+        '
+        Me.TextBox456.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox456.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox456.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox456.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox456.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox456.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox456.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox456.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox456.Height = 0.1496063!
+        Me.TextBox456.Left = 0!
+        Me.TextBox456.Name = "TextBox456"
+        Me.TextBox456.Style = "text-align: right; "
+        Me.TextBox456.Text = "② Tsd"
+        Me.TextBox456.Top = 2.441921!
+        Me.TextBox456.Width = 0.472441!
+        '
+        'txtT2Tse22
+        '
+        Me.txtT2Tse22.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse22.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse22.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse22.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse22.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse22.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse22.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse22.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse22.Height = 0.1496063!
+        Me.txtT2Tse22.Left = 0.6041667!
+        Me.txtT2Tse22.Name = "txtT2Tse22"
+        Me.txtT2Tse22.Style = "text-align: center; "
+        Me.txtT2Tse22.Text = Nothing
+        Me.txtT2Tse22.Top = 2.593611!
+        Me.txtT2Tse22.Width = 0.472441!
+        '
+        'txtT2Tse23
+        '
+        Me.txtT2Tse23.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse23.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse23.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse23.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+    End Sub
+
+End Class

@@ -1,0 +1,695 @@
+Partial Public Class ARptET_Sub_HRope_S2_2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart6()
+        '
+        'txtT2Tse09
+        '
+        Me.txtT2Tse09.Name = "txtT2Tse09"
+        Me.txtT2Tse09.Style = "text-align: center; "
+        Me.txtT2Tse09.Text = Nothing
+        Me.txtT2Tse09.Top = 1.076944!
+        Me.txtT2Tse09.Width = 0.472441!
+        '
+        'txtT2Tse10
+        '
+        Me.txtT2Tse10.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse10.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse10.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse10.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse10.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse10.Height = 0.1496063!
+        Me.txtT2Tse10.Left = 5.010417!
+        Me.txtT2Tse10.Name = "txtT2Tse10"
+        Me.txtT2Tse10.Style = "text-align: center; "
+        Me.txtT2Tse10.Text = Nothing
+        Me.txtT2Tse10.Top = 1.076944!
+        Me.txtT2Tse10.Width = 0.472441!
+        '
+        'txtT2Tse11
+        '
+        Me.txtT2Tse11.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse11.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse11.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse11.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse11.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse11.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse11.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse11.Height = 0.1496063!
+        Me.txtT2Tse11.Left = 5.5!
+        Me.txtT2Tse11.Name = "txtT2Tse11"
+        Me.txtT2Tse11.Style = "text-align: center; "
+        Me.txtT2Tse11.Text = Nothing
+        Me.txtT2Tse11.Top = 1.076944!
+        Me.txtT2Tse11.Width = 0.472441!
+        '
+        'txtT2Tse12
+        '
+        Me.txtT2Tse12.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse12.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse12.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse12.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse12.Height = 0.1496063!
+        Me.txtT2Tse12.Left = 5.989583!
+        Me.txtT2Tse12.Name = "txtT2Tse12"
+        Me.txtT2Tse12.Style = "text-align: center; "
+        Me.txtT2Tse12.Text = Nothing
+        Me.txtT2Tse12.Top = 1.076944!
+        Me.txtT2Tse12.Width = 0.472441!
+        '
+        'txtT2Tse13
+        '
+        Me.txtT2Tse13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse13.Height = 0.1496063!
+        Me.txtT2Tse13.Left = 6.479167!
+        Me.txtT2Tse13.Name = "txtT2Tse13"
+        Me.txtT2Tse13.Style = "text-align: center; "
+        Me.txtT2Tse13.Text = Nothing
+        Me.txtT2Tse13.Top = 1.076944!
+        Me.txtT2Tse13.Width = 0.472441!
+        '
+        'txtT2Tse14
+        '
+        Me.txtT2Tse14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse14.Height = 0.1496063!
+        Me.txtT2Tse14.Left = 6.96875!
+        Me.txtT2Tse14.Name = "txtT2Tse14"
+        Me.txtT2Tse14.Style = "text-align: center; "
+        Me.txtT2Tse14.Text = Nothing
+        Me.txtT2Tse14.Top = 1.076944!
+        Me.txtT2Tse14.Width = 0.472441!
+        '
+        'txtT2Tse15
+        '
+        Me.txtT2Tse15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse15.Height = 0.1496063!
+        Me.txtT2Tse15.Left = 7.458333!
+        Me.txtT2Tse15.Name = "txtT2Tse15"
+        Me.txtT2Tse15.Style = "text-align: center; "
+        Me.txtT2Tse15.Text = Nothing
+        Me.txtT2Tse15.Top = 1.076944!
+        Me.txtT2Tse15.Width = 0.472441!
+        '
+        'txtT2Tse16
+        '
+        Me.txtT2Tse16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse16.Height = 0.1496063!
+        Me.txtT2Tse16.Left = 7.947917!
+        Me.txtT2Tse16.Name = "txtT2Tse16"
+        Me.txtT2Tse16.Style = "text-align: center; "
+        Me.txtT2Tse16.Text = Nothing
+        Me.txtT2Tse16.Top = 1.076944!
+        Me.txtT2Tse16.Width = 0.472441!
+        '
+        'txtT2Tse17
+        '
+        Me.txtT2Tse17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse17.Height = 0.1496063!
+        Me.txtT2Tse17.Left = 8.4375!
+        Me.txtT2Tse17.Name = "txtT2Tse17"
+        Me.txtT2Tse17.Style = "text-align: center; "
+        Me.txtT2Tse17.Text = Nothing
+        Me.txtT2Tse17.Top = 1.076944!
+        Me.txtT2Tse17.Width = 0.472441!
+        '
+        'txtT2Tse18
+        '
+        Me.txtT2Tse18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse18.Height = 0.1496063!
+        Me.txtT2Tse18.Left = 8.927083!
+        Me.txtT2Tse18.Name = "txtT2Tse18"
+        Me.txtT2Tse18.Style = "text-align: center; "
+        Me.txtT2Tse18.Text = Nothing
+        Me.txtT2Tse18.Top = 1.076944!
+        Me.txtT2Tse18.Width = 0.472441!
+        '
+        'txtT2Tse19
+        '
+        Me.txtT2Tse19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse19.Height = 0.1496063!
+        Me.txtT2Tse19.Left = 9.416667!
+        Me.txtT2Tse19.Name = "txtT2Tse19"
+        Me.txtT2Tse19.Style = "text-align: center; "
+        Me.txtT2Tse19.Text = Nothing
+        Me.txtT2Tse19.Top = 1.076944!
+        Me.txtT2Tse19.Width = 0.472441!
+        '
+        'txtT2Tse20
+        '
+        Me.txtT2Tse20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse20.Height = 0.1496063!
+        Me.txtT2Tse20.Left = 9.90625!
+        Me.txtT2Tse20.Name = "txtT2Tse20"
+        Me.txtT2Tse20.Style = "text-align: center; "
+        Me.txtT2Tse20.Text = Nothing
+        Me.txtT2Tse20.Top = 1.076944!
+        Me.txtT2Tse20.Width = 0.472441!
+        '
+        'txtT2Tse21
+        '
+        Me.txtT2Tse21.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Tse21.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse21.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Tse21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse21.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Tse21.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse21.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Tse21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Tse21.Height = 0.1496063!
+        Me.txtT2Tse21.Left = 10.39583!
+        Me.txtT2Tse21.Name = "txtT2Tse21"
+        Me.txtT2Tse21.Style = "text-align: center; "
+        Me.txtT2Tse21.Text = Nothing
+        Me.txtT2Tse21.Top = 1.076944!
+        Me.txtT2Tse21.Width = 0.472441!
+        '
+        'TextBox110
+        '
+        Me.TextBox110.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox110.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox110.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox110.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox110.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox110.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox110.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox110.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox110.Height = 0.1496063!
+        Me.TextBox110.Left = 0!
+        Me.TextBox110.Name = "TextBox110"
+        Me.TextBox110.Style = "text-align: right; "
+        Me.TextBox110.Text = "Tse"
+        Me.TextBox110.Top = 1.076944!
+        Me.TextBox110.Width = 0.472441!
+        '
+        'txtT2To01
+        '
+        Me.txtT2To01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To01.Height = 0.1496063!
+        Me.txtT2To01.Left = 0.8437502!
+        Me.txtT2To01.Name = "txtT2To01"
+        Me.txtT2To01.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To01.Text = Nothing
+        Me.txtT2To01.Top = 1.224393!
+        Me.txtT2To01.Width = 0.472441!
+        '
+        'txtT2To02
+        '
+        Me.txtT2To02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To02.Height = 0.1496063!
+        Me.txtT2To02.Left = 1.333333!
+        Me.txtT2To02.Name = "txtT2To02"
+        Me.txtT2To02.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To02.Text = Nothing
+        Me.txtT2To02.Top = 1.224393!
+        Me.txtT2To02.Width = 0.472441!
+        '
+        'txtT2To03
+        '
+        Me.txtT2To03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To03.Height = 0.1496063!
+        Me.txtT2To03.Left = 1.822916!
+        Me.txtT2To03.Name = "txtT2To03"
+        Me.txtT2To03.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To03.Text = Nothing
+        Me.txtT2To03.Top = 1.224393!
+        Me.txtT2To03.Width = 0.472441!
+        '
+        'txtT2To04
+        '
+        Me.txtT2To04.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To04.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To04.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To04.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To04.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To04.Height = 0.1496063!
+        Me.txtT2To04.Left = 2.3125!
+        Me.txtT2To04.Name = "txtT2To04"
+        Me.txtT2To04.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To04.Text = Nothing
+        Me.txtT2To04.Top = 1.224393!
+        Me.txtT2To04.Width = 0.472441!
+        '
+        'txtT2To05
+        '
+        Me.txtT2To05.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To05.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To05.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To05.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To05.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To05.Height = 0.1496063!
+        Me.txtT2To05.Left = 2.802083!
+        Me.txtT2To05.Name = "txtT2To05"
+        Me.txtT2To05.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To05.Text = Nothing
+        Me.txtT2To05.Top = 1.224393!
+        Me.txtT2To05.Width = 0.472441!
+        '
+        'txtT2To06
+        '
+        Me.txtT2To06.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To06.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To06.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To06.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To06.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To06.Height = 0.1496063!
+        Me.txtT2To06.Left = 3.291666!
+        Me.txtT2To06.Name = "txtT2To06"
+        Me.txtT2To06.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To06.Text = Nothing
+        Me.txtT2To06.Top = 1.224393!
+        Me.txtT2To06.Width = 0.472441!
+        '
+        'txtT2To07
+        '
+        Me.txtT2To07.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To07.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To07.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To07.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To07.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To07.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To07.Height = 0.1496063!
+        Me.txtT2To07.Left = 3.78125!
+        Me.txtT2To07.Name = "txtT2To07"
+        Me.txtT2To07.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To07.Text = Nothing
+        Me.txtT2To07.Top = 1.224393!
+        Me.txtT2To07.Width = 0.472441!
+        '
+        'txtT2To08
+        '
+        Me.txtT2To08.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To08.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To08.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To08.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To08.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To08.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To08.Height = 0.1496063!
+        Me.txtT2To08.Left = 4.270833!
+        Me.txtT2To08.Name = "txtT2To08"
+        Me.txtT2To08.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To08.Text = Nothing
+        Me.txtT2To08.Top = 1.224393!
+        Me.txtT2To08.Width = 0.472441!
+        '
+        'txtT2To09
+        '
+        Me.txtT2To09.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Height = 0.1496063!
+        Me.txtT2To09.Left = 4.760416!
+        Me.txtT2To09.Name = "txtT2To09"
+        Me.txtT2To09.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To09.Text = Nothing
+        Me.txtT2To09.Top = 1.224393!
+        Me.txtT2To09.Width = 0.472441!
+        '
+        'txtT2To10
+        '
+        Me.txtT2To10.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Height = 0.1496063!
+        Me.txtT2To10.Left = 5.25!
+        Me.txtT2To10.Name = "txtT2To10"
+        Me.txtT2To10.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To10.Text = Nothing
+        Me.txtT2To10.Top = 1.224393!
+        Me.txtT2To10.Width = 0.472441!
+        '
+        'txtT2To11
+        '
+        Me.txtT2To11.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Height = 0.1496063!
+        Me.txtT2To11.Left = 5.739583!
+        Me.txtT2To11.Name = "txtT2To11"
+        Me.txtT2To11.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To11.Text = Nothing
+        Me.txtT2To11.Top = 1.224393!
+        Me.txtT2To11.Width = 0.472441!
+        '
+        'txtT2To12
+        '
+        Me.txtT2To12.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Height = 0.1496063!
+        Me.txtT2To12.Left = 6.229167!
+        Me.txtT2To12.Name = "txtT2To12"
+        Me.txtT2To12.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To12.Text = Nothing
+        Me.txtT2To12.Top = 1.224393!
+        Me.txtT2To12.Width = 0.472441!
+        '
+        'txtT2To13
+        '
+        Me.txtT2To13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Height = 0.1496063!
+        Me.txtT2To13.Left = 6.71875!
+        Me.txtT2To13.Name = "txtT2To13"
+        Me.txtT2To13.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To13.Text = Nothing
+        Me.txtT2To13.Top = 1.224393!
+        Me.txtT2To13.Width = 0.472441!
+        '
+        'txtT2To14
+        '
+        Me.txtT2To14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Height = 0.1496063!
+        Me.txtT2To14.Left = 7.208333!
+        Me.txtT2To14.Name = "txtT2To14"
+        Me.txtT2To14.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To14.Text = Nothing
+        Me.txtT2To14.Top = 1.224393!
+        Me.txtT2To14.Width = 0.472441!
+        '
+        'txtT2To15
+        '
+        Me.txtT2To15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Height = 0.1496063!
+        Me.txtT2To15.Left = 7.697917!
+        Me.txtT2To15.Name = "txtT2To15"
+        Me.txtT2To15.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To15.Text = Nothing
+        Me.txtT2To15.Top = 1.224393!
+        Me.txtT2To15.Width = 0.472441!
+        '
+        'txtT2To16
+        '
+        Me.txtT2To16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Height = 0.1496063!
+        Me.txtT2To16.Left = 8.1875!
+        Me.txtT2To16.Name = "txtT2To16"
+        Me.txtT2To16.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To16.Text = Nothing
+        Me.txtT2To16.Top = 1.224393!
+        Me.txtT2To16.Width = 0.472441!
+        '
+        'txtT2To17
+        '
+        Me.txtT2To17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Height = 0.1496063!
+        Me.txtT2To17.Left = 8.677085!
+        Me.txtT2To17.Name = "txtT2To17"
+        Me.txtT2To17.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To17.Text = Nothing
+        Me.txtT2To17.Top = 1.224393!
+        Me.txtT2To17.Width = 0.472441!
+        '
+        'txtT2To18
+        '
+        Me.txtT2To18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Height = 0.1496063!
+        Me.txtT2To18.Left = 9.166668!
+        Me.txtT2To18.Name = "txtT2To18"
+        Me.txtT2To18.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To18.Text = Nothing
+        Me.txtT2To18.Top = 1.224393!
+        Me.txtT2To18.Width = 0.472441!
+        '
+        'txtT2To19
+        '
+        Me.txtT2To19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Height = 0.1496063!
+        Me.txtT2To19.Left = 9.656251!
+        Me.txtT2To19.Name = "txtT2To19"
+        Me.txtT2To19.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To19.Text = Nothing
+        Me.txtT2To19.Top = 1.224393!
+        Me.txtT2To19.Width = 0.472441!
+        '
+        'txtT2To20
+        '
+        Me.txtT2To20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Height = 0.1496063!
+        Me.txtT2To20.Left = 10.14583!
+        Me.txtT2To20.Name = "txtT2To20"
+        Me.txtT2To20.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To20.Text = Nothing
+        Me.txtT2To20.Top = 1.224393!
+        Me.txtT2To20.Width = 0.472441!
+        '
+        'TextBox131
+        '
+        Me.TextBox131.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Height = 0.1496063!
+        Me.TextBox131.Left = 0!
+        Me.TextBox131.Name = "TextBox131"
+        Me.TextBox131.Style = "ddo-char-set: 128; text-align: right; font-family: ＭＳ 明朝; "
+        Me.TextBox131.Text = "To"
+        Me.TextBox131.Top = 1.224393!
+        Me.TextBox131.Width = 0.472441!
+        '
+        'txtT2Dip01
+        '
+        Me.txtT2Dip01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Height = 0.1496063!
+        Me.txtT2Dip01.Left = 0.8437501!
+        Me.txtT2Dip01.Name = "txtT2Dip01"
+        Me.txtT2Dip01.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip01.Text = Nothing
+        Me.txtT2Dip01.Top = 1.378166!
+        Me.txtT2Dip01.Width = 0.472441!
+        '
+        'txtT2Dip02
+        '
+        Me.txtT2Dip02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Height = 0.1496063!
+        Me.txtT2Dip02.Left = 1.333333!
+        Me.txtT2Dip02.Name = "txtT2Dip02"
+        Me.txtT2Dip02.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip02.Text = Nothing
+        Me.txtT2Dip02.Top = 1.378166!
+        Me.txtT2Dip02.Width = 0.472441!
+        '
+        'txtT2Dip03
+        '
+        Me.txtT2Dip03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Height = 0.1496063!
+        Me.txtT2Dip03.Left = 1.822916!
+        Me.txtT2Dip03.Name = "txtT2Dip03"
+        Me.txtT2Dip03.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip03.Text = Nothing
+        Me.txtT2Dip03.Top = 1.378166!
+        Me.txtT2Dip03.Width = 0.472441!
+        '
+        'txtT2Dip04
+        '
+        Me.txtT2Dip04.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Height = 0.1496063!
+        Me.txtT2Dip04.Left = 2.3125!
+    End Sub
+
+End Class

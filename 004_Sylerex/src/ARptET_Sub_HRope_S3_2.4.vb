@@ -1,0 +1,700 @@
+Partial Public Class ARptET_Sub_HRope_S3_2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+#Region "レポートデザイナーで生成されたコード"
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart9()
+        Me.txtT1Tsd30.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd30.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd30.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd30.Height = 0.1496063!
+        Me.txtT1Tsd30.Left = 4.520833!
+        Me.txtT1Tsd30.Name = "txtT1Tsd30"
+        Me.txtT1Tsd30.Style = "text-align: center; "
+        Me.txtT1Tsd30.Text = Nothing
+        Me.txtT1Tsd30.Top = 2.139403!
+        Me.txtT1Tsd30.Width = 0.472441!
+        '
+        'txtT1Tsd31
+        '
+        Me.txtT1Tsd31.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd31.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd31.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd31.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd31.Height = 0.1496063!
+        Me.txtT1Tsd31.Left = 5.010417!
+        Me.txtT1Tsd31.Name = "txtT1Tsd31"
+        Me.txtT1Tsd31.Style = "text-align: center; "
+        Me.txtT1Tsd31.Text = Nothing
+        Me.txtT1Tsd31.Top = 2.139403!
+        Me.txtT1Tsd31.Width = 0.472441!
+        '
+        'txtT1Tsd32
+        '
+        Me.txtT1Tsd32.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd32.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd32.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd32.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd32.Height = 0.1496063!
+        Me.txtT1Tsd32.Left = 5.5!
+        Me.txtT1Tsd32.Name = "txtT1Tsd32"
+        Me.txtT1Tsd32.Style = "text-align: center; "
+        Me.txtT1Tsd32.Text = Nothing
+        Me.txtT1Tsd32.Top = 2.139403!
+        Me.txtT1Tsd32.Width = 0.472441!
+        '
+        'txtT1Tsd33
+        '
+        Me.txtT1Tsd33.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd33.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd33.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd33.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd33.Height = 0.1496063!
+        Me.txtT1Tsd33.Left = 5.989583!
+        Me.txtT1Tsd33.Name = "txtT1Tsd33"
+        Me.txtT1Tsd33.Style = "text-align: center; "
+        Me.txtT1Tsd33.Text = Nothing
+        Me.txtT1Tsd33.Top = 2.139403!
+        Me.txtT1Tsd33.Width = 0.472441!
+        '
+        'txtT1Tsd34
+        '
+        Me.txtT1Tsd34.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd34.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd34.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd34.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd34.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd34.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd34.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd34.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd34.Height = 0.1496063!
+        Me.txtT1Tsd34.Left = 6.479167!
+        Me.txtT1Tsd34.Name = "txtT1Tsd34"
+        Me.txtT1Tsd34.Style = "text-align: center; "
+        Me.txtT1Tsd34.Text = Nothing
+        Me.txtT1Tsd34.Top = 2.139403!
+        Me.txtT1Tsd34.Width = 0.472441!
+        '
+        'txtT1Tsd35
+        '
+        Me.txtT1Tsd35.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd35.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd35.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd35.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd35.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd35.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd35.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd35.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd35.Height = 0.1496063!
+        Me.txtT1Tsd35.Left = 6.96875!
+        Me.txtT1Tsd35.Name = "txtT1Tsd35"
+        Me.txtT1Tsd35.Style = "text-align: center; "
+        Me.txtT1Tsd35.Text = Nothing
+        Me.txtT1Tsd35.Top = 2.139403!
+        Me.txtT1Tsd35.Width = 0.472441!
+        '
+        'txtT1Tsd36
+        '
+        Me.txtT1Tsd36.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd36.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd36.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd36.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd36.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd36.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd36.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd36.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd36.Height = 0.1496063!
+        Me.txtT1Tsd36.Left = 7.458333!
+        Me.txtT1Tsd36.Name = "txtT1Tsd36"
+        Me.txtT1Tsd36.Style = "text-align: center; "
+        Me.txtT1Tsd36.Text = Nothing
+        Me.txtT1Tsd36.Top = 2.139403!
+        Me.txtT1Tsd36.Width = 0.472441!
+        '
+        'txtT1Tsd37
+        '
+        Me.txtT1Tsd37.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd37.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd37.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd37.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd37.Height = 0.1496063!
+        Me.txtT1Tsd37.Left = 7.947917!
+        Me.txtT1Tsd37.Name = "txtT1Tsd37"
+        Me.txtT1Tsd37.Style = "text-align: center; "
+        Me.txtT1Tsd37.Text = Nothing
+        Me.txtT1Tsd37.Top = 2.139403!
+        Me.txtT1Tsd37.Width = 0.472441!
+        '
+        'txtT1Tsd38
+        '
+        Me.txtT1Tsd38.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd38.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd38.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd38.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd38.Height = 0.1496063!
+        Me.txtT1Tsd38.Left = 8.4375!
+        Me.txtT1Tsd38.Name = "txtT1Tsd38"
+        Me.txtT1Tsd38.Style = "text-align: center; "
+        Me.txtT1Tsd38.Text = Nothing
+        Me.txtT1Tsd38.Top = 2.139403!
+        Me.txtT1Tsd38.Width = 0.472441!
+        '
+        'txtT1Tsd39
+        '
+        Me.txtT1Tsd39.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd39.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd39.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd39.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd39.Height = 0.1496063!
+        Me.txtT1Tsd39.Left = 8.927083!
+        Me.txtT1Tsd39.Name = "txtT1Tsd39"
+        Me.txtT1Tsd39.Style = "text-align: center; "
+        Me.txtT1Tsd39.Text = Nothing
+        Me.txtT1Tsd39.Top = 2.139403!
+        Me.txtT1Tsd39.Width = 0.472441!
+        '
+        'txtT1Tsd40
+        '
+        Me.txtT1Tsd40.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd40.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd40.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd40.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd40.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd40.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd40.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd40.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd40.Height = 0.1496063!
+        Me.txtT1Tsd40.Left = 9.416667!
+        Me.txtT1Tsd40.Name = "txtT1Tsd40"
+        Me.txtT1Tsd40.Style = "text-align: center; "
+        Me.txtT1Tsd40.Text = Nothing
+        Me.txtT1Tsd40.Top = 2.139403!
+        Me.txtT1Tsd40.Width = 0.472441!
+        '
+        'txtT1Tsd41
+        '
+        Me.txtT1Tsd41.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd41.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd41.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd41.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd41.Height = 0.1496063!
+        Me.txtT1Tsd41.Left = 9.90625!
+        Me.txtT1Tsd41.Name = "txtT1Tsd41"
+        Me.txtT1Tsd41.Style = "text-align: center; "
+        Me.txtT1Tsd41.Text = Nothing
+        Me.txtT1Tsd41.Top = 2.139403!
+        Me.txtT1Tsd41.Width = 0.472441!
+        '
+        'txtT1Tsd42
+        '
+        Me.txtT1Tsd42.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd42.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd42.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd42.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd42.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd42.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd42.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd42.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd42.Height = 0.1496063!
+        Me.txtT1Tsd42.Left = 10.39583!
+        Me.txtT1Tsd42.Name = "txtT1Tsd42"
+        Me.txtT1Tsd42.Style = "text-align: center; "
+        Me.txtT1Tsd42.Text = Nothing
+        Me.txtT1Tsd42.Top = 2.139403!
+        Me.txtT1Tsd42.Width = 0.472441!
+        '
+        'TextBox370
+        '
+        Me.TextBox370.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox370.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox370.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox370.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox370.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox370.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox370.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox370.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox370.Height = 0.1496063!
+        Me.TextBox370.Left = 0!
+        Me.TextBox370.Name = "TextBox370"
+        Me.TextBox370.Style = "text-align: right; "
+        Me.TextBox370.Text = "① Tsd"
+        Me.TextBox370.Top = 2.139403!
+        Me.TextBox370.Width = 0.472441!
+        '
+        'txtT1Tse22
+        '
+        Me.txtT1Tse22.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse22.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse22.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse22.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse22.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse22.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse22.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse22.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse22.Height = 0.1496063!
+        Me.txtT1Tse22.Left = 0.6041667!
+        Me.txtT1Tse22.Name = "txtT1Tse22"
+        Me.txtT1Tse22.Style = "text-align: center; "
+        Me.txtT1Tse22.Text = Nothing
+        Me.txtT1Tse22.Top = 2.291092!
+        Me.txtT1Tse22.Width = 0.472441!
+        '
+        'txtT1Tse23
+        '
+        Me.txtT1Tse23.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse23.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse23.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse23.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse23.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse23.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse23.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse23.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse23.Height = 0.1496063!
+        Me.txtT1Tse23.Left = 1.09375!
+        Me.txtT1Tse23.Name = "txtT1Tse23"
+        Me.txtT1Tse23.Style = "text-align: center; "
+        Me.txtT1Tse23.Text = Nothing
+        Me.txtT1Tse23.Top = 2.291092!
+        Me.txtT1Tse23.Width = 0.472441!
+        '
+        'txtT1Tse24
+        '
+        Me.txtT1Tse24.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse24.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse24.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse24.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse24.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse24.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse24.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse24.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse24.Height = 0.1496063!
+        Me.txtT1Tse24.Left = 1.583333!
+        Me.txtT1Tse24.Name = "txtT1Tse24"
+        Me.txtT1Tse24.Style = "text-align: center; "
+        Me.txtT1Tse24.Text = Nothing
+        Me.txtT1Tse24.Top = 2.291092!
+        Me.txtT1Tse24.Width = 0.472441!
+        '
+        'txtT1Tse25
+        '
+        Me.txtT1Tse25.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse25.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse25.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse25.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse25.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse25.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse25.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse25.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse25.Height = 0.1496063!
+        Me.txtT1Tse25.Left = 2.072917!
+        Me.txtT1Tse25.Name = "txtT1Tse25"
+        Me.txtT1Tse25.Style = "text-align: center; "
+        Me.txtT1Tse25.Text = Nothing
+        Me.txtT1Tse25.Top = 2.291092!
+        Me.txtT1Tse25.Width = 0.472441!
+        '
+        'txtT1Tse26
+        '
+        Me.txtT1Tse26.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse26.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse26.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse26.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse26.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse26.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse26.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse26.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse26.Height = 0.1496063!
+        Me.txtT1Tse26.Left = 2.5625!
+        Me.txtT1Tse26.Name = "txtT1Tse26"
+        Me.txtT1Tse26.Style = "text-align: center; "
+        Me.txtT1Tse26.Text = Nothing
+        Me.txtT1Tse26.Top = 2.291092!
+        Me.txtT1Tse26.Width = 0.472441!
+        '
+        'txtT1Tse27
+        '
+        Me.txtT1Tse27.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse27.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse27.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse27.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse27.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse27.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse27.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse27.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse27.Height = 0.1496063!
+        Me.txtT1Tse27.Left = 3.052083!
+        Me.txtT1Tse27.Name = "txtT1Tse27"
+        Me.txtT1Tse27.Style = "text-align: center; "
+        Me.txtT1Tse27.Text = Nothing
+        Me.txtT1Tse27.Top = 2.291092!
+        Me.txtT1Tse27.Width = 0.472441!
+        '
+        'txtT1Tse28
+        '
+        Me.txtT1Tse28.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse28.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse28.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse28.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse28.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse28.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse28.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse28.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse28.Height = 0.1496063!
+        Me.txtT1Tse28.Left = 3.541667!
+        Me.txtT1Tse28.Name = "txtT1Tse28"
+        Me.txtT1Tse28.Style = "text-align: center; "
+        Me.txtT1Tse28.Text = Nothing
+        Me.txtT1Tse28.Top = 2.291092!
+        Me.txtT1Tse28.Width = 0.472441!
+        '
+        'txtT1Tse29
+        '
+        Me.txtT1Tse29.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse29.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse29.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse29.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse29.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse29.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse29.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse29.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse29.Height = 0.1496063!
+        Me.txtT1Tse29.Left = 4.03125!
+        Me.txtT1Tse29.Name = "txtT1Tse29"
+        Me.txtT1Tse29.Style = "text-align: center; "
+        Me.txtT1Tse29.Text = Nothing
+        Me.txtT1Tse29.Top = 2.291092!
+        Me.txtT1Tse29.Width = 0.472441!
+        '
+        'txtT1Tse30
+        '
+        Me.txtT1Tse30.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse30.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse30.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse30.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse30.Height = 0.1496063!
+        Me.txtT1Tse30.Left = 4.520833!
+        Me.txtT1Tse30.Name = "txtT1Tse30"
+        Me.txtT1Tse30.Style = "text-align: center; "
+        Me.txtT1Tse30.Text = Nothing
+        Me.txtT1Tse30.Top = 2.291092!
+        Me.txtT1Tse30.Width = 0.472441!
+        '
+        'txtT1Tse31
+        '
+        Me.txtT1Tse31.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse31.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse31.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse31.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse31.Height = 0.1496063!
+        Me.txtT1Tse31.Left = 5.010417!
+        Me.txtT1Tse31.Name = "txtT1Tse31"
+        Me.txtT1Tse31.Style = "text-align: center; "
+        Me.txtT1Tse31.Text = Nothing
+        Me.txtT1Tse31.Top = 2.291092!
+        Me.txtT1Tse31.Width = 0.472441!
+        '
+        'txtT1Tse32
+        '
+        Me.txtT1Tse32.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse32.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse32.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse32.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse32.Height = 0.1496063!
+        Me.txtT1Tse32.Left = 5.5!
+        Me.txtT1Tse32.Name = "txtT1Tse32"
+        Me.txtT1Tse32.Style = "text-align: center; "
+        Me.txtT1Tse32.Text = Nothing
+        Me.txtT1Tse32.Top = 2.291092!
+        Me.txtT1Tse32.Width = 0.472441!
+        '
+        'txtT1Tse33
+        '
+        Me.txtT1Tse33.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse33.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse33.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse33.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse33.Height = 0.1496063!
+        Me.txtT1Tse33.Left = 5.989583!
+        Me.txtT1Tse33.Name = "txtT1Tse33"
+        Me.txtT1Tse33.Style = "text-align: center; "
+        Me.txtT1Tse33.Text = Nothing
+        Me.txtT1Tse33.Top = 2.291092!
+        Me.txtT1Tse33.Width = 0.472441!
+        '
+        'txtT1Tse34
+        '
+        Me.txtT1Tse34.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse34.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse34.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse34.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse34.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse34.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse34.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse34.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse34.Height = 0.1496063!
+        Me.txtT1Tse34.Left = 6.479167!
+        Me.txtT1Tse34.Name = "txtT1Tse34"
+        Me.txtT1Tse34.Style = "text-align: center; "
+        Me.txtT1Tse34.Text = Nothing
+        Me.txtT1Tse34.Top = 2.291092!
+        Me.txtT1Tse34.Width = 0.472441!
+        '
+        'txtT1Tse35
+        '
+        Me.txtT1Tse35.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse35.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse35.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse35.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse35.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse35.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse35.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse35.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse35.Height = 0.1496063!
+        Me.txtT1Tse35.Left = 6.96875!
+        Me.txtT1Tse35.Name = "txtT1Tse35"
+        Me.txtT1Tse35.Style = "text-align: center; "
+        Me.txtT1Tse35.Text = Nothing
+        Me.txtT1Tse35.Top = 2.291092!
+        Me.txtT1Tse35.Width = 0.472441!
+        '
+        'txtT1Tse36
+        '
+        Me.txtT1Tse36.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse36.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse36.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse36.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse36.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse36.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse36.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse36.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse36.Height = 0.1496063!
+        Me.txtT1Tse36.Left = 7.458333!
+        Me.txtT1Tse36.Name = "txtT1Tse36"
+        Me.txtT1Tse36.Style = "text-align: center; "
+        Me.txtT1Tse36.Text = Nothing
+        Me.txtT1Tse36.Top = 2.291092!
+        Me.txtT1Tse36.Width = 0.472441!
+        '
+        'txtT1Tse37
+        '
+        Me.txtT1Tse37.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse37.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse37.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse37.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse37.Height = 0.1496063!
+        Me.txtT1Tse37.Left = 7.947917!
+        Me.txtT1Tse37.Name = "txtT1Tse37"
+        Me.txtT1Tse37.Style = "text-align: center; "
+        Me.txtT1Tse37.Text = Nothing
+        Me.txtT1Tse37.Top = 2.291092!
+        Me.txtT1Tse37.Width = 0.472441!
+        '
+        'txtT1Tse38
+        '
+        Me.txtT1Tse38.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse38.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse38.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse38.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse38.Height = 0.1496063!
+        Me.txtT1Tse38.Left = 8.4375!
+        Me.txtT1Tse38.Name = "txtT1Tse38"
+        Me.txtT1Tse38.Style = "text-align: center; "
+        Me.txtT1Tse38.Text = Nothing
+        Me.txtT1Tse38.Top = 2.291092!
+        Me.txtT1Tse38.Width = 0.472441!
+        '
+        'txtT1Tse39
+        '
+        Me.txtT1Tse39.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse39.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse39.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse39.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse39.Height = 0.1496063!
+        Me.txtT1Tse39.Left = 8.927083!
+        Me.txtT1Tse39.Name = "txtT1Tse39"
+        Me.txtT1Tse39.Style = "text-align: center; "
+        Me.txtT1Tse39.Text = Nothing
+        Me.txtT1Tse39.Top = 2.291092!
+        Me.txtT1Tse39.Width = 0.472441!
+        '
+        'txtT1Tse40
+        '
+        Me.txtT1Tse40.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse40.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse40.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse40.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse40.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse40.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse40.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse40.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse40.Height = 0.1496063!
+        Me.txtT1Tse40.Left = 9.416667!
+        Me.txtT1Tse40.Name = "txtT1Tse40"
+        Me.txtT1Tse40.Style = "text-align: center; "
+        Me.txtT1Tse40.Text = Nothing
+        Me.txtT1Tse40.Top = 2.291092!
+        Me.txtT1Tse40.Width = 0.472441!
+        '
+        'txtT1Tse41
+        '
+        Me.txtT1Tse41.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse41.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse41.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse41.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse41.Height = 0.1496063!
+        Me.txtT1Tse41.Left = 9.90625!
+        Me.txtT1Tse41.Name = "txtT1Tse41"
+        Me.txtT1Tse41.Style = "text-align: center; "
+        Me.txtT1Tse41.Text = Nothing
+        Me.txtT1Tse41.Top = 2.291092!
+        Me.txtT1Tse41.Width = 0.472441!
+        '
+        'txtT1Tse42
+        '
+        Me.txtT1Tse42.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse42.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse42.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse42.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse42.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse42.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse42.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse42.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse42.Height = 0.1496063!
+        Me.txtT1Tse42.Left = 10.39583!
+        Me.txtT1Tse42.Name = "txtT1Tse42"
+        Me.txtT1Tse42.Style = "text-align: center; "
+        Me.txtT1Tse42.Text = Nothing
+        Me.txtT1Tse42.Top = 2.291092!
+        Me.txtT1Tse42.Width = 0.472441!
+        '
+        'TextBox392
+        '
+        Me.TextBox392.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox392.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox392.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox392.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox392.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox392.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox392.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox392.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox392.Height = 0.1496063!
+        Me.TextBox392.Left = 0!
+        Me.TextBox392.Name = "TextBox392"
+        Me.TextBox392.Style = "text-align: right; "
+        Me.TextBox392.Text = "Tse"
+        Me.TextBox392.Top = 2.291092!
+        Me.TextBox392.Width = 0.472441!
+        '
+        'txtT1To21
+        '
+        Me.txtT1To21.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1To21.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To21.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1To21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To21.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1To21.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To21.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1To21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To21.Height = 0.1496063!
+        Me.txtT1To21.Left = 0.8437502!
+        Me.txtT1To21.Name = "txtT1To21"
+        Me.txtT1To21.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1To21.Text = Nothing
+        Me.txtT1To21.Top = 2.438541!
+        Me.txtT1To21.Width = 0.472441!
+        '
+        'txtT1To22
+        '
+        Me.txtT1To22.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1To22.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To22.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1To22.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To22.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1To22.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To22.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1To22.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To22.Height = 0.1496063!
+        Me.txtT1To22.Left = 1.333333!
+        Me.txtT1To22.Name = "txtT1To22"
+        Me.txtT1To22.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT1To22.Text = Nothing
+        Me.txtT1To22.Top = 2.438541!
+        Me.txtT1To22.Width = 0.472441!
+        '
+        'txtT1To23
+        '
+        Me.txtT1To23.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1To23.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To23.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1To23.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To23.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1To23.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1To23.Border.TopColor = System.Drawing.Color.Black
+    End Sub
+#End Region
+
+
+End Class

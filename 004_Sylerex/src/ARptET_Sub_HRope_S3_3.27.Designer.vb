@@ -1,0 +1,79 @@
+Partial Public Class ARptET_Sub_HRope_S3_3
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+#Region "Windows Form Designer generated code "
+    Friend WithEvents txtT1To57 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To58 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To59 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To60 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox781 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip41 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip42 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip43 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip44 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip45 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip46 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip47 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip48 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip49 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip50 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip51 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip52 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip53 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip54 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip55 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip56 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip57 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip58 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip59 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip60 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox802 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd43 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd44 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd45 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd46 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd47 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd48 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd49 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd50 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd51 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd52 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd53 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd54 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd55 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd56 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd57 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd58 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd59 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd60 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd61 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd62 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd63 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox824 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse43 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse44 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse45 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse46 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse47 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse48 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse49 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse50 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse51 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse52 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse53 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse54 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse55 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse56 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse57 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse58 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse59 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse60 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse61 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse62 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse63 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox846 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2To41 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2To42 As DataDynamics.ActiveReports.TextBox
+#End Region
+
+End Class

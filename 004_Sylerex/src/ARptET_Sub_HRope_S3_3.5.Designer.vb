@@ -1,0 +1,686 @@
+Partial Public Class ARptET_Sub_HRope_S3_3
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    'メモ: 以下のプロシージャは ActiveReports デザイナで必要です。
+    'ActiveReports デザイナを使用して変更できます。
+    'コード エディタを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart8()
+        Me.txtT2To08.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To08.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To08.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To08.Height = 0.1496063!
+        Me.txtT2To08.Left = 4.270833!
+        Me.txtT2To08.Name = "txtT2To08"
+        Me.txtT2To08.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To08.Text = Nothing
+        Me.txtT2To08.Top = 1.224393!
+        Me.txtT2To08.Width = 0.472441!
+        '
+        'txtT2To09
+        '
+        Me.txtT2To09.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To09.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To09.Height = 0.1496063!
+        Me.txtT2To09.Left = 4.760416!
+        Me.txtT2To09.Name = "txtT2To09"
+        Me.txtT2To09.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To09.Text = Nothing
+        Me.txtT2To09.Top = 1.224393!
+        Me.txtT2To09.Width = 0.472441!
+        '
+        'txtT2To10
+        '
+        Me.txtT2To10.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To10.Height = 0.1496063!
+        Me.txtT2To10.Left = 5.25!
+        Me.txtT2To10.Name = "txtT2To10"
+        Me.txtT2To10.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To10.Text = Nothing
+        Me.txtT2To10.Top = 1.224393!
+        Me.txtT2To10.Width = 0.472441!
+        '
+        'txtT2To11
+        '
+        Me.txtT2To11.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To11.Height = 0.1496063!
+        Me.txtT2To11.Left = 5.739583!
+        Me.txtT2To11.Name = "txtT2To11"
+        Me.txtT2To11.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To11.Text = Nothing
+        Me.txtT2To11.Top = 1.224393!
+        Me.txtT2To11.Width = 0.472441!
+        '
+        'txtT2To12
+        '
+        Me.txtT2To12.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To12.Height = 0.1496063!
+        Me.txtT2To12.Left = 6.229167!
+        Me.txtT2To12.Name = "txtT2To12"
+        Me.txtT2To12.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To12.Text = Nothing
+        Me.txtT2To12.Top = 1.224393!
+        Me.txtT2To12.Width = 0.472441!
+        '
+        'txtT2To13
+        '
+        Me.txtT2To13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To13.Height = 0.1496063!
+        Me.txtT2To13.Left = 6.71875!
+        Me.txtT2To13.Name = "txtT2To13"
+        Me.txtT2To13.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To13.Text = Nothing
+        Me.txtT2To13.Top = 1.224393!
+        Me.txtT2To13.Width = 0.472441!
+        '
+        'txtT2To14
+        '
+        Me.txtT2To14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To14.Height = 0.1496063!
+        Me.txtT2To14.Left = 7.208333!
+        Me.txtT2To14.Name = "txtT2To14"
+        Me.txtT2To14.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To14.Text = Nothing
+        Me.txtT2To14.Top = 1.224393!
+        Me.txtT2To14.Width = 0.472441!
+        '
+        'txtT2To15
+        '
+        Me.txtT2To15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To15.Height = 0.1496063!
+        Me.txtT2To15.Left = 7.697917!
+        Me.txtT2To15.Name = "txtT2To15"
+        Me.txtT2To15.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To15.Text = Nothing
+        Me.txtT2To15.Top = 1.224393!
+        Me.txtT2To15.Width = 0.472441!
+        '
+        'txtT2To16
+        '
+        Me.txtT2To16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To16.Height = 0.1496063!
+        Me.txtT2To16.Left = 8.1875!
+        Me.txtT2To16.Name = "txtT2To16"
+        Me.txtT2To16.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To16.Text = Nothing
+        Me.txtT2To16.Top = 1.224393!
+        Me.txtT2To16.Width = 0.472441!
+        '
+        'txtT2To17
+        '
+        Me.txtT2To17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To17.Height = 0.1496063!
+        Me.txtT2To17.Left = 8.677085!
+        Me.txtT2To17.Name = "txtT2To17"
+        Me.txtT2To17.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To17.Text = Nothing
+        Me.txtT2To17.Top = 1.224393!
+        Me.txtT2To17.Width = 0.472441!
+        '
+        'txtT2To18
+        '
+        Me.txtT2To18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To18.Height = 0.1496063!
+        Me.txtT2To18.Left = 9.166668!
+        Me.txtT2To18.Name = "txtT2To18"
+        Me.txtT2To18.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To18.Text = Nothing
+        Me.txtT2To18.Top = 1.224393!
+        Me.txtT2To18.Width = 0.472441!
+        '
+        'txtT2To19
+        '
+        Me.txtT2To19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To19.Height = 0.1496063!
+        Me.txtT2To19.Left = 9.656251!
+        Me.txtT2To19.Name = "txtT2To19"
+        Me.txtT2To19.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To19.Text = Nothing
+        Me.txtT2To19.Top = 1.224393!
+        Me.txtT2To19.Width = 0.472441!
+        '
+        'txtT2To20
+        '
+        Me.txtT2To20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2To20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2To20.Height = 0.1496063!
+        Me.txtT2To20.Left = 10.14583!
+        Me.txtT2To20.Name = "txtT2To20"
+        Me.txtT2To20.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2To20.Text = Nothing
+        Me.txtT2To20.Top = 1.224393!
+        Me.txtT2To20.Width = 0.472441!
+        '
+        'TextBox131
+        '
+        Me.TextBox131.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox131.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox131.Height = 0.1496063!
+        Me.TextBox131.Left = 0!
+        Me.TextBox131.Name = "TextBox131"
+        Me.TextBox131.Style = "ddo-char-set: 128; text-align: right; font-family: ＭＳ 明朝; "
+        Me.TextBox131.Text = "To"
+        Me.TextBox131.Top = 1.224393!
+        Me.TextBox131.Width = 0.472441!
+        '
+        'txtT2Dip01
+        '
+        Me.txtT2Dip01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip01.Height = 0.1496063!
+        Me.txtT2Dip01.Left = 0.8437501!
+        Me.txtT2Dip01.Name = "txtT2Dip01"
+        Me.txtT2Dip01.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip01.Text = Nothing
+        Me.txtT2Dip01.Top = 1.378166!
+        Me.txtT2Dip01.Width = 0.472441!
+        '
+        'txtT2Dip02
+        '
+        Me.txtT2Dip02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip02.Height = 0.1496063!
+        Me.txtT2Dip02.Left = 1.333333!
+        Me.txtT2Dip02.Name = "txtT2Dip02"
+        Me.txtT2Dip02.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip02.Text = Nothing
+        Me.txtT2Dip02.Top = 1.378166!
+        Me.txtT2Dip02.Width = 0.472441!
+        '
+        'txtT2Dip03
+        '
+        Me.txtT2Dip03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip03.Height = 0.1496063!
+        Me.txtT2Dip03.Left = 1.822916!
+        Me.txtT2Dip03.Name = "txtT2Dip03"
+        Me.txtT2Dip03.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip03.Text = Nothing
+        Me.txtT2Dip03.Top = 1.378166!
+        Me.txtT2Dip03.Width = 0.472441!
+        '
+        'txtT2Dip04
+        '
+        Me.txtT2Dip04.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip04.Height = 0.1496063!
+        Me.txtT2Dip04.Left = 2.3125!
+        Me.txtT2Dip04.Name = "txtT2Dip04"
+        Me.txtT2Dip04.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip04.Text = Nothing
+        Me.txtT2Dip04.Top = 1.378166!
+        Me.txtT2Dip04.Width = 0.472441!
+        '
+        'txtT2Dip05
+        '
+        Me.txtT2Dip05.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip05.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip05.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip05.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip05.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip05.Height = 0.1496063!
+        Me.txtT2Dip05.Left = 2.802083!
+        Me.txtT2Dip05.Name = "txtT2Dip05"
+        Me.txtT2Dip05.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip05.Text = Nothing
+        Me.txtT2Dip05.Top = 1.378166!
+        Me.txtT2Dip05.Width = 0.472441!
+        '
+        'txtT2Dip06
+        '
+        Me.txtT2Dip06.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip06.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip06.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip06.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip06.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip06.Height = 0.1496063!
+        Me.txtT2Dip06.Left = 3.291666!
+        Me.txtT2Dip06.Name = "txtT2Dip06"
+        Me.txtT2Dip06.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip06.Text = Nothing
+        Me.txtT2Dip06.Top = 1.378166!
+        Me.txtT2Dip06.Width = 0.472441!
+        '
+        'txtT2Dip07
+        '
+        Me.txtT2Dip07.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip07.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip07.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip07.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip07.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip07.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip07.Height = 0.1496063!
+        Me.txtT2Dip07.Left = 3.78125!
+        Me.txtT2Dip07.Name = "txtT2Dip07"
+        Me.txtT2Dip07.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip07.Text = Nothing
+        Me.txtT2Dip07.Top = 1.378166!
+        Me.txtT2Dip07.Width = 0.472441!
+        '
+        'txtT2Dip08
+        '
+        Me.txtT2Dip08.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip08.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip08.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip08.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip08.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip08.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip08.Height = 0.1496063!
+        Me.txtT2Dip08.Left = 4.270833!
+        Me.txtT2Dip08.Name = "txtT2Dip08"
+        Me.txtT2Dip08.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip08.Text = Nothing
+        Me.txtT2Dip08.Top = 1.378166!
+        Me.txtT2Dip08.Width = 0.472441!
+        '
+        'txtT2Dip09
+        '
+        Me.txtT2Dip09.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip09.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip09.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip09.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip09.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip09.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip09.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip09.Height = 0.1496063!
+        Me.txtT2Dip09.Left = 4.760416!
+        Me.txtT2Dip09.Name = "txtT2Dip09"
+        Me.txtT2Dip09.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip09.Text = Nothing
+        Me.txtT2Dip09.Top = 1.378166!
+        Me.txtT2Dip09.Width = 0.472441!
+        '
+        'txtT2Dip10
+        '
+        Me.txtT2Dip10.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip10.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip10.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip10.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip10.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip10.Height = 0.1496063!
+        Me.txtT2Dip10.Left = 5.25!
+        Me.txtT2Dip10.Name = "txtT2Dip10"
+        Me.txtT2Dip10.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip10.Text = Nothing
+        Me.txtT2Dip10.Top = 1.378166!
+        Me.txtT2Dip10.Width = 0.472441!
+        '
+        'txtT2Dip11
+        '
+        Me.txtT2Dip11.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip11.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip11.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip11.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip11.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip11.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip11.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip11.Height = 0.1496063!
+        Me.txtT2Dip11.Left = 5.739583!
+        Me.txtT2Dip11.Name = "txtT2Dip11"
+        Me.txtT2Dip11.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip11.Text = Nothing
+        Me.txtT2Dip11.Top = 1.378166!
+        Me.txtT2Dip11.Width = 0.472441!
+        '
+        'txtT2Dip12
+        '
+        Me.txtT2Dip12.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip12.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip12.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip12.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip12.Height = 0.1496063!
+        Me.txtT2Dip12.Left = 6.229167!
+        Me.txtT2Dip12.Name = "txtT2Dip12"
+        Me.txtT2Dip12.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip12.Text = Nothing
+        Me.txtT2Dip12.Top = 1.378166!
+        Me.txtT2Dip12.Width = 0.472441!
+        '
+        'txtT2Dip13
+        '
+        Me.txtT2Dip13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip13.Height = 0.1496063!
+        Me.txtT2Dip13.Left = 6.71875!
+        Me.txtT2Dip13.Name = "txtT2Dip13"
+        Me.txtT2Dip13.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip13.Text = Nothing
+        Me.txtT2Dip13.Top = 1.378166!
+        Me.txtT2Dip13.Width = 0.472441!
+        '
+        'txtT2Dip14
+        '
+        Me.txtT2Dip14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip14.Height = 0.1496063!
+        Me.txtT2Dip14.Left = 7.208334!
+        Me.txtT2Dip14.Name = "txtT2Dip14"
+        Me.txtT2Dip14.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip14.Text = Nothing
+        Me.txtT2Dip14.Top = 1.378166!
+        Me.txtT2Dip14.Width = 0.472441!
+        '
+        'txtT2Dip15
+        '
+        Me.txtT2Dip15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip15.Height = 0.1496063!
+        Me.txtT2Dip15.Left = 7.697917!
+        Me.txtT2Dip15.Name = "txtT2Dip15"
+        Me.txtT2Dip15.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip15.Text = Nothing
+        Me.txtT2Dip15.Top = 1.378166!
+        Me.txtT2Dip15.Width = 0.472441!
+        '
+        'txtT2Dip16
+        '
+        Me.txtT2Dip16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip16.Height = 0.1496063!
+        Me.txtT2Dip16.Left = 8.1875!
+        Me.txtT2Dip16.Name = "txtT2Dip16"
+        Me.txtT2Dip16.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip16.Text = Nothing
+        Me.txtT2Dip16.Top = 1.378166!
+        Me.txtT2Dip16.Width = 0.472441!
+        '
+        'txtT2Dip17
+        '
+        Me.txtT2Dip17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip17.Height = 0.1496063!
+        Me.txtT2Dip17.Left = 8.677085!
+        Me.txtT2Dip17.Name = "txtT2Dip17"
+        Me.txtT2Dip17.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip17.Text = Nothing
+        Me.txtT2Dip17.Top = 1.378166!
+        Me.txtT2Dip17.Width = 0.472441!
+        '
+        'txtT2Dip18
+        '
+        Me.txtT2Dip18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip18.Height = 0.1496063!
+        Me.txtT2Dip18.Left = 9.166668!
+        Me.txtT2Dip18.Name = "txtT2Dip18"
+        Me.txtT2Dip18.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip18.Text = Nothing
+        Me.txtT2Dip18.Top = 1.378166!
+        Me.txtT2Dip18.Width = 0.472441!
+        '
+        'txtT2Dip19
+        '
+        Me.txtT2Dip19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip19.Height = 0.1496063!
+        Me.txtT2Dip19.Left = 9.656251!
+        Me.txtT2Dip19.Name = "txtT2Dip19"
+        Me.txtT2Dip19.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip19.Text = Nothing
+        Me.txtT2Dip19.Top = 1.378166!
+        Me.txtT2Dip19.Width = 0.472441!
+        '
+        'txtT2Dip20
+        '
+        Me.txtT2Dip20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT2Dip20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT2Dip20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT2Dip20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT2Dip20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT2Dip20.Height = 0.1496063!
+        Me.txtT2Dip20.Left = 10.14583!
+        Me.txtT2Dip20.Name = "txtT2Dip20"
+        Me.txtT2Dip20.Style = "ddo-char-set: 128; text-align: center; font-family: ＭＳ 明朝; "
+        Me.txtT2Dip20.Text = Nothing
+        Me.txtT2Dip20.Top = 1.378166!
+        Me.txtT2Dip20.Width = 0.472441!
+        '
+        'TextBox152
+        '
+        Me.TextBox152.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox152.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox152.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox152.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox152.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox152.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox152.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox152.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox152.Height = 0.1496063!
+        Me.TextBox152.Left = 0!
+        Me.TextBox152.Name = "TextBox152"
+        Me.TextBox152.Style = "ddo-char-set: 128; text-align: right; font-family: ＭＳ 明朝; "
+        Me.TextBox152.Text = "DIP"
+        Me.TextBox152.Top = 1.378166!
+        Me.TextBox152.Width = 0.472441!
+        '
+        'txtT3Tsd01
+        '
+        Me.txtT3Tsd01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT3Tsd01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT3Tsd01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT3Tsd01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT3Tsd01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd01.Height = 0.1496063!
+        Me.txtT3Tsd01.Left = 0.6041667!
+        Me.txtT3Tsd01.Name = "txtT3Tsd01"
+        Me.txtT3Tsd01.Style = "text-align: center; "
+        Me.txtT3Tsd01.Text = Nothing
+        Me.txtT3Tsd01.Top = 1.550689!
+        Me.txtT3Tsd01.Width = 0.472441!
+        '
+        'txtT3Tsd02
+        '
+        Me.txtT3Tsd02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT3Tsd02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT3Tsd02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT3Tsd02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT3Tsd02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd02.Height = 0.1496063!
+        Me.txtT3Tsd02.Left = 1.09375!
+        Me.txtT3Tsd02.Name = "txtT3Tsd02"
+        Me.txtT3Tsd02.Style = "text-align: center; "
+        Me.txtT3Tsd02.Text = Nothing
+        Me.txtT3Tsd02.Top = 1.550689!
+        Me.txtT3Tsd02.Width = 0.472441!
+        '
+        'txtT3Tsd03
+        '
+        Me.txtT3Tsd03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT3Tsd03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT3Tsd03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT3Tsd03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT3Tsd03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT3Tsd03.Height = 0.1496063!
+        Me.txtT3Tsd03.Left = 1.583333!
+        Me.txtT3Tsd03.Name = "txtT3Tsd03"
+        Me.txtT3Tsd03.Style = "text-align: center; "
+        Me.txtT3Tsd03.Text = Nothing
+    End Sub
+
+End Class

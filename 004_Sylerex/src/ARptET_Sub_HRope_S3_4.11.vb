@@ -1,0 +1,8 @@
+Partial Public Class ARptET_Sub_HRope_S3_4
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+#Region "コントロール"
+
+#End Region
+
+End Class

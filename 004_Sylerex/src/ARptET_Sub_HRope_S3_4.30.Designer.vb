@@ -1,0 +1,80 @@
+Partial Public Class ARptET_Sub_HRope_S3_4
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+#Region "ActiveReport Designer 生成されたコード"
+    Friend WithEvents txtT1Tse41 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Tse42 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox392 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To21 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To39 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1To40 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox413 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip21 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip39 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT1Dip40 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox434 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd27 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd28 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd29 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd30 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd31 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd32 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd33 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd34 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd35 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd36 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd37 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd38 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd39 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd40 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd41 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tsd42 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox456 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse22 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse23 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse24 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse25 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse26 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtT2Tse27 As DataDynamics.ActiveReports.TextBox
+#End Region 'ActiveReport Designer 生成されたコード
+
+End Class

@@ -1,0 +1,707 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class ARptET_Sub_HRope_S3_4
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+        '
+        'txtTNo12
+        '
+        Me.txtTNo12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo12.Height = 0.1496063!
+        Me.txtTNo12.Left = 5.989583!
+        Me.txtTNo12.Name = "txtTNo12"
+        Me.txtTNo12.Style = "text-align: center; "
+        Me.txtTNo12.Text = Nothing
+        Me.txtTNo12.Top = 0.01271325!
+        Me.txtTNo12.Width = 0.472441!
+        '
+        'txtTNo13
+        '
+        Me.txtTNo13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo13.Height = 0.1496063!
+        Me.txtTNo13.Left = 6.479167!
+        Me.txtTNo13.Name = "txtTNo13"
+        Me.txtTNo13.Style = "text-align: center; "
+        Me.txtTNo13.Text = Nothing
+        Me.txtTNo13.Top = 0.01271325!
+        Me.txtTNo13.Width = 0.472441!
+        '
+        'txtTNo14
+        '
+        Me.txtTNo14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo14.Height = 0.1496063!
+        Me.txtTNo14.Left = 6.96875!
+        Me.txtTNo14.Name = "txtTNo14"
+        Me.txtTNo14.Style = "text-align: center; "
+        Me.txtTNo14.Text = Nothing
+        Me.txtTNo14.Top = 0.01271325!
+        Me.txtTNo14.Width = 0.472441!
+        '
+        'txtTNo15
+        '
+        Me.txtTNo15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo15.Height = 0.1496063!
+        Me.txtTNo15.Left = 7.458333!
+        Me.txtTNo15.Name = "txtTNo15"
+        Me.txtTNo15.Style = "text-align: center; "
+        Me.txtTNo15.Text = Nothing
+        Me.txtTNo15.Top = 0.01271325!
+        Me.txtTNo15.Width = 0.472441!
+        '
+        'txtTNo16
+        '
+        Me.txtTNo16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo16.Height = 0.1496063!
+        Me.txtTNo16.Left = 7.947917!
+        Me.txtTNo16.Name = "txtTNo16"
+        Me.txtTNo16.Style = "text-align: center; "
+        Me.txtTNo16.Text = Nothing
+        Me.txtTNo16.Top = 0.01271325!
+        Me.txtTNo16.Width = 0.472441!
+        '
+        'txtTNo17
+        '
+        Me.txtTNo17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo17.Height = 0.1496063!
+        Me.txtTNo17.Left = 8.4375!
+        Me.txtTNo17.Name = "txtTNo17"
+        Me.txtTNo17.Style = "text-align: center; "
+        Me.txtTNo17.Text = Nothing
+        Me.txtTNo17.Top = 0.01271325!
+        Me.txtTNo17.Width = 0.472441!
+        '
+        'txtTNo18
+        '
+        Me.txtTNo18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo18.Height = 0.1496063!
+        Me.txtTNo18.Left = 8.927083!
+        Me.txtTNo18.Name = "txtTNo18"
+        Me.txtTNo18.Style = "text-align: center; "
+        Me.txtTNo18.Text = Nothing
+        Me.txtTNo18.Top = 0.01271325!
+        Me.txtTNo18.Width = 0.472441!
+        '
+        'txtTNo19
+        '
+        Me.txtTNo19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo19.Height = 0.1496063!
+        Me.txtTNo19.Left = 9.416667!
+        Me.txtTNo19.Name = "txtTNo19"
+        Me.txtTNo19.Style = "text-align: center; "
+        Me.txtTNo19.Text = Nothing
+        Me.txtTNo19.Top = 0.01271325!
+        Me.txtTNo19.Width = 0.472441!
+        '
+        'txtTNo20
+        '
+        Me.txtTNo20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo20.Height = 0.1496063!
+        Me.txtTNo20.Left = 9.90625!
+        Me.txtTNo20.Name = "txtTNo20"
+        Me.txtTNo20.Style = "text-align: center; "
+        Me.txtTNo20.Text = Nothing
+        Me.txtTNo20.Top = 0.01271325!
+        Me.txtTNo20.Width = 0.472441!
+        '
+        'txtTNo21
+        '
+        Me.txtTNo21.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTNo21.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo21.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTNo21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo21.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTNo21.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo21.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTNo21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtTNo21.Height = 0.1496063!
+        Me.txtTNo21.Left = 10.39583!
+        Me.txtTNo21.Name = "txtTNo21"
+        Me.txtTNo21.Style = "text-align: center; "
+        Me.txtTNo21.Text = Nothing
+        Me.txtTNo21.Top = 0.01271325!
+        Me.txtTNo21.Width = 0.472441!
+        '
+        'TextBox1037
+        '
+        Me.TextBox1037.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox1037.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox1037.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox1037.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox1037.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox1037.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox1037.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox1037.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox1037.Height = 0.1496063!
+        Me.TextBox1037.Left = 0!
+        Me.TextBox1037.Name = "TextBox1037"
+        Me.TextBox1037.Style = "text-align: center; "
+        Me.TextBox1037.Text = "No"
+        Me.TextBox1037.Top = 0.01271325!
+        Me.TextBox1037.Width = 0.472441!
+        '
+        'txtJyoutaiNo
+        '
+        Me.txtJyoutaiNo.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtJyoutaiNo.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtJyoutaiNo.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtJyoutaiNo.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtJyoutaiNo.Border.RightColor = System.Drawing.Color.Black
+        Me.txtJyoutaiNo.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtJyoutaiNo.Border.TopColor = System.Drawing.Color.Black
+        Me.txtJyoutaiNo.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtJyoutaiNo.Height = 0.1496063!
+        Me.txtJyoutaiNo.Left = 0!
+        Me.txtJyoutaiNo.Name = "txtJyoutaiNo"
+        Me.txtJyoutaiNo.Style = "text-align: center; "
+        Me.txtJyoutaiNo.Text = "(@)"
+        Me.txtJyoutaiNo.Top = 0.1770833!
+        Me.txtJyoutaiNo.Width = 0.472441!
+        '
+        'txtPosition
+        '
+        Me.txtPosition.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtPosition.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtPosition.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtPosition.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtPosition.Border.RightColor = System.Drawing.Color.Black
+        Me.txtPosition.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtPosition.Border.TopColor = System.Drawing.Color.Black
+        Me.txtPosition.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtPosition.CanGrow = False
+        Me.txtPosition.Height = 0.1496063!
+        Me.txtPosition.Left = 0.6041668!
+        Me.txtPosition.Name = "txtPosition"
+        Me.txtPosition.Style = "color: Black; text-align: left; font-size: 10pt; white-space: nowrap; "
+        Me.txtPosition.Text = Nothing
+        Me.txtPosition.Top = 0.1770833!
+        Me.txtPosition.Width = 10.26378!
+        '
+        'txtT1Tsd01
+        '
+        Me.txtT1Tsd01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd01.Height = 0.1496063!
+        Me.txtT1Tsd01.Left = 0.6041667!
+        Me.txtT1Tsd01.Name = "txtT1Tsd01"
+        Me.txtT1Tsd01.Style = "text-align: center; "
+        Me.txtT1Tsd01.Text = Nothing
+        Me.txtT1Tsd01.Top = 0.3206529!
+        Me.txtT1Tsd01.Width = 0.472441!
+        '
+        'txtT1Tsd02
+        '
+        Me.txtT1Tsd02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd02.Height = 0.1496063!
+        Me.txtT1Tsd02.Left = 1.09375!
+        Me.txtT1Tsd02.Name = "txtT1Tsd02"
+        Me.txtT1Tsd02.Style = "text-align: center; "
+        Me.txtT1Tsd02.Text = Nothing
+        Me.txtT1Tsd02.Top = 0.3206529!
+        Me.txtT1Tsd02.Width = 0.472441!
+        '
+        'txtT1Tsd03
+        '
+        Me.txtT1Tsd03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd03.Height = 0.1496063!
+        Me.txtT1Tsd03.Left = 1.583333!
+        Me.txtT1Tsd03.Name = "txtT1Tsd03"
+        Me.txtT1Tsd03.Style = "text-align: center; "
+        Me.txtT1Tsd03.Text = Nothing
+        Me.txtT1Tsd03.Top = 0.3206529!
+        Me.txtT1Tsd03.Width = 0.472441!
+        '
+        'txtT1Tsd04
+        '
+        Me.txtT1Tsd04.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd04.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd04.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd04.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd04.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd04.Height = 0.1496063!
+        Me.txtT1Tsd04.Left = 2.072917!
+        Me.txtT1Tsd04.Name = "txtT1Tsd04"
+        Me.txtT1Tsd04.Style = "text-align: center; "
+        Me.txtT1Tsd04.Text = Nothing
+        Me.txtT1Tsd04.Top = 0.3206529!
+        Me.txtT1Tsd04.Width = 0.472441!
+        '
+        'txtT1Tsd05
+        '
+        Me.txtT1Tsd05.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd05.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd05.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd05.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd05.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd05.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd05.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd05.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd05.Height = 0.1496063!
+        Me.txtT1Tsd05.Left = 2.5625!
+        Me.txtT1Tsd05.Name = "txtT1Tsd05"
+        Me.txtT1Tsd05.Style = "text-align: center; "
+        Me.txtT1Tsd05.Text = Nothing
+        Me.txtT1Tsd05.Top = 0.3206529!
+        Me.txtT1Tsd05.Width = 0.472441!
+        '
+        'txtT1Tsd06
+        '
+        Me.txtT1Tsd06.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd06.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd06.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd06.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd06.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd06.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd06.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd06.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd06.Height = 0.1496063!
+        Me.txtT1Tsd06.Left = 3.052083!
+        Me.txtT1Tsd06.Name = "txtT1Tsd06"
+        Me.txtT1Tsd06.Style = "text-align: center; "
+        Me.txtT1Tsd06.Text = Nothing
+        Me.txtT1Tsd06.Top = 0.3206529!
+        Me.txtT1Tsd06.Width = 0.472441!
+        '
+        'txtT1Tsd07
+        '
+        Me.txtT1Tsd07.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd07.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd07.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd07.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd07.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd07.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd07.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd07.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd07.Height = 0.1496063!
+        Me.txtT1Tsd07.Left = 3.541667!
+        Me.txtT1Tsd07.Name = "txtT1Tsd07"
+        Me.txtT1Tsd07.Style = "text-align: center; "
+        Me.txtT1Tsd07.Text = Nothing
+        Me.txtT1Tsd07.Top = 0.3206529!
+        Me.txtT1Tsd07.Width = 0.472441!
+        '
+        'txtT1Tsd08
+        '
+        Me.txtT1Tsd08.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd08.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd08.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd08.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd08.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd08.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd08.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd08.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd08.Height = 0.1496063!
+        Me.txtT1Tsd08.Left = 4.03125!
+        Me.txtT1Tsd08.Name = "txtT1Tsd08"
+        Me.txtT1Tsd08.Style = "text-align: center; "
+        Me.txtT1Tsd08.Text = Nothing
+        Me.txtT1Tsd08.Top = 0.3206529!
+        Me.txtT1Tsd08.Width = 0.472441!
+        '
+        'txtT1Tsd09
+        '
+        Me.txtT1Tsd09.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd09.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd09.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd09.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd09.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd09.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd09.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd09.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd09.Height = 0.1496063!
+        Me.txtT1Tsd09.Left = 4.520833!
+        Me.txtT1Tsd09.Name = "txtT1Tsd09"
+        Me.txtT1Tsd09.Style = "text-align: center; "
+        Me.txtT1Tsd09.Text = Nothing
+        Me.txtT1Tsd09.Top = 0.3206529!
+        Me.txtT1Tsd09.Width = 0.472441!
+        '
+        'txtT1Tsd10
+        '
+        Me.txtT1Tsd10.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd10.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd10.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd10.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd10.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd10.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd10.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd10.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd10.Height = 0.1496063!
+        Me.txtT1Tsd10.Left = 5.010417!
+        Me.txtT1Tsd10.Name = "txtT1Tsd10"
+        Me.txtT1Tsd10.Style = "text-align: center; "
+        Me.txtT1Tsd10.Text = Nothing
+        Me.txtT1Tsd10.Top = 0.3206529!
+        Me.txtT1Tsd10.Width = 0.472441!
+        '
+        'txtT1Tsd11
+        '
+        Me.txtT1Tsd11.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd11.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd11.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd11.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd11.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd11.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd11.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd11.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd11.Height = 0.1496063!
+        Me.txtT1Tsd11.Left = 5.5!
+        Me.txtT1Tsd11.Name = "txtT1Tsd11"
+        Me.txtT1Tsd11.Style = "text-align: center; "
+        Me.txtT1Tsd11.Text = Nothing
+        Me.txtT1Tsd11.Top = 0.3206529!
+        Me.txtT1Tsd11.Width = 0.472441!
+        '
+        'txtT1Tsd12
+        '
+        Me.txtT1Tsd12.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd12.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd12.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd12.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd12.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd12.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd12.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd12.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd12.Height = 0.1496063!
+        Me.txtT1Tsd12.Left = 5.989583!
+        Me.txtT1Tsd12.Name = "txtT1Tsd12"
+        Me.txtT1Tsd12.Style = "text-align: center; "
+        Me.txtT1Tsd12.Text = Nothing
+        Me.txtT1Tsd12.Top = 0.3206529!
+        Me.txtT1Tsd12.Width = 0.472441!
+        '
+        'txtT1Tsd13
+        '
+        Me.txtT1Tsd13.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd13.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd13.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd13.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd13.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd13.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd13.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd13.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd13.Height = 0.1496063!
+        Me.txtT1Tsd13.Left = 6.479167!
+        Me.txtT1Tsd13.Name = "txtT1Tsd13"
+        Me.txtT1Tsd13.Style = "text-align: center; "
+        Me.txtT1Tsd13.Text = Nothing
+        Me.txtT1Tsd13.Top = 0.3206529!
+        Me.txtT1Tsd13.Width = 0.472441!
+        '
+        'txtT1Tsd14
+        '
+        Me.txtT1Tsd14.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd14.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd14.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd14.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd14.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd14.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd14.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd14.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd14.Height = 0.1496063!
+        Me.txtT1Tsd14.Left = 6.96875!
+        Me.txtT1Tsd14.Name = "txtT1Tsd14"
+        Me.txtT1Tsd14.Style = "text-align: center; "
+        Me.txtT1Tsd14.Text = Nothing
+        Me.txtT1Tsd14.Top = 0.3206529!
+        Me.txtT1Tsd14.Width = 0.472441!
+        '
+        'txtT1Tsd15
+        '
+        Me.txtT1Tsd15.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd15.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd15.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd15.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd15.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd15.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd15.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd15.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd15.Height = 0.1496063!
+        Me.txtT1Tsd15.Left = 7.458333!
+        Me.txtT1Tsd15.Name = "txtT1Tsd15"
+        Me.txtT1Tsd15.Style = "text-align: center; "
+        Me.txtT1Tsd15.Text = Nothing
+        Me.txtT1Tsd15.Top = 0.3206529!
+        Me.txtT1Tsd15.Width = 0.472441!
+        '
+        'txtT1Tsd16
+        '
+        Me.txtT1Tsd16.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd16.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd16.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd16.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd16.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd16.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd16.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd16.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd16.Height = 0.1496063!
+        Me.txtT1Tsd16.Left = 7.947917!
+        Me.txtT1Tsd16.Name = "txtT1Tsd16"
+        Me.txtT1Tsd16.Style = "text-align: center; "
+        Me.txtT1Tsd16.Text = Nothing
+        Me.txtT1Tsd16.Top = 0.3206529!
+        Me.txtT1Tsd16.Width = 0.472441!
+        '
+        'txtT1Tsd17
+        '
+        Me.txtT1Tsd17.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd17.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd17.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd17.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd17.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd17.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd17.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd17.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd17.Height = 0.1496063!
+        Me.txtT1Tsd17.Left = 8.4375!
+        Me.txtT1Tsd17.Name = "txtT1Tsd17"
+        Me.txtT1Tsd17.Style = "text-align: center; "
+        Me.txtT1Tsd17.Text = Nothing
+        Me.txtT1Tsd17.Top = 0.3206529!
+        Me.txtT1Tsd17.Width = 0.472441!
+        '
+        'txtT1Tsd18
+        '
+        Me.txtT1Tsd18.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd18.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd18.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd18.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd18.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd18.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd18.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd18.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd18.Height = 0.1496063!
+        Me.txtT1Tsd18.Left = 8.927083!
+        Me.txtT1Tsd18.Name = "txtT1Tsd18"
+        Me.txtT1Tsd18.Style = "text-align: center; "
+        Me.txtT1Tsd18.Text = Nothing
+        Me.txtT1Tsd18.Top = 0.3206529!
+        Me.txtT1Tsd18.Width = 0.472441!
+        '
+        'txtT1Tsd19
+        '
+        Me.txtT1Tsd19.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd19.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd19.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd19.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd19.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd19.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd19.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd19.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd19.Height = 0.1496063!
+        Me.txtT1Tsd19.Left = 9.416667!
+        Me.txtT1Tsd19.Name = "txtT1Tsd19"
+        Me.txtT1Tsd19.Style = "text-align: center; "
+        Me.txtT1Tsd19.Text = Nothing
+        Me.txtT1Tsd19.Top = 0.3206529!
+        Me.txtT1Tsd19.Width = 0.472441!
+        '
+        'txtT1Tsd20
+        '
+        Me.txtT1Tsd20.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd20.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd20.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd20.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd20.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd20.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd20.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd20.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd20.Height = 0.1496063!
+        Me.txtT1Tsd20.Left = 9.90625!
+        Me.txtT1Tsd20.Name = "txtT1Tsd20"
+        Me.txtT1Tsd20.Style = "text-align: center; "
+        Me.txtT1Tsd20.Text = Nothing
+        Me.txtT1Tsd20.Top = 0.3206529!
+        Me.txtT1Tsd20.Width = 0.472441!
+        '
+        'txtT1Tsd21
+        '
+        Me.txtT1Tsd21.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tsd21.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd21.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tsd21.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd21.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tsd21.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd21.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tsd21.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tsd21.Height = 0.1496063!
+        Me.txtT1Tsd21.Left = 10.39583!
+        Me.txtT1Tsd21.Name = "txtT1Tsd21"
+        Me.txtT1Tsd21.Style = "text-align: center; "
+        Me.txtT1Tsd21.Text = Nothing
+        Me.txtT1Tsd21.Top = 0.3206529!
+        Me.txtT1Tsd21.Width = 0.472441!
+        '
+        'TextBox22
+        '
+        Me.TextBox22.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox22.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox22.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox22.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox22.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox22.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox22.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox22.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox22.Height = 0.1496063!
+        Me.TextBox22.Left = 0!
+        Me.TextBox22.Name = "TextBox22"
+        Me.TextBox22.Style = "text-align: right; "
+        Me.TextBox22.Text = "① Tsd"
+        Me.TextBox22.Top = 0.3206529!
+        Me.TextBox22.Width = 0.472441!
+        '
+        'txtT1Tse01
+        '
+        Me.txtT1Tse01.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse01.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse01.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse01.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse01.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse01.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse01.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse01.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse01.Height = 0.1496063!
+        Me.txtT1Tse01.Left = 0.6041667!
+        Me.txtT1Tse01.Name = "txtT1Tse01"
+        Me.txtT1Tse01.Style = "text-align: center; "
+        Me.txtT1Tse01.Text = Nothing
+        Me.txtT1Tse01.Top = 0.4723425!
+        Me.txtT1Tse01.Width = 0.472441!
+        '
+        'txtT1Tse02
+        '
+        Me.txtT1Tse02.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse02.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse02.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse02.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse02.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse02.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse02.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse02.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse02.Height = 0.1496063!
+        Me.txtT1Tse02.Left = 1.09375!
+        Me.txtT1Tse02.Name = "txtT1Tse02"
+        Me.txtT1Tse02.Style = "text-align: center; "
+        Me.txtT1Tse02.Text = Nothing
+        Me.txtT1Tse02.Top = 0.4723425!
+        Me.txtT1Tse02.Width = 0.472441!
+        '
+        'txtT1Tse03
+        '
+        Me.txtT1Tse03.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse03.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse03.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse03.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse03.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse03.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse03.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse03.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse03.Height = 0.1496063!
+        Me.txtT1Tse03.Left = 1.583333!
+        Me.txtT1Tse03.Name = "txtT1Tse03"
+        Me.txtT1Tse03.Style = "text-align: center; "
+        Me.txtT1Tse03.Text = Nothing
+        Me.txtT1Tse03.Top = 0.4723425!
+        Me.txtT1Tse03.Width = 0.472441!
+        '
+        'txtT1Tse04
+        '
+        Me.txtT1Tse04.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtT1Tse04.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse04.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtT1Tse04.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse04.Border.RightColor = System.Drawing.Color.Black
+        Me.txtT1Tse04.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse04.Border.TopColor = System.Drawing.Color.Black
+        Me.txtT1Tse04.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtT1Tse04.Height = 0.1496063!
+        Me.txtT1Tse04.Left = 2.072917!
+        Me.txtT1Tse04.Name = "txtT1Tse04"
+        Me.txtT1Tse04.Style = "text-align: center; "
+        Me.txtT1Tse04.Text = Nothing
+        Me.txtT1Tse04.Top = 0.4723425!
+        Me.txtT1Tse04.Width = 0.472441!
+    End Sub
+
+End Class

@@ -1,0 +1,760 @@
+Imports DataDynamics.ActiveReports
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class ARptKDRT_Sub2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+        Me.txtH23.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH23.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH23.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH23.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH23.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH23.Height = 0.1574803!
+        Me.txtH23.Left = 1.09375!
+        Me.txtH23.Name = "txtH23"
+        Me.txtH23.Style = "text-align: center; "
+        Me.txtH23.Text = Nothing
+        Me.txtH23.Top = 1.519603!
+        Me.txtH23.Width = 0.472441!
+        '
+        'txtH24
+        '
+        Me.txtH24.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH24.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH24.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH24.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH24.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH24.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH24.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH24.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH24.Height = 0.1574803!
+        Me.txtH24.Left = 1.583333!
+        Me.txtH24.Name = "txtH24"
+        Me.txtH24.Style = "text-align: center; "
+        Me.txtH24.Text = Nothing
+        Me.txtH24.Top = 1.519603!
+        Me.txtH24.Width = 0.472441!
+        '
+        'txtH25
+        '
+        Me.txtH25.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH25.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH25.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH25.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH25.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH25.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH25.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH25.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH25.Height = 0.1574803!
+        Me.txtH25.Left = 2.072917!
+        Me.txtH25.Name = "txtH25"
+        Me.txtH25.Style = "text-align: center; "
+        Me.txtH25.Text = Nothing
+        Me.txtH25.Top = 1.519603!
+        Me.txtH25.Width = 0.472441!
+        '
+        'txtH26
+        '
+        Me.txtH26.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH26.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH26.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH26.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH26.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH26.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH26.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH26.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH26.Height = 0.1574803!
+        Me.txtH26.Left = 2.5625!
+        Me.txtH26.Name = "txtH26"
+        Me.txtH26.Style = "text-align: center; "
+        Me.txtH26.Text = Nothing
+        Me.txtH26.Top = 1.519603!
+        Me.txtH26.Width = 0.472441!
+        '
+        'txtH27
+        '
+        Me.txtH27.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH27.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH27.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH27.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH27.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH27.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH27.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH27.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH27.Height = 0.1574803!
+        Me.txtH27.Left = 3.052083!
+        Me.txtH27.Name = "txtH27"
+        Me.txtH27.Style = "text-align: center; "
+        Me.txtH27.Text = Nothing
+        Me.txtH27.Top = 1.519603!
+        Me.txtH27.Width = 0.472441!
+        '
+        'txtH28
+        '
+        Me.txtH28.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH28.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH28.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH28.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH28.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH28.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH28.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH28.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH28.Height = 0.1574803!
+        Me.txtH28.Left = 3.541667!
+        Me.txtH28.Name = "txtH28"
+        Me.txtH28.Style = "text-align: center; "
+        Me.txtH28.Text = Nothing
+        Me.txtH28.Top = 1.519603!
+        Me.txtH28.Width = 0.472441!
+        '
+        'txtH29
+        '
+        Me.txtH29.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH29.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH29.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH29.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH29.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH29.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH29.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH29.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH29.Height = 0.1574803!
+        Me.txtH29.Left = 4.03125!
+        Me.txtH29.Name = "txtH29"
+        Me.txtH29.Style = "text-align: center; "
+        Me.txtH29.Text = Nothing
+        Me.txtH29.Top = 1.519603!
+        Me.txtH29.Width = 0.472441!
+        '
+        'txtH30
+        '
+        Me.txtH30.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH30.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH30.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH30.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH30.Height = 0.1574803!
+        Me.txtH30.Left = 4.520833!
+        Me.txtH30.Name = "txtH30"
+        Me.txtH30.Style = "text-align: center; "
+        Me.txtH30.Text = Nothing
+        Me.txtH30.Top = 1.519603!
+        Me.txtH30.Width = 0.472441!
+        '
+        'txtH31
+        '
+        Me.txtH31.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH31.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH31.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH31.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH31.Height = 0.1574803!
+        Me.txtH31.Left = 5.010417!
+        Me.txtH31.Name = "txtH31"
+        Me.txtH31.Style = "text-align: center; "
+        Me.txtH31.Text = Nothing
+        Me.txtH31.Top = 1.519603!
+        Me.txtH31.Width = 0.472441!
+        '
+        'txtH32
+        '
+        Me.txtH32.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH32.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH32.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH32.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH32.Height = 0.1574803!
+        Me.txtH32.Left = 5.5!
+        Me.txtH32.Name = "txtH32"
+        Me.txtH32.Style = "text-align: center; "
+        Me.txtH32.Text = Nothing
+        Me.txtH32.Top = 1.519603!
+        Me.txtH32.Width = 0.472441!
+        '
+        'txtH33
+        '
+        Me.txtH33.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH33.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH33.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH33.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH33.Height = 0.1574803!
+        Me.txtH33.Left = 5.989583!
+        Me.txtH33.Name = "txtH33"
+        Me.txtH33.Style = "text-align: center; "
+        Me.txtH33.Text = Nothing
+        Me.txtH33.Top = 1.519603!
+        Me.txtH33.Width = 0.472441!
+        '
+        'txtH34
+        '
+        Me.txtH34.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH34.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH34.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH34.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH34.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH34.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH34.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH34.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH34.Height = 0.1574803!
+        Me.txtH34.Left = 6.479167!
+        Me.txtH34.Name = "txtH34"
+        Me.txtH34.Style = "text-align: center; "
+        Me.txtH34.Text = Nothing
+        Me.txtH34.Top = 1.519603!
+        Me.txtH34.Width = 0.472441!
+        '
+        'txtH35
+        '
+        Me.txtH35.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH35.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH35.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH35.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH35.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH35.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH35.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH35.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH35.Height = 0.1574803!
+        Me.txtH35.Left = 6.96875!
+        Me.txtH35.Name = "txtH35"
+        Me.txtH35.Style = "text-align: center; "
+        Me.txtH35.Text = Nothing
+        Me.txtH35.Top = 1.519603!
+        Me.txtH35.Width = 0.472441!
+        '
+        'txtH36
+        '
+        Me.txtH36.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH36.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH36.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH36.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH36.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH36.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH36.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH36.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH36.Height = 0.1574803!
+        Me.txtH36.Left = 7.458333!
+        Me.txtH36.Name = "txtH36"
+        Me.txtH36.Style = "text-align: center; "
+        Me.txtH36.Text = Nothing
+        Me.txtH36.Top = 1.519603!
+        Me.txtH36.Width = 0.472441!
+        '
+        'txtH37
+        '
+        Me.txtH37.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH37.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH37.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH37.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH37.Height = 0.1574803!
+        Me.txtH37.Left = 7.947917!
+        Me.txtH37.Name = "txtH37"
+        Me.txtH37.Style = "text-align: center; "
+        Me.txtH37.Text = Nothing
+        Me.txtH37.Top = 1.519603!
+        Me.txtH37.Width = 0.472441!
+        '
+        'txtH38
+        '
+        Me.txtH38.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH38.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH38.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH38.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH38.Height = 0.1574803!
+        Me.txtH38.Left = 8.437501!
+        Me.txtH38.Name = "txtH38"
+        Me.txtH38.Style = "text-align: center; "
+        Me.txtH38.Text = Nothing
+        Me.txtH38.Top = 1.519603!
+        Me.txtH38.Width = 0.472441!
+        '
+        'txtH39
+        '
+        Me.txtH39.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH39.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH39.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH39.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH39.Height = 0.1574803!
+        Me.txtH39.Left = 8.927084!
+        Me.txtH39.Name = "txtH39"
+        Me.txtH39.Style = "text-align: center; "
+        Me.txtH39.Text = Nothing
+        Me.txtH39.Top = 1.519603!
+        Me.txtH39.Width = 0.472441!
+        '
+        'txtH40
+        '
+        Me.txtH40.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH40.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH40.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH40.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH40.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH40.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH40.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH40.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH40.Height = 0.1574803!
+        Me.txtH40.Left = 9.416668!
+        Me.txtH40.Name = "txtH40"
+        Me.txtH40.Style = "text-align: center; "
+        Me.txtH40.Text = Nothing
+        Me.txtH40.Top = 1.519603!
+        Me.txtH40.Width = 0.472441!
+        '
+        'txtH41
+        '
+        Me.txtH41.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH41.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH41.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH41.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH41.Height = 0.1574803!
+        Me.txtH41.Left = 9.906249!
+        Me.txtH41.Name = "txtH41"
+        Me.txtH41.Style = "text-align: center; "
+        Me.txtH41.Text = Nothing
+        Me.txtH41.Top = 1.519603!
+        Me.txtH41.Width = 0.472441!
+        '
+        'TextBox71
+        '
+        Me.TextBox71.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox71.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox71.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox71.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox71.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox71.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox71.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox71.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox71.Height = 0.1574803!
+        Me.TextBox71.Left = 0.0!
+        Me.TextBox71.Name = "TextBox71"
+        Me.TextBox71.Style = "text-align: center; "
+        Me.TextBox71.Text = "H"
+        Me.TextBox71.Top = 1.519603!
+        Me.TextBox71.Width = 0.472441!
+        '
+        'txtH42
+        '
+        Me.txtH42.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtH42.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH42.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtH42.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH42.Border.RightColor = System.Drawing.Color.Black
+        Me.txtH42.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH42.Border.TopColor = System.Drawing.Color.Black
+        Me.txtH42.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtH42.Height = 0.1574803!
+        Me.txtH42.Left = 10.39583!
+        Me.txtH42.Name = "txtH42"
+        Me.txtH42.Style = "text-align: center; "
+        Me.txtH42.Text = Nothing
+        Me.txtH42.Top = 1.519603!
+        Me.txtH42.Width = 0.472441!
+        '
+        'txtG22
+        '
+        Me.txtG22.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG22.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG22.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG22.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG22.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG22.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG22.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG22.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG22.Height = 0.1574803!
+        Me.txtG22.Left = 0.6041668!
+        Me.txtG22.Name = "txtG22"
+        Me.txtG22.Style = "text-align: center; "
+        Me.txtG22.Text = Nothing
+        Me.txtG22.Top = 1.7!
+        Me.txtG22.Width = 0.472441!
+        '
+        'txtG23
+        '
+        Me.txtG23.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG23.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG23.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG23.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG23.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG23.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG23.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG23.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG23.Height = 0.1574803!
+        Me.txtG23.Left = 1.09375!
+        Me.txtG23.Name = "txtG23"
+        Me.txtG23.Style = "text-align: center; "
+        Me.txtG23.Text = Nothing
+        Me.txtG23.Top = 1.7!
+        Me.txtG23.Width = 0.472441!
+        '
+        'txtG24
+        '
+        Me.txtG24.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG24.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG24.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG24.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG24.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG24.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG24.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG24.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG24.Height = 0.1574803!
+        Me.txtG24.Left = 1.583333!
+        Me.txtG24.Name = "txtG24"
+        Me.txtG24.Style = "text-align: center; "
+        Me.txtG24.Text = Nothing
+        Me.txtG24.Top = 1.7!
+        Me.txtG24.Width = 0.472441!
+        '
+        'txtG25
+        '
+        Me.txtG25.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG25.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG25.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG25.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG25.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG25.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG25.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG25.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG25.Height = 0.1574803!
+        Me.txtG25.Left = 2.072917!
+        Me.txtG25.Name = "txtG25"
+        Me.txtG25.Style = "text-align: center; "
+        Me.txtG25.Text = Nothing
+        Me.txtG25.Top = 1.7!
+        Me.txtG25.Width = 0.472441!
+        '
+        'txtG26
+        '
+        Me.txtG26.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG26.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG26.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG26.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG26.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG26.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG26.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG26.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG26.Height = 0.1574803!
+        Me.txtG26.Left = 2.5625!
+        Me.txtG26.Name = "txtG26"
+        Me.txtG26.Style = "text-align: center; "
+        Me.txtG26.Text = Nothing
+        Me.txtG26.Top = 1.7!
+        Me.txtG26.Width = 0.472441!
+        '
+        'txtG27
+        '
+        Me.txtG27.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG27.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG27.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG27.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG27.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG27.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG27.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG27.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG27.Height = 0.1574803!
+        Me.txtG27.Left = 3.052083!
+        Me.txtG27.Name = "txtG27"
+        Me.txtG27.Style = "text-align: center; "
+        Me.txtG27.Text = Nothing
+        Me.txtG27.Top = 1.7!
+        Me.txtG27.Width = 0.472441!
+        '
+        'txtG28
+        '
+        Me.txtG28.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG28.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG28.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG28.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG28.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG28.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG28.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG28.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG28.Height = 0.1574803!
+        Me.txtG28.Left = 3.541667!
+        Me.txtG28.Name = "txtG28"
+        Me.txtG28.Style = "text-align: center; "
+        Me.txtG28.Text = Nothing
+        Me.txtG28.Top = 1.7!
+        Me.txtG28.Width = 0.472441!
+        '
+        'txtG29
+        '
+        Me.txtG29.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG29.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG29.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG29.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG29.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG29.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG29.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG29.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG29.Height = 0.1574803!
+        Me.txtG29.Left = 4.03125!
+        Me.txtG29.Name = "txtG29"
+        Me.txtG29.Style = "text-align: center; "
+        Me.txtG29.Text = Nothing
+        Me.txtG29.Top = 1.7!
+        Me.txtG29.Width = 0.472441!
+        '
+        'txtG30
+        '
+        Me.txtG30.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG30.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG30.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG30.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG30.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG30.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG30.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG30.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG30.Height = 0.1574803!
+        Me.txtG30.Left = 4.520833!
+        Me.txtG30.Name = "txtG30"
+        Me.txtG30.Style = "text-align: center; "
+        Me.txtG30.Text = Nothing
+        Me.txtG30.Top = 1.7!
+        Me.txtG30.Width = 0.472441!
+        '
+        'txtG31
+        '
+        Me.txtG31.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG31.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG31.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG31.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG31.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG31.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG31.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG31.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG31.Height = 0.1574803!
+        Me.txtG31.Left = 5.010417!
+        Me.txtG31.Name = "txtG31"
+        Me.txtG31.Style = "text-align: center; "
+        Me.txtG31.Text = Nothing
+        Me.txtG31.Top = 1.7!
+        Me.txtG31.Width = 0.472441!
+        '
+        'txtG32
+        '
+        Me.txtG32.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG32.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG32.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG32.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG32.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG32.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG32.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG32.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG32.Height = 0.1574803!
+        Me.txtG32.Left = 5.5!
+        Me.txtG32.Name = "txtG32"
+        Me.txtG32.Style = "text-align: center; "
+        Me.txtG32.Text = Nothing
+        Me.txtG32.Top = 1.7!
+        Me.txtG32.Width = 0.472441!
+        '
+        'txtG33
+        '
+        Me.txtG33.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG33.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG33.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG33.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG33.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG33.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG33.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG33.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG33.Height = 0.1574803!
+        Me.txtG33.Left = 5.989583!
+        Me.txtG33.Name = "txtG33"
+        Me.txtG33.Style = "text-align: center; "
+        Me.txtG33.Text = Nothing
+        Me.txtG33.Top = 1.7!
+        Me.txtG33.Width = 0.472441!
+        '
+        'txtG34
+        '
+        Me.txtG34.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG34.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG34.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG34.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG34.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG34.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG34.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG34.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG34.Height = 0.1574803!
+        Me.txtG34.Left = 6.479167!
+        Me.txtG34.Name = "txtG34"
+        Me.txtG34.Style = "text-align: center; "
+        Me.txtG34.Text = Nothing
+        Me.txtG34.Top = 1.7!
+        Me.txtG34.Width = 0.472441!
+        '
+        'txtG35
+        '
+        Me.txtG35.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG35.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG35.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG35.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG35.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG35.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG35.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG35.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG35.Height = 0.1574803!
+        Me.txtG35.Left = 6.96875!
+        Me.txtG35.Name = "txtG35"
+        Me.txtG35.Style = "text-align: center; "
+        Me.txtG35.Text = Nothing
+        Me.txtG35.Top = 1.7!
+        Me.txtG35.Width = 0.472441!
+        '
+        'txtG36
+        '
+        Me.txtG36.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG36.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG36.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG36.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG36.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG36.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG36.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG36.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG36.Height = 0.1574803!
+        Me.txtG36.Left = 7.458333!
+        Me.txtG36.Name = "txtG36"
+        Me.txtG36.Style = "text-align: center; "
+        Me.txtG36.Text = Nothing
+        Me.txtG36.Top = 1.7!
+        Me.txtG36.Width = 0.472441!
+        '
+        'txtG37
+        '
+        Me.txtG37.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG37.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG37.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG37.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG37.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG37.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG37.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG37.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG37.Height = 0.1574803!
+        Me.txtG37.Left = 7.947917!
+        Me.txtG37.Name = "txtG37"
+        Me.txtG37.Style = "text-align: center; "
+        Me.txtG37.Text = Nothing
+        Me.txtG37.Top = 1.7!
+        Me.txtG37.Width = 0.472441!
+        '
+        'txtG38
+        '
+        Me.txtG38.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG38.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG38.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG38.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG38.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG38.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG38.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG38.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG38.Height = 0.1574803!
+        Me.txtG38.Left = 8.437501!
+        Me.txtG38.Name = "txtG38"
+        Me.txtG38.Style = "text-align: center; "
+        Me.txtG38.Text = Nothing
+        Me.txtG38.Top = 1.7!
+        Me.txtG38.Width = 0.472441!
+        '
+        'txtG39
+        '
+        Me.txtG39.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG39.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG39.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG39.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG39.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG39.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG39.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG39.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG39.Height = 0.1574803!
+        Me.txtG39.Left = 8.927084!
+        Me.txtG39.Name = "txtG39"
+        Me.txtG39.Style = "text-align: center; "
+        Me.txtG39.Text = Nothing
+        Me.txtG39.Top = 1.7!
+        Me.txtG39.Width = 0.472441!
+        '
+        'txtG40
+        '
+        Me.txtG40.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG40.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG40.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG40.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG40.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG40.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG40.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG40.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG40.Height = 0.1574803!
+        Me.txtG40.Left = 9.416668!
+        Me.txtG40.Name = "txtG40"
+        Me.txtG40.Style = "text-align: center; "
+        Me.txtG40.Text = Nothing
+        Me.txtG40.Top = 1.7!
+        Me.txtG40.Width = 0.472441!
+        '
+        'txtG41
+        '
+        Me.txtG41.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtG41.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG41.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtG41.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG41.Border.RightColor = System.Drawing.Color.Black
+        Me.txtG41.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG41.Border.TopColor = System.Drawing.Color.Black
+        Me.txtG41.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.txtG41.Height = 0.1574803!
+        Me.txtG41.Left = 9.906249!
+        Me.txtG41.Name = "txtG41"
+        Me.txtG41.Style = "text-align: center; "
+        Me.txtG41.Text = Nothing
+        Me.txtG41.Top = 1.7!
+        Me.txtG41.Width = 0.472441!
+        '
+        'TextBox93
+        '
+        Me.TextBox93.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox93.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox93.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox93.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox93.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox93.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox93.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox93.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.None
+        Me.TextBox93.Height = 0.1574803!
+        Me.TextBox93.Left = 0.0!
+        Me.TextBox93.Name = "TextBox93"
+        Me.TextBox93.Style = "text-align: center; "
+        Me.TextBox93.Text = "G"
+        Me.TextBox93.Top = 1.7!
+    End Sub
+
+End Class

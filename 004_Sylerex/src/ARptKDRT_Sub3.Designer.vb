@@ -1,0 +1,12 @@
+Partial Public Class ARptKDRT_Sub3
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class

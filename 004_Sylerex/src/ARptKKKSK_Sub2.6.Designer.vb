@@ -1,0 +1,84 @@
+Option Strict Off
+Option Explicit On
+
+Partial Class ARptKKKSK_Sub2
+	Inherits DataDynamics.ActiveReports.ActiveReport3
+#Region "ActiveReports Designer Generated Code(関数削除禁止)"
+	Friend WithEvents txtA06 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA07 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA08 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA09 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA10 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA11 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA12 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA13 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA14 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA15 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA16 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA17 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA18 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA19 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA20 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents TextBox45 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtA21 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF01 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF02 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF03 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF04 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF05 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF06 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF07 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF08 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF09 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF10 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF11 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF12 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF13 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF14 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF15 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF16 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF17 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF18 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF19 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF20 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents TextBox24 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtF21 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo22 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo23 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo24 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo25 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo26 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo27 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo28 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo29 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo30 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo31 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo32 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo33 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo34 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo35 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo36 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo37 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo38 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo39 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo40 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo41 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtTNo42 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents Line5 As DataDynamics.ActiveReports.Line
+	Friend WithEvents TextBox26 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd22 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd23 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd24 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd25 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd26 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd27 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd28 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd29 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd30 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd31 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd32 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd33 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd34 As DataDynamics.ActiveReports.TextBox
+	Friend WithEvents txtAd35 As DataDynamics.ActiveReports.TextBox
+#End Region
+End Class

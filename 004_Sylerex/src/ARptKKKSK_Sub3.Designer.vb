@@ -1,0 +1,12 @@
+Partial Public Class ARptKKKSK_Sub3
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    'Clean up any resources being used.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
+End Class

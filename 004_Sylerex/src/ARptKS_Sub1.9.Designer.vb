@@ -1,0 +1,6 @@
+Imports DataDynamics.ActiveReports 
+Imports DataDynamics.ActiveReports.Document
+
+Partial Public Class ARptKS_Sub1
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+End Class

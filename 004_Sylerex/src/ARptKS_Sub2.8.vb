@@ -1,0 +1,4 @@
+Partial Public Class ARptKS_Sub2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class

@@ -1,0 +1,283 @@
+Partial Public Class ARptKT_Sub2
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
+    Private WithEvents Detail As DataDynamics.ActiveReports.Detail
+    Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
+
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(ARptKT_Sub2))
+        Me.PageHeader = New DataDynamics.ActiveReports.PageHeader
+        Me.Detail = New DataDynamics.ActiveReports.Detail
+        Me.txtKNo = New DataDynamics.ActiveReports.TextBox
+        Me.txtS = New DataDynamics.ActiveReports.TextBox
+        Me.txtTko = New DataDynamics.ActiveReports.TextBox
+        Me.txtDk = New DataDynamics.ActiveReports.TextBox
+        Me.txtBikou = New DataDynamics.ActiveReports.TextBox
+        Me.PageFooter = New DataDynamics.ActiveReports.PageFooter
+        Me.GroupHeader1 = New DataDynamics.ActiveReports.GroupHeader
+        Me.TextBox1 = New DataDynamics.ActiveReports.TextBox
+        Me.TextBox3 = New DataDynamics.ActiveReports.TextBox
+        Me.TextBox4 = New DataDynamics.ActiveReports.TextBox
+        Me.TextBox5 = New DataDynamics.ActiveReports.TextBox
+        Me.GroupFooter1 = New DataDynamics.ActiveReports.GroupFooter
+        CType(Me.txtKNo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTko, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtDk, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtBikou, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Height = 0.0!
+        Me.PageHeader.Name = "PageHeader"
+        Me.PageHeader.Visible = False
+        '
+        'Detail
+        '
+        Me.Detail.CanShrink = True
+        Me.Detail.ColumnSpacing = 0.0!
+        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.txtKNo, Me.txtS, Me.txtTko, Me.txtDk, Me.txtBikou})
+        Me.Detail.Height = 0.7874016!
+        Me.Detail.Name = "Detail"
+        '
+        'txtKNo
+        '
+        Me.txtKNo.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtKNo.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtKNo.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtKNo.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtKNo.Border.RightColor = System.Drawing.Color.Black
+        Me.txtKNo.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtKNo.Border.TopColor = System.Drawing.Color.Black
+        Me.txtKNo.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtKNo.Height = 0.2362205!
+        Me.txtKNo.Left = 0.3460884!
+        Me.txtKNo.Name = "txtKNo"
+        Me.txtKNo.Style = "text-align: center; font-weight: normal; background-color: White; "
+        Me.txtKNo.Text = "kNo"
+        Me.txtKNo.Top = 0.0!
+        Me.txtKNo.Width = 0.6456693!
+        '
+        'txtS
+        '
+        Me.txtS.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtS.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtS.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtS.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtS.Border.RightColor = System.Drawing.Color.Black
+        Me.txtS.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtS.Border.TopColor = System.Drawing.Color.Black
+        Me.txtS.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtS.Height = 0.2362205!
+        Me.txtS.Left = 2.127338!
+        Me.txtS.Name = "txtS"
+        Me.txtS.Style = "text-align: center; font-weight: normal; background-color: White; "
+        Me.txtS.Text = "S(m)"
+        Me.txtS.Top = 0.0!
+        Me.txtS.Width = 0.7913386!
+        '
+        'txtTko
+        '
+        Me.txtTko.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtTko.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtTko.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtTko.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtTko.Border.RightColor = System.Drawing.Color.Black
+        Me.txtTko.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtTko.Border.TopColor = System.Drawing.Color.Black
+        Me.txtTko.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtTko.Height = 0.2362205!
+        Me.txtTko.Left = 5.731504!
+        Me.txtTko.Name = "txtTko"
+        Me.txtTko.Style = "text-align: center; font-weight: normal; background-color: White; "
+        Me.txtTko.Text = "Tko(kgf)"
+        Me.txtTko.Top = 0.0!
+        Me.txtTko.Width = 1.011811!
+        '
+        'txtDk
+        '
+        Me.txtDk.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtDk.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtDk.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtDk.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtDk.Border.RightColor = System.Drawing.Color.Black
+        Me.txtDk.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtDk.Border.TopColor = System.Drawing.Color.Black
+        Me.txtDk.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtDk.Height = 0.2362205!
+        Me.txtDk.Left = 6.741921!
+        Me.txtDk.Name = "txtDk"
+        Me.txtDk.Style = "text-align: center; font-weight: normal; background-color: White; "
+        Me.txtDk.Text = "dk(m)"
+        Me.txtDk.Top = 0.0!
+        Me.txtDk.Width = 1.011811!
+        '
+        'txtBikou
+        '
+        Me.txtBikou.Border.BottomColor = System.Drawing.Color.Black
+        Me.txtBikou.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtBikou.Border.LeftColor = System.Drawing.Color.Black
+        Me.txtBikou.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtBikou.Border.RightColor = System.Drawing.Color.Black
+        Me.txtBikou.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtBikou.Border.TopColor = System.Drawing.Color.Black
+        Me.txtBikou.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.txtBikou.Height = 0.2362205!
+        Me.txtBikou.Left = 7.752337!
+        Me.txtBikou.Name = "txtBikou"
+        Me.txtBikou.Style = "text-align: left; font-weight: normal; background-color: White; "
+        Me.txtBikou.Text = "備考"
+        Me.txtBikou.Top = 0.0!
+        Me.txtBikou.Width = 2.80315!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Height = 0.0!
+        Me.PageFooter.Name = "PageFooter"
+        Me.PageFooter.Visible = False
+        '
+        'GroupHeader1
+        '
+        Me.GroupHeader1.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.TextBox1, Me.TextBox3, Me.TextBox4, Me.TextBox5})
+        Me.GroupHeader1.Height = 0.1181102!
+        Me.GroupHeader1.Name = "GroupHeader1"
+        Me.GroupHeader1.RepeatStyle = DataDynamics.ActiveReports.RepeatStyle.OnPage
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox1.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox1.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox1.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox1.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox1.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox1.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox1.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox1.Height = 0.1181102!
+        Me.TextBox1.Left = 0.3460884!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Style = "text-align: center; font-weight: bold; "
+        Me.TextBox1.Text = Nothing
+        Me.TextBox1.Top = 0.0!
+        Me.TextBox1.Width = 0.6456693!
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox3.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox3.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox3.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox3.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox3.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox3.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox3.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox3.Height = 0.1181102!
+        Me.TextBox3.Left = 5.731504!
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Style = "text-align: right; font-weight: bold; "
+        Me.TextBox3.Text = Nothing
+        Me.TextBox3.Top = 0.0!
+        Me.TextBox3.Width = 1.011811!
+        '
+        'TextBox4
+        '
+        Me.TextBox4.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox4.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox4.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox4.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox4.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.Height = 0.1181102!
+        Me.TextBox4.Left = 6.741921!
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Style = "text-align: right; font-weight: bold; "
+        Me.TextBox4.Text = Nothing
+        Me.TextBox4.Top = 0.0!
+        Me.TextBox4.Width = 1.011811!
+        '
+        'TextBox5
+        '
+        Me.TextBox5.Border.BottomColor = System.Drawing.Color.Black
+        Me.TextBox5.Border.BottomStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.Border.LeftColor = System.Drawing.Color.Black
+        Me.TextBox5.Border.LeftStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.Border.RightColor = System.Drawing.Color.Black
+        Me.TextBox5.Border.RightStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.Border.TopColor = System.Drawing.Color.Black
+        Me.TextBox5.Border.TopStyle = DataDynamics.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.Height = 0.1181102!
+        Me.TextBox5.Left = 7.752337!
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Style = "text-align: left; font-weight: bold; "
+        Me.TextBox5.Text = Nothing
+        Me.TextBox5.Top = 0.0!
+        Me.TextBox5.Width = 2.80315!
+        '
+        'GroupFooter1
+        '
+        Me.GroupFooter1.Height = 0.0!
+        Me.GroupFooter1.Name = "GroupFooter1"
+        Me.GroupFooter1.Visible = False
+        '
+        'ARptKT_Sub2
+        '
+        Me.MasterReport = False
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0.3937008!
+        Me.PageSettings.Margins.Left = 0.3937008!
+        Me.PageSettings.Margins.Right = 0.3937008!
+        Me.PageSettings.Margins.Top = 0.3937008!
+        Me.PageSettings.Orientation = DataDynamics.ActiveReports.Document.PageOrientation.Landscape
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.267716!
+        Me.PrintWidth = 10.90158!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.GroupHeader1)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.GroupFooter1)
+        Me.Sections.Add(Me.PageFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-style: normal; text-decoration: none; font-weight: normal; font-size: 10pt; color: " & _
+                    "Black; font-family: ""ＭＳ 明朝""; ddo-char-set: 204; vertical-align: middle; ", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold" & _
+                    "; ", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 14pt; font-weight: bold" & _
+                    "; ", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold" & _
+                    "; ", "Heading3", "Normal"))
+        CType(Me.txtKNo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtS, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtTko, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtDk, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtBikou, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents txtKNo As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtS As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtTko As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtDk As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents txtBikou As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents GroupHeader1 As DataDynamics.ActiveReports.GroupHeader
+    Friend WithEvents GroupFooter1 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents TextBox1 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox3 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox4 As DataDynamics.ActiveReports.TextBox
+    Friend WithEvents TextBox5 As DataDynamics.ActiveReports.TextBox
+End Class
