@@ -27,7 +27,7 @@ Partial Class DlgInput
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel
         Me.btnOk = New System.Windows.Forms.Button
         Me.btnCancel = New System.Windows.Forms.Button
-        Me.txtInputValue = New DMSylerexSekou.TextBox_Cust
+        Me.txtInputValue = New DMPowerLine.TextBox_Cust
         CType(Me.picIcon, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TableLayoutPanel2.SuspendLayout()
         Me.SuspendLayout()
@@ -85,7 +85,7 @@ Partial Class DlgInput
         '
         'txtInputValue
         '
-        Me.txtInputValue.InputValueRegulation = DMSylerexSekou.TextBox_Cust.Inputregulation_Type.IntNumberPlus
+        Me.txtInputValue.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumberPlus
         Me.txtInputValue.Location = New System.Drawing.Point(43, 48)
         Me.txtInputValue.Name = "txtInputValue"
         Me.txtInputValue.Size = New System.Drawing.Size(142, 19)
@@ -120,5 +120,5 @@ Partial Class DlgInput
     Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents btnOk As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
-    Friend WithEvents txtInputValue As DMSylerexSekou.TextBox_Cust
+    Friend WithEvents txtInputValue As DMPowerLine.TextBox_Cust
 End Class

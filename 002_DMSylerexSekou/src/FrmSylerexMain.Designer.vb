@@ -61,10 +61,10 @@ Partial Class FrmSylerexMain
         Me.spcSylerex = New System.Windows.Forms.SplitContainer
         Me.gpbRowEdit = New System.Windows.Forms.GroupBox
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel
-        Me.dgvTettou = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvTettou = New DMSylerexSekou.DataGridView_Cust
         Me.btnTettouTwSet = New System.Windows.Forms.Button
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel
-        Me.dgvJyuudan = New Gslsn08.Win.Forms.DataGridView_Cust
+        Me.dgvJyuudan = New DMSylerexSekou.DataGridView_Cust
         Me.btnJyoukenZu02 = New System.Windows.Forms.Button
         Me.btnEntry = New System.Windows.Forms.Button
         Me.btnPrint = New System.Windows.Forms.Button
@@ -74,7 +74,7 @@ Partial Class FrmSylerexMain
         Me.btnCheckDtSylerex = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
-        Me.txtLineName = New Gslsn08.Win.Forms.TextBox_Cust
+        Me.txtLineName = New DMPowerLine.TextBox_Cust
         lblNoCN = New System.Windows.Forms.Label
         lblTettouNoCN = New System.Windows.Forms.Label
         lblL1CN = New System.Windows.Forms.Label
@@ -644,10 +644,10 @@ Partial Class FrmSylerexMain
         Me.dgvTettou.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.dgvTettou.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvTettou.ColumnHeadersVisible = False
-        Me.dgvTettou.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.LeftRight
+        Me.dgvTettou.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvTettou.Location = New System.Drawing.Point(8, 54)
         Me.dgvTettou.Name = "dgvTettou"
-        Me.dgvTettou.RightLeftFocus = Gslsn08.Win.Forms.DataGridView_Cust.RightLeftMode_Type.LeftRight
+        Me.dgvTettou.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvTettou.RowHeadersWidth = 24
         Me.dgvTettou.RowTemplate.Height = 21
         Me.dgvTettou.Size = New System.Drawing.Size(424, 276)
@@ -695,10 +695,10 @@ Partial Class FrmSylerexMain
         Me.dgvJyuudan.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.dgvJyuudan.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvJyuudan.ColumnHeadersVisible = False
-        Me.dgvJyuudan.EnterFocus = Gslsn08.Win.Forms.DataGridView_Cust.EnterMode_Type.LeftRight
+        Me.dgvJyuudan.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvJyuudan.Location = New System.Drawing.Point(8, 46)
         Me.dgvJyuudan.Name = "dgvJyuudan"
-        Me.dgvJyuudan.RightLeftFocus = Gslsn08.Win.Forms.DataGridView_Cust.RightLeftMode_Type.LeftRight
+        Me.dgvJyuudan.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvJyuudan.RowHeadersWidth = 24
         Me.dgvJyuudan.RowTemplate.Height = 21
         Me.dgvJyuudan.Size = New System.Drawing.Size(424, 295)
@@ -853,9 +853,9 @@ Partial Class FrmSylerexMain
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents txtLineName As Gslsn08.Win.Forms.TextBox_Cust
+    Friend WithEvents txtLineName As DMPowerLine.TextBox_Cust
     Friend WithEvents lblLineName As System.Windows.Forms.Label
-    Friend WithEvents dgvTettou As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvTettou As DMSylerexSekou.DataGridView_Cust
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents tlpClmName As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents btnRowInsert As System.Windows.Forms.Button
@@ -863,7 +863,7 @@ Partial Class FrmSylerexMain
     Friend WithEvents btnRowAdd As System.Windows.Forms.Button
     Friend WithEvents btnDecide As System.Windows.Forms.Button
     Friend WithEvents btnJyoukenZu01 As System.Windows.Forms.Button
-    Friend WithEvents dgvJyuudan As Gslsn08.Win.Forms.DataGridView_Cust
+    Friend WithEvents dgvJyuudan As DMSylerexSekou.DataGridView_Cust
     Friend WithEvents spcSylerex As System.Windows.Forms.SplitContainer
     Friend WithEvents btnJyoukenZu02 As System.Windows.Forms.Button
     Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel

@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 Imports System.Globalization
 Imports Gslsn08.Win.Forms
 
-Module ModSylerex
+Public Module ModSylerex
 
     Public Const SYLEREX_MDBNAME As String = "SylerexSekou.mdb"
     ''' <summary>
