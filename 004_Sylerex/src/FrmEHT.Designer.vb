@@ -32,7 +32,7 @@ Partial Class FrmEHT
         Me.btnPre = New System.Windows.Forms.Button
         Me.btnNext = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
-        Me.dgvRope = New Cls.DataGridView_Cust
+        Me.dgvRope = New DMSylerexSekou.DataGridView_Cust
         Me.clmRope = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.clmRopeSyubetsu = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.gbxSylerexSuiheiTyouryoku = New System.Windows.Forms.GroupBox
@@ -44,7 +44,7 @@ Partial Class FrmEHT
         Me.lblTo4Max = New System.Windows.Forms.Label
         Me.lblTo3Max = New System.Windows.Forms.Label
         Me.tlpColumn = New System.Windows.Forms.TableLayoutPanel
-        Me.dgvSylerexTyoryoku = New Cls.DataGridView_Cust
+        Me.dgvSylerexTyoryoku = New DMSylerexSekou.DataGridView_Cust
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Dim lblTo4 As System.Windows.Forms.Label = New System.Windows.Forms.Label
@@ -583,12 +583,12 @@ Partial Class FrmEHT
         Me.dgvSylerexTyoryoku.AllowUserToResizeRows = False
         Me.dgvSylerexTyoryoku.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvSylerexTyoryoku.ColumnHeadersVisible = False
-        Me.dgvSylerexTyoryoku.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.Column
+        Me.dgvSylerexTyoryoku.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvSylerexTyoryoku.Location = New System.Drawing.Point(8, 64)
         Me.dgvSylerexTyoryoku.MultiSelect = False
         Me.dgvSylerexTyoryoku.Name = "dgvSylerexTyoryoku"
         Me.dgvSylerexTyoryoku.ReadOnly = True
-        Me.dgvSylerexTyoryoku.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.One
+        Me.dgvSylerexTyoryoku.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvSylerexTyoryoku.RowHeadersWidth = 38
         Me.dgvSylerexTyoryoku.RowTemplate.Height = 21
         Me.dgvSylerexTyoryoku.ShowRowNumber = True
@@ -647,10 +647,10 @@ Partial Class FrmEHT
     Private WithEvents btnPre As System.Windows.Forms.Button
     Private WithEvents btnNext As System.Windows.Forms.Button
     Private WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Private WithEvents dgvRope As Cls.DataGridView_Cust
+    Private WithEvents dgvRope As DMSylerexSekou.DataGridView_Cust
     Private WithEvents gbxSylerexSuiheiTyouryoku As System.Windows.Forms.GroupBox
     Private WithEvents tlpColumn As System.Windows.Forms.TableLayoutPanel
-    Private WithEvents dgvSylerexTyoryoku As Cls.DataGridView_Cust
+    Private WithEvents dgvSylerexTyoryoku As DMSylerexSekou.DataGridView_Cust
     Private WithEvents tlpMax As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents lblTooMax As System.Windows.Forms.Label
     Friend WithEvents lblTohMax As System.Windows.Forms.Label

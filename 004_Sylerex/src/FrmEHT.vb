@@ -67,7 +67,7 @@ Public Class FrmEHT
         If e.KeyCode = Keys.Enter Then
             Dim flg As Boolean = False
             ' The grids handle Enter themselves, so the form moves focus only for other controls.
-            If TypeOf Me.ActiveControl Is Cls.DataGridView_Cust _
+            If TypeOf Me.ActiveControl Is DMSylerexSekou.DataGridView_Cust _
             OrElse TypeOf Me.ActiveControl Is DataGridViewComboBoxEditingControl Then
                 flg = True
             End If
@@ -349,7 +349,7 @@ Public Class FrmEHT
 #End Region
 
     Private Sub dgv_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSylerexTyoryoku.CellEnter, dgvRope.CellEnter
-        Dim dgv As Cls.DataGridView_Cust = DirectCast(sender, Cls.DataGridView_Cust)
+        Dim dgv As DMSylerexSekou.DataGridView_Cust = DirectCast(sender, DMSylerexSekou.DataGridView_Cust)
 
         ' The Focused checks stop the two grids from driving each other in a loop. Setting
         ' CurrentCell on the other grid raises its CellEnter, but that grid is not focused, so the

@@ -58,10 +58,10 @@ Partial Public Class FrmESPT
         Me.rdoSi = New System.Windows.Forms.RadioButton()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.btnSave = New System.Windows.Forms.Button()
-        Me.dgvRope = New Cls.DataGridView_Cust()
+        Me.dgvRope = New DMSylerexSekou.DataGridView_Cust()
         Me.clmRope = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.clmRopeSyubetsu = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.dgvSylerexShijiTyoryoku = New Cls.DataGridView_Cust()
+        Me.dgvSylerexShijiTyoryoku = New DMSylerexSekou.DataGridView_Cust()
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Dim lblColumnNo As System.Windows.Forms.Label = New System.Windows.Forms.Label()
@@ -679,12 +679,12 @@ Partial Public Class FrmESPT
         Me.dgvSylerexShijiTyoryoku.AllowUserToResizeRows = False
         Me.dgvSylerexShijiTyoryoku.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvSylerexShijiTyoryoku.ColumnHeadersVisible = False
-        Me.dgvSylerexShijiTyoryoku.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.EnterMode
+        Me.dgvSylerexShijiTyoryoku.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvSylerexShijiTyoryoku.Location = New System.Drawing.Point(8, 64)
         Me.dgvSylerexShijiTyoryoku.MultiSelect = False
         Me.dgvSylerexShijiTyoryoku.Name = "dgvSylerexShijiTyoryoku"
         Me.dgvSylerexShijiTyoryoku.ReadOnly = True
-        Me.dgvSylerexShijiTyoryoku.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.RightLeftMode
+        Me.dgvSylerexShijiTyoryoku.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvSylerexShijiTyoryoku.RowHeadersWidth = 38
         Me.dgvSylerexShijiTyoryoku.RowTemplate.Height = 21
         Me.dgvSylerexShijiTyoryoku.ShowRowNumber = True
@@ -753,8 +753,8 @@ Partial Public Class FrmESPT
     Private WithEvents btnNext As System.Windows.Forms.Button
     Private WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Private WithEvents gbxSylerexShijitenTyouryoku As System.Windows.Forms.GroupBox
-    Private WithEvents dgvSylerexShijiTyoryoku As Cls.DataGridView_Cust
-    Private WithEvents dgvRope As Cls.DataGridView_Cust
+    Private WithEvents dgvSylerexShijiTyoryoku As DMSylerexSekou.DataGridView_Cust
+    Private WithEvents dgvRope As DMSylerexSekou.DataGridView_Cust
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Private WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel

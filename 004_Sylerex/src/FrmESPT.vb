@@ -663,9 +663,9 @@ Public Class FrmESPT
     ''' </summary>
     Private Sub dgv_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSylerexShijiTyoryoku.CellEnter, dgvRope.CellEnter
 
-        Dim dgv As Cls.DataGridView_Cust
+        Dim dgv As DMSylerexSekou.DataGridView_Cust
 
-        dgv = DirectCast(sender, Cls.DataGridView_Cust)
+        dgv = DirectCast(sender, DMSylerexSekou.DataGridView_Cust)
 
         'セルのフォーカスの状態
         'Enter・Tab   方向：左→右・上→下

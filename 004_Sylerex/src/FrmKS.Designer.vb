@@ -40,7 +40,7 @@ Partial Class FrmKS
         Me.rdoCgs = New System.Windows.Forms.RadioButton()
         Me.rdoSi = New System.Windows.Forms.RadioButton()
         Me.pnlWindPre = New System.Windows.Forms.Panel()
-        Me.txtWindVelocity = New Cls.TextBox_Cust()
+        Me.txtWindVelocity = New DMPowerLine.TextBox_Cust()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnKentouIchiranPrint = New System.Windows.Forms.Button()
@@ -328,7 +328,7 @@ Partial Class FrmKS
         'txtWindVelocity
         '
         Me.txtWindVelocity.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtWindVelocity.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.INTEGER_ONLY
+        Me.txtWindVelocity.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumberPlus
         Me.txtWindVelocity.Location = New System.Drawing.Point(64, 5)
         Me.txtWindVelocity.MaxLength = 2
         Me.txtWindVelocity.Name = "txtWindVelocity"
@@ -511,7 +511,7 @@ Partial Class FrmKS
     Friend WithEvents lblSelect5 As System.Windows.Forms.Label
     Friend WithEvents pnlWindPre As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents txtWindVelocity As Cls.TextBox_Cust
+    Friend WithEvents txtWindVelocity As DMPowerLine.TextBox_Cust
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Private WithEvents msp As System.Windows.Forms.MenuStrip
     Private WithEvents tsmFile As System.Windows.Forms.ToolStripMenuItem

@@ -75,7 +75,7 @@ Public Class FrmKS
 
             '"DataGridView_Cust" 及び "DataGridViewComboBoxEditingControl" 以外で Enterキーを押した時、次のコントロールへのフォーカス移動
             Dim chk As Boolean = False
-            If TypeOf (Me.ActiveControl) Is DataGridView_Cust OrElse TypeOf (Me.ActiveControl) Is DataGridViewComboBoxEditingControl Then
+            If TypeOf (Me.ActiveControl) Is DMSylerexSekou.DataGridView_Cust OrElse TypeOf (Me.ActiveControl) Is DataGridViewComboBoxEditingControl Then
                 chk = True
             End If
             If Not chk Then

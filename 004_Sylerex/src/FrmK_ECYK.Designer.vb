@@ -47,7 +47,7 @@ Partial Class FrmK_ECYK
         Me.lblShitatMax = New System.Windows.Forms.Label()
         Me.lblLtMax = New System.Windows.Forms.Label()
         Me.tlpColumn = New System.Windows.Forms.TableLayoutPanel()
-        Me.dgvChido = New Sylerex.Cls.DataGridView_Cust()
+        Me.dgvChido = New DMSylerexSekou.DataGridView_Cust()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.btnPre = New System.Windows.Forms.Button()
         Me.btnPrint = New System.Windows.Forms.Button()
@@ -795,12 +795,12 @@ Partial Class FrmK_ECYK
         Me.dgvChido.AllowUserToResizeRows = False
         Me.dgvChido.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvChido.ColumnHeadersVisible = False
-        Me.dgvChido.EnterFocus = Sylerex.Cls.DataGridView_Cust.EnterMode_Type.Left
+        Me.dgvChido.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvChido.Location = New System.Drawing.Point(8, 88)
         Me.dgvChido.MultiSelect = False
         Me.dgvChido.Name = "dgvChido"
         Me.dgvChido.ReadOnly = True
-        Me.dgvChido.RightLeftFocus = Sylerex.Cls.DataGridView_Cust.RightLeftMode_Type.HEADERTEXT
+        Me.dgvChido.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvChido.RowHeadersWidth = 38
         Me.dgvChido.RowTemplate.Height = 21
         Me.dgvChido.ShowRowNumber = True
@@ -959,7 +959,7 @@ Partial Class FrmK_ECYK
     Friend WithEvents lblShitatMax As System.Windows.Forms.Label
     Friend WithEvents lblLtMax As System.Windows.Forms.Label
     Private WithEvents tlpColumn As System.Windows.Forms.TableLayoutPanel
-    Private WithEvents dgvChido As Sylerex.Cls.DataGridView_Cust
+    Private WithEvents dgvChido As DMSylerexSekou.DataGridView_Cust
     Private WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button
     Private WithEvents btnPre As System.Windows.Forms.Button

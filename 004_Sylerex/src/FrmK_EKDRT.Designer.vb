@@ -39,7 +39,7 @@ Partial Class FrmK_EKDRT
         Dim Label14 As System.Windows.Forms.Label
         Me.lblResult = New System.Windows.Forms.Label()
         Me.lblDRopeAnritsu = New System.Windows.Forms.Label()
-        Me.cmbWire = New Cls.ComboBox_Cust()
+        Me.cmbWire = New DMPowerLine.ComboBox_Cust()
         Me.lblAnritsuValue = New System.Windows.Forms.Label()
         Me.lblKDRopeMaxTValue = New System.Windows.Forms.Label()
         Me.lblRopeSKajyuuValue = New System.Windows.Forms.Label()
@@ -64,7 +64,7 @@ Partial Class FrmK_EKDRT
         Me.lblG1Max = New System.Windows.Forms.Label()
         Me.lblG2Max = New System.Windows.Forms.Label()
         Me.tlpColumn = New System.Windows.Forms.TableLayoutPanel()
-        Me.dgvDRopeTension = New Cls.DataGridView_Cust()
+        Me.dgvDRopeTension = New DMSylerexSekou.DataGridView_Cust()
         Me.btnPre = New System.Windows.Forms.Button()
         Me.gpbBtn = New System.Windows.Forms.GroupBox()
         Me.btnPrint = New System.Windows.Forms.Button()
@@ -619,12 +619,12 @@ Partial Class FrmK_EKDRT
         Me.dgvDRopeTension.AllowUserToResizeRows = False
         Me.dgvDRopeTension.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvDRopeTension.ColumnHeadersVisible = False
-        Me.dgvDRopeTension.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.PressFocus
+        Me.dgvDRopeTension.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvDRopeTension.Location = New System.Drawing.Point(8, 72)
         Me.dgvDRopeTension.MultiSelect = False
         Me.dgvDRopeTension.Name = "dgvDRopeTension"
         Me.dgvDRopeTension.ReadOnly = True
-        Me.dgvDRopeTension.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.None
+        Me.dgvDRopeTension.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.None
         Me.dgvDRopeTension.RowHeadersWidth = 38
         Me.dgvDRopeTension.RowTemplate.Height = 21
         Me.dgvDRopeTension.ShowRowNumber = True
@@ -810,7 +810,7 @@ Partial Class FrmK_EKDRT
     Friend WithEvents lblG1Max As System.Windows.Forms.Label
     Friend WithEvents lblG2Max As System.Windows.Forms.Label
     Private WithEvents tlpColumn As System.Windows.Forms.TableLayoutPanel
-    Private WithEvents dgvDRopeTension As Cls.DataGridView_Cust
+    Private WithEvents dgvDRopeTension As DMSylerexSekou.DataGridView_Cust
     Private WithEvents btnPre As System.Windows.Forms.Button
     Private WithEvents gpbBtn As System.Windows.Forms.GroupBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button
@@ -821,7 +821,7 @@ Partial Class FrmK_EKDRT
     Friend WithEvents lblMaxDT1Tettou As System.Windows.Forms.Label
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents lblDRopeAnritsu As System.Windows.Forms.Label
-    Friend WithEvents cmbWire As Cls.ComboBox_Cust
+    Friend WithEvents cmbWire As DMPowerLine.ComboBox_Cust
     Friend WithEvents lblRopeSKajyuuValue As System.Windows.Forms.Label
     Friend WithEvents lblResult As System.Windows.Forms.Label
     Friend WithEvents lblAnritsuValue As System.Windows.Forms.Label

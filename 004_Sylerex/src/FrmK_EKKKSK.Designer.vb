@@ -70,7 +70,7 @@ Partial Class FrmK_EKKKSK
         Me.lblAlphaT2Max = New System.Windows.Forms.Label
         Me.lblAlphaTMax = New System.Windows.Forms.Label
         Me.lblFaiTMax = New System.Windows.Forms.Label
-        Me.dgvKatenary = New Cls.DataGridView_Cust
+        Me.dgvKatenary = New DMSylerexSekou.DataGridView_Cust
         Me.btnPrint = New System.Windows.Forms.Button
         Me.btnPre = New System.Windows.Forms.Button
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
@@ -757,12 +757,12 @@ Partial Class FrmK_EKKKSK
         Me.dgvKatenary.AllowUserToResizeRows = False
         Me.dgvKatenary.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvKatenary.ColumnHeadersVisible = False
-        Me.dgvKatenary.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.TAB_TO_NEXT_COLUMN
+        Me.dgvKatenary.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvKatenary.Location = New System.Drawing.Point(8, 88)
         Me.dgvKatenary.MultiSelect = False
         Me.dgvKatenary.Name = "dgvKatenary"
         Me.dgvKatenary.ReadOnly = True
-        Me.dgvKatenary.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.TAB_TO_NEXT_COLUMN
+        Me.dgvKatenary.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvKatenary.RowHeadersWidth = 38
         Me.dgvKatenary.RowTemplate.Height = 21
         Me.dgvKatenary.ShowRowNumber = True
@@ -902,7 +902,7 @@ Partial Class FrmK_EKKKSK
     Friend WithEvents lblMinKatenaryHTettou As System.Windows.Forms.Label
     Friend WithEvents lblKinsyaSKakuHTettou As System.Windows.Forms.Label
     Friend WithEvents lblKatenaryT As System.Windows.Forms.Label
-    Private WithEvents dgvKatenary As Cls.DataGridView_Cust
+    Private WithEvents dgvKatenary As DMSylerexSekou.DataGridView_Cust
     Private WithEvents gbxKatenary As System.Windows.Forms.GroupBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -53,7 +53,7 @@ Partial Class FrmK_EKYK
         Me.lblI2Max = New System.Windows.Forms.Label
         Me.gbxKinsyaHureKaku = New System.Windows.Forms.GroupBox
         Me.tlpColumn = New System.Windows.Forms.TableLayoutPanel
-        Me.dgvKinsyaYHureKaku = New Cls.DataGridView_Cust
+        Me.dgvKinsyaYHureKaku = New DMSylerexSekou.DataGridView_Cust
         Me.lblMaxKYK2Tettou = New System.Windows.Forms.Label
         Me.lblMaxKYK1Tettou = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
@@ -488,12 +488,12 @@ Partial Class FrmK_EKYK
         Me.dgvKinsyaYHureKaku.AllowUserToResizeRows = False
         Me.dgvKinsyaYHureKaku.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvKinsyaYHureKaku.ColumnHeadersVisible = False
-        Me.dgvKinsyaYHureKaku.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.EnterMove
+        Me.dgvKinsyaYHureKaku.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvKinsyaYHureKaku.Location = New System.Drawing.Point(8, 72)
         Me.dgvKinsyaYHureKaku.MultiSelect = False
         Me.dgvKinsyaYHureKaku.Name = "dgvKinsyaYHureKaku"
         Me.dgvKinsyaYHureKaku.ReadOnly = True
-        Me.dgvKinsyaYHureKaku.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.Focus_Move
+        Me.dgvKinsyaYHureKaku.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvKinsyaYHureKaku.RowHeadersWidth = 38
         Me.dgvKinsyaYHureKaku.RowTemplate.Height = 21
         Me.dgvKinsyaYHureKaku.ShowRowNumber = True
@@ -677,7 +677,7 @@ Partial Class FrmK_EKYK
     Friend WithEvents lblI2Max As System.Windows.Forms.Label
     Private WithEvents gbxKinsyaHureKaku As System.Windows.Forms.GroupBox
     Private WithEvents tlpColumn As System.Windows.Forms.TableLayoutPanel
-    Private WithEvents dgvKinsyaYHureKaku As Cls.DataGridView_Cust
+    Private WithEvents dgvKinsyaYHureKaku As DMSylerexSekou.DataGridView_Cust
     Friend WithEvents lblMaxKYK2Tettou As System.Windows.Forms.Label
     Friend WithEvents lblMaxKYK1Tettou As System.Windows.Forms.Label
     Private WithEvents GroupBox2 As System.Windows.Forms.GroupBox

@@ -47,7 +47,7 @@ Partial Class FrmK_ETUSK
     Me.lblV1Max = New System.Windows.Forms.Label()
     Me.lblV2Max = New System.Windows.Forms.Label()
     Me.tlpColumn = New System.Windows.Forms.TableLayoutPanel()
-    Me.dgvTettouUdegane = New Cls.DataGridView_Cust()
+    Me.dgvTettouUdegane = New DMSylerexSekou.DataGridView_Cust()
     Me.GroupBox1 = New System.Windows.Forms.GroupBox()
     Me.lblMaxSK2Tettou = New System.Windows.Forms.Label()
     Me.lblMaxSK1Tettou = New System.Windows.Forms.Label()
@@ -572,12 +572,12 @@ Partial Class FrmK_ETUSK
     Me.dgvTettouUdegane.AllowUserToResizeRows = False
     Me.dgvTettouUdegane.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
     Me.dgvTettouUdegane.ColumnHeadersVisible = False
-    Me.dgvTettouUdegane.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.MoveRight
+    Me.dgvTettouUdegane.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
     Me.dgvTettouUdegane.Location = New System.Drawing.Point(8, 72)
     Me.dgvTettouUdegane.MultiSelect = False
     Me.dgvTettouUdegane.Name = "dgvTettouUdegane"
     Me.dgvTettouUdegane.ReadOnly = True
-    Me.dgvTettouUdegane.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.MoveLeft
+    Me.dgvTettouUdegane.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
     Me.dgvTettouUdegane.RowHeadersWidth = 38
     Me.dgvTettouUdegane.RowTemplate.Height = 21
     Me.dgvTettouUdegane.ShowRowNumber = True
@@ -720,7 +720,7 @@ Partial Class FrmK_ETUSK
   Private WithEvents btnPre As System.Windows.Forms.Button
   Private WithEvents gbxSylerexUdeganeKajyuu As System.Windows.Forms.GroupBox
   Private WithEvents tlpColumn As System.Windows.Forms.TableLayoutPanel
-  Private WithEvents dgvTettouUdegane As Cls.DataGridView_Cust
+  Private WithEvents dgvTettouUdegane As DMSylerexSekou.DataGridView_Cust
   Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
   Private WithEvents GroupBox1 As System.Windows.Forms.GroupBox
   Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -57,10 +57,10 @@ Partial Class FrmNHT
         Me.lblTd3Max = New System.Windows.Forms.Label()
         Me.lblTd4Max = New System.Windows.Forms.Label()
         Me.TableLayoutPanel2 = New System.Windows.Forms.TableLayoutPanel()
-        Me.dgvNeedTyoryoku = New Cls.DataGridView_Cust()
+        Me.dgvNeedTyoryoku = New DMSylerexSekou.DataGridView_Cust()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.dgvDHikidashiT = New Cls.DataGridView_Cust()
-        Me.dgvRope = New Cls.DataGridView_Cust()
+        Me.dgvDHikidashiT = New DMSylerexSekou.DataGridView_Cust()
+        Me.dgvRope = New DMSylerexSekou.DataGridView_Cust()
         Me.clmRope = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.clmRopeSyubetsu = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
@@ -485,12 +485,12 @@ Partial Class FrmNHT
         Me.dgvNeedTyoryoku.AllowUserToResizeRows = False
         Me.dgvNeedTyoryoku.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvNeedTyoryoku.ColumnHeadersVisible = False
-        Me.dgvNeedTyoryoku.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.MovingLeftRight
+        Me.dgvNeedTyoryoku.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvNeedTyoryoku.Location = New System.Drawing.Point(8, 64)
         Me.dgvNeedTyoryoku.MultiSelect = False
         Me.dgvNeedTyoryoku.Name = "dgvNeedTyoryoku"
         Me.dgvNeedTyoryoku.ReadOnly = True
-        Me.dgvNeedTyoryoku.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.MovingUpDown
+        Me.dgvNeedTyoryoku.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvNeedTyoryoku.RowHeadersWidth = 38
         Me.dgvNeedTyoryoku.RowTemplate.Height = 21
         Me.dgvNeedTyoryoku.ShowRowNumber = True
@@ -693,12 +693,12 @@ Partial Class FrmNHT
     End Sub
 
     Private WithEvents gbxSuiheiTyoryoku As System.Windows.Forms.GroupBox
-    Private WithEvents dgvNeedTyoryoku As Cls.DataGridView_Cust
+    Private WithEvents dgvNeedTyoryoku As DMSylerexSekou.DataGridView_Cust
     Private WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Private WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Private WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Private WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
-    Private WithEvents dgvRope As Cls.DataGridView_Cust
+    Private WithEvents dgvRope As DMSylerexSekou.DataGridView_Cust
     Private WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Private WithEvents lblTohMax As System.Windows.Forms.Label
     Private WithEvents lblTdhMax As System.Windows.Forms.Label
@@ -707,7 +707,7 @@ Partial Class FrmNHT
     Private WithEvents lblTd3Max As System.Windows.Forms.Label
     Private WithEvents lblTd4Max As System.Windows.Forms.Label
     Private WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents dgvDHikidashiT As Cls.DataGridView_Cust
+    Private WithEvents dgvDHikidashiT As DMSylerexSekou.DataGridView_Cust
     Private WithEvents btnNext As System.Windows.Forms.Button
     Private WithEvents btnPre As System.Windows.Forms.Button
     Friend WithEvents clmRope As System.Windows.Forms.DataGridViewTextBoxColumn

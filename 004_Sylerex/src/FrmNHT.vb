@@ -365,7 +365,7 @@ Public Class FrmNHT
 #Region " Public Cellter/Leaveイベント "
 
     Private Sub dgv_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dgvNeedTyoryoku.CellEnter, dgvRope.CellEnter
-        Dim dgv As DataGridView_Cust = DirectCast(sender, DataGridView_Cust)        'この操作を行ったデータグリッドビュー
+        Dim dgv As DMSylerexSekou.DataGridView_Cust = DirectCast(sender, DMSylerexSekou.DataGridView_Cust)        'この操作を行ったデータグリッドビュー
 
         With dgv
             ' The Focused checks make only user moves synchronise the grids. Without them, setting
@@ -447,7 +447,7 @@ Public Class FrmNHT
             ' is never one of the dashed ones.
             Dim flgErr As Boolean = False
 
-            Dim dgv As DataGridView_Cust = DirectCast(sender, DataGridView_Cust)
+            Dim dgv As DMSylerexSekou.DataGridView_Cust = DirectCast(sender, DMSylerexSekou.DataGridView_Cust)
 
 #Region "各行入力判定"
             Dim str As String
@@ -503,7 +503,7 @@ Public Class FrmNHT
     '  理屈：グリッドのデータはテーブル経由のため、テーブル⇒グリッドへデータが流れる。しかしグリッド編集だと、テーブルへのデータが流れない。
     '--------------------------------------------------
     Private Sub dgvDHikidashiT_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDHikidashiT.CellEndEdit
-        Dim dgv As DataGridView_Cust = DirectCast(sender, DataGridView_Cust)
+        Dim dgv As DMSylerexSekou.DataGridView_Cust = DirectCast(sender, DMSylerexSekou.DataGridView_Cust)
 
         Dim drEdit As DataRow = ClsMy.ConversionFromDgrToDr(dgv.Rows(e.RowIndex))
 

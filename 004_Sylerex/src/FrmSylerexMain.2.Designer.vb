@@ -16,30 +16,30 @@ Partial Class FrmSylerexMain
     Private WithEvents tsmVerInfo As System.Windows.Forms.ToolStripMenuItem
 
     Private WithEvents gpbKentouName As System.Windows.Forms.GroupBox
-    Private WithEvents txtKentouKouteiName As Cls.TextBox_Cust
+    Private WithEvents txtKentouKouteiName As DMPowerLine.TextBox_Cust
     Private WithEvents gpbSekkei01 As System.Windows.Forms.GroupBox
-    Private WithEvents dgvSekkei01 As Cls.DataGridView_Cust
+    Private WithEvents dgvSekkei01 As DMSylerexSekou.DataGridView_Cust
     Private WithEvents gpbMessage As System.Windows.Forms.GroupBox
     Private WithEvents gpbSekkei03 As System.Windows.Forms.GroupBox
-    Private WithEvents cmbShijitenKouteisa As Cls.ComboBox_Cust
-    Private WithEvents txtCounterWeightPlus As Cls.TextBox_Cust
-    Private WithEvents txtKinsyaWeight As Cls.TextBox_Cust
-    Private WithEvents txtSagyouinWeight As Cls.TextBox_Cust
-    Private WithEvents txtKinsyaTeikouPL As Cls.TextBox_Cust
-    Private WithEvents txtKinsyaTeikouWR As Cls.TextBox_Cust
-    Private WithEvents cmbKinsyaSyubetsu As Cls.ComboBox_Cust
-    Private WithEvents txtKinsyaCodeAnzenritsu As Cls.TextBox_Cust
-    Private WithEvents txtSylerexWireAnzenRitsu As Cls.TextBox_Cust
+    Private WithEvents cmbShijitenKouteisa As DMPowerLine.ComboBox_Cust
+    Private WithEvents txtCounterWeightPlus As DMPowerLine.TextBox_Cust
+    Private WithEvents txtKinsyaWeight As DMPowerLine.TextBox_Cust
+    Private WithEvents txtSagyouinWeight As DMPowerLine.TextBox_Cust
+    Private WithEvents txtKinsyaTeikouPL As DMPowerLine.TextBox_Cust
+    Private WithEvents txtKinsyaTeikouWR As DMPowerLine.TextBox_Cust
+    Private WithEvents cmbKinsyaSyubetsu As DMPowerLine.ComboBox_Cust
+    Private WithEvents txtKinsyaCodeAnzenritsu As DMPowerLine.TextBox_Cust
+    Private WithEvents txtSylerexWireAnzenRitsu As DMPowerLine.TextBox_Cust
     Private WithEvents gpbSekkei02 As System.Windows.Forms.GroupBox
-    Private WithEvents cmbSylerexHouhou As Cls.ComboBox_Cust
+    Private WithEvents cmbSylerexHouhou As DMPowerLine.ComboBox_Cust
     Private WithEvents gpb01 As System.Windows.Forms.GroupBox
     Private WithEvents btnZu02Open As System.Windows.Forms.Button
     Private WithEvents btnClose As System.Windows.Forms.Button
     Private WithEvents btnZu01Open As System.Windows.Forms.Button
     Private WithEvents btnCalc As System.Windows.Forms.Button
     Private WithEvents btnTest As System.Windows.Forms.Button
-    Private WithEvents cmbDoujiSylerexJyousuu As Cls.ComboBox_Cust
-    Private WithEvents txtLineName As Cls.TextBox_Cust
+    Private WithEvents cmbDoujiSylerexJyousuu As DMPowerLine.ComboBox_Cust
+    Private WithEvents txtLineName As DMPowerLine.TextBox_Cust
     Private WithEvents gpbLineName As System.Windows.Forms.GroupBox
     Private WithEvents Button1 As System.Windows.Forms.Button
     Private WithEvents lblDoujiSylerexJyousuu As System.Windows.Forms.Label

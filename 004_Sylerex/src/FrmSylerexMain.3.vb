@@ -147,7 +147,7 @@ Partial Public Class FrmSylerexMain
         ' grid and its combo editor are left out so the grid keeps its own Enter handling.
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
             Dim flagExcept = False
-            If TypeOf Me.ActiveControl Is Cls.DataGridView_Cust Then
+            If TypeOf Me.ActiveControl Is DMSylerexSekou.DataGridView_Cust Then
                 flagExcept = True
             ElseIf TypeOf Me.ActiveControl Is DataGridViewComboBoxEditingControl Then
                 flagExcept = True
@@ -266,19 +266,19 @@ Partial Public Class FrmSylerexMain
                                         , Me.lblTsuke3 _
                                         , Me.lblTsuke4 _
                                         }
-        Me._aryS02WD = New Cls.ComboBox_Cust() {Me.cmbHikiWD _
+        Me._aryS02WD = New DMPowerLine.ComboBox_Cust() {Me.cmbHikiWD _
                                                 , Me.cmbTsuke1WD _
                                                 , Me.cmbTsuke2WD _
                                                 , Me.cmbTsuke3WD _
                                                 , Me.cmbTsuke4WD _
                                                 }
-        Me._aryS02SyubetsuPL_Wire = New Cls.ComboBox_Cust() {Me.cmbHikiSelect _
+        Me._aryS02SyubetsuPL_Wire = New DMPowerLine.ComboBox_Cust() {Me.cmbHikiSelect _
                                                             , Me.cmbTsuke1Select _
                                                             , Me.cmbTsuke2Select _
                                                             , Me.cmbTsuke3Select _
                                                             , Me.cmbTsuke4Select _
                                                             }
-        Me._aryS02Arm = New Cls.ComboBox_Cust() {Me.cmbHikiArm _
+        Me._aryS02Arm = New DMPowerLine.ComboBox_Cust() {Me.cmbHikiArm _
                                                 , Me.cmbTsuke1Arm _
                                                 , Me.cmbTsuke2Arm _
                                                 , Me.cmbTsuke3Arm _
@@ -502,7 +502,7 @@ Partial Public Class FrmSylerexMain
 #Region " DataGridView関連 "
     ' CellValidating
     Private Sub dgvSekkei01_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgvSekkei01.CellValidating
-        Dim dgv = DirectCast(sender, Cls.DataGridView_Cust)
+        Dim dgv = DirectCast(sender, DMSylerexSekou.DataGridView_Cust)
         ' Validation needs the bound values of the paired column, so an unbound grid is not
         ' checked.
         If dgv.DataSource Is Nothing Then Exit Sub
@@ -542,7 +542,7 @@ Partial Public Class FrmSylerexMain
     End Sub
     ' CellEndEdit
     Private Sub dgvSekkei01_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSekkei01.CellEndEdit
-        Dim dgv = DirectCast(sender, Cls.DataGridView_Cust)
+        Dim dgv = DirectCast(sender, DMSylerexSekou.DataGridView_Cust)
         Dim dr = ClsMy.ConversionFromDgrToDr(dgv.Rows(e.RowIndex))
         Dim numberOfCheckFlag As Boolean = False
         If dgv.Columns("c") Is dgv.Columns(e.ColumnIndex) Then

@@ -25,7 +25,7 @@ Partial Public Class FrmSylerexMain
 
         ' Both handled combos are ComboBox_Cust; the branch below goes by which one raised the
         ' event.
-        Dim cmbtmp As ComboBox_Cust = DirectCast(sender, ComboBox_Cust)
+        Dim cmbtmp As DMPowerLine.ComboBox_Cust = DirectCast(sender, DMPowerLine.ComboBox_Cust)
 
         If cmbtmp Is Me.cmbSylerexHouhou Then     '延線方法
 
@@ -205,13 +205,13 @@ Partial Public Class FrmSylerexMain
     ''' <remarks></remarks>
     Private Sub cmbWD_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHikiWD.SelectedIndexChanged, cmbTsuke1WD.SelectedIndexChanged, cmbTsuke2WD.SelectedIndexChanged, cmbTsuke3WD.SelectedIndexChanged, cmbTsuke4WD.SelectedIndexChanged
 
-        Dim cmbtime As ComboBox_Cust = DirectCast(sender, ComboBox_Cust)
+        Dim cmbtime As DMPowerLine.ComboBox_Cust = DirectCast(sender, DMPowerLine.ComboBox_Cust)
 
         S02DataSourceChanged(cmbtime)
 
     End Sub
 
-    Private Sub S02DataSourceChanged(ByVal cmb As ComboBox_Cust)
+    Private Sub S02DataSourceChanged(ByVal cmb As DMPowerLine.ComboBox_Cust)
 
         ' Index 0 is rope and 1 is power line; -1 leaves the Select list's binding unchanged.
         Select Case cmb.SelectedIndex
@@ -276,7 +276,7 @@ Partial Public Class FrmSylerexMain
             ' uses all five.
             For i As Integer = 0 To Me.cmbSylerexHouhou.SelectedIndex + 1
                 ' This matches on the displayed text; any other item leaves the slot as it was.
-                Select Case DirectCast(_aryS02WD(i), ComboBox_Cust).SelectedItem.ToString
+                Select Case DirectCast(_aryS02WD(i), DMPowerLine.ComboBox_Cust).SelectedItem.ToString
                     Case "ロープ"
                         _aryS02SourceDt(i) = _dtWire.Copy
                     Case "電力線"
@@ -286,8 +286,8 @@ Partial Public Class FrmSylerexMain
 
             ' Unused slots are reset to wire copies. For example, method 1 fills slots 0 to 2 from
             ' their WD choice and sets slots 3 and 4 to wire. With method 3 every slot is in use.
-            If DirectCast(cmbSylerexHouhou, ComboBox_Cust).SelectedIndex <> 3 Then
-                For i As Integer = DirectCast(cmbSylerexHouhou, ComboBox_Cust).SelectedIndex + 2 To _aryS02SourceDt.Length - 1
+            If DirectCast(cmbSylerexHouhou, DMPowerLine.ComboBox_Cust).SelectedIndex <> 3 Then
+                For i As Integer = DirectCast(cmbSylerexHouhou, DMPowerLine.ComboBox_Cust).SelectedIndex + 2 To _aryS02SourceDt.Length - 1
                     _aryS02SourceDt(i) = _dtWire.Copy
                 Next
             End If
@@ -303,7 +303,7 @@ Partial Public Class FrmSylerexMain
     ''' <remarks></remarks>
     Private Sub cmbSelect_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHikiSelect.SelectedIndexChanged, cmbTsuke1Select.SelectedIndexChanged, cmbTsuke2Select.SelectedIndexChanged, cmbTsuke3Select.SelectedIndexChanged, cmbTsuke4Select.SelectedIndexChanged
 
-        Dim cmbtime As ComboBox_Cust = DirectCast(sender, ComboBox_Cust)
+        Dim cmbtime As DMPowerLine.ComboBox_Cust = DirectCast(sender, DMPowerLine.ComboBox_Cust)
         ' With no selection the combo becomes DropDown and is tinted pale yellow (FF, FB, DF); any
         ' selection returns it to DropDownList on white.
         If cmbtime.SelectedIndex = -1 Then
@@ -416,7 +416,7 @@ Partial Public Class FrmSylerexMain
     ''' <remarks></remarks>
     Private Sub txtbox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCounterWeightPlus.Leave, txtKinsyaWeight.Leave, txtSagyouinWeight.Leave, txtKinsyaTeikouPL.Leave, txtKinsyaTeikouWR.Leave, txtKinsyaCodeAnzenritsu.Leave, txtSylerexWireAnzenRitsu.Leave
 
-        Dim txtbox As TextBox_Cust = DirectCast(sender, TextBox_Cust)
+        Dim txtbox As DMPowerLine.TextBox_Cust = DirectCast(sender, DMPowerLine.TextBox_Cust)
 
         CheckInputScope(txtbox)
 
@@ -449,7 +449,7 @@ Partial Public Class FrmSylerexMain
     ''' </summary>
     ''' <param name="textbox">検査を行なうテキストボックス</param>
     ''' <remarks></remarks>
-    Private Sub CheckInputScope(ByVal textbox As TextBox_Cust)
+    Private Sub CheckInputScope(ByVal textbox As DMPowerLine.TextBox_Cust)
 
         ' A box matched by none of the branches keeps these defaults and is cut to a whole number.
         Dim roundDigit As Integer = 0
@@ -540,7 +540,7 @@ Partial Public Class FrmSylerexMain
     ''' <remarks></remarks>
     Private Function CheckValueNothing() As Boolean
 
-        Dim dgv As DataGridView_Cust = Me.dgvSekkei01
+        Dim dgv As DMSylerexSekou.DataGridView_Cust = Me.dgvSekkei01
 
 
         '検討工程名が未入力ならそれを促す
@@ -582,11 +582,11 @@ Partial Public Class FrmSylerexMain
             For Each ctl As Control In Me.gpbSekkei03.Controls
                 ' Only direct children of gpbSekkei03 are checked; text boxes nested in another
                 ' container inside it are not.
-                If TypeOf ctl Is TextBox_Cust Then
+                If TypeOf ctl Is DMPowerLine.TextBox_Cust Then
                     If ctl.Text = "" AndAlso ctl.Enabled = True Then
                         ' Adding 1 to TabIndex keeps the order, so sorting picks the empty box
                         ' that comes first in tab order.
-                        dt.Rows.Add(Convert.ToDecimal((ctl.TabIndex + 1).ToString), DirectCast(ctl, TextBox_Cust).Name)
+                        dt.Rows.Add(Convert.ToDecimal((ctl.TabIndex + 1).ToString), DirectCast(ctl, DMPowerLine.TextBox_Cust).Name)
                     End If
                 End If
             Next
@@ -665,9 +665,9 @@ Partial Public Class FrmSylerexMain
         ' gives four rows. WD and Arm of every slot in use need a selected item.
         For i As Integer = 0 To Me.cmbSylerexHouhou.SelectedIndex + 1
             ' The DataRow column is left Nothing here and filled in the next loop.
-            dt.Rows.Add(_aryS02Directions(i).Text, DirectCast(_aryS02WD(i), ComboBox_Cust).SelectedItem.ToString, _
+            dt.Rows.Add(_aryS02Directions(i).Text, DirectCast(_aryS02WD(i), DMPowerLine.ComboBox_Cust).SelectedItem.ToString, _
                         Nothing, _
-                        DirectCast(_aryS02Arm(i), ComboBox_Cust).SelectedItem.ToString)
+                        DirectCast(_aryS02Arm(i), DMPowerLine.ComboBox_Cust).SelectedItem.ToString)
         Next
 
         'S02Setは各工程毎に延線方向を異にする
@@ -677,20 +677,20 @@ Partial Public Class FrmSylerexMain
             If dt.Rows(i).Item("ワイヤOR電力線の選択").ToString = "ロープ" Then
                 ' With no selection in the slot's list, the DataRow kept in _aryS02OpenFileDr for
                 ' that slot is used instead.
-                If DirectCast(_aryS02SyubetsuPL_Wire(i), ComboBox_Cust).SelectedIndex = -1 Then
+                If DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex = -1 Then
                     dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = DirectCast(_aryS02OpenFileDr(i), DataRow)
                 Else
                     ' The list is bound to an unsorted copy of _dtWire, so its SelectedIndex is
                     ' also the row index in _dtWire; the stored row comes from _dtWire itself, not
                     ' from the copy.
-                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtWire.Rows(DirectCast(_aryS02SyubetsuPL_Wire(i), ComboBox_Cust).SelectedIndex)
+                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtWire.Rows(DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex)
                 End If
             ElseIf dt.Rows(i).Item("ワイヤOR電力線の選択").ToString = "電力線" Then
-                If DirectCast(_aryS02SyubetsuPL_Wire(i), ComboBox_Cust).SelectedIndex = -1 Then
+                If DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex = -1 Then
                     dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = DirectCast(_aryS02OpenFileDr(i), DataRow)
                 Else
                     ' Same index rule, against _dtPowerLine.
-                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtPowerLine.Rows(DirectCast(_aryS02SyubetsuPL_Wire(i), ComboBox_Cust).SelectedIndex)
+                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtPowerLine.Rows(DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex)
                 End If
             End If
         Next

@@ -202,7 +202,7 @@ Partial Public Class FrmSylerexMain
                         '一回更新がかからないとセットできないため
                         CType(_aryS02SyubetsuPL_Wire(i), ComboBox).SelectedIndex = -1
 
-                        Dim cmbS02TmpS As ComboBox_Cust = _aryS02SyubetsuPL_Wire(i)
+                        Dim cmbS02TmpS As DMPowerLine.ComboBox_Cust = _aryS02SyubetsuPL_Wire(i)
                         ' Builds "種別 線種 径[mm]". Each digit of 線種 is replaced in turn: 0 is
                         ' dropped, and 1 to 5 become A種, B種, C種, G種, 特種. For 線種 "2" and 径 "12.5"
                         ' the text ends in "B種 12.5[mm]". The replacement texts contain no digits,
@@ -321,7 +321,7 @@ Partial Public Class FrmSylerexMain
             ' RenewS02DtAry must run first so that each W/D combo is rebound against the new
             ' tables.
             For i = 0 To _aryS02WD.Length - 1
-                Call S02DataSourceChanged(CType(_aryS02WD(i), ComboBox_Cust))
+                Call S02DataSourceChanged(CType(_aryS02WD(i), DMPowerLine.ComboBox_Cust))
             Next
         End If
 
@@ -368,7 +368,7 @@ Partial Public Class FrmSylerexMain
             Dim i As Integer
 
             For i = 0 To _aryS02WD.Length - 1
-                Call S02DataSourceChanged(CType(_aryS02WD(i), ComboBox_Cust))
+                Call S02DataSourceChanged(CType(_aryS02WD(i), DMPowerLine.ComboBox_Cust))
             Next
 
         End If
@@ -530,7 +530,7 @@ Partial Public Class FrmSylerexMain
 
         ' txtLineName is wired to this handler but has no branch, so entering it leaves the
         ' previous help text.
-        Dim txt As TextBox_Cust = CType(sender, TextBox_Cust)
+        Dim txt As DMPowerLine.TextBox_Cust = CType(sender, DMPowerLine.TextBox_Cust)
 
         If txt Is Me.txtKentouKouteiName Then
             HelpKentouKoteiName()
@@ -558,7 +558,7 @@ Partial Public Class FrmSylerexMain
     ''' </summary>
     Private Sub dgvSekkei01_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSekkei01.CellEnter
 
-        HelpSekkei01Dgv(CType(sender, DataGridView_Cust), e)
+        HelpSekkei01Dgv(CType(sender, DMSylerexSekou.DataGridView_Cust), e)
 
 
     End Sub
@@ -566,7 +566,7 @@ Partial Public Class FrmSylerexMain
 
     Private Sub cmb_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSylerexHouhou.Enter, cmbShijitenKouteisa.Enter, cmbDoujiSylerexJyousuu.Enter, cmbKinsyaSyubetsu.Enter
 
-        Dim cmb As ComboBox_Cust = CType(sender, ComboBox_Cust)
+        Dim cmb As DMPowerLine.ComboBox_Cust = CType(sender, DMPowerLine.ComboBox_Cust)
 
         If cmb Is Me.cmbSylerexHouhou Then
             HelpSylerexHouhou()
@@ -583,17 +583,17 @@ Partial Public Class FrmSylerexMain
 
     Private Sub cmbWD_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHikiWD.Enter, cmbTsuke1WD.Enter, cmbTsuke2WD.Enter, cmbTsuke3WD.Enter, cmbTsuke4WD.Enter
 
-        Dim cmb As ComboBox_Cust = CType(sender, ComboBox_Cust)
+        Dim cmb As DMPowerLine.ComboBox_Cust = CType(sender, DMPowerLine.ComboBox_Cust)
         HelpWD(cmb)
     End Sub
     Private Sub cmbSelect_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHikiSelect.Enter, cmbTsuke1Select.Enter, cmbTsuke2Select.Enter, cmbTsuke3Select.Enter, cmbTsuke4Select.Enter
 
-        Dim cmb As ComboBox_Cust = CType(sender, ComboBox_Cust)
+        Dim cmb As DMPowerLine.ComboBox_Cust = CType(sender, DMPowerLine.ComboBox_Cust)
         HelpSyubetsuPL_Wire(cmb)
     End Sub
     Private Sub cmbArm_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHikiArm.Enter, cmbTsuke1Arm.Enter, cmbTsuke2Arm.Enter, cmbTsuke3Arm.Enter, cmbTsuke4Arm.Enter
 
-        Dim cmb As ComboBox_Cust = CType(sender, ComboBox_Cust)
+        Dim cmb As DMPowerLine.ComboBox_Cust = CType(sender, DMPowerLine.ComboBox_Cust)
         HelpArm(cmb)
     End Sub
 
@@ -654,7 +654,7 @@ Partial Public Class FrmSylerexMain
     ''' Shows the c or δ input range for the current row, derived from the other column so that c
     ''' stays at least 0.1 above δ.
     ''' </summary>
-    Private Sub HelpSekkei01Dgv(ByVal sender As Cls.DataGridView_Cust, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub HelpSekkei01Dgv(ByVal sender As DMSylerexSekou.DataGridView_Cust, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         Dim msg As String
 
         If Me.dgvSekkei01.Columns(e.ColumnIndex).HeaderText = "c(m)" Then
@@ -708,7 +708,7 @@ Partial Public Class FrmSylerexMain
 
         rtxtHelp.Text = msg
     End Sub
-    Private Sub HelpWD(ByVal cmb As ComboBox_Cust)
+    Private Sub HelpWD(ByVal cmb As DMPowerLine.ComboBox_Cust)
         Dim msg As String
         Dim strHikiTsukeStr As String = ""
 
@@ -732,7 +732,7 @@ Partial Public Class FrmSylerexMain
 
         rtxtHelp.Text = msg
     End Sub
-    Private Sub HelpSyubetsuPL_Wire(ByVal cmb As ComboBox_Cust)
+    Private Sub HelpSyubetsuPL_Wire(ByVal cmb As DMPowerLine.ComboBox_Cust)
         Dim msg As String
         Dim strHikiTsukeStr As String = ""
         Dim strWD As String = ""
@@ -780,7 +780,7 @@ Partial Public Class FrmSylerexMain
 
         rtxtHelp.Text = msg
     End Sub
-    Private Sub HelpArm(ByVal cmb As ComboBox_Cust)
+    Private Sub HelpArm(ByVal cmb As DMPowerLine.ComboBox_Cust)
         Dim msg As String
         Dim strHikiTsukeStr As String = ""
 

@@ -51,49 +51,49 @@ Partial Class FrmSylerexMain
         Me.tsmHelp = New System.Windows.Forms.ToolStripMenuItem()
         Me.tsmVerInfo = New System.Windows.Forms.ToolStripMenuItem()
         Me.gpbKentouName = New System.Windows.Forms.GroupBox()
-        Me.txtKentouKouteiName = New Cls.TextBox_Cust()
+        Me.txtKentouKouteiName = New DMPowerLine.TextBox_Cust()
         Me.gpbSekkei01 = New System.Windows.Forms.GroupBox()
         Me.btnZu01Open = New System.Windows.Forms.Button()
-        Me.dgvSekkei01 = New Cls.DataGridView_Cust()
+        Me.dgvSekkei01 = New DMSylerexSekou.DataGridView_Cust()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.gpbMessage = New System.Windows.Forms.GroupBox()
         Me.rtxtHelp = New System.Windows.Forms.RichTextBox()
         Me.gpbSekkei03 = New System.Windows.Forms.GroupBox()
-        Me.txtKinsyaCodeAnzenritsu = New Cls.TextBox_Cust()
+        Me.txtKinsyaCodeAnzenritsu = New DMPowerLine.TextBox_Cust()
         Me.btnTest = New System.Windows.Forms.Button()
-        Me.txtSylerexWireAnzenRitsu = New Cls.TextBox_Cust()
-        Me.txtKinsyaTeikouWR = New Cls.TextBox_Cust()
-        Me.txtKinsyaTeikouPL = New Cls.TextBox_Cust()
-        Me.txtSagyouinWeight = New Cls.TextBox_Cust()
-        Me.txtKinsyaWeight = New Cls.TextBox_Cust()
-        Me.txtCounterWeightPlus = New Cls.TextBox_Cust()
-        Me.cmbDoujiSylerexJyousuu = New Cls.ComboBox_Cust()
-        Me.cmbKinsyaSyubetsu = New Cls.ComboBox_Cust()
-        Me.cmbShijitenKouteisa = New Cls.ComboBox_Cust()
+        Me.txtSylerexWireAnzenRitsu = New DMPowerLine.TextBox_Cust()
+        Me.txtKinsyaTeikouWR = New DMPowerLine.TextBox_Cust()
+        Me.txtKinsyaTeikouPL = New DMPowerLine.TextBox_Cust()
+        Me.txtSagyouinWeight = New DMPowerLine.TextBox_Cust()
+        Me.txtKinsyaWeight = New DMPowerLine.TextBox_Cust()
+        Me.txtCounterWeightPlus = New DMPowerLine.TextBox_Cust()
+        Me.cmbDoujiSylerexJyousuu = New DMPowerLine.ComboBox_Cust()
+        Me.cmbKinsyaSyubetsu = New DMPowerLine.ComboBox_Cust()
+        Me.cmbShijitenKouteisa = New DMPowerLine.ComboBox_Cust()
         Me.gpbSekkei02 = New System.Windows.Forms.GroupBox()
         Me.tlpSylerexType = New System.Windows.Forms.TableLayoutPanel()
-        Me.cmbHikiWD = New Cls.ComboBox_Cust()
-        Me.cmbHikiSelect = New Cls.ComboBox_Cust()
-        Me.cmbHikiArm = New Cls.ComboBox_Cust()
-        Me.cmbTsuke1WD = New Cls.ComboBox_Cust()
-        Me.cmbTsuke1Select = New Cls.ComboBox_Cust()
-        Me.cmbTsuke1Arm = New Cls.ComboBox_Cust()
-        Me.cmbTsuke2WD = New Cls.ComboBox_Cust()
-        Me.cmbTsuke2Select = New Cls.ComboBox_Cust()
-        Me.cmbTsuke2Arm = New Cls.ComboBox_Cust()
-        Me.cmbTsuke3WD = New Cls.ComboBox_Cust()
-        Me.cmbTsuke3Select = New Cls.ComboBox_Cust()
-        Me.cmbTsuke3Arm = New Cls.ComboBox_Cust()
+        Me.cmbHikiWD = New DMPowerLine.ComboBox_Cust()
+        Me.cmbHikiSelect = New DMPowerLine.ComboBox_Cust()
+        Me.cmbHikiArm = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke1WD = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke1Select = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke1Arm = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke2WD = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke2Select = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke2Arm = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke3WD = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke3Select = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke3Arm = New DMPowerLine.ComboBox_Cust()
         Me.lblHiki = New System.Windows.Forms.Label()
         Me.lblTsuke1 = New System.Windows.Forms.Label()
         Me.lblTsuke2 = New System.Windows.Forms.Label()
         Me.lblTsuke3 = New System.Windows.Forms.Label()
         Me.lblTsuke4 = New System.Windows.Forms.Label()
-        Me.cmbTsuke4WD = New Cls.ComboBox_Cust()
-        Me.cmbTsuke4Select = New Cls.ComboBox_Cust()
-        Me.cmbTsuke4Arm = New Cls.ComboBox_Cust()
+        Me.cmbTsuke4WD = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke4Select = New DMPowerLine.ComboBox_Cust()
+        Me.cmbTsuke4Arm = New DMPowerLine.ComboBox_Cust()
         Me.btnZu02Open = New System.Windows.Forms.Button()
-        Me.cmbSylerexHouhou = New Cls.ComboBox_Cust()
+        Me.cmbSylerexHouhou = New DMPowerLine.ComboBox_Cust()
         Me.gpb01 = New System.Windows.Forms.GroupBox()
         Me.btnCalc = New System.Windows.Forms.Button()
         Me.btnClose = New System.Windows.Forms.Button()
@@ -101,7 +101,7 @@ Partial Class FrmSylerexMain
         Me.rdoCgs = New System.Windows.Forms.RadioButton()
         Me.rdoSi = New System.Windows.Forms.RadioButton()
         Me.gpbLineName = New System.Windows.Forms.GroupBox()
-        Me.txtLineName = New Cls.TextBox_Cust()
+        Me.txtLineName = New DMPowerLine.TextBox_Cust()
         Me.gpbFile = New System.Windows.Forms.GroupBox()
         Me.btnFileOpen = New System.Windows.Forms.Button()
         lblKouteiName = New System.Windows.Forms.Label()
@@ -533,10 +533,10 @@ Partial Class FrmSylerexMain
         Me.dgvSekkei01.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.dgvSekkei01.ColumnHeadersHeight = 25
         Me.dgvSekkei01.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Me.dgvSekkei01.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.EnterMove
+        Me.dgvSekkei01.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvSekkei01.Location = New System.Drawing.Point(8, 48)
         Me.dgvSekkei01.Name = "dgvSekkei01"
-        Me.dgvSekkei01.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.EnableCursor
+        Me.dgvSekkei01.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvSekkei01.RowHeadersWidth = 24
         Me.dgvSekkei01.RowTemplate.Height = 21
         Me.dgvSekkei01.Size = New System.Drawing.Size(488, 405)
@@ -613,7 +613,7 @@ Partial Class FrmSylerexMain
         'txtKinsyaCodeAnzenritsu
         '
         Me.txtKinsyaCodeAnzenritsu.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKinsyaCodeAnzenritsu.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.DecimalLessOne
+        Me.txtKinsyaCodeAnzenritsu.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKinsyaCodeAnzenritsu.Location = New System.Drawing.Point(367, 232)
         Me.txtKinsyaCodeAnzenritsu.MaxLength = 4
         Me.txtKinsyaCodeAnzenritsu.Name = "txtKinsyaCodeAnzenritsu"
@@ -634,7 +634,7 @@ Partial Class FrmSylerexMain
         'txtSylerexWireAnzenRitsu
         '
         Me.txtSylerexWireAnzenRitsu.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtSylerexWireAnzenRitsu.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.DecimalLessOne
+        Me.txtSylerexWireAnzenRitsu.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtSylerexWireAnzenRitsu.Location = New System.Drawing.Point(367, 208)
         Me.txtSylerexWireAnzenRitsu.MaxLength = 4
         Me.txtSylerexWireAnzenRitsu.Name = "txtSylerexWireAnzenRitsu"
@@ -645,7 +645,7 @@ Partial Class FrmSylerexMain
         'txtKinsyaTeikouWR
         '
         Me.txtKinsyaTeikouWR.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKinsyaTeikouWR.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.DecimalLessOne
+        Me.txtKinsyaTeikouWR.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKinsyaTeikouWR.Location = New System.Drawing.Point(367, 136)
         Me.txtKinsyaTeikouWR.MaxLength = 5
         Me.txtKinsyaTeikouWR.Name = "txtKinsyaTeikouWR"
@@ -656,7 +656,7 @@ Partial Class FrmSylerexMain
         'txtKinsyaTeikouPL
         '
         Me.txtKinsyaTeikouPL.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKinsyaTeikouPL.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.DecimalLessOne
+        Me.txtKinsyaTeikouPL.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKinsyaTeikouPL.Location = New System.Drawing.Point(367, 112)
         Me.txtKinsyaTeikouPL.MaxLength = 5
         Me.txtKinsyaTeikouPL.Name = "txtKinsyaTeikouPL"
@@ -667,7 +667,7 @@ Partial Class FrmSylerexMain
         'txtSagyouinWeight
         '
         Me.txtSagyouinWeight.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtSagyouinWeight.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.DecimalLessOne
+        Me.txtSagyouinWeight.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtSagyouinWeight.Location = New System.Drawing.Point(367, 88)
         Me.txtSagyouinWeight.MaxLength = 5
         Me.txtSagyouinWeight.Name = "txtSagyouinWeight"
@@ -678,7 +678,7 @@ Partial Class FrmSylerexMain
         'txtKinsyaWeight
         '
         Me.txtKinsyaWeight.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKinsyaWeight.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.DecimalLessOne
+        Me.txtKinsyaWeight.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKinsyaWeight.Location = New System.Drawing.Point(367, 64)
         Me.txtKinsyaWeight.MaxLength = 5
         Me.txtKinsyaWeight.Name = "txtKinsyaWeight"
@@ -689,7 +689,7 @@ Partial Class FrmSylerexMain
         'txtCounterWeightPlus
         '
         Me.txtCounterWeightPlus.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtCounterWeightPlus.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.DecimalLessOne
+        Me.txtCounterWeightPlus.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtCounterWeightPlus.Location = New System.Drawing.Point(367, 40)
         Me.txtCounterWeightPlus.MaxLength = 5
         Me.txtCounterWeightPlus.Name = "txtCounterWeightPlus"

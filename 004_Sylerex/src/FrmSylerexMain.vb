@@ -38,26 +38,26 @@ Partial Public Class FrmSylerexMain
     ''' Each of the five rows (Hiki and Tsuke1 to Tsuke4) has a label and the same three combo
     ''' boxes, WD, Select and Arm. A new row needs all three for the layout to stay consistent.
     ''' </summary>
-    Friend WithEvents cmbHikiWD As Cls.ComboBox_Cust
-    Friend WithEvents cmbHikiSelect As Cls.ComboBox_Cust
-    Friend WithEvents cmbHikiArm As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke1WD As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke1Select As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke1Arm As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke2WD As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke2Select As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke2Arm As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke3WD As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke3Select As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke3Arm As Cls.ComboBox_Cust
+    Friend WithEvents cmbHikiWD As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbHikiSelect As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbHikiArm As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke1WD As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke1Select As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke1Arm As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke2WD As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke2Select As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke2Arm As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke3WD As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke3Select As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke3Arm As DMPowerLine.ComboBox_Cust
     Friend WithEvents lblHiki As System.Windows.Forms.Label
     Friend WithEvents lblTsuke1 As System.Windows.Forms.Label
     Friend WithEvents lblTsuke2 As System.Windows.Forms.Label
     Friend WithEvents lblTsuke3 As System.Windows.Forms.Label
     Friend WithEvents lblTsuke4 As System.Windows.Forms.Label
-    Friend WithEvents cmbTsuke4WD As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke4Select As Cls.ComboBox_Cust
-    Friend WithEvents cmbTsuke4Arm As Cls.ComboBox_Cust
+    Friend WithEvents cmbTsuke4WD As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke4Select As DMPowerLine.ComboBox_Cust
+    Friend WithEvents cmbTsuke4Arm As DMPowerLine.ComboBox_Cust
 #End Region
 
 #Region "定数"
@@ -81,11 +81,11 @@ Partial Public Class FrmSylerexMain
     ''' <summary>ラベル-向きに使用</summary>
     Private _aryS02Directions() As Label
     ''' <summary>コンボボックス-WD・WR</summary>
-    Private _aryS02WD() As Cls.ComboBox_Cust
+    Private _aryS02WD() As DMPowerLine.ComboBox_Cust
     ''' <summary>コンボボックス-種別(パワーライン・ワイヤー)</summary>
-    Private _aryS02SyubetsuPL_Wire() As Cls.ComboBox_Cust
+    Private _aryS02SyubetsuPL_Wire() As DMPowerLine.ComboBox_Cust
     ''' <summary>コンボボックス-アーム</summary>
-    Private _aryS02Arm() As Cls.ComboBox_Cust
+    Private _aryS02Arm() As DMPowerLine.ComboBox_Cust
 #End Region
 #End Region
 
