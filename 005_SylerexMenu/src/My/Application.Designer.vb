@@ -1,0 +1,22 @@
+Option Strict On
+Option Explicit On
+
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.EnableVisualStyles = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        ''' <summary>The key check runs first; FrmTop refuses to start without it.</summary>
+        Protected Overrides Sub OnCreateMainForm()
+            Using check As New Global.gshsck.FrmHsck
+                check.ShowDialog()
+            End Using
+            Me.MainForm = New Global.SylerexMenu.FrmTop
+        End Sub
+    End Class
+End Namespace
