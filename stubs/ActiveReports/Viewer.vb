@@ -56,7 +56,7 @@ Namespace DataDynamics.ActiveReports.Viewer
             Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
                 MyBase.OnPaint(e)
                 For Each item As PageItem In _page.Items
-                    e.Graphics.DrawString(item.Text, Font, Brushes.Black, item.Left * Dpi, item.Top * Dpi)
+                    If Not String.IsNullOrEmpty(item.Text) Then e.Graphics.DrawString(item.Text, Font, Brushes.Black, item.Left * Dpi, item.Top * Dpi)
                 Next
             End Sub
         End Class
