@@ -132,8 +132,7 @@ Partial Public Class ClsCalc
 
             '引き及びロープ側牽引ロープの安全率 SI
             sData(1, 0) = sData(0, 0)
-            ' This is rounded to one place, yet the verdict prints it with two.
-            dblSi = ClsMy.MyRound(CDec(drn("張力_SI")) / ClsMy.TaniTrans(twMax, ClsMy.TaniTrans_Type.kgf_To_kN), 1, False, "")
+            dblSi = ClsMy.MyRound(CDec(drn("張力_SI")) / ClsMy.TaniTrans(twMax, ClsMy.TaniTrans_Type.kgf_To_kN), 2, False, "")
             sData(1, 2) = sData(0, 2)
             sData(1, 3) = "T = " & drn("張力_SI").ToString & " [kN]"
             sData(1, 4) = dblSi.ToString

@@ -366,7 +366,7 @@ Partial Public Class ClsCalc
 
     ' FIH = atan(√(1/c² − 1)) with c = cos(arh) − sin²(θ/2)(cos arh + cos(arh1 − arh2)); at θ =
     ' 0 this reduces to FIH = ARH.
-    dtKatenary.Rows(i)!FIH = ClsMy.MyRound(CDec(Math.Atan((1 / (Math.Cos(arh) - Math.Sin(sitaKaku / 2) ^ 2 * (Math.Cos(arh) + Math.Cos(arh1 - arh2))) ^ 2 - 1) ^ 0.5) * 180 / Math.PI), 2, False, "")
+    dtKatenary.Rows(i)!FIH = ClsMy.MyRound(CDec(Math.Atan((1 / (Math.Cos(arh) - Math.Sin(sitaKaku / 2) ^ 2 * (Math.Cos(arh) + Math.Cos((arh1 - arh2) * Math.PI / 180))) ^ 2 - 1) ^ 0.5) * 180 / Math.PI), 2, False, "")
 
     ' Column j keeps this position's values for the extreme search that follows.
     dtAr1.Rows(i)(j) = dtKatenary.Rows(i)!ARH1

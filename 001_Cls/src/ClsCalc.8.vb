@@ -67,7 +67,7 @@ Partial Public Class ClsCalc
 
         ' atan(√(1/c² − 1)) equals acos(c) for 0 < c ≤ 1. For example, c = 0.5 gives 60°. When |c|
         ' > 1 the root is NaN and Convert.ToDecimal throws an OverflowException.
-        dtTmp.Rows(i)("FIS") = ClsMy.MyRound(Convert.ToDecimal(Atan((1 / (Cos(Alpha) - Sin(Theta / 2) ^ 2 * (Cos(Alpha) + Cos(L0 - L04))) ^ 2 - 1) ^ 0.5) * 180 / PI), 2, False, "")
+        dtTmp.Rows(i)("FIS") = ClsMy.MyRound(Convert.ToDecimal(Atan((1 / (Cos(Alpha) - Sin(Theta / 2) ^ 2 * (Cos(Alpha) + Cos((L0 - L04) * PI / 180))) ^ 2 - 1) ^ 0.5) * 180 / PI), 2, False, "")
 
         'Fis()計算
         dtAr1.Rows(i).Item(j) = dtTmp.Rows(i).Item("ARS1")
@@ -122,7 +122,7 @@ Partial Public Class ClsCalc
         Dim L0 As Decimal = Convert.ToDecimal(dtKatenary.Rows(i).Item("ART1"))
         Dim L01 As Decimal = Convert.ToDecimal(dtKatenary.Rows(i).Item("ART2"))
 
-        dtKatenary.Rows(i)("FIT") = ClsMy.MyRound(Convert.ToDecimal(Atan((1 / (Cos(Alpha) - Sin(Theta / 2) ^ 2 * (Cos(Alpha) + Cos(L0 - L01))) ^ 2 - 1) ^ 0.5) * 180 / PI), 2, False, "")
+        dtKatenary.Rows(i)("FIT") = ClsMy.MyRound(Convert.ToDecimal(Atan((1 / (Cos(Alpha) - Sin(Theta / 2) ^ 2 * (Cos(Alpha) + Cos((L0 - L01) * PI / 180))) ^ 2 - 1) ^ 0.5) * 180 / PI), 2, False, "")
 
         dtAr1.Rows(i).Item(j) = dtKatenary.Rows(i).Item("ART1")
         dtAr2.Rows(i).Item(j) = dtKatenary.Rows(i).Item("ART2")

@@ -118,7 +118,9 @@ Public Class FrmEHT
             FrmNHT.IstFrmNHTension.Location = Me.Location
             FrmNHT.IstFrmNHTension.Visible = True
         End If
-        Me.Close()
+        ' A modal screen closes through its DialogResult: Mono ignores a Close while another modal
+        ' screen is active (FrmKS going back).
+        Me.DialogResult = DialogResult.Cancel
     End Sub
     Private Sub btnNext_Click(ByVal sender As System.Object, _
                               ByVal e As System.EventArgs) _

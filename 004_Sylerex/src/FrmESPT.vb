@@ -756,7 +756,9 @@ Public Class FrmESPT
 
 
 
-        Me.Close()
+        ' A modal screen closes through its DialogResult: Mono ignores a Close while another modal
+        ' screen is active (FrmKS going back).
+        Me.DialogResult = DialogResult.Cancel
 
     End Sub
 

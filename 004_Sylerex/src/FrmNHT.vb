@@ -342,6 +342,12 @@ Public Class FrmNHT
     End Sub
 
     Private Sub FrmNeedHorizontalTension_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' Mono shows a form that went back (closed) while loading all the same: it closes from the
+        ' message loop.
+        If _Pref Then
+            BeginInvoke(New MethodInvoker(AddressOf Close))
+            Exit Sub
+        End If
         ' The main form stays hidden while this one is open. PrefMove makes it visible again.
         FrmSylerexMain.IstFrmSylerexMain.Visible = False
     End Sub
@@ -491,6 +497,7 @@ Public Class FrmNHT
             If flgErr Then
                 '値の入力が範囲外の時
                 dgv.CancelEdit()    ' ※セルが赤くなるだけなので、キャンセル入れないと入力できてしまう
+                e.Cancel = True
             End If
         End If
 
@@ -610,7 +617,9 @@ Public Class FrmNHT
 
         End If
 
-        Close()
+        ' A modal screen closes through its DialogResult: Mono ignores a Close while another modal
+        ' screen is active (FrmKS going back).
+        DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click

@@ -469,7 +469,9 @@ Partial Public Class FrmSylerexMain
         ' This has the same role as _flagClose. Setting it before Close stops FormClosing from
         ' asking whether to quit.
         _Pref = True
-        Me.Close()
+        ' Shown modally by the menu, it closes through its DialogResult: Mono ignores a Close while
+        ' another modal screen is active (FrmKS going back to the menu).
+        Me.DialogResult = DialogResult.Cancel
     End Sub
     ' 独自の閉じる処理
     Private Sub FormClose()
@@ -536,9 +538,12 @@ Partial Public Class FrmSylerexMain
             End If
             cancel = Not ClsMy.CheckValueScope(ClsMy.NumHalfConvert(e.FormattedValue.ToString), minStr, maxStr, False)
         End If
-        ' An out-of-range entry is discarded and the cell goes back to its previous value.
-        ' Validation is not cancelled, so focus can still leave the cell.
-        If cancel Then dgv.CancelEdit()
+        ' An out-of-range entry is discarded and the cell goes back to its previous value; the
+        ' validation is cancelled too, or Mono commits the entry all the same.
+        If cancel Then
+            dgv.CancelEdit()
+            e.Cancel = True
+        End If
     End Sub
     ' CellEndEdit
     Private Sub dgvSekkei01_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSekkei01.CellEndEdit

@@ -195,6 +195,9 @@ Partial Public Class FrmSylerexMain
                     Dim arm As String
 
                     '[W/D]と[種別]をセットする
+                    ' W/D is cleared first so that setting it rebinds the kind list: Mono moves a bound
+                    ' list whose selection is cleared back to its first row, unless it is already there.
+                    CType(_aryS02WD(i), ComboBox).SelectedIndex = -1
                     If data.S02DtWD_Arm.Rows(i).Item("clmWD").ToString = "ロープ" Then
                         CType(_aryS02WD(i), ComboBox).SelectedIndex = 0
                         _aryS02OpenFileDr(i) = data.S02DtWire.Rows(i)

@@ -1,0 +1,238 @@
+Imports Cls
+Imports Sylerex
+
+''' <summary>
+''' Drives the 延線 screens as a user does: opens FrmSylerexMain on the line of the shipped database,
+''' finds controls and menu items by name, types into grid cells, and walks the chain of modal
+''' screens (計算 → FrmNHT → FrmEHT → FrmESPT → FrmKS → a check), each screen handled once shown.
+''' Message boxes are answered by Modal; a modal form no step expects is disposed (closing it could
+''' ask to quit) and reported.
+''' </summary>
+Public Class Screens
+    Implements IDisposable
+
+    Public ReadOnly Modal As Modal
+    Public ReadOnly Main As FrmSylerexMain
+    ''' <summary>Each modal form shown, by type name, in order.</summary>
+    Public ReadOnly Shown As New List(Of String)
+    Private ReadOnly _steps As New List(Of Func(Of Form, Boolean))
+    ''' <summary>Failures inside a step, raised again by Dispose.</summary>
+    Private ReadOnly _errors As New List(Of Exception)
+
+    ''' <param name="answers">the answers to the message boxes, in turn (the last one repeats)</param>
+    Public Sub New(ParamArray answers As DialogResult())
+        Me.New(False, answers)
+    End Sub
+
+    ''' <param name="modally">Main is left to be shown modally, as the menu shows it (steps then run in its loop)</param>
+    Public Sub New(ByVal modally As Boolean, ParamArray answers As DialogResult())
+        Databases.Restore()
+        Modal = New Modal(If(answers.Length = 0, {DialogResult.Yes}, answers))
+        Modal.When(Of Form)(AddressOf Dispatch)
+        Main = OpenMain(Not modally)
+        If Not modally Then Ctl(Of RadioButton)(Main, "rdoCgs").PerformClick()
+    End Sub
+
+    ''' <summary>FrmSylerexMain on the first line of the works master.</summary>
+    Public Shared Function OpenMain(Optional ByVal show As Boolean = True) As FrmSylerexMain
+        Dim master As New DataTable
+        ClsDB.GetDtFromMdb("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ClsDB.SylerexSekouMdbPath, master,
+                           "SELECT LineName, ControlCode FROM Master")
+        Dim main As New FrmSylerexMain(master.Rows(0)("ControlCode").ToString, master.Rows(0)("LineName").ToString)
+        If show Then main.Show()
+        Return main
+    End Function
+
+    Public Shared Function Ctl(Of T As Control)(ByVal form As Control, ByVal name As String) As T
+        Return DirectCast(form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>The menu or tool-strip item of that name.</summary>
+    Public Shared Function Item(ByVal form As Control, ByVal name As String) As ToolStripItem
+        Return Items(form.Controls.Cast(Of Control)()).First(Function(i) i.Name = name)
+    End Function
+
+    Private Shared Iterator Function Items(ByVal controls As IEnumerable(Of Control)) As IEnumerable(Of ToolStripItem)
+        For Each c In controls
+            If TypeOf c Is ToolStrip Then
+                For Each i In Items(DirectCast(c, ToolStrip).Items)
+                    Yield i
+                Next
+            End If
+            For Each i In Items(c.Controls.Cast(Of Control)())
+                Yield i
+            Next
+        Next
+    End Function
+
+    Private Shared Iterator Function Items(ByVal list As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        For Each i As ToolStripItem In list
+            Yield i
+            If TypeOf i Is ToolStripDropDownItem Then
+                For Each d In Items(DirectCast(i, ToolStripDropDownItem).DropDownItems)
+                    Yield d
+                Next
+            End If
+        Next
+    End Function
+
+    ''' <summary>Types text into a cell and leaves it, as the user does (the grid then ends its row's edit).</summary>
+    Public Shared Sub Type(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer, ByVal text As String)
+        grid.Focus()
+        grid.CurrentCell = grid(column, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+        grid.BindingContext(grid.DataSource).EndCurrentEdit()
+    End Sub
+
+    ''' <summary>Types text into a text box and leaves it for the next one.</summary>
+    Public Shared Sub Type(ByVal box As TextBox, ByVal text As String)
+        box.Focus()
+        box.Text = text
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    ''' <summary>Selects the item whose text contains the given text.</summary>
+    Public Shared Sub Choose(ByVal combo As ComboBox, ByVal text As String)
+        combo.SelectedIndex = Enumerable.Range(0, combo.Items.Count).First(Function(i) combo.GetItemText(combo.Items(i)).Contains(text))
+    End Sub
+
+    ''' <summary>The formatted cell of a grid, as shown.</summary>
+    Public Shared Function Cell(ByVal form As Form, ByVal grid As String, ByVal column As String, ByVal row As Integer) As String
+        Return Ctl(Of DataGridView)(form, grid)(column, row).FormattedValue.ToString()
+    End Function
+
+    ''' <summary>
+    ''' The example line's conditions: c 20.0 and δ 5.0 on span 13～14 (the only one with an
+    ''' obstacle), 1条-1条引き with a 6×24 A種 20 mm rope (1.35 kg/m) pulling an ACSR 160 (0.735 kg/m)
+    ''' both on arm C3, the support heights considered, counterweight 100, sheave 50, worker 80 kg,
+    ''' sheave coefficients 1.015 (power line) and 1.005 (rope), safety factors 4.00 and 4.00.
+    ''' </summary>
+    Public Sub FillConditions()
+        Ctl(Of TextBox)(Main, "txtKentouKouteiName").Text = "試験工程"
+        Dim grid = Ctl(Of DataGridView)(Main, "dgvSekkei01")
+        Type(grid, "δ", 2, "5")
+        Type(grid, "c", 2, "20")
+        Ctl(Of ComboBox)(Main, "cmbSylerexHouhou").SelectedIndex = 0
+        Ctl(Of ComboBox)(Main, "cmbHikiWD").SelectedIndex = 0
+        Choose(Ctl(Of ComboBox)(Main, "cmbHikiSelect"), "6×24 A種 20[mm]")
+        Ctl(Of ComboBox)(Main, "cmbHikiArm").SelectedIndex = 3
+        Ctl(Of ComboBox)(Main, "cmbTsuke1WD").SelectedIndex = 1
+        Choose(Ctl(Of ComboBox)(Main, "cmbTsuke1Select"), "ACSR 160")
+        Ctl(Of ComboBox)(Main, "cmbTsuke1Arm").SelectedIndex = 3
+        Ctl(Of ComboBox)(Main, "cmbShijitenKouteisa").SelectedIndex = 0
+        For Each pair In {("txtCounterWeightPlus", "100"), ("txtKinsyaWeight", "50"), ("txtSagyouinWeight", "80"),
+                          ("txtKinsyaTeikouPL", "1.015"), ("txtKinsyaTeikouWR", "1.005"),
+                          ("txtSylerexWireAnzenRitsu", "4.00"), ("txtKinsyaCodeAnzenritsu", "4.00")}
+            Ctl(Of TextBox)(Main, pair.Item1).Text = pair.Item2
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' When a screen of type T opens: runs step on it once it is shown, then goes back with its
+    ''' 前へ if the step left it open (neither hidden nor closing).
+    ''' </summary>
+    Public Function [At](Of T As Form)(ByVal [step] As Action(Of T)) As Screens
+        _steps.Add(Function(f)
+                       If TypeOf f IsNot T Then Return False
+                       f.BeginInvoke(Sub()
+                                         Try
+                                             [step](DirectCast(f, T))
+                                             If f.Visible AndAlso f.DialogResult = DialogResult.None Then Ctl(Of Button)(f, "btnPre").PerformClick()
+                                         Catch ex As Exception
+                                             _errors.Add(ex)
+                                             f.Dispose()
+                                         End Try
+                                     End Sub)
+                       Return True
+                   End Function)
+        Return Me
+    End Function
+
+    ''' <summary>Expects screen T to close by itself once its pending messages are handled.</summary>
+    Public Function Closes(Of T As Form)() As Screens
+        _steps.Add(Function(f)
+                       If TypeOf f IsNot T Then Return False
+                       Dim tries = 0
+                       Dim check As MethodInvoker = Nothing
+                       check = Sub()
+                                   If Not f.Visible Then Return
+                                   tries += 1
+                                   If tries < 20 Then
+                                       f.BeginInvoke(check)
+                                   Else
+                                       _errors.Add(New InvalidOperationException(f.GetType().Name & " stayed open"))
+                                       f.Dispose()
+                                   End If
+                               End Sub
+                       f.BeginInvoke(check)
+                       Return True
+                   End Function)
+        Return Me
+    End Function
+
+    ''' <summary>Goes on from screen T with its 次へ (entering a D-site payout tension of 2200 kgf on FrmNHT).</summary>
+    Public Function Through(Of T As Form)() As Screens
+        Return [At](Of T)(Sub(f)
+                              If TypeOf f Is FrmNHT Then PayOut(f, "2200")
+                              Ctl(Of Button)(f, "btnNext").PerformClick()
+                          End Sub)
+    End Function
+
+    ''' <summary>Goes through FrmNHT, FrmEHT and FrmESPT to FrmKS, where it runs step.</summary>
+    Public Function ToKS(ByVal [step] As Action(Of FrmKS)) As Screens
+        Return Through(Of FrmNHT)().Through(Of FrmEHT)().Through(Of FrmESPT)().At(Of FrmKS)(
+            Sub(f)
+                [step](f)
+                If f.Visible Then
+                    Ctl(Of Button)(f, "btnReSetting").PerformClick()
+                End If
+            End Sub)
+    End Function
+
+    ''' <summary>Runs check number n (1 to 5, check 5 at wind speed 15 m/s) from FrmKS.</summary>
+    Public Shared Sub Check(ByVal ks As Form, ByVal n As Integer)
+        Ctl(Of RadioButton)(ks, "rdo" & n).Checked = True
+        If n = 5 Then Ctl(Of TextBox)(ks, "txtWindVelocity").Text = "15"
+        Ctl(Of Button)(ks, "btnKentou").PerformClick()
+    End Sub
+
+    ''' <summary>Enters the D-site payout tension of each attached rope.</summary>
+    Public Shared Sub PayOut(ByVal nht As Form, ByVal tension As String)
+        Dim grid = Ctl(Of DataGridView)(nht, "dgvDHikidashiT")
+        For i = 0 To grid.RowCount - 1
+            Type(grid, "D場引出口張力", i, tension)
+        Next
+    End Sub
+
+    ''' <summary>Answers the next file dialog with that path.</summary>
+    Public Function File(ByVal path As String) As Screens
+        _steps.Add(Function(f)
+                       If f.GetType().Name <> "DialogForm" Then Return False
+                       f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                       f.AcceptButton.PerformClick()
+                       Return True
+                   End Function)
+        Return Me
+    End Function
+
+    Private Sub Dispatch(ByVal f As Form)
+        Shown.Add(f.GetType().Name)
+        For Each [step] In _steps
+            If [step](f) Then
+                _steps.Remove([step])
+                Return
+            End If
+        Next
+        _errors.Add(New InvalidOperationException("unexpected " & f.GetType().Name))
+        f.Dispose()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Modal.Dispose()
+        If Not Main.IsDisposed Then Main.PrefMove()
+        Main.Dispose()
+        If _errors.Count > 0 Then Throw New AggregateException(_errors)
+    End Sub
+End Class
