@@ -30,7 +30,7 @@ Partial Class FrmKSAft
         Me.rdoSi = New System.Windows.Forms.RadioButton
         Me.gpbWindSetting = New System.Windows.Forms.GroupBox
         Me.pnlWindPre = New System.Windows.Forms.Panel
-        Me.txtWindPre = New Cls.TextBox_Cust
+        Me.txtWindPre = New DMPowerLine.TextBox_Cust
         Me.Label2 = New System.Windows.Forms.Label
         Me.btnWindReset = New System.Windows.Forms.Button
         Me.btnWindKakutei = New System.Windows.Forms.Button
@@ -166,7 +166,7 @@ Partial Class FrmKSAft
         '
         'txtWindPre
         '
-        Me.txtWindPre.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.Int
+        Me.txtWindPre.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumberPlus
         Me.txtWindPre.Location = New System.Drawing.Point(216, 5)
         Me.txtWindPre.MaxLength = 2
         Me.txtWindPre.Name = "txtWindPre"
@@ -420,7 +420,7 @@ Partial Class FrmKSAft
     Friend WithEvents rdo1 As System.Windows.Forms.RadioButton
     Friend WithEvents btnPref As System.Windows.Forms.Button
     Friend WithEvents pnlWindPre As System.Windows.Forms.Panel
-    Friend WithEvents txtWindPre As Cls.TextBox_Cust
+    Friend WithEvents txtWindPre As DMPowerLine.TextBox_Cust
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents btnWindReset As System.Windows.Forms.Button
     Friend WithEvents btnWindKakutei As System.Windows.Forms.Button

@@ -147,7 +147,7 @@ Public Class FrmKSAft
 
             ' Inside a grid or its combo editor, Enter is left to the grid. Elsewhere Enter moves
             ' like Tab, and Shift+Enter moves backwards.
-            If TypeOf Me.ActiveControl Is Cls.DataGridView_Cust OrElse TypeOf Me.ActiveControl Is DataGridViewComboBoxEditingControl Then
+            If TypeOf Me.ActiveControl Is DMSylerexSekou.DataGridView_Cust OrElse TypeOf Me.ActiveControl Is DataGridViewComboBoxEditingControl Then
 
                 flg = True
 

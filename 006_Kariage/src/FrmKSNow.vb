@@ -102,7 +102,7 @@ Public Class FrmKSNow
             Dim f As Boolean = False
 
             ' Grid controls keep Enter for their own editing, so focus is not moved for them.
-            If TypeOf Me.ActiveControl Is Cls.DataGridView_Cust OrElse _
+            If TypeOf Me.ActiveControl Is DMSylerexSekou.DataGridView_Cust OrElse _
                 TypeOf Me.ActiveControl Is DataGridViewComboBoxEditingControl Then
                 f = True
             End If

@@ -28,7 +28,7 @@ Partial Class FrmK_KKDRT
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.lblResult = New System.Windows.Forms.Label()
         Me.lblDRopeAnritsu = New System.Windows.Forms.Label()
-        Me.cmbWire = New Cls.ComboBox_Cust()
+        Me.cmbWire = New DMPowerLine.ComboBox_Cust()
         Me.lblAnritsuValue = New System.Windows.Forms.Label()
         Me.lblKDRopeMaxTValue = New System.Windows.Forms.Label()
         Me.lblRopeSKajyuuValue = New System.Windows.Forms.Label()
@@ -47,7 +47,7 @@ Partial Class FrmK_KKDRT
         Me.TableLayoutPanel3 = New System.Windows.Forms.TableLayoutPanel()
         Me.lblColumnV = New System.Windows.Forms.Label()
         Me.lblColumnH = New System.Windows.Forms.Label()
-        Me.dgvKKDRT = New Cls.DataGridView_Cust()
+        Me.dgvKKDRT = New DMSylerexSekou.DataGridView_Cust()
         Me.pnlKariageGo = New System.Windows.Forms.Panel()
         Me.lblSouteiMaxWindValue = New System.Windows.Forms.Label()
         Me.lblPLDanseiKeisuuValue = New System.Windows.Forms.Label()
@@ -499,12 +499,12 @@ Partial Class FrmK_KKDRT
         Me.dgvKKDRT.AllowUserToResizeRows = False
         Me.dgvKKDRT.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvKKDRT.ColumnHeadersVisible = False
-        Me.dgvKKDRT.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.CellFocus
+        Me.dgvKKDRT.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvKKDRT.Location = New System.Drawing.Point(8, 72)
         Me.dgvKKDRT.MultiSelect = False
         Me.dgvKKDRT.Name = "dgvKKDRT"
         Me.dgvKKDRT.ReadOnly = True
-        Me.dgvKKDRT.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.CellFocus
+        Me.dgvKKDRT.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvKKDRT.RowHeadersWidth = 38
         Me.dgvKKDRT.RowTemplate.Height = 21
         Me.dgvKKDRT.ShowRowNumber = True
@@ -733,7 +733,7 @@ Partial Class FrmK_KKDRT
     End Sub
     Friend WithEvents lblResult As System.Windows.Forms.Label
     Friend WithEvents lblDRopeAnritsu As System.Windows.Forms.Label
-    Friend WithEvents cmbWire As Cls.ComboBox_Cust
+    Friend WithEvents cmbWire As DMPowerLine.ComboBox_Cust
     Friend WithEvents lblAnritsuValue As System.Windows.Forms.Label
     Friend WithEvents lblKDRopeMaxTValue As System.Windows.Forms.Label
     Friend WithEvents lblRopeSKajyuuValue As System.Windows.Forms.Label
@@ -741,7 +741,7 @@ Partial Class FrmK_KKDRT
     Private WithEvents gpbbtn As System.Windows.Forms.GroupBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button
     Private WithEvents btnPre As System.Windows.Forms.Button
-    Private WithEvents dgvKKDRT As Cls.DataGridView_Cust
+    Private WithEvents dgvKKDRT As DMSylerexSekou.DataGridView_Cust
     Friend WithEvents lblKariageHoukouValue As System.Windows.Forms.Label
     Private WithEvents gpbKKDRT As System.Windows.Forms.GroupBox
     Private WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel

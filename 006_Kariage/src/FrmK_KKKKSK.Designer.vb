@@ -36,7 +36,7 @@ Partial Class FrmK_KKKKSK
         Me.lblAlphaEMax = New System.Windows.Forms.Label
         Me.lblAlphaMax = New System.Windows.Forms.Label
         Me.lblFaiMax = New System.Windows.Forms.Label
-        Me.dgvKKYK = New Cls.DataGridView_Cust
+        Me.dgvKKYK = New DMSylerexSekou.DataGridView_Cust
         Me.btnPre = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.lblMaxKinsyaSessyokuTettouValue = New System.Windows.Forms.Label
@@ -432,12 +432,12 @@ Partial Class FrmK_KKKKSK
         Me.dgvKKYK.AllowUserToResizeRows = False
         Me.dgvKKYK.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvKKYK.ColumnHeadersVisible = False
-        Me.dgvKKYK.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.CurrentCell
+        Me.dgvKKYK.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.None
         Me.dgvKKYK.Location = New System.Drawing.Point(8, 72)
         Me.dgvKKYK.MultiSelect = False
         Me.dgvKKYK.Name = "dgvKKYK"
         Me.dgvKKYK.ReadOnly = True
-        Me.dgvKKYK.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.CurrentCell
+        Me.dgvKKYK.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.None
         Me.dgvKKYK.RowHeadersWidth = 38
         Me.dgvKKYK.RowTemplate.Height = 21
         Me.dgvKKYK.ShowRowNumber = True
@@ -591,7 +591,7 @@ Partial Class FrmK_KKKKSK
     Private WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents lblAlphaEMax As System.Windows.Forms.Label
     Friend WithEvents lblAlphaMax As System.Windows.Forms.Label
-    Private WithEvents dgvKKYK As Cls.DataGridView_Cust
+    Private WithEvents dgvKKYK As DMSylerexSekou.DataGridView_Cust
     Private WithEvents btnPre As System.Windows.Forms.Button
     Private WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Private WithEvents GroupBox2 As System.Windows.Forms.GroupBox

@@ -52,7 +52,7 @@ Partial Class FrmK_KKYK
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.btnPre = New System.Windows.Forms.Button
         Me.btnPrint = New System.Windows.Forms.Button
-        Me.dgvKKYK = New Cls.DataGridView_Cust
+        Me.dgvKKYK = New DMSylerexSekou.DataGridView_Cust
         Me.gbxKTUSK = New System.Windows.Forms.GroupBox
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.gbxPrint = New System.Windows.Forms.GroupBox
@@ -433,12 +433,12 @@ Partial Class FrmK_KKYK
         Me.dgvKKYK.AllowUserToResizeRows = False
         Me.dgvKKYK.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvKKYK.ColumnHeadersVisible = False
-        Me.dgvKKYK.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.Vertical
+        Me.dgvKKYK.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.UpDown
         Me.dgvKKYK.Location = New System.Drawing.Point(8, 72)
         Me.dgvKKYK.MultiSelect = False
         Me.dgvKKYK.Name = "dgvKKYK"
         Me.dgvKKYK.ReadOnly = True
-        Me.dgvKKYK.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.Vertical
+        Me.dgvKKYK.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.None
         Me.dgvKKYK.RowHeadersWidth = 38
         Me.dgvKKYK.RowTemplate.Height = 21
         Me.dgvKKYK.ShowRowNumber = True
@@ -546,7 +546,7 @@ Partial Class FrmK_KKYK
     Private WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents btnPrint As System.Windows.Forms.Button
     Private WithEvents btnPre As System.Windows.Forms.Button
-    Private WithEvents dgvKKYK As Cls.DataGridView_Cust
+    Private WithEvents dgvKKYK As DMSylerexSekou.DataGridView_Cust
     Private WithEvents gbxKTUSK As System.Windows.Forms.GroupBox
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents lblVt As System.Windows.Forms.Label

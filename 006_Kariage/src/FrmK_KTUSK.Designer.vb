@@ -40,7 +40,7 @@ Partial Class FrmK_KTUSK
         Me.tlpColumn = New System.Windows.Forms.TableLayoutPanel
         Me.lblColumnVt = New System.Windows.Forms.Label
         Me.lblColumnV = New System.Windows.Forms.Label
-        Me.dgvKTUSK = New Cls.DataGridView_Cust
+        Me.dgvKTUSK = New DMSylerexSekou.DataGridView_Cust
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.pnlKariageGo = New System.Windows.Forms.Panel
         Me.lblSouteiMaxWind = New System.Windows.Forms.Label
@@ -357,12 +357,12 @@ Partial Class FrmK_KTUSK
         Me.dgvKTUSK.AllowUserToResizeRows = False
         Me.dgvKTUSK.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvKTUSK.ColumnHeadersVisible = False
-        Me.dgvKTUSK.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.[Next]
+        Me.dgvKTUSK.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvKTUSK.Location = New System.Drawing.Point(8, 72)
         Me.dgvKTUSK.MultiSelect = False
         Me.dgvKTUSK.Name = "dgvKTUSK"
         Me.dgvKTUSK.ReadOnly = True
-        Me.dgvKTUSK.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.CellPosition
+        Me.dgvKTUSK.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvKTUSK.RowHeadersWidth = 38
         Me.dgvKTUSK.RowTemplate.Height = 21
         Me.dgvKTUSK.ShowRowNumber = True
@@ -609,7 +609,7 @@ Partial Class FrmK_KTUSK
     Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Private WithEvents gbxKTUSK As System.Windows.Forms.GroupBox
     Private WithEvents tlpColumn As System.Windows.Forms.TableLayoutPanel
-    Private WithEvents dgvKTUSK As Cls.DataGridView_Cust
+    Private WithEvents dgvKTUSK As DMSylerexSekou.DataGridView_Cust
     Private WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents lblVt As System.Windows.Forms.Label

@@ -113,9 +113,9 @@ Public Class FrmK_KTUSK
                 ' The CGS table is always computed first and the SI table is derived from it. Only
                 ' the after-lift case needs the wind speed from _IstKSAft, which is null when
                 ' KariageJi is True.
-                _dtKTUSK_Cgs = CalcKariageJiSuiKajyuu(.DtPowerLine(False), .DtS01.Rows(0), .DtS02.Rows(0), .DtShijitenHosei)
+                _dtKTUSK_Cgs = CalcKariageJiSuiKajyuu(.DtKariage(False), .DtS01.Rows(0), .DtS02.Rows(0), .DtShijitenHosei)
             Else
-                _dtKTUSK_Cgs = CalcKariageGoSuiKajyuu(.DtPowerLine(False), .DtS01.Rows(0), .DtS02.Rows(0), .DtShijitenHosei, _IstKSAft.WindPre)
+                _dtKTUSK_Cgs = CalcKariageGoSuiKajyuu(.DtKariage(False), .DtS01.Rows(0), .DtS02.Rows(0), .DtShijitenHosei, _IstKSAft.WindPre)
 
             End If
         End With

@@ -2,14 +2,14 @@ Partial Class FrmKariageMain
     Inherits System.Windows.Forms.Form
 
     Private WithEvents gpbSekkei01 As System.Windows.Forms.GroupBox
-    Private WithEvents txtKinsyaCodeAnzenritsu As Cls.TextBox_Cust  '許容安全率仮設計　2014追加
-    Private WithEvents txtSagyouinWeight As Cls.TextBox_Cust        '作業員重量仮設計
-    Private WithEvents txtKinsyaWeight As Cls.TextBox_Cust          '金車重量仮設計
-    Private WithEvents cmbDoujiKariageJyousuu As Cls.ComboBox_Cust  '同時掛け荷重項数
-    Private WithEvents cmbShijitenKouteisa As Cls.ComboBox_Cust     '支点工程差
+    Private WithEvents txtKinsyaCodeAnzenritsu As DMPowerLine.TextBox_Cust  '許容安全率仮設計　2014追加
+    Private WithEvents txtSagyouinWeight As DMPowerLine.TextBox_Cust        '作業員重量仮設計
+    Private WithEvents txtKinsyaWeight As DMPowerLine.TextBox_Cust          '金車重量仮設計
+    Private WithEvents cmbDoujiKariageJyousuu As DMPowerLine.ComboBox_Cust  '同時掛け荷重項数
+    Private WithEvents cmbShijitenKouteisa As DMPowerLine.ComboBox_Cust     '支点工程差
     Private WithEvents rtxtHelp As System.Windows.Forms.RichTextBox
     Private WithEvents gpbMessage As System.Windows.Forms.GroupBox
-    Private WithEvents dgvResult As Cls.DataGridView_Cust
+    Private WithEvents dgvResult As DMSylerexSekou.DataGridView_Cust
     Private WithEvents tsmVerInfo As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents gpbResult As System.Windows.Forms.GroupBox
     Private WithEvents tlpClmName As System.Windows.Forms.TableLayoutPanel
@@ -31,15 +31,15 @@ Partial Class FrmKariageMain
     Private WithEvents btnCalc As System.Windows.Forms.Button
     Private WithEvents btnPrint As System.Windows.Forms.Button
     Private WithEvents gpbSekkei02 As System.Windows.Forms.GroupBox
-    Private WithEvents cmbKariageHoukou As Cls.ComboBox_Cust        '2014追加
-    Private WithEvents txtKariageKinsyaTeikou As Cls.TextBox_Cust
-    Private WithEvents txtKariageKinsenT As Cls.TextBox_Cust
-    Private WithEvents txtKariageKansokuKeikanNo As Cls.TextBox_Cust
-    Private WithEvents cmbKariageArm As Cls.ComboBox_Cust
-    Private WithEvents txtKariageStartKeikanNo As Cls.TextBox_Cust
-    Private WithEvents txtKansokuTemp As Cls.TextBox_Cust
-    Private WithEvents txtKansokuKeikanKinsenT As Cls.TextBox_Cust
-    Private WithEvents cmbPowerLine As Cls.ComboBox_Cust   'リスト機能
+    Private WithEvents cmbKariageHoukou As DMPowerLine.ComboBox_Cust        '2014追加
+    Private WithEvents txtKariageKinsyaTeikou As DMPowerLine.TextBox_Cust
+    Private WithEvents txtKariageKinsenT As DMPowerLine.TextBox_Cust
+    Private WithEvents txtKariageKansokuKeikanNo As DMPowerLine.TextBox_Cust
+    Private WithEvents cmbKariageArm As DMPowerLine.ComboBox_Cust
+    Private WithEvents txtKariageStartKeikanNo As DMPowerLine.TextBox_Cust
+    Private WithEvents txtKansokuTemp As DMPowerLine.TextBox_Cust
+    Private WithEvents txtKansokuKeikanKinsenT As DMPowerLine.TextBox_Cust
+    Private WithEvents cmbPowerLine As DMPowerLine.ComboBox_Cust   'リスト機能
     Private WithEvents lblDoujiKariageJyousuu As System.Windows.Forms.Label
     Private WithEvents tspWireMainte As System.Windows.Forms.ToolStripMenuItem
     Private WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator

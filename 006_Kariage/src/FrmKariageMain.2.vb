@@ -164,7 +164,7 @@ Partial Public Class FrmKariageMain
         End Get
     End Property
 
-    Public ReadOnly Property DtKariage(ByVal si As Boolean) As DataTable
+    Default Public ReadOnly Property DtKariage(ByVal si As Boolean) As DataTable
         Get
             If si Then
                 Return _dtKariage_Si.Copy()
@@ -225,7 +225,7 @@ Partial Public Class FrmKariageMain
 
             ' Enter is left to the grid and its combo editor so it keeps its own editing behaviour
             ' there.
-            If ((TypeOf ActiveControl Is Cls.DataGridView_Cust) _
+            If ((TypeOf ActiveControl Is DMSylerexSekou.DataGridView_Cust) _
             OrElse TypeOf ActiveControl Is DataGridViewComboBoxEditingControl) Then
                 ignore = True
             End If

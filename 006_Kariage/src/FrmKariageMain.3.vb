@@ -410,7 +410,7 @@ Partial Public Class FrmKariageMain
             For i As Integer = 0 To _dtKariage_Cgs.Rows.Count - 1
                 _dtKariage_Cgs.Rows(i).Item("Tko") = tmp.Rows(i).Item("Tko")
                 _dtKariage_Cgs.Rows(i).Item("d") = tmp.Rows(i).Item("d")
-                _dtKariage_Si.Rows(i).Item("Tko") = TaniTrans(Convert.ToDecimal(tmp.Rows(i).Item("Tko")), TaniTrans_Type.CgsKgfToSiKN)
+                _dtKariage_Si.Rows(i).Item("Tko") = ClsMy.TaniTrans(Convert.ToDecimal(tmp.Rows(i).Item("Tko")), TaniTrans_Type.CgsKgfToSiKN)
                 _dtKariage_Si.Rows(i).Item("d") = tmp.Rows(i).Item("d")
             Next
 
@@ -623,10 +623,10 @@ Partial Public Class FrmKariageMain
 
             If My.Settings.tani = True Then
                 KansokuKinsenT_SiKN = Convert.ToDecimal(txtKansokuKeikanKinsenT.Text)
-                KansokuKinsenT_CgsKgf = TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.SiKNToCgsKgf)
+                KansokuKinsenT_CgsKgf = ClsMy.TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.SiKNToCgsKgf)
             Else
                 KansokuKinsenT_CgsKgf = Convert.ToDecimal(txtKansokuKeikanKinsenT.Text)
-                KansokuKinsenT_SiKN = TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.CgsKgfToSiKN)
+                KansokuKinsenT_SiKN = ClsMy.TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.CgsKgfToSiKN)
             End If
 
             .Clear()

@@ -355,7 +355,7 @@ Partial Public Class FrmKariageMain
                         cmbShijitenKouteisa.Enter
 
         Dim iCmb As ComboBox_Cust
-        iCmb = CType(sender, Cls.ComboBox_Cust)
+        iCmb = CType(sender, DMPowerLine.ComboBox_Cust)
         If iCmb Is cmbDoujiKariageJyousuu Then
             Call HelpDoujiKariageJyousuu()
         ElseIf iCmb Is cmbKariageArm Then
@@ -385,7 +385,7 @@ Partial Public Class FrmKariageMain
                     txtKariageKinsyaTeikou.Enter
 
         Dim iTxt As TextBox_Cust
-        iTxt = CType(sender, Cls.TextBox_Cust)
+        iTxt = CType(sender, DMPowerLine.TextBox_Cust)
         If iTxt Is txtKinsyaWeight Then
             Call HelpKinsyaWeight()
         ElseIf iTxt Is txtSagyouinWeight Then

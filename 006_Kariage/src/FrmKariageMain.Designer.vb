@@ -31,20 +31,20 @@ Partial Class FrmKariageMain
         Me.lblKansokuTemp = New System.Windows.Forms.Label
         Me.lblKansokuKeikanKinsenT = New System.Windows.Forms.Label
         Me.gpbSekkei01 = New System.Windows.Forms.GroupBox
-        Me.cmbPowerLine = New Cls.ComboBox_Cust
+        Me.cmbPowerLine = New DMPowerLine.ComboBox_Cust
         Me.lblPowerLine = New System.Windows.Forms.Label
-        Me.txtKinsyaCodeAnzenritsu = New Cls.TextBox_Cust
-        Me.txtSagyouinWeight = New Cls.TextBox_Cust
-        Me.txtKinsyaWeight = New Cls.TextBox_Cust
-        Me.cmbDoujiKariageJyousuu = New Cls.ComboBox_Cust
-        Me.cmbShijitenKouteisa = New Cls.ComboBox_Cust
+        Me.txtKinsyaCodeAnzenritsu = New DMPowerLine.TextBox_Cust
+        Me.txtSagyouinWeight = New DMPowerLine.TextBox_Cust
+        Me.txtKinsyaWeight = New DMPowerLine.TextBox_Cust
+        Me.cmbDoujiKariageJyousuu = New DMPowerLine.ComboBox_Cust
+        Me.cmbShijitenKouteisa = New DMPowerLine.ComboBox_Cust
         Me.lblDoujiKariageJyousuu = New System.Windows.Forms.Label
         Me.rtxtHelp = New System.Windows.Forms.RichTextBox
         Me.gpbMessage = New System.Windows.Forms.GroupBox
         Me.tsmVerInfo = New System.Windows.Forms.ToolStripMenuItem
         Me.gpbResult = New System.Windows.Forms.GroupBox
         Me.tlpClmName = New System.Windows.Forms.TableLayoutPanel
-        Me.dgvResult = New Cls.DataGridView_Cust
+        Me.dgvResult = New DMSylerexSekou.DataGridView_Cust
         Me.gpb01 = New System.Windows.Forms.GroupBox
         Me.btnPrint = New System.Windows.Forms.Button
         Me.btnTest = New System.Windows.Forms.Button
@@ -82,17 +82,17 @@ Partial Class FrmKariageMain
         Me.tspClose = New System.Windows.Forms.ToolStripMenuItem
         Me.gpb02 = New System.Windows.Forms.GroupBox
         Me.gpbSekkei02 = New System.Windows.Forms.GroupBox
-        Me.txtKansokuTemp = New Cls.TextBox_Cust
-        Me.cmbKariageHoukou = New Cls.ComboBox_Cust
-        Me.txtKariageStartKeikanNo = New Cls.TextBox_Cust
-        Me.txtKansokuKeikanKinsenT = New Cls.TextBox_Cust
-        Me.txtKariageKinsyaTeikou = New Cls.TextBox_Cust
-        Me.txtKariageKinsenT = New Cls.TextBox_Cust
-        Me.txtKariageKansokuKeikanNo = New Cls.TextBox_Cust
-        Me.cmbKariageArm = New Cls.ComboBox_Cust
+        Me.txtKansokuTemp = New DMPowerLine.TextBox_Cust
+        Me.cmbKariageHoukou = New DMPowerLine.ComboBox_Cust
+        Me.txtKariageStartKeikanNo = New DMPowerLine.TextBox_Cust
+        Me.txtKansokuKeikanKinsenT = New DMPowerLine.TextBox_Cust
+        Me.txtKariageKinsyaTeikou = New DMPowerLine.TextBox_Cust
+        Me.txtKariageKinsenT = New DMPowerLine.TextBox_Cust
+        Me.txtKariageKansokuKeikanNo = New DMPowerLine.TextBox_Cust
+        Me.cmbKariageArm = New DMPowerLine.ComboBox_Cust
         Me.lblKariageKinsyaTeikou = New System.Windows.Forms.Label
         Me.gpbLineName = New System.Windows.Forms.GroupBox
-        Me.txtLineName = New Cls.TextBox_Cust
+        Me.txtLineName = New DMPowerLine.TextBox_Cust
         Me.gpbTani = New System.Windows.Forms.GroupBox
         Me.rdoCgs = New System.Windows.Forms.RadioButton
         Me.rdoSi = New System.Windows.Forms.RadioButton
@@ -422,7 +422,7 @@ Partial Class FrmKariageMain
         'txtKinsyaCodeAnzenritsu
         '
         Me.txtKinsyaCodeAnzenritsu.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKinsyaCodeAnzenritsu.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_s3_d1_p
+        Me.txtKinsyaCodeAnzenritsu.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKinsyaCodeAnzenritsu.Location = New System.Drawing.Point(368, 144)
         Me.txtKinsyaCodeAnzenritsu.MaxLength = 5
         Me.txtKinsyaCodeAnzenritsu.Name = "txtKinsyaCodeAnzenritsu"
@@ -433,7 +433,7 @@ Partial Class FrmKariageMain
         'txtSagyouinWeight
         '
         Me.txtSagyouinWeight.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtSagyouinWeight.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_i4_others
+        Me.txtSagyouinWeight.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumberPlus
         Me.txtSagyouinWeight.Location = New System.Drawing.Point(368, 72)
         Me.txtSagyouinWeight.MaxLength = 5
         Me.txtSagyouinWeight.Name = "txtSagyouinWeight"
@@ -444,7 +444,7 @@ Partial Class FrmKariageMain
         'txtKinsyaWeight
         '
         Me.txtKinsyaWeight.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKinsyaWeight.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_i4_others
+        Me.txtKinsyaWeight.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumberPlus
         Me.txtKinsyaWeight.Location = New System.Drawing.Point(368, 48)
         Me.txtKinsyaWeight.MaxLength = 5
         Me.txtKinsyaWeight.Name = "txtKinsyaWeight"
@@ -566,10 +566,10 @@ Partial Class FrmKariageMain
         Me.dgvResult.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.dgvResult.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvResult.ColumnHeadersVisible = False
-        Me.dgvResult.EnterFocus = Cls.DataGridView_Cust.EnterMode_Type.Cell
+        Me.dgvResult.EnterFocus = DMSylerexSekou.DataGridView_Cust.EnterMode_Type.LeftRight
         Me.dgvResult.Location = New System.Drawing.Point(8, 72)
         Me.dgvResult.Name = "dgvResult"
-        Me.dgvResult.RightLeftFocus = Cls.DataGridView_Cust.RightLeftMode_Type.LeftRight
+        Me.dgvResult.RightLeftFocus = DMSylerexSekou.DataGridView_Cust.RightLeftMode_Type.LeftRight
         Me.dgvResult.RowHeadersWidth = 24
         Me.dgvResult.RowTemplate.Height = 21
         Me.dgvResult.Size = New System.Drawing.Size(488, 453)
@@ -882,7 +882,7 @@ Partial Class FrmKariageMain
         'txtKansokuTemp
         '
         Me.txtKansokuTemp.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKansokuTemp.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_i3_others
+        Me.txtKansokuTemp.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumber
         Me.txtKansokuTemp.Location = New System.Drawing.Point(368, 144)
         Me.txtKansokuTemp.MaxLength = 3
         Me.txtKansokuTemp.Name = "txtKansokuTemp"
@@ -904,7 +904,7 @@ Partial Class FrmKariageMain
         'txtKariageStartKeikanNo
         '
         Me.txtKariageStartKeikanNo.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKariageStartKeikanNo.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_i4_others
+        Me.txtKariageStartKeikanNo.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumberPlus
         Me.txtKariageStartKeikanNo.Location = New System.Drawing.Point(368, 72)
         Me.txtKariageStartKeikanNo.MaxLength = 4
         Me.txtKariageStartKeikanNo.Name = "txtKariageStartKeikanNo"
@@ -915,7 +915,7 @@ Partial Class FrmKariageMain
         'txtKansokuKeikanKinsenT
         '
         Me.txtKansokuKeikanKinsenT.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKansokuKeikanKinsenT.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_s3_d1_p
+        Me.txtKansokuKeikanKinsenT.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKansokuKeikanKinsenT.Location = New System.Drawing.Point(368, 120)
         Me.txtKansokuKeikanKinsenT.MaxLength = 7
         Me.txtKansokuKeikanKinsenT.Name = "txtKansokuKeikanKinsenT"
@@ -926,7 +926,7 @@ Partial Class FrmKariageMain
         'txtKariageKinsyaTeikou
         '
         Me.txtKariageKinsyaTeikou.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKariageKinsyaTeikou.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_s3_d1_p
+        Me.txtKariageKinsyaTeikou.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKariageKinsyaTeikou.Location = New System.Drawing.Point(368, 192)
         Me.txtKariageKinsyaTeikou.MaxLength = 5
         Me.txtKariageKinsyaTeikou.Name = "txtKariageKinsyaTeikou"
@@ -937,7 +937,7 @@ Partial Class FrmKariageMain
         'txtKariageKinsenT
         '
         Me.txtKariageKinsenT.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKariageKinsenT.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_s3_d1_p
+        Me.txtKariageKinsenT.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.RealNumberPlus
         Me.txtKariageKinsenT.Location = New System.Drawing.Point(368, 168)
         Me.txtKariageKinsenT.MaxLength = 5
         Me.txtKariageKinsenT.Name = "txtKariageKinsenT"
@@ -948,7 +948,7 @@ Partial Class FrmKariageMain
         'txtKariageKansokuKeikanNo
         '
         Me.txtKariageKansokuKeikanNo.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.txtKariageKansokuKeikanNo.InputValueRegulation = Cls.TextBox_Cust.Inputregulation_Type.num_i4_others
+        Me.txtKariageKansokuKeikanNo.InputValueRegulation = DMPowerLine.TextBox_Cust.Inputregulation_Type.IntNumberPlus
         Me.txtKariageKansokuKeikanNo.Location = New System.Drawing.Point(368, 96)
         Me.txtKariageKansokuKeikanNo.MaxLength = 5
         Me.txtKariageKansokuKeikanNo.Name = "txtKariageKansokuKeikanNo"
