@@ -342,8 +342,8 @@ Skip:
                         ' α is the sum of the two values already rounded to 2 decimals.
                         dtReturn.Rows(i).Item("α") = CDec(dtReturn.Rows(i).Item("αd")) + CDec(dtReturn.Rows(i).Item("αe"))  '(Deg)
                         α_Rad = CDec(dtReturn.Rows(i).Item("α")) * Math.PI / 180   'Deg→Radian
-                        αfd_Rad = dtReturn.Rows(i).Item("αd")
-                        αfe_Rad = dtReturn.Rows(i).Item("αe")
+                        αfd_Rad = CDec(dtReturn.Rows(i).Item("αd")) * Math.PI / 180
+                        αfe_Rad = CDec(dtReturn.Rows(i).Item("αe")) * Math.PI / 180
                         '剛性架線間の角度(Deg)
                         dtReturn.Rows(i).Item("φ") = Math.Cos(α_Rad) - (Math.Sin(dblPai / 2) ^ 2) * ((Math.Cos(α_Rad)) + (Math.Cos(αfd_Rad - αfe_Rad)))
                         ' atan(√(1/c² − 1)) equals acos(|c|), so φ always falls between 0 and 90°

@@ -59,6 +59,8 @@ Partial Public Class ClsCalc
                         K1H = CDec(dtKariage.Rows(0)("H")) + K1L
                         K2H = CDec(dtKariage.Rows(dtKariage.Rows.Count - 1)("H")) - K2L
                     Case "3"
+                        K1H = CDec(dtKariage.Rows(0)("H"))
+                        K2H = CDec(dtKariage.Rows(dtKariage.Rows.Count - 1)("H"))
                 End Select
 
                 dtHoseiH.Rows(i)("TdhHoseiH") = K1H

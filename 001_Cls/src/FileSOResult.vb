@@ -14,5 +14,5 @@ Public Enum FileSOResult
     NG = Miss
     FAILED = Miss
     Err = Miss
-    OpenCanceled = Cancel
+    OpenCanceled = Miss
 End Enum

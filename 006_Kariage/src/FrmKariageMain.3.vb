@@ -674,7 +674,7 @@ Partial Public Class FrmKariageMain
                     Dim dat As PreserveDataKariage = DirectCast(sobj, PreserveDataKariage)
 
                     'タイトルバーに読み込んだファイル名を表示
-                    OpenFileCheck(dat)
+                    If Not OpenFileCheck(dat) Then Exit Sub
 
                     _loadFilePath = opnDlg.FileName
                     Dim index As Integer = opnDlg.FileName.LastIndexOf("\"c) + 1
@@ -682,8 +682,7 @@ Partial Public Class FrmKariageMain
                     Me.Text = FormTitle & "---【" & fileName & "】"
 
                 Catch ex As Exception
-                    Stop
-                    MessageBoxCust.Show("ファイルの形式が異なります。" & System.Environment.NewLine & "架線延線のデータファイルを指定してください。", "ファイル形式エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBoxCust.Show("ファイルの形式が異なります。" & System.Environment.NewLine & "架線仮上げのデータファイルを指定してください。", "ファイル形式エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 End Try
             End If

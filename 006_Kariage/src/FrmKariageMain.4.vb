@@ -11,7 +11,7 @@ Partial Public Class FrmKariageMain
 #End Region
 
 #Region "不使用"
-    Private Sub OpenFileCheck(ByVal data As PreserveDataKariage)
+    Private Function OpenFileCheck(ByVal data As PreserveDataKariage) As Boolean
         Dim incF As Boolean
         Dim addF As Boolean
         Dim KCnt As Integer
@@ -27,7 +27,7 @@ Partial Public Class FrmKariageMain
                                        Environment.NewLine &
                                        "異なる線路情報のデータですが現在の線路に読み込みますか？", "現在の線路情報の保存ファイルではありません。",
                                        MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then
-                    Exit Sub
+                    Return False
                 End If
             End If
         End If
@@ -137,7 +137,8 @@ Partial Public Class FrmKariageMain
         Else
             MessageBoxCust.Show("線路情報の読み込みが完了しました。", "読み込み完了", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' One handler serves three senders. The button and the Save menu always open a dialog.
