@@ -87,7 +87,7 @@ Partial Public Class ARptKDRT_Aft
         Else
             txtPlDanseiKeisuuValue.Text = _
                String.Format("{0:0.00##}", rowPL("弾性係数_CGS")) _
-               & Space(1) & "× 10³ [kgf/m²]"
+               & Space(1) & "× 10³ [kgf/mm²]"
         End If
 
         '条数、使用金車重量

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Public Class ARptKYK_Sub2
+Partial Public Class ARptKYK_Sub2
     Inherits DataDynamics.ActiveReports.ActiveReport3
 
     'Form は Dispose をオーバーライドしてコンポーネントの一覧をクリーンアップします。

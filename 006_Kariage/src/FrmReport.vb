@@ -101,7 +101,7 @@ Public Class FrmReport
 				R = New ARptKDRT_Aft
 			Else
 				_title = "架線施工設計計算・仮上げ(仮上げ後検討一覧)"
-				R = New ARptKSAf
+				R = New ARptKSAft
 			End If
 
 			Text = _title & "[" & Date.Now.Date.ToString("yyyyMMdd") & "]"
@@ -215,7 +215,7 @@ Public Class FrmReport
 			ElseIf Not FrmK_KKDRT.IstFrmK_KKDRT Is Nothing AndAlso Me.Owner Is FrmK_KKDRT.IstFrmK_KKDRT Then
 				R = New ARptKDRT_Aft
 			Else
-				R = New ARptKSAf
+				R = New ARptKSAft
 			End If
 		End If
 
