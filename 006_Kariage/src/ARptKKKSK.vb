@@ -24,12 +24,12 @@ Public Class ARptKKKSK
 
         ' 最小カテナリー角は画面と同じく仮上げする側の範囲から、最大金車接触角は全鉄塔から
         Dim dtKKKKSK As DataTable = _IstFrmKKKKSK.DtKatenaryKinsyaSKaku
-        Dim startNo As Integer = Convert.ToInt32(_IstFrmMain.DtS02.Rows(0)("仮上げ開始径間番号")) - 1
+        Dim startNo As Integer = Convert.ToInt32(_IstFrmMain.DtS02.Rows(0)("仮上げ開始径間番号"))
         Dim minIndex As Integer
         If Convert.ToInt32(_IstFrmMain.DtS02.Rows(0)("仮上げ方向")) = 0 Then
             minIndex = ClsMy.ScopeMaxValueIndex(dtKKKKSK.Columns("α"), startNo, dtKKKKSK.Rows.Count - 1, False)
         Else
-            minIndex = ClsMy.ScopeMaxValueIndex(dtKKKKSK.Columns("α"), 0, startNo, False)
+            minIndex = ClsMy.ScopeMaxValueIndex(dtKKKKSK.Columns("α"), 0, startNo - 1, False)
         End If
         AddRow("最小カテナリー角発生鉄塔", "No." & dtKKKKSK.Rows(minIndex)("鉄塔番号").ToString)
         AddRow("最大金車接触角発生鉄塔", "No." & dtKKKKSK.Rows(ClsMy.ScopeMaxValueIndex(dtKKKKSK.Columns("φ"), True))("鉄塔番号").ToString)

@@ -110,7 +110,7 @@ Public Class FrmK_KKKKSK
         '   ⅰ)仮上げ方向が”上り”の場合---->仮上げ開始径間番号+1行目
         '   ⅱ)仮上げ方向が”下り”の場合---->最後(終点)
         If Convert.ToInt32(_IstMain.DtS02.Rows(0)("仮上げ方向")) = 0 Then
-            nS = (Convert.ToInt32(_IstMain.DtS02.Rows(0)("仮上げ開始径間番号")) - 1)
+            nS = Convert.ToInt32(_IstMain.DtS02.Rows(0)("仮上げ開始径間番号"))
             nE = _dtKKKKSK.Rows.Count - 1
         Else
             nS = 0
