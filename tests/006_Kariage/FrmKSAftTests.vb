@@ -5,10 +5,12 @@ Imports Kariage
 Public Class FrmKSAftTests
 
     <Fact>
-    Public Sub TheWindSpeedIsCheckedBeforeItIsConfirmedAndCanBeReset()
+    Public Sub TheWindSpeedIsCheckedBeforeItIsConfirmedAndTheConditionsSave()
         Dim frm = Calculated(teikou:="1.000")
         Dim states As New List(Of String)
-        Using modal As New Modal(DialogResult.OK, DialogResult.OK, DialogResult.Yes)
+        Dim kar = Path.Combine(Path.GetTempPath(), "仮上げ後.kar")
+        File.Delete(kar)
+        Using modal As New Modal(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.Yes, DialogResult.OK, DialogResult.Yes)
             Drive(Of FrmKSAft)(modal, Sub(a)
                                           Dim wind = Find(Of TextBox)(a, "txtWindPre")
                                           Dim confirm = Find(Of Button)(a, "btnWindKakutei")
@@ -23,13 +25,19 @@ Public Class FrmKSAftTests
                                           states.Add(a.WindPre & " " & kentou.Enabled)
                                           Find(Of Button)(a, "btnWindReset").PerformClick()
                                           states.Add(Find(Of Panel)(a, "pnlWindPre").Enabled & " " & kentou.Enabled)
+                                          Find(Of Button)(a, "btnFileSave").PerformClick()
                                           Find(Of Button)(a, "btnPref").PerformClick()
                                       End Sub)
+            modal.When(Of Form)(Sub(f) AnswerFile(f, kar))
             Find(Of Button)(frm, "btnKentou").PerformClick()
+            Assert.Contains("に保存しました。", modal.Messages(4))
             Assert.Contains("範囲:1～50", modal.Messages(0))
             Assert.Contains("想定最大風速が未入力です。", modal.Messages(1))
         End Using
         Assert.Equal({" False", "40 True", "True False"}, states)
+        Using dlg As New OpenFileDialog With {.FileName = kar}
+            Assert.Equal("1.000", DirectCast(ClsFIO.OpenFromBinaryFile(dlg), PreserveDataKariage).S02KariageKinsyaTeikouKeisuu)
+        End Using
         CloseMain(frm)
     End Sub
 
