@@ -48,19 +48,19 @@ Partial Public Class ARptET_Sub_HRope_S1_1
         If _printTani = True Then
             ' The branches differ only in the argument, which picks the unit of the returned
             ' tables. It must agree with _printTani, which later picks the number format.
-            _dtTsxh = Cls.ClsCalc.get_DtTsxh(True)                 'Hロープ施工時の吊り合い張力を取得
-            _dtTsx = Cls.ClsCalc.get_DtTsx(True)                 'Hロープ施工時の吊り合い張力を取得
-            _dtTsh = Cls.ClsCalc.get_DtTsh(True)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTsxh = Cls.ClsCalc.DtTsxh(True)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTsx = Cls.ClsCalc.DtTsx(True)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTsh = Cls.ClsCalc.DtTsh(True)                 'Hロープ施工時の吊り合い張力を取得
             ''''''＋追加20090716_1＿打合せメモより
-            _dtTohE = Cls.ClsCalc.get_DtTohE(True)                 'Hロープ施工時の吊り合い張力を取得
-            _dtToh = Cls.ClsCalc.get_DtToh(True)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTohE = Cls.ClsCalc.DtTohE(True)                 'Hロープ施工時の吊り合い張力を取得
+            _dtToh = Cls.ClsCalc.DtToh(True)                 'Hロープ施工時の吊り合い張力を取得
         Else
-            _dtTsxh = Cls.ClsCalc.get_DtTsxh(False)                 'Hロープ施工時の吊り合い張力を取得
-            _dtTsx = Cls.ClsCalc.get_DtTsx(False)                 'Hロープ施工時の吊り合い張力を取得
-            _dtTsh = Cls.ClsCalc.get_DtTsh(False)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTsxh = Cls.ClsCalc.DtTsxh(False)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTsx = Cls.ClsCalc.DtTsx(False)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTsh = Cls.ClsCalc.DtTsh(False)                 'Hロープ施工時の吊り合い張力を取得
             ''''''＋追加20090716_1＿打合せメモより
-            _dtTohE = Cls.ClsCalc.get_DtTohE(False)                 'Hロープ施工時の吊り合い張力を取得
-            _dtToh = Cls.ClsCalc.get_DtToh(False)                 'Hロープ施工時の吊り合い張力を取得
+            _dtTohE = Cls.ClsCalc.DtTohE(False)                 'Hロープ施工時の吊り合い張力を取得
+            _dtToh = Cls.ClsCalc.DtToh(False)                 'Hロープ施工時の吊り合い張力を取得
         End If
         '20211102 修正ed　===========================================================================================
 

@@ -39,17 +39,17 @@ Partial Public Class ARptET_Sub_HRope_S2_3
         ' False without. All five getters get the same flag so the page never mixes the two
         ' formats.
         If _printTani Then
-            _dtTsxh = get_DtTsxh(True)
-            _dtTsx = get_DtTsx(True)
-            _dtTsh = get_DtTsh(True)
-            _dtTohE = get_DtTohE(True)
-            _dtToh = get_DtToh(True)
+            _dtTsxh = DtTsxh(True)
+            _dtTsx = DtTsx(True)
+            _dtTsh = DtTsh(True)
+            _dtTohE = DtTohE(True)
+            _dtToh = DtToh(True)
         Else
-            _dtTsxh = get_DtTsxh(False)
-            _dtTsx = get_DtTsx(False)
-            _dtTsh = get_DtTsh(False)
-            _dtTohE = get_DtTohE(False)
-            _dtToh = get_DtToh(False)
+            _dtTsxh = DtTsxh(False)
+            _dtTsx = DtTsx(False)
+            _dtTsh = DtTsh(False)
+            _dtTohE = DtTohE(False)
+            _dtToh = DtToh(False)
         End If
 
         ' The dip tables are taken as they are, without the units flag, so the user's units choice

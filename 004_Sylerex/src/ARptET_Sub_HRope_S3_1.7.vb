@@ -28,21 +28,21 @@ Partial Public Class ARptET_Sub_HRope_S3_1
         _printTani = _IstFrmESPT.PrintTani
         _dtSylerex = _IstFrmMain.DtSylerex
         If (_printTani) Then
-            _dtTsxh = SYLEREX.Cls.ClsCalc.DtTsxh(True)
-            _dtTsx = SYLEREX.Cls.ClsCalc.DtTsx(True)
-            _dtTsh = SYLEREX.Cls.ClsCalc.DtTsh(True)
-            _dtTohE = SYLEREX.Cls.ClsCalc.DtTohE(True)
-            _dtToh = SYLEREX.Cls.ClsCalc.DtToh(True)
+            _dtTsxh = Cls.ClsCalc.DtTsxh(True)
+            _dtTsx = Cls.ClsCalc.DtTsx(True)
+            _dtTsh = Cls.ClsCalc.DtTsh(True)
+            _dtTohE = Cls.ClsCalc.DtTohE(True)
+            _dtToh = Cls.ClsCalc.DtToh(True)
 
         Else
-            _dtTsxh = SYLEREX.Cls.ClsCalc.DtTsxh(False)
-            _dtTsx = SYLEREX.Cls.ClsCalc.DtTsx(False)
-            _dtTsh = SYLEREX.Cls.ClsCalc.DtTsh(False)
-            _dtTohE = SYLEREX.Cls.ClsCalc.DtTohE(False)
-            _dtToh = SYLEREX.Cls.ClsCalc.DtToh(False)
+            _dtTsxh = Cls.ClsCalc.DtTsxh(False)
+            _dtTsx = Cls.ClsCalc.DtTsx(False)
+            _dtTsh = Cls.ClsCalc.DtTsh(False)
+            _dtTohE = Cls.ClsCalc.DtTohE(False)
+            _dtToh = Cls.ClsCalc.DtToh(False)
         End If
-        _dtDipE = SYLEREX.Cls.ClsCalc.dtDipE
-        _dtDip = SYLEREX.Cls.ClsCalc.DtDip
+        _dtDipE = Cls.ClsCalc.dtDipE
+        _dtDip = Cls.ClsCalc.DtDip
 
     End Sub
 
@@ -106,22 +106,22 @@ Partial Public Class ARptET_Sub_HRope_S3_1
             If _fetchCount < 21 Then
                 ' Each band of states puts its own position in one of the three labels and fills
                 ' the other two with the fixed all-pull or all-attach text.
-                txtPosition.Text = SYLEREX.Cls.ClsCH.CwPos(_fetchCount)
-                txtPosition2.Text = SYLEREX.Cls.ClsCH.CwPosAllHiki
-                txtPosition3.Text = SYLEREX.Cls.ClsCH.CwPosAllHiki
+                txtPosition.Text = Cls.ClsCH.CwPos(_fetchCount)
+                txtPosition2.Text = Cls.ClsCH.CwPosAllHiki
+                txtPosition3.Text = Cls.ClsCH.CwPosAllHiki
 
             ElseIf _fetchCount < 41 Then
-                txtPosition.Text = SYLEREX.Cls.ClsCH.CwPosAllTsuke
+                txtPosition.Text = Cls.ClsCH.CwPosAllTsuke
                 ' The offset restarts the position index for this band, so state 21 reads
                 ' CwPos(1).
-                txtPosition2.Text = SYLEREX.Cls.ClsCH.CwPos(_fetchCount - 20)  '[-20]に注意
-                txtPosition3.Text = SYLEREX.Cls.ClsCH.CwPosAllHiki
+                txtPosition2.Text = Cls.ClsCH.CwPos(_fetchCount - 20)  '[-20]に注意
+                txtPosition3.Text = Cls.ClsCH.CwPosAllHiki
 
             Else
-                txtPosition.Text = SYLEREX.Cls.ClsCH.CwPosAllTsuke
-                txtPosition2.Text = SYLEREX.Cls.ClsCH.CwPosAllTsuke
+                txtPosition.Text = Cls.ClsCH.CwPosAllTsuke
+                txtPosition2.Text = Cls.ClsCH.CwPosAllTsuke
                 ' Likewise state 41 reads CwPos(1).
-                txtPosition3.Text = SYLEREX.Cls.ClsCH.CwPos(_fetchCount - 40)  '[-40]に注意
+                txtPosition3.Text = Cls.ClsCH.CwPos(_fetchCount - 40)  '[-40]に注意
 
             End If
             '---

@@ -1,6 +1,5 @@
 Imports Cls.ClsMy
 Imports Gen = Cls.ClsGen
-Imports Sylerex.My = Cls.ClsMy
 Imports Calc = Cls.ClsCalc
 Partial Public Class ARptET_Sub_Sekou
     Inherits DataDynamics.ActiveReports.ActiveReport3

@@ -13,10 +13,14 @@ Namespace DataDynamics.ActiveReports
         Public Property Visible As Boolean = True
         Public ReadOnly Property Border As New Border
 
-        Public ReadOnly Property Location As PointF
+        Public Property Location As PointF
             Get
                 Return New PointF(Left, Top)
             End Get
+            Set(ByVal value As PointF)
+                Left = value.X
+                Top = value.Y
+            End Set
         End Property
 
         Public Property Size As SizeF

@@ -1,0 +1,43 @@
+''' <summary>
+''' 状態別の張力：鉄塔数（列は鉄塔数 + 1：S1 は 21 列、S2 は 42 列、S3 は 63 列）と延線するロープの数
+''' （設計条件02の行数 - 1：_1 ～ _4）に合う ARptET_Sub_HRope_S*_* を載せる
+''' </summary>
+Partial Public Class ARptET_Sub_HRope
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub ARptET_Sub_HRope_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+        Dim main As FrmSylerexMain = FrmSylerexMain.IstFrmSylerexMain
+        Dim towers As Integer = main.DtSylerex.Rows.Count
+        Dim ropes As Integer = main.DtSekkeiJyouken02.Rows.Count - 1
+
+        '鉄塔番号の列は (D)、鉄塔、(E) の towers + 1 列。S2 は 20 列目、S3 は 20・40 列目を繰り返す
+        If towers <= 20 Then
+            Select Case ropes
+                Case 1 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_1()
+                Case 2 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_2()
+                Case 3 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_3()
+                Case 4 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_4()
+            End Select
+        ElseIf towers <= 40 Then
+            Select Case ropes
+                Case 1 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_1()
+                Case 2 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_2()
+                Case 3 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_3()
+                Case 4 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_4()
+            End Select
+        Else
+            Select Case ropes
+                Case 1 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_1()
+                Case 2 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_2()
+                Case 3 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_3()
+                Case 4 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_4()
+            End Select
+        End If
+    End Sub
+
+End Class
