@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DataGridView_Cust
-    Inherits System.Windows.Forms.DataGridView
+    Inherits DMPowerLine.DataGridView_Cust
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -10,7 +10,7 @@ Imports Gslsn08.Win.Forms
 ''' </summary>
 Public Class DataGridView_Cust
 
-    Public Enum EnterMode_Type
+    Public Shadows Enum EnterMode_Type
         None
         LeftRight
         UpDown
@@ -21,8 +21,6 @@ Public Class DataGridView_Cust
         LeftRight
     End Enum
 
-    Private _ShowNumber As Boolean = False
-
     Private _EnterFocus As EnterMode_Type = EnterMode_Type.None
     Private _RightLeftFocus As RightLeftMode_Type = RightLeftMode_Type.None
 
@@ -32,22 +30,9 @@ Public Class DataGridView_Cust
         InitializeComponent()
     End Sub
 
-    <System.ComponentModel.DefaultValue(False)> _
-    <System.ComponentModel.Description("行番号を振るかどうかを指定します。")> _
-    <System.ComponentModel.Category("表示2")> _
-    Public Property ShowRowNumber() As Boolean
-        Get
-            Return _ShowNumber
-        End Get
-        Set(ByVal Value As Boolean)
-            _ShowNumber = Value
-        End Set
-    End Property
-
-
     <System.ComponentModel.Description("Enterキーによるフォーカスの上下、左右の移動を有効にします。")> _
     <System.ComponentModel.Category("キー")> _
-    Public Property EnterFocus() As EnterMode_Type
+    Public Shadows Property EnterFocus() As EnterMode_Type
         Get
             Return _EnterFocus
         End Get

@@ -57,10 +57,10 @@ Public Class DlgInput
     ''' <remarks></remarks>
     Public Shared Function Show2() As Integer
         Using DlgTet As New DlgInput
-            DlgTet.ShowDialog()
+            If DlgTet.ShowDialog() <> Windows.Forms.DialogResult.OK Then _TettouCount = 0
 
             ' The count is shared, so it outlives the disposed dialog. It holds 2–58 after OK and
-            ' 0 after the Cancel button.
+            ' 0 otherwise.
             Show2 = _TettouCount
         End Using
     End Function

@@ -521,7 +521,9 @@ Public Class FrmSylerexMain
             Exit Sub
         End If
         Dim dgv As DataGridView_Cust = CType(sender, DataGridView_Cust)
-        If dgv.CurrentCell Is Nothing Then
+        ' Mono raises RowEnter after setting CurrentCell, so while binding, the span grid may not
+        ' hold the row yet.
+        If dgv.CurrentCell Is Nothing OrElse dgvJyuudan.RowCount <= e.RowIndex Then
             Exit Sub
         End If
 
@@ -1010,6 +1012,8 @@ Public Class FrmSylerexMain
         InsertRow(dt, lRIndex)
         GyouNo(cRIndex, dgvTettou, False)
         TettouDecide2(cRIndex)
+        ' Mono keeps a row's visibility at its index, so the new row would take the end row's.
+        DgvVisibleChange()
 
         ' RowCount − 2 is the new tower, now the last visible one.
         dgvTettou.CurrentCell = dgvTettou.Item(dgvTettou.Columns("鉄塔番号").Index, dgvTettou.RowCount - 2)

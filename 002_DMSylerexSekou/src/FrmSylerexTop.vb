@@ -20,7 +20,7 @@ Public Class FrmSylerexTop
 
     Public Sub New()
         InitializeComponent()
-        ' Stays No unless a child dialog result or a successful delete replaces it.
+        ' Stays No until a child form reports a save (Yes) or a delete succeeds.
         _renew = DialogResult.No
     End Sub
 
@@ -65,6 +65,8 @@ Public Class FrmSylerexTop
             If MdbExistent(MdbDirPath, SylerexSekouMdbName, Msg, MsgTitle) = False Then
                 MessageBoxCust.Show("アプリケーションを終了します。", "アプリケーションの終了", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Application.Exit()
+            Else
+                ReadMasterTable(lbxLineName)
             End If
         End If
 
@@ -114,7 +116,7 @@ Public Class FrmSylerexTop
             ' The Finally block shows this form again and refreshes the buttons even when
             ' ShowDialog throws.
             Me.Visible = False
-            _renew = f.ShowDialog(Me)
+            If f.ShowDialog(Me) = DialogResult.Yes Then _renew = DialogResult.Yes
 
         Catch ex As Exception
             MessageBoxCust.Show(ex.Message)
@@ -138,7 +140,7 @@ Public Class FrmSylerexTop
         ' No Catch here, so errors propagate after the form is restored.
         Try
             Me.Visible = False
-            _renew = f.ShowDialog(Me)
+            If f.ShowDialog(Me) = DialogResult.Yes Then _renew = DialogResult.Yes
         Finally
             Me.Visible = True
             f.Dispose()

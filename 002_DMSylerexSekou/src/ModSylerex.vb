@@ -221,9 +221,9 @@ ByVal lParam As Integer) As Integer
              OrElse Decimal.Parse(textBox.Text) > Decimal.Parse(scpEnd) Then
 
                 MessageBoxCust.Show("入力値が範囲外です。範囲:" & _
-                    String.Format(scpStart, "0.00") & _
+                    Decimal.Parse(scpStart).ToString("0.00") & _
                     "～" & _
-                    String.Format(scpEnd, "0.00"), _
+                    Decimal.Parse(scpEnd).ToString("0.00"), _
                     "入力値の規定オーバー", _
                     MessageBoxButtons.OK, _
                     MessageBoxIcon.Information)
@@ -271,9 +271,9 @@ ByVal lParam As Integer) As Integer
                 If temp2 > Decimal.Parse(str) OrElse _
                  Decimal.Parse(str) > temp1 Then
                     MessageBoxCust.Show("入力値が範囲外です。範囲:" & _
-                        String.Format(scpStart, "0.00") & _
+                        temp2.ToString("0.00") & _
                         "～" & _
-                        String.Format(scpEnd, "0.00"), _
+                        temp1.ToString("0.00"), _
                         "入力値の規定オーバー", _
                         MessageBoxButtons.OK, _
                         MessageBoxIcon.Information)
