@@ -85,6 +85,20 @@ Public Class DataGridView_Cust
         End If
         Return MyBase.ProcessDialogKey(keyData)
     End Function
+    ''' <summary>
+    ''' A CellValidating handler may call EndEdit (FrmPowerLineDataMainte does), which under Mono
+    ''' validates the same cell again without end: the nested validation is skipped.
+    ''' </summary>
+    Private _inCellValidating As Boolean
+    Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+        If _inCellValidating Then Return
+        _inCellValidating = True
+        Try
+            MyBase.OnCellValidating(e)
+        Finally
+            _inCellValidating = False
+        End Try
+    End Sub
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As System.Windows.Forms.KeyEventArgs) As Boolean
         If EnterFocus = EnterMode_Type.UpDown Then
             If e.KeyCode = Keys.Enter Then

@@ -143,7 +143,8 @@ Public Class FrmPowerLineDataMainte
                     '//後処理
                     _dtPowerLineData.Clear()
                     _dtPowerLineData = mod2.DtPowerLineData
-                    dgvPowerLineData.DataSource = _dtPowerLineData
+                    _dvPowerLineData.Table = _dtPowerLineData
+                    DgvSetting()
                     ' From now on the form reports Yes on close, telling the caller the stored
                     ' data changed.
                     _reNew = DialogResult.Yes

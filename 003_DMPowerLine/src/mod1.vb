@@ -20,7 +20,7 @@ Module Mod1
         ' here.
         If sclStart > Decimal.Parse(txtbox.Text) OrElse Decimal.Parse(txtbox.Text) > sclEnd Then
             Gslsn08.Win.Forms.MessageBoxCust.Show("入力値が範囲外です。" & _
-                                        "範囲:" & String.Format(scpStart, "0.00") & "～" & String.Format(scpEnd, "0.00") & "", _
+                                        "範囲:" & String.Format("{0:0.00}", sclStart) & "～" & String.Format("{0:0.00}", sclEnd) & "", _
                                         "入力値の規定オーバー", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' With del the rejected value is cleared. Either way focus returns to the box so the

@@ -356,9 +356,15 @@ Module ModIO
         cmd.Transaction = tsc
 
         Try
-            For Each str As String In sqlArray
-                If str <> "" Then
-                    cmd.CommandText = str
+            ' An item is the SQL text, or an Object() of the SQL text and the values of its ? in order.
+            For Each item As Object In sqlArray
+                Dim sql() As Object = If(TypeOf item Is Object(), CType(item, Object()), New Object() {item})
+                If CStr(sql(0)) <> "" Then
+                    cmd.CommandText = CStr(sql(0))
+                    cmd.Parameters.Clear()
+                    For i As Integer = 1 To sql.Length - 1
+                        cmd.Parameters.AddWithValue("?", sql(i))
+                    Next
                     cmd.ExecuteNonQuery()
                 End If
             Next
