@@ -1966,6 +1966,8 @@ Public Class FrmSylerexMain
     ''' </summary>
     Private Sub DataReload()
         _dtSylerex.Clear()
+        ' Mono's grids do not show a column added to the bound table (Key), so they are bound anew.
+        dgvTettou.DataSource = Nothing : dgvJyuudan.DataSource = Nothing
         SelectDataRead()
         ' SelectDataRead hides Key only when _NewData is False. _NewData is still True during the
         ' reload that follows a first save, so Key is hidden here explicitly.

@@ -119,6 +119,9 @@ ByVal lParam As Integer) As Integer
             lbx.DataSource = _dtMaster
             lbx.DisplayMember = SYLEREX_LINENAME
             lbx.ValueMember = SYLEREX_CONTROLCODE
+            ' .NET selects the first line of the bound list, which the callers' buttons read; Mono
+            ' does not.
+            If _dtMaster.Rows.Count > 0 Then lbx.SelectedIndex = 0
 
         Catch ex As Exception
             MessageBoxCust.Show(SylerexSekouMdbName & _
@@ -221,9 +224,9 @@ ByVal lParam As Integer) As Integer
              OrElse Decimal.Parse(textBox.Text) > Decimal.Parse(scpEnd) Then
 
                 MessageBoxCust.Show("入力値が範囲外です。範囲:" & _
-                    Decimal.Parse(scpStart).ToString("0.00") & _
+                    String.Format("{0:0.00}", Decimal.Parse(scpStart)) & _
                     "～" & _
-                    Decimal.Parse(scpEnd).ToString("0.00"), _
+                    String.Format("{0:0.00}", Decimal.Parse(scpEnd)), _
                     "入力値の規定オーバー", _
                     MessageBoxButtons.OK, _
                     MessageBoxIcon.Information)
@@ -271,9 +274,9 @@ ByVal lParam As Integer) As Integer
                 If temp2 > Decimal.Parse(str) OrElse _
                  Decimal.Parse(str) > temp1 Then
                     MessageBoxCust.Show("入力値が範囲外です。範囲:" & _
-                        temp2.ToString("0.00") & _
+                        String.Format("{0:0.00}", temp2) & _
                         "～" & _
-                        temp1.ToString("0.00"), _
+                        String.Format("{0:0.00}", temp1), _
                         "入力値の規定オーバー", _
                         MessageBoxButtons.OK, _
                         MessageBoxIcon.Information)
