@@ -25,18 +25,18 @@ Public Class FrmSylerexMainTests
     <Fact>
     Public Sub TowerCountIsTakenBetweenTwoAnd58()
         Using modal As New Modal(DialogResult.Yes)
-            modal.When(Of DlgInput)(Sub(d) d.BeginInvoke(Sub()
-                                                             For Each value In {"", "1", "59", "3"}
-                                                                 d.txtInputValue.Text = value
-                                                                 d.btnOk.PerformClick()
-                                                             Next
-                                                         End Sub))
+            modal.When(Of DlgInput)(Sub(d)
+                                        For Each value In {"", "1", "59", "3"}
+                                            d.txtInputValue.Text = value
+                                            d.btnOk.PerformClick()
+                                        Next
+                                    End Sub)
             Assert.Equal(3, DlgInput.Show2())
             Assert.Equal(3, modal.Messages.Count)
             Assert.Contains("範囲:2.00～58.00", modal.Messages(2))
         End Using
         Using modal As New Modal(DialogResult.Yes)
-            modal.When(Of DlgInput)(Sub(d) d.BeginInvoke(Sub() d.Close()))
+            modal.When(Of DlgInput)(Sub(d) d.Close())
             Assert.Equal(0, DlgInput.Show2())
             Assert.Contains("新規作成の中止", modal.Messages.Single())
         End Using

@@ -1,49 +1,26 @@
 Imports System.IO
-Imports System.Runtime.ExceptionServices
 Imports Cls
 Imports DMSylerexSekou
 
 ''' <summary>延線施工データメンテナンス on SylerexSekou.mdb: the list of lines and the screens it opens.</summary>
 Public Class FrmSylerexTopTests
-    Implements IDisposable
 
     Private Const SAMPLE_CODE As String = "2019/04/15 10:30:12+3221225472"
     Private Const SAMPLE_NAME As String = "見本送電線 No.12～No.17"
-    Private _failure As ExceptionDispatchInfo
 
     Public Sub New()
         Databases.Restore()
     End Sub
 
-    ''' <summary>A failure inside a modal form closed it: it fails the test here.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _failure?.Throw()
-    End Sub
-
-    ''' <summary>
-    ''' Works the modal form T, once shown, from its own message loop, where the message boxes it
-    ''' opens are answered; a failure hides the form and fails the test.
-    ''' </summary>
-    Private Function Drive(Of T As Form)(ByVal modal As Modal, ByVal action As Action(Of T)) As Modal
-        Return modal.When(Of T)(Sub(f) f.BeginInvoke(Sub()
-                                                         Try
-                                                             action(f)
-                                                         Catch ex As Exception
-                                                             _failure = ExceptionDispatchInfo.Capture(ex)
-                                                             f.Hide()
-                                                         End Try
-                                                     End Sub))
-    End Function
-
     <Fact>
     Public Sub DeletedLineLeavesTheListAndTheMenuIsToldToReload()
         Using modal As New Modal(DialogResult.Yes)
-            Drive(Of DlgInput)(modal, Sub(d)
+            modal.When(Of DlgInput)(Sub(d)
                                           d.txtInputValue.Text = "2"
                                           d.btnOk.PerformClick()
                                       End Sub)
-            Drive(Of FrmSylerexMain)(modal, Sub(f) f.btnClose.PerformClick())
-            Drive(Of FrmSylerexTop)(modal, Sub(top)
+            modal.When(Of FrmSylerexMain)(Sub(f) f.btnClose.PerformClick())
+            modal.When(Of FrmSylerexTop)(Sub(top)
                                                Assert.Equal(1, top.lbxLineName.Items.Count)
                                                top.btnRemove.PerformClick()
                                                Assert.Equal(0, top.lbxLineName.Items.Count)
@@ -72,11 +49,11 @@ Public Class FrmSylerexTopTests
     Public Sub NewLineIsEnteredSavedAndListed()
         Using modal As New Modal(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.OK), top As New FrmSylerexTop
             top.Show()
-            Drive(Of DlgInput)(modal, Sub(d)
+            modal.When(Of DlgInput)(Sub(d)
                                           d.txtInputValue.Text = "2"
                                           d.btnOk.PerformClick()
                                       End Sub)
-            Drive(Of FrmSylerexMain)(modal, Sub(f)
+            modal.When(Of FrmSylerexMain)(Sub(f)
                                                 f.txtLineName.Text = New String("線"c, 31)
                                                 f.txtLineName.Focus()
                                                 f.dgvTettou.Focus()
@@ -109,7 +86,7 @@ Public Class FrmSylerexTopTests
     Public Sub EditedLineIsSavedInOneGoAndReadBack()
         Using modal As New Modal(DialogResult.Yes, DialogResult.Yes, DialogResult.OK), top As New FrmSylerexTop
             top.Show()
-            Drive(Of FrmSylerexMain)(modal, Sub(f)
+            modal.When(Of FrmSylerexMain)(Sub(f)
                                                 Assert.Equal(7, f.DtSylerex.Rows.Count)
                                                 FrmSylerexMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
                                                 f.dgvTettou.CurrentCell = f.dgvTettou.Item("鉄塔番号", 1)
@@ -163,17 +140,17 @@ Public Class FrmSylerexTopTests
         Dim texts As New List(Of String)
         Using modal As New Modal(DialogResult.Yes), top As New FrmSylerexTop
             top.Show()
-            Drive(Of FrmSylerexMain)(modal, Sub(f)
+            modal.When(Of FrmSylerexMain)(Sub(f)
                                                 FrmSylerexMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
                                                 f.btnPrint.PerformClick()
                                                 f.btnClose.PerformClick()
                                             End Sub)
-            Drive(Of FrmReport)(modal, Sub(r)
+            modal.When(Of FrmReport)(Sub(r)
                                            texts.AddRange(r.Viewer1.Document.Pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text))
                                            r.Viewer1.Toolbar.Items.OfType(Of DataDynamics.ActiveReports.Toolbar.Tool)().Single(Function(t) t.Id = 1000).PerformClick()
                                            r.Close()
                                        End Sub)
-            Drive(Of Form)(modal, Sub(d)
+            modal.When(Of Form)(Sub(d)
                                       Dim all = d.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.Cast(Of Control).Concat({c}))
                                       all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = pdf
                                       all.OfType(Of Button).Single(Function(b) b.Text = "Save").PerformClick()

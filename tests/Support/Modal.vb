@@ -1,10 +1,14 @@
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
 
 ''' <summary>
 ''' Answers the modal windows that the code under test opens, from a WinForms Timer on the test's
 ''' own thread (a modal loop keeps dispatching its ticks). Message boxes are answered in turn with
 ''' the given results (the last one repeats); their caption and text are kept in Messages. A modal
-''' form registered with [When] is handed to its handler, which must close it.
+''' form registered with [When] is handed to its handler, which must close it. The handler runs
+''' from the form's own message loop (Mono doesn't tick the timer while a tick's handler runs, so a
+''' message box or dialog the handler opens is answered there); a failure in it hides the form and
+''' fails the test when the Modal is disposed.
 ''' </summary>
 Public NotInheritable Class Modal
     Implements IDisposable
@@ -14,6 +18,7 @@ Public NotInheritable Class Modal
     Private _last As DialogResult = DialogResult.OK
     Private ReadOnly _handlers As New List(Of Func(Of Form, Boolean))
     Private ReadOnly _seen As New HashSet(Of Form)
+    Private _failure As ExceptionDispatchInfo
     ''' <summary>"caption: text" of each message box, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
 
@@ -27,7 +32,14 @@ Public NotInheritable Class Modal
     Public Function [When](Of T As Form)(ByVal handle As Action(Of T)) As Modal
         _handlers.Add(Function(f)
                           If TypeOf f IsNot T Then Return False
-                          handle(DirectCast(f, T))
+                          f.BeginInvoke(Sub()
+                                            Try
+                                                handle(DirectCast(f, T))
+                                            Catch ex As Exception
+                                                _failure = ExceptionDispatchInfo.Capture(ex)
+                                                f.Hide()
+                                            End Try
+                                        End Sub)
                           Return True
                       End Function)
         Return Me
@@ -55,5 +67,6 @@ Public NotInheritable Class Modal
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _timer.Dispose()
+        _failure?.Throw()
     End Sub
 End Class
