@@ -410,7 +410,7 @@ Partial Public Class FrmKariageMain
             For i As Integer = 0 To _dtKariage_Cgs.Rows.Count - 1
                 _dtKariage_Cgs.Rows(i).Item("Tko") = tmp.Rows(i).Item("Tko")
                 _dtKariage_Cgs.Rows(i).Item("d") = tmp.Rows(i).Item("d")
-                _dtKariage_Si.Rows(i).Item("Tko") = TaniTrans(Convert.ToDecimal(tmp.Rows(i).Item("Tko")), TaniTrans_Type.CgsKgfToSiKN)
+                _dtKariage_Si.Rows(i).Item("Tko") = ClsMy.TaniTrans(Convert.ToDecimal(tmp.Rows(i).Item("Tko")), TaniTrans_Type.CgsKgfToSiKN)
                 _dtKariage_Si.Rows(i).Item("d") = tmp.Rows(i).Item("d")
             Next
 
@@ -623,10 +623,10 @@ Partial Public Class FrmKariageMain
 
             If My.Settings.tani = True Then
                 KansokuKinsenT_SiKN = Convert.ToDecimal(txtKansokuKeikanKinsenT.Text)
-                KansokuKinsenT_CgsKgf = TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.SiKNToCgsKgf)
+                KansokuKinsenT_CgsKgf = ClsMy.TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.SiKNToCgsKgf)
             Else
                 KansokuKinsenT_CgsKgf = Convert.ToDecimal(txtKansokuKeikanKinsenT.Text)
-                KansokuKinsenT_SiKN = TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.CgsKgfToSiKN)
+                KansokuKinsenT_SiKN = ClsMy.TaniTrans(Convert.ToDecimal(txtKansokuKeikanKinsenT.Text), TaniTrans_Type.CgsKgfToSiKN)
             End If
 
             .Clear()
@@ -674,7 +674,7 @@ Partial Public Class FrmKariageMain
                     Dim dat As PreserveDataKariage = DirectCast(sobj, PreserveDataKariage)
 
                     'タイトルバーに読み込んだファイル名を表示
-                    OpenFileCheck(dat)
+                    If Not OpenFileCheck(dat) Then Exit Sub
 
                     _loadFilePath = opnDlg.FileName
                     Dim index As Integer = opnDlg.FileName.LastIndexOf("\"c) + 1
@@ -682,8 +682,7 @@ Partial Public Class FrmKariageMain
                     Me.Text = FormTitle & "---【" & fileName & "】"
 
                 Catch ex As Exception
-                    Stop
-                    MessageBoxCust.Show("ファイルの形式が異なります。" & System.Environment.NewLine & "架線延線のデータファイルを指定してください。", "ファイル形式エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBoxCust.Show("ファイルの形式が異なります。" & System.Environment.NewLine & "架線仮上げのデータファイルを指定してください。", "ファイル形式エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 End Try
             End If
