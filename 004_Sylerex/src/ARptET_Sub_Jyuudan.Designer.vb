@@ -5,7 +5,7 @@ Partial Public Class ARptET_Sub_Jyuudan
     Private WithEvents PageHeader As DataDynamics.ActiveReports.PageHeader
     Private WithEvents GroupHeader1 As DataDynamics.ActiveReports.GroupHeader
     Private WithEvents Detail As DataDynamics.ActiveReports.Detail
-    Private WithEvents GroupFooter1 As DataDynamics.ActiveReports.GroupFooter
+    Friend WithEvents GroupFooter1 As DataDynamics.ActiveReports.GroupFooter
     Private WithEvents PageFooter As DataDynamics.ActiveReports.PageFooter
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -24,12 +24,17 @@ Partial Public Class ARptET_Sub_Jyuudan
 
     Private Sub ARptET_Sub_Jyuudan_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
         For i As Integer = 0 To _dtSource.Columns.Count - 1
-            CType(Me.Detail.Controls("txtValue" & i), DataDynamics.ActiveReports.TextBox).Text = Me.Fields(_dtSource.Columns(i).ColumnName).Value.ToString
+            CType(Me.Detail.Controls("txtValue" & i), DataDynamics.ActiveReports.TextBox).Text = TextOf(Me.Fields(_dtSource.Columns(i).ColumnName).Value)
         Next
     End Sub
 
-    Private Shared Function NewCell(ByVal name As String, ByVal column As Integer, ByVal text As String) As DataDynamics.ActiveReports.TextBox
-        Return New DataDynamics.ActiveReports.TextBox With {.Name = name, .Text = text, .Left = column * 0.72!, .Width = 0.72!, .Height = 0.1574803!}
+    Protected Overridable Function TextOf(ByVal value As Object) As String
+        Return value.ToString
+    End Function
+
+    ''' <summary>column 列目、row 行目の欄（幅 0.72、高さ 0.1574803 インチ）</summary>
+    Protected Shared Function NewCell(ByVal name As String, ByVal column As Integer, ByVal text As String, Optional ByVal row As Integer = 0) As DataDynamics.ActiveReports.TextBox
+        Return New DataDynamics.ActiveReports.TextBox With {.Name = name, .Text = text, .Left = column * 0.72!, .Top = row * 0.1574803!, .Width = 0.72!, .Height = 0.1574803!}
     End Function
 
 End Class
