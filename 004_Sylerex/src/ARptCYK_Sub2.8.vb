@@ -15,7 +15,7 @@ Partial Public Class ARptCYK_Sub2
         _IstFrmMain = FrmSylerexMain.IstFrmSylerexMain
         _printTani = FrmK_ECYK.IstFrmK_ECYK.PrintTani
         _dtSylerex = _IstFrmMain.DtSylerex
-        _dtT = ClsCalc.get_DtCykT(_printTani)
+        _dtT = ClsCalc.DtCykT(_printTani)
         _dtDip = ClsCalc.DtCykDip
         _dtSit = ClsCalc.DtCykSit
         _dtL = ClsCalc.DtCykL

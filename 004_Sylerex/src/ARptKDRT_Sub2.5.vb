@@ -17,9 +17,9 @@ Partial Public Class ARptKDRT_Sub2
         ' PrintTani is read once here, so later changes on the form do not affect this instance.
         _printTani = _IstFrmK_EKDRT.PrintTani
         _dtSylerex = _IstFrmMain.DtSylerex
-        _dtV = ClsCalc.get_DtKdrtV(_printTani)
-        _dtY = ClsCalc.get_DtKdrtY(_printTani)
-        _dtG = ClsCalc.get_DtKdrtG(_printTani)
+        _dtV = ClsCalc.DtKdrtV(_printTani)
+        _dtY = ClsCalc.DtKdrtY(_printTani)
+        _dtG = ClsCalc.DtKdrtG(_printTani)
 
     End Sub
 

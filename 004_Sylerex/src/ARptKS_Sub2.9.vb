@@ -27,8 +27,8 @@ Partial Public Class ARptKS_Sub2
 		_dtSylerex = FrmSylerexMain.IstFrmSylerexMain.DtSylerex
 		' A table is loaded only when its check, indexes 0 to 4, has finished. Otherwise the field
 		' stays Nothing.
-		If FrmKS.IstFrmKS.KentouEnd(0) Then _dtV = Cls.ClsCalc.get_DtTuskV(_printTani)
-		If FrmKS.IstFrmKS.KentouEnd(1) Then _dtG = Cls.ClsCalc.get_DtKdrtG(_printTani)
+		If FrmKS.IstFrmKS.KentouEnd(0) Then _dtV = Cls.ClsCalc.DtTuskV(_printTani)
+		If FrmKS.IstFrmKS.KentouEnd(1) Then _dtG = Cls.ClsCalc.DtKdrtG(_printTani)
 		If FrmKS.IstFrmKS.KentouEnd(2) Then _dtE = Cls.ClsCalc.DtKykE
 		If FrmKS.IstFrmKS.KentouEnd(3) Then
 			_dtAd = Cls.ClsCalc.DtKkkskAr1
@@ -37,7 +37,7 @@ Partial Public Class ARptKS_Sub2
 			_dtFi = Cls.ClsCalc.DtKkkskFi
 		End If
 		If FrmKS.IstFrmKS.KentouEnd(4) Then
-			_dtT = Cls.ClsCalc.get_DtCykT(_printTani)
+			_dtT = Cls.ClsCalc.DtCykT(_printTani)
 			_dtDip = Cls.ClsCalc.DtCykDip
 			_dtL = Cls.ClsCalc.DtCykL
 		End If

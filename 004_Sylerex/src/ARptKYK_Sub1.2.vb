@@ -170,9 +170,9 @@ Partial Public Class ARptKYK_Sub1
                             ' The calculation tables are transposed here: their rows become report
                             ' columns and their columns become report rows, hence the j - 1 and i
                             ' - 1 offsets.
-                            _dtVSource.Rows(i)(j) = String.Format(_printTani.MyIIF("{0:0.00}", "{0:0}"), _
+                            _dtVSource.Rows(i)(j) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _
                                                                    Convert.ToDecimal(_dtV.Rows(j - 1)(i - 1)))
-                            _dtYSource.Rows(i)(j) = String.Format(_printTani.MyIIF("{0:0.00}", "{0:0}"), _
+                            _dtYSource.Rows(i)(j) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _
                                                                    Convert.ToDecimal(_dtY.Rows(j - 1)(i - 1)))
                             _dtESource.Rows(i)(j) = String.Format("{0:0.0}", _
                                                                    Convert.ToDecimal(_dtE.Rows(j - 1)(i - 1)))

@@ -1,0 +1,834 @@
+Partial Public Class ARptTUSK_Sub3
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.PageHeader = New DataDynamics.ActiveReports.PageHeader
+        Me.Detail = New DataDynamics.ActiveReports.Detail
+        Me.PageFooter = New DataDynamics.ActiveReports.PageFooter
+        Me.Line1 = New DataDynamics.ActiveReports.Line
+        Me.txtTNo01 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo02 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo03 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo04 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo05 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo06 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo07 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo08 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo09 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo10 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo11 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo12 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo13 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo14 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo15 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo16 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo17 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo18 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo19 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo20 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo21 = New DataDynamics.ActiveReports.TextBox
+        Me.Line2 = New DataDynamics.ActiveReports.Line
+        Me.TextBox1 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV01 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV02 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV03 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV04 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV05 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV06 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV07 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV08 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV09 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV10 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV11 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV12 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV13 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV14 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV15 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV16 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV17 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV18 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV19 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV20 = New DataDynamics.ActiveReports.TextBox
+        Me.TextBox2 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV21 = New DataDynamics.ActiveReports.TextBox
+        Me.txtPosition = New DataDynamics.ActiveReports.TextBox
+        Me.txtJyoutaiNo = New DataDynamics.ActiveReports.TextBox
+        Me.Line4 = New DataDynamics.ActiveReports.Line
+        Me.txtTNo22 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo23 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo24 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo25 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo26 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo27 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo28 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo29 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo30 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo31 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo32 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo33 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo34 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo35 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo36 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo37 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo38 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo39 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo40 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo41 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo42 = New DataDynamics.ActiveReports.TextBox
+        Me.Line5 = New DataDynamics.ActiveReports.Line
+        Me.TextBox24 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV22 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV23 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV24 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV25 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV26 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV27 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV28 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV29 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV30 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV31 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV32 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV33 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV34 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV35 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV36 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV37 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV38 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV39 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV40 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV41 = New DataDynamics.ActiveReports.TextBox
+        Me.TextBox45 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV42 = New DataDynamics.ActiveReports.TextBox
+        Me.txtPosition2 = New DataDynamics.ActiveReports.TextBox
+        Me.txtJyoutaiNo2 = New DataDynamics.ActiveReports.TextBox
+        Me.Line3 = New DataDynamics.ActiveReports.Line
+        Me.Line6 = New DataDynamics.ActiveReports.Line
+        Me.txtTNo43 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo44 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo45 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo46 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo47 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo48 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo49 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo50 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo51 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo52 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo53 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo54 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo55 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo56 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo57 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo58 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo59 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo60 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo61 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo62 = New DataDynamics.ActiveReports.TextBox
+        Me.txtTNo63 = New DataDynamics.ActiveReports.TextBox
+        Me.Line7 = New DataDynamics.ActiveReports.Line
+        Me.TextBox25 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV43 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV44 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV45 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV46 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV47 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV48 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV49 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV50 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV51 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV52 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV53 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV54 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV55 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV56 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV57 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV58 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV59 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV60 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV61 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV62 = New DataDynamics.ActiveReports.TextBox
+        Me.TextBox47 = New DataDynamics.ActiveReports.TextBox
+        Me.txtV63 = New DataDynamics.ActiveReports.TextBox
+        Me.txtPosition3 = New DataDynamics.ActiveReports.TextBox
+        Me.txtJyoutaiNo3 = New DataDynamics.ActiveReports.TextBox
+        CType(Me.txtTNo01, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo02, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo03, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo04, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo05, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo06, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo07, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo08, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo09, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV01, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV02, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV03, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV04, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV05, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV06, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV07, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV08, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV09, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPosition, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtJyoutaiNo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo31, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo32, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo34, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo35, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo36, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo37, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo38, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo39, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo40, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo41, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo42, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV31, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV32, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV34, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV35, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV36, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV37, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV38, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV39, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV40, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV41, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV42, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPosition2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtJyoutaiNo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo43, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo46, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo47, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo49, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo50, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo51, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo52, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo53, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo54, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo55, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo56, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo57, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo58, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo59, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo60, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo61, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo62, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTNo63, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV43, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV46, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV47, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV49, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV50, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV51, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV52, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV53, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV54, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV55, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV56, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV57, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV58, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV59, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV60, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV61, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV62, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox47, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtV63, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPosition3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtJyoutaiNo3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Height = 0.0!
+        Me.PageHeader.Name = "PageHeader"
+        Me.PageHeader.Visible = False
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DataDynamics.ActiveReports.ARControl() {Me.Line1, Me.txtTNo01, Me.txtTNo02, Me.txtTNo03, Me.txtTNo04, Me.txtTNo05, Me.txtTNo06, Me.txtTNo07, Me.txtTNo08, Me.txtTNo09, Me.txtTNo10, Me.txtTNo11, Me.txtTNo12, Me.txtTNo13, Me.txtTNo14, Me.txtTNo15, Me.txtTNo16, Me.txtTNo17, Me.txtTNo18, Me.txtTNo19, Me.txtTNo20, Me.txtTNo21, Me.Line2, Me.TextBox1, Me.txtV01, Me.txtV02, Me.txtV03, Me.txtV04, Me.txtV05, Me.txtV06, Me.txtV07, Me.txtV08, Me.txtV09, Me.txtV10, Me.txtV11, Me.txtV12, Me.txtV13, Me.txtV14, Me.txtV15, Me.txtV16, Me.txtV17, Me.txtV18, Me.txtV19, Me.txtV20, Me.TextBox2, Me.txtV21, Me.txtPosition, Me.txtJyoutaiNo, Me.Line4, Me.txtTNo22, Me.txtTNo23, Me.txtTNo24, Me.txtTNo25, Me.txtTNo26, Me.txtTNo27, Me.txtTNo28, Me.txtTNo29, Me.txtTNo30, Me.txtTNo31, Me.txtTNo32, Me.txtTNo33, Me.txtTNo34, Me.txtTNo35, Me.txtTNo36, Me.txtTNo37, Me.txtTNo38, Me.txtTNo39, Me.txtTNo40, Me.txtTNo41, Me.txtTNo42, Me.Line5, Me.TextBox24, Me.txtV22, Me.txtV23, Me.txtV24, Me.txtV25, Me.txtV26, Me.txtV27, Me.txtV28, Me.txtV29, Me.txtV30, Me.txtV31, Me.txtV32, Me.txtV33, Me.txtV34, Me.txtV35, Me.txtV36, Me.txtV37, Me.txtV38, Me.txtV39, Me.txtV40, Me.txtV41, Me.TextBox45, Me.txtV42, Me.txtPosition2, Me.txtJyoutaiNo2, Me.Line3, Me.Line6, Me.txtTNo43, Me.txtTNo44, Me.txtTNo45, Me.txtTNo46, Me.txtTNo47, Me.txtTNo48, Me.txtTNo49, Me.txtTNo50, Me.txtTNo51, Me.txtTNo52, Me.txtTNo53, Me.txtTNo54, Me.txtTNo55, Me.txtTNo56, Me.txtTNo57, Me.txtTNo58, Me.txtTNo59, Me.txtTNo60, Me.txtTNo61, Me.txtTNo62, Me.txtTNo63, Me.Line7, Me.TextBox25, Me.txtV43, Me.txtV44, Me.txtV45, Me.txtV46, Me.txtV47, Me.txtV48, Me.txtV49, Me.txtV50, Me.txtV51, Me.txtV52, Me.txtV53, Me.txtV54, Me.txtV55, Me.txtV56, Me.txtV57, Me.txtV58, Me.txtV59, Me.txtV60, Me.txtV61, Me.txtV62, Me.TextBox47, Me.txtV63, Me.txtPosition3, Me.txtJyoutaiNo3})
+        Me.Detail.Height = 1.7621!
+        Me.Detail.Name = "Detail"
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart2()
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0.0!
+        Me.Line1.Left = 0.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Top = 0.0!
+        Me.Line1.Width = 10.90158!
+        Me.Line1.X1 = 0.0!
+        Me.Line1.X2 = 10.90158!
+        Me.Line1.Y1 = 0.0!
+        Me.Line1.Y2 = 0.0!
+        '
+        'txtTNo01
+        '
+        Me.txtTNo01.Height = 0.1574803!
+        Me.txtTNo01.Left = 0.6041667!
+        Me.txtTNo01.Name = "txtTNo01"
+        Me.txtTNo01.Top = 0.0198168!
+        Me.txtTNo01.Width = 0.472441!
+        '
+        'txtTNo02
+        '
+        Me.txtTNo02.Height = 0.1574803!
+        Me.txtTNo02.Left = 1.09375!
+        Me.txtTNo02.Name = "txtTNo02"
+        Me.txtTNo02.Top = 0.0198168!
+        Me.txtTNo02.Width = 0.472441!
+        '
+        'txtTNo03
+        '
+        Me.txtTNo03.Height = 0.1574803!
+        Me.txtTNo03.Left = 1.583333!
+        Me.txtTNo03.Name = "txtTNo03"
+        Me.txtTNo03.Top = 0.0198168!
+        Me.txtTNo03.Width = 0.472441!
+        '
+        'txtTNo04
+        '
+        Me.txtTNo04.Height = 0.1574803!
+        Me.txtTNo04.Left = 2.072917!
+        Me.txtTNo04.Name = "txtTNo04"
+        Me.txtTNo04.Top = 0.0198168!
+        Me.txtTNo04.Width = 0.472441!
+        '
+        'txtTNo05
+        '
+        Me.txtTNo05.Height = 0.1574803!
+        Me.txtTNo05.Left = 2.5625!
+        Me.txtTNo05.Name = "txtTNo05"
+        Me.txtTNo05.Top = 0.0198168!
+        Me.txtTNo05.Width = 0.472441!
+        '
+        'txtTNo06
+        '
+        Me.txtTNo06.Height = 0.1574803!
+        Me.txtTNo06.Left = 3.052083!
+        Me.txtTNo06.Name = "txtTNo06"
+        Me.txtTNo06.Top = 0.0198168!
+        Me.txtTNo06.Width = 0.472441!
+        '
+        'txtTNo07
+        '
+        Me.txtTNo07.Height = 0.1574803!
+        Me.txtTNo07.Left = 3.541666!
+        Me.txtTNo07.Name = "txtTNo07"
+        Me.txtTNo07.Top = 0.0198168!
+        Me.txtTNo07.Width = 0.472441!
+        '
+        'txtTNo08
+        '
+        Me.txtTNo08.Height = 0.1574803!
+        Me.txtTNo08.Left = 4.03125!
+        Me.txtTNo08.Name = "txtTNo08"
+        Me.txtTNo08.Top = 0.0198168!
+        Me.txtTNo08.Width = 0.472441!
+        '
+        'txtTNo09
+        '
+        Me.txtTNo09.Height = 0.1574803!
+        Me.txtTNo09.Left = 4.520833!
+        Me.txtTNo09.Name = "txtTNo09"
+        Me.txtTNo09.Top = 0.0198168!
+        Me.txtTNo09.Width = 0.472441!
+        '
+        'txtTNo10
+        '
+        Me.txtTNo10.Height = 0.1574803!
+        Me.txtTNo10.Left = 5.010416!
+        Me.txtTNo10.Name = "txtTNo10"
+        Me.txtTNo10.Top = 0.0198168!
+        Me.txtTNo10.Width = 0.472441!
+        '
+        'txtTNo11
+        '
+        Me.txtTNo11.Height = 0.1574803!
+        Me.txtTNo11.Left = 5.5!
+        Me.txtTNo11.Name = "txtTNo11"
+        Me.txtTNo11.Top = 0.0198168!
+        Me.txtTNo11.Width = 0.472441!
+        '
+        'txtTNo12
+        '
+        Me.txtTNo12.Height = 0.1574803!
+        Me.txtTNo12.Left = 5.989583!
+        Me.txtTNo12.Name = "txtTNo12"
+        Me.txtTNo12.Top = 0.0198168!
+        Me.txtTNo12.Width = 0.472441!
+        '
+        'txtTNo13
+        '
+        Me.txtTNo13.Height = 0.1574803!
+        Me.txtTNo13.Left = 6.479166!
+        Me.txtTNo13.Name = "txtTNo13"
+        Me.txtTNo13.Top = 0.0198168!
+        Me.txtTNo13.Width = 0.472441!
+        '
+        'txtTNo14
+        '
+        Me.txtTNo14.Height = 0.1574803!
+        Me.txtTNo14.Left = 6.96875!
+        Me.txtTNo14.Name = "txtTNo14"
+        Me.txtTNo14.Top = 0.0198168!
+        Me.txtTNo14.Width = 0.472441!
+        '
+        'txtTNo15
+        '
+        Me.txtTNo15.Height = 0.1574803!
+        Me.txtTNo15.Left = 7.458333!
+        Me.txtTNo15.Name = "txtTNo15"
+        Me.txtTNo15.Top = 0.0198168!
+        Me.txtTNo15.Width = 0.472441!
+        '
+        'txtTNo16
+        '
+        Me.txtTNo16.Height = 0.1574803!
+        Me.txtTNo16.Left = 7.947916!
+        Me.txtTNo16.Name = "txtTNo16"
+        Me.txtTNo16.Top = 0.0198168!
+        Me.txtTNo16.Width = 0.472441!
+        '
+        'txtTNo17
+        '
+        Me.txtTNo17.Height = 0.1574803!
+        Me.txtTNo17.Left = 8.437499!
+        Me.txtTNo17.Name = "txtTNo17"
+        Me.txtTNo17.Top = 0.0198168!
+        Me.txtTNo17.Width = 0.472441!
+        '
+        'txtTNo18
+        '
+        Me.txtTNo18.Height = 0.1574803!
+        Me.txtTNo18.Left = 8.927083!
+        Me.txtTNo18.Name = "txtTNo18"
+        Me.txtTNo18.Top = 0.0198168!
+        Me.txtTNo18.Width = 0.472441!
+        '
+        'txtTNo19
+        '
+        Me.txtTNo19.Height = 0.1574803!
+        Me.txtTNo19.Left = 9.416666!
+        Me.txtTNo19.Name = "txtTNo19"
+        Me.txtTNo19.Top = 0.0198168!
+        Me.txtTNo19.Width = 0.472441!
+        '
+        'txtTNo20
+        '
+        Me.txtTNo20.Height = 0.1574803!
+        Me.txtTNo20.Left = 9.906249!
+        Me.txtTNo20.Name = "txtTNo20"
+        Me.txtTNo20.Top = 0.0198168!
+        Me.txtTNo20.Width = 0.472441!
+        '
+        'txtTNo21
+        '
+        Me.txtTNo21.Height = 0.1574803!
+        Me.txtTNo21.Left = 10.39583!
+        Me.txtTNo21.Name = "txtTNo21"
+        Me.txtTNo21.Top = 0.0198168!
+        Me.txtTNo21.Width = 0.472441!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0.0!
+        Me.Line2.Left = 0.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0.3692065!
+        Me.Line2.Width = 10.90158!
+        Me.Line2.X1 = 0.0!
+        Me.Line2.X2 = 10.90158!
+        Me.Line2.Y1 = 0.3692065!
+        Me.Line2.Y2 = 0.3692065!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Height = 0.1574803!
+        Me.TextBox1.Left = 0.0!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Top = 0.0198168!
+        Me.TextBox1.Width = 0.472441!
+        '
+        'txtV01
+        '
+        Me.txtV01.Height = 0.1574803!
+        Me.txtV01.Left = 0.6041667!
+        Me.txtV01.Name = "txtV01"
+        Me.txtV01.Top = 0.3892065!
+        Me.txtV01.Width = 0.472441!
+        '
+        'txtV02
+        '
+        Me.txtV02.Height = 0.1574803!
+        Me.txtV02.Left = 1.09375!
+        Me.txtV02.Name = "txtV02"
+        Me.txtV02.Top = 0.3892065!
+        Me.txtV02.Width = 0.472441!
+        '
+        'txtV03
+        '
+        Me.txtV03.Height = 0.1574803!
+        Me.txtV03.Left = 1.583333!
+        Me.txtV03.Name = "txtV03"
+        Me.txtV03.Top = 0.3892065!
+        Me.txtV03.Width = 0.472441!
+        '
+        'txtV04
+        '
+        Me.txtV04.Height = 0.1574803!
+        Me.txtV04.Left = 2.072917!
+        Me.txtV04.Name = "txtV04"
+        Me.txtV04.Top = 0.3892065!
+        Me.txtV04.Width = 0.472441!
+        '
+        'txtV05
+        '
+        Me.txtV05.Height = 0.1574803!
+        Me.txtV05.Left = 2.5625!
+        Me.txtV05.Name = "txtV05"
+        Me.txtV05.Top = 0.3892065!
+        Me.txtV05.Width = 0.472441!
+        '
+        'txtV06
+        '
+        Me.txtV06.Height = 0.1574803!
+        Me.txtV06.Left = 3.052083!
+        Me.txtV06.Name = "txtV06"
+        Me.txtV06.Top = 0.3892065!
+        Me.txtV06.Width = 0.472441!
+        '
+        'txtV07
+        '
+        Me.txtV07.Height = 0.1574803!
+        Me.txtV07.Left = 3.541666!
+        Me.txtV07.Name = "txtV07"
+        Me.txtV07.Top = 0.3892065!
+        Me.txtV07.Width = 0.472441!
+        '
+        'txtV08
+        '
+        Me.txtV08.Height = 0.1574803!
+        Me.txtV08.Left = 4.03125!
+        Me.txtV08.Name = "txtV08"
+        Me.txtV08.Top = 0.3892065!
+        Me.txtV08.Width = 0.472441!
+        '
+        'txtV09
+        '
+        Me.txtV09.Height = 0.1574803!
+        Me.txtV09.Left = 4.520833!
+        Me.txtV09.Name = "txtV09"
+        Me.txtV09.Top = 0.3892065!
+        Me.txtV09.Width = 0.472441!
+        '
+        'txtV10
+        '
+        Me.txtV10.Height = 0.1574803!
+        Me.txtV10.Left = 5.010416!
+        Me.txtV10.Name = "txtV10"
+        Me.txtV10.Top = 0.3892065!
+        Me.txtV10.Width = 0.472441!
+        '
+        'txtV11
+        '
+        Me.txtV11.Height = 0.1574803!
+        Me.txtV11.Left = 5.5!
+        Me.txtV11.Name = "txtV11"
+        Me.txtV11.Top = 0.3892065!
+        Me.txtV11.Width = 0.472441!
+        '
+        'txtV12
+        '
+        Me.txtV12.Height = 0.1574803!
+        Me.txtV12.Left = 5.989583!
+        Me.txtV12.Name = "txtV12"
+        Me.txtV12.Top = 0.3892065!
+        Me.txtV12.Width = 0.472441!
+        '
+        'txtV13
+        '
+        Me.txtV13.Height = 0.1574803!
+        Me.txtV13.Left = 6.479166!
+        Me.txtV13.Name = "txtV13"
+        Me.txtV13.Top = 0.3892065!
+        Me.txtV13.Width = 0.472441!
+        '
+        'txtV14
+        '
+        Me.txtV14.Height = 0.1574803!
+        Me.txtV14.Left = 6.96875!
+        Me.txtV14.Name = "txtV14"
+        Me.txtV14.Top = 0.3892065!
+        Me.txtV14.Width = 0.472441!
+        '
+        'txtV15
+        '
+        Me.txtV15.Height = 0.1574803!
+        Me.txtV15.Left = 7.458333!
+        Me.txtV15.Name = "txtV15"
+        Me.txtV15.Top = 0.3892065!
+        Me.txtV15.Width = 0.472441!
+        '
+        'txtV16
+        '
+        Me.txtV16.Height = 0.1574803!
+        Me.txtV16.Left = 7.947916!
+        Me.txtV16.Name = "txtV16"
+        Me.txtV16.Top = 0.3892065!
+        Me.txtV16.Width = 0.472441!
+        '
+        'txtV17
+        '
+        Me.txtV17.Height = 0.1574803!
+        Me.txtV17.Left = 8.437499!
+        Me.txtV17.Name = "txtV17"
+        Me.txtV17.Top = 0.3892065!
+        Me.txtV17.Width = 0.472441!
+        '
+        'txtV18
+        '
+        Me.txtV18.Height = 0.1574803!
+        Me.txtV18.Left = 8.927083!
+        Me.txtV18.Name = "txtV18"
+        Me.txtV18.Top = 0.3892065!
+        Me.txtV18.Width = 0.472441!
+        '
+        'txtV19
+        '
+        Me.txtV19.Height = 0.1574803!
+        Me.txtV19.Left = 9.416666!
+        Me.txtV19.Name = "txtV19"
+        Me.txtV19.Top = 0.3892065!
+        Me.txtV19.Width = 0.472441!
+        '
+        'txtV20
+        '
+        Me.txtV20.Height = 0.1574803!
+        Me.txtV20.Left = 9.906249!
+        Me.txtV20.Name = "txtV20"
+        Me.txtV20.Top = 0.3892065!
+        Me.txtV20.Width = 0.472441!
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Height = 0.1574803!
+        Me.TextBox2.Left = 0.0!
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Top = 0.3892065!
+        Me.TextBox2.Width = 0.472441!
+        '
+        'txtV21
+        '
+        Me.txtV21.Height = 0.1574803!
+        Me.txtV21.Left = 10.39583!
+        Me.txtV21.Name = "txtV21"
+        Me.txtV21.Top = 0.3892065!
+        Me.txtV21.Width = 0.472441!
+        '
+        'txtPosition
+        '
+        Me.txtPosition.Height = 0.1496063!
+        Me.txtPosition.Left = 0.6041667!
+        Me.txtPosition.Name = "txtPosition"
+        Me.txtPosition.Top = 0.2154368!
+        Me.txtPosition.Width = 10.26411!
+        '
+        'txtJyoutaiNo
+        '
+        Me.txtJyoutaiNo.Height = 0.1496063!
+        Me.txtJyoutaiNo.Left = 0.0!
+        Me.txtJyoutaiNo.Name = "txtJyoutaiNo"
+        Me.txtJyoutaiNo.Top = 0.2154368!
+        Me.txtJyoutaiNo.Width = 0.472441!
+        '
+        'Line4
+        '
+        Me.Line4.Height = 0.0!
+        Me.Line4.Left = 0.0!
+        Me.Line4.Name = "Line4"
+        Me.Line4.Top = 0.5748164!
+        Me.Line4.Width = 10.90158!
+        Me.Line4.X1 = 0.0!
+        Me.Line4.X2 = 10.90158!
+        Me.Line4.Y1 = 0.5748164!
+        Me.Line4.Y2 = 0.5748164!
+        '
+        'txtTNo22
+        '
+        Me.txtTNo22.Height = 0.1574803!
+        Me.txtTNo22.Left = 0.6041667!
+        Me.txtTNo22.Name = "txtTNo22"
+        Me.txtTNo22.Top = 0.5948164!
+        Me.txtTNo22.Width = 0.472441!
+        '
+        'txtTNo23
+        '
+        Me.txtTNo23.Height = 0.1574803!
+        Me.txtTNo23.Left = 1.09375!
+        Me.txtTNo23.Name = "txtTNo23"
+        Me.txtTNo23.Top = 0.5948164!
+        Me.txtTNo23.Width = 0.472441!
+        '
+        'txtTNo24
+        '
+        Me.txtTNo24.Height = 0.1574803!
+        Me.txtTNo24.Left = 1.583333!
+        Me.txtTNo24.Name = "txtTNo24"
+        Me.txtTNo24.Top = 0.5948164!
+        Me.txtTNo24.Width = 0.472441!
+        '
+        'txtTNo25
+        '
+        Me.txtTNo25.Height = 0.1574803!
+        Me.txtTNo25.Left = 2.072917!
+        Me.txtTNo25.Name = "txtTNo25"
+        Me.txtTNo25.Top = 0.5948164!
+        Me.txtTNo25.Width = 0.472441!
+        '
+        'txtTNo26
+        '
+        Me.txtTNo26.Height = 0.1574803!
+        Me.txtTNo26.Left = 2.5625!
+        Me.txtTNo26.Name = "txtTNo26"
+        Me.txtTNo26.Top = 0.5948164!
+        Me.txtTNo26.Width = 0.472441!
+        '
+        'txtTNo27
+        '
+        Me.txtTNo27.Height = 0.1574803!
+        Me.txtTNo27.Left = 3.052083!
+        Me.txtTNo27.Name = "txtTNo27"
+        Me.txtTNo27.Top = 0.5948164!
+        Me.txtTNo27.Width = 0.472441!
+        '
+        'txtTNo28
+        '
+        Me.txtTNo28.Height = 0.1574803!
+        Me.txtTNo28.Left = 3.541666!
+        Me.txtTNo28.Name = "txtTNo28"
+        Me.txtTNo28.Top = 0.5948164!
+        Me.txtTNo28.Width = 0.472441!
+        '
+        'txtTNo29
+        '
+        Me.txtTNo29.Height = 0.1574803!
+        Me.txtTNo29.Left = 4.03125!
+        Me.txtTNo29.Name = "txtTNo29"
+        Me.txtTNo29.Top = 0.5948164!
+        Me.txtTNo29.Width = 0.472441!
+        '
+        'txtTNo30
+        '
+        Me.txtTNo30.Height = 0.1574803!
+        Me.txtTNo30.Left = 4.520833!
+        Me.txtTNo30.Name = "txtTNo30"
+        Me.txtTNo30.Top = 0.5948164!
+        Me.txtTNo30.Width = 0.472441!
+        '
+        'txtTNo31
+        '
+        Me.txtTNo31.Height = 0.1574803!
+        Me.txtTNo31.Left = 5.010416!
+        Me.txtTNo31.Name = "txtTNo31"
+        Me.txtTNo31.Top = 0.5948164!
+        Me.txtTNo31.Width = 0.472441!
+        '
+        'txtTNo32
+        '
+        Me.txtTNo32.Height = 0.1574803!
+        Me.txtTNo32.Left = 5.5!
+        Me.txtTNo32.Name = "txtTNo32"
+        Me.txtTNo32.Top = 0.5948164!
+        Me.txtTNo32.Width = 0.472441!
+        '
+        'txtTNo33
+        '
+        Me.txtTNo33.Height = 0.1574803!
+        Me.txtTNo33.Left = 5.989583!
+        Me.txtTNo33.Name = "txtTNo33"
+        Me.txtTNo33.Top = 0.5948164!
+        Me.txtTNo33.Width = 0.472441!
+        '
+        'txtTNo34
+        '
+        Me.txtTNo34.Height = 0.1574803!
+        Me.txtTNo34.Left = 6.479166!
+        Me.txtTNo34.Name = "txtTNo34"
+        Me.txtTNo34.Top = 0.5948164!
+        Me.txtTNo34.Width = 0.472441!
+        '
+        'txtTNo35
+        '
+        Me.txtTNo35.Height = 0.1574803!
+        Me.txtTNo35.Left = 6.96875!
+        Me.txtTNo35.Name = "txtTNo35"
+        Me.txtTNo35.Top = 0.5948164!
+        Me.txtTNo35.Width = 0.472441!
+        '
+        'txtTNo36
+        '
+        Me.txtTNo36.Height = 0.1574803!
+    End Sub
+End Class
