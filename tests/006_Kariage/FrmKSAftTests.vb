@@ -11,7 +11,7 @@ Public Class FrmKSAftTests
         Dim kar = Path.Combine(Path.GetTempPath(), "仮上げ後.kar")
         File.Delete(kar)
         Using modal As New Modal(DialogResult.OK, DialogResult.OK, DialogResult.Yes, DialogResult.Yes, DialogResult.OK, DialogResult.Yes)
-            Drive(Of FrmKSAft)(modal, Sub(a)
+            modal.When(Of FrmKSAft)(Sub(a)
                                           Dim wind = Find(Of TextBox)(a, "txtWindPre")
                                           Dim confirm = Find(Of Button)(a, "btnWindKakutei")
                                           Dim kentou = Find(Of Button)(a, "btnKentou")
@@ -53,7 +53,7 @@ Public Class FrmKSAftTests
         Dim pdf = Path.Combine(Path.GetTempPath(), "仮上げ後.pdf")
         File.Delete(pdf)
         Using modal As New Modal(DialogResult.Yes, DialogResult.OK, DialogResult.Yes)
-            Drive(Of FrmKSAft)(modal, Sub(a)
+            modal.When(Of FrmKSAft)(Sub(a)
                                           Find(Of TextBox)(a, "txtWindPre").Text = "40"
                                           Find(Of Button)(a, "btnWindKakutei").PerformClick()
                                           For Each rdo In {"rdo1", "rdo2"}
@@ -63,18 +63,18 @@ Public Class FrmKSAftTests
                                           Find(Of Button)(a, "btnKentouIchiranPrint").PerformClick()
                                           Find(Of Button)(a, "btnPref").PerformClick()
                                       End Sub)
-            Drive(Of FrmK_KTUSK)(modal, Sub(f)
+            modal.When(Of FrmK_KTUSK)(Sub(f)
                                             seen("wind") = Find(Of Label)(f, "lblSouteiMaxWindValue").Text
                                             Find(Of Button)(f, "btnPrint").PerformClick()
                                             Find(Of Button)(f, "btnPre").PerformClick()
                                         End Sub)
-            Drive(Of FrmK_KKDRT)(modal, Sub(f)
+            modal.When(Of FrmK_KKDRT)(Sub(f)
                                             Find(Of ComboBox)(f, "cmbWire").SelectedIndex = 2
                                             seen("H15") = FrmK_KKDRT.IstFrmK_KKDRT(False).Rows(4)("H").ToString
                                             Find(Of Button)(f, "btnPrint").PerformClick()
                                             Find(Of Button)(f, "btnPre").PerformClick()
                                         End Sub)
-            Drive(Of FrmReport)(modal, Sub(r)
+            modal.When(Of FrmReport)(Sub(r)
                                            seen(r.Text.Split("("c, ")"c)(1)) = ReportText(r)
                                            If r.Owner Is FrmK_KKDRT.IstFrmK_KKDRT Then SavePdf(r, pdf) Else r.Close()
                                        End Sub)

@@ -20,7 +20,7 @@ Public Class FrmKSNowTests
         Dim seen As New Dictionary(Of String, String)
         Dim marks As New List(Of Color)
         Using modal As New Modal(DialogResult.Yes)
-            Drive(Of FrmKSNow)(modal, Sub(k)
+            modal.When(Of FrmKSNow)(Sub(k)
                                           For Each rdo In {"rdo1", "rdo2", "rdo3", "rdo4"}
                                               Find(Of RadioButton)(k, rdo).Checked = True
                                               Find(Of Button)(k, "btnKentou").PerformClick()
@@ -36,14 +36,14 @@ Public Class FrmKSNowTests
                             Find(Of Button)(f, "btnPrint").PerformClick()
                             Find(Of Button)(f, "btnPre").PerformClick()
                         End Sub
-            Drive(Of FrmK_KTUSK)(modal, Sub(f) check(f, {"lblV1Max", "lblMaxSKajyuuTettouValue"}))
-            Drive(Of FrmK_KKDRT)(modal, Sub(f)
+            modal.When(Of FrmK_KTUSK)(Sub(f) check(f, {"lblV1Max", "lblMaxSKajyuuTettouValue"}))
+            modal.When(Of FrmK_KKDRT)(Sub(f)
                                             Find(Of ComboBox)(f, "cmbWire").SelectedIndex = 0
                                             check(f, {"lblGMax", "lblResult", "lblMaxDRopeTTettouValue"})
                                         End Sub)
-            Drive(Of FrmK_KKYK)(modal, Sub(f) check(f, {"lblEMax"}))
-            Drive(Of FrmK_KKKKSK)(modal, Sub(f) check(f, {"lblFaiMax", "lblMaxKinsyaSessyokuTettouValue", "lblMinKatenaryTettouValue"}))
-            Drive(Of FrmReport)(modal, Sub(r)
+            modal.When(Of FrmK_KKYK)(Sub(f) check(f, {"lblEMax"}))
+            modal.When(Of FrmK_KKKKSK)(Sub(f) check(f, {"lblFaiMax", "lblMaxKinsyaSessyokuTettouValue", "lblMinKatenaryTettouValue"}))
+            modal.When(Of FrmReport)(Sub(r)
                                            seen(r.Text.Split("("c, ")"c)(1)) = ReportText(r)
                                            r.Close()
                                        End Sub)
@@ -77,7 +77,7 @@ Public Class FrmKSNowTests
         Dim results As New List(Of String)
         Dim marks As New List(Of Color)
         Using modal As New Modal(DialogResult.Yes)
-            Drive(Of FrmKSNow)(modal, Sub(k)
+            modal.When(Of FrmKSNow)(Sub(k)
                                           Find(Of RadioButton)(k, "rdo2").Checked = True
                                           For Each wire In {0, 2}
                                               Find(Of Button)(k, "btnKentou").Tag = wire
@@ -87,7 +87,7 @@ Public Class FrmKSNowTests
                                           Next
                                           Find(Of Button)(k, "btnPref").PerformClick()
                                       End Sub)
-            Drive(Of FrmK_KKDRT)(modal, Sub(f)
+            modal.When(Of FrmK_KKDRT)(Sub(f)
                                             Find(Of ComboBox)(f, "cmbWire").SelectedIndex = CInt(FrmKSNow.IstFrmKSNow.Controls.Find("btnKentou", True)(0).Tag)
                                             results.Add(Find(Of Label)(f, "lblResult").Text & " " & Find(Of Button)(f, "btnPrint").Enabled)
                                             Find(Of Button)(f, "btnPre").PerformClick()
@@ -107,12 +107,12 @@ Public Class FrmKSNowTests
         File.Delete(kar)
         Using frm As New FrmKariageMain(LINE_CODE, LINE_NAME),
               modal As New Modal(DialogResult.OK, DialogResult.OK, DialogResult.Yes)
-            Drive(Of FrmKariageMain)(modal, Sub(m)
+            modal.When(Of FrmKariageMain)(Sub(m)
                                                 EnterConditions(m)
                                                 Find(Of Button)(m, "btnCalc").PerformClick()
                                                 Find(Of Button)(m, "btnKentou").PerformClick()
                                             End Sub)
-            Drive(Of FrmKSNow)(modal, Sub(k)
+            modal.When(Of FrmKSNow)(Sub(k)
                                           Find(Of Button)(k, "btnFileSave").PerformClick()
                                           Find(Of Button)(k, "btntspGoBackToMainMenu").PerformClick()
                                       End Sub)

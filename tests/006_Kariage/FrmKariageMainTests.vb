@@ -82,7 +82,7 @@ Public Class FrmKariageMainTests
         File.Delete(pdf)
         Dim text As String = Nothing
         Using modal As New Modal(DialogResult.OK)
-            Drive(Of FrmReport)(modal, Sub(r)
+            modal.When(Of FrmReport)(Sub(r)
                                            text = r.Text & "|" & ReportText(r)
                                            SavePdf(r, pdf)
                                        End Sub).When(Of Form)(Sub(f) AnswerFile(f, pdf))
@@ -156,7 +156,7 @@ Public Class FrmKariageMainTests
         Find(Of RadioButton)(frm, "rdoPrintSi").Checked = True
         Dim text As String = Nothing
         Using modal As New Modal()
-            Drive(Of FrmReport)(modal, Sub(r)
+            modal.When(Of FrmReport)(Sub(r)
                                            text = ReportText(r)
                                            r.Close()
                                        End Sub)
@@ -173,7 +173,7 @@ Public Class FrmKariageMainTests
         Dim opened As New List(Of String)
         Using modal As New Modal()
             For Each name In {"tspPowerLineMainte", "tspWireMainte", "tsmVerInfo"}
-                Drive(Of Form)(modal, Sub(f)
+                modal.When(Of Form)(Sub(f)
                                           opened.Add(f.GetType().Name)
                                           f.Close()
                                       End Sub)

@@ -66,11 +66,6 @@ Public Module Screens
         Return items.Concat(items.SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripMenuItem)())).First(Function(m) m.Name = name)
     End Function
 
-    ''' <summary>Runs action on the modal form T once its own loop runs (so it may open more).</summary>
-    Public Function Drive(Of T As Form)(ByVal modal As Modal, ByVal action As Action(Of T)) As Modal
-        Return modal.When(Of T)(Sub(f) f.BeginInvoke(Sub() action(f)))
-    End Function
-
     ''' <summary>The texts the report window shows, page after page.</summary>
     Public Function ReportText(ByVal report As Form) As String
         Dim viewer = Find(Of Viewer)(report, "Viewer")
