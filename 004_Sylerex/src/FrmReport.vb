@@ -45,6 +45,24 @@ Public Class FrmReport
             Case Me.Owner Is FrmESPT.IstFrmESPTension
                 _title = "架線施工設計計算・延線(延線張力計算)"
                 Return New ARptET
+            Case Me.Owner Is FrmKS.IstFrmKS
+                _title = "架線施工設計計算・延線(検討結果一覧)"
+                Return New ARptKS
+            Case Me.Owner Is FrmK_ETUSK.IstFrmK_USK
+                _title = "架線施工設計計算・延線(腕金垂直荷重の検討)"
+                Return New ARptTUSK
+            Case Me.Owner Is FrmK_EKDRT.IstFrmK_EKDT
+                _title = "架線施工設計計算・延線(延線金車台付けロープ張力の検討)"
+                Return New ARptKDRT
+            Case Me.Owner Is FrmK_EKYK.IstFrmK_EKYK
+                _title = "架線施工設計計算・延線(延線金車横振れ角の検討)"
+                Return New ARptKYK
+            Case Me.Owner Is FrmK_EKKKSK.IstFrmK_KKKSK
+                _title = "架線施工設計計算・延線(カテナリー角、金車接触角(抱き角)の検討)"
+                Return New ARptKKKSK
+            Case Me.Owner Is FrmK_ECYK.IstFrmK_ECYK
+                _title = "架線施工設計計算・延線(弛度、横振れ角、横振れ巾の検討)"
+                Return New ARptCYK
         End Select
         Return Nothing
     End Function
