@@ -58,11 +58,11 @@ Public Class FrmSylerexTopTests
                                                 f.txtLineName.Focus()
                                                 f.dgvTettou.Focus()
                                                 f.txtLineName.Text = SAMPLE_NAME
-                                                FrmSylerexMainTests.Type(f.dgvTettou, "鉄塔番号", 0, "1")
-                                                FrmSylerexMainTests.Type(f.dgvTettou, "鉄塔番号", 1, "2")
+                                                SylerexSekouMainTests.Type(f.dgvTettou, "鉄塔番号", 0, "1")
+                                                SylerexSekouMainTests.Type(f.dgvTettou, "鉄塔番号", 1, "2")
                                                 f.btnDecide.PerformClick()
                                                 For row As Integer = 0 To 2
-                                                    FrmSylerexMainTests.Type(f.dgvJyuudan, "S(ｍ)", row, CStr(100 * (row + 1)))
+                                                    SylerexSekouMainTests.Type(f.dgvJyuudan, "S(ｍ)", row, CStr(100 * (row + 1)))
                                                 Next
                                                 f.btnEntry.PerformClick()
                                                 f.txtLineName.Text = "新線"
@@ -77,9 +77,9 @@ Public Class FrmSylerexTopTests
         End Using
         Dim code = ModSylerex.DtMaster.Select("LineName = '新線'").Single()("ControlCode").ToString()
         Dim saved = ClsDB.GetSylerexDt(code)
-        Assert.Equal({"1", "2", "―(E)―"}, FrmSylerexMainTests.Column(saved, "鉄塔番号"))
-        Assert.Equal({"(D)～1", "1～2", "2～(E)"}, FrmSylerexMainTests.Column(saved, "No～No"))
-        Assert.Equal({"100.0", "200.0", "300.0"}, FrmSylerexMainTests.Column(saved, "S"))
+        Assert.Equal({"1", "2", "―(E)―"}, SylerexSekouMainTests.Column(saved, "鉄塔番号"))
+        Assert.Equal({"(D)～1", "1～2", "2～(E)"}, SylerexSekouMainTests.Column(saved, "No～No"))
+        Assert.Equal({"100.0", "200.0", "300.0"}, SylerexSekouMainTests.Column(saved, "S"))
     End Sub
 
     <Fact>
@@ -88,7 +88,7 @@ Public Class FrmSylerexTopTests
             top.Show()
             modal.When(Of FrmSylerexMain)(Sub(f)
                                                 Assert.Equal(7, f.DtSylerex.Rows.Count)
-                                                FrmSylerexMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
+                                                SylerexSekouMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
                                                 f.dgvTettou.CurrentCell = f.dgvTettou.Item("鉄塔番号", 1)
                                                 f.btnRowDelete.PerformClick()
                                                 f.txtLineName.Text = "改名線"
@@ -102,8 +102,8 @@ Public Class FrmSylerexTopTests
             Assert.Equal("改名線", ModSylerex.DtMaster.Rows(0)("LineName"))
         End Using
         Dim saved = ClsDB.GetSylerexDt(SAMPLE_CODE)
-        Assert.Equal({"1", "2", "3", "4", "5", "6"}, FrmSylerexMainTests.Column(saved, "No"))
-        Assert.Equal({"(D)～12", "12～14", "14～15"}, FrmSylerexMainTests.Column(saved, "No～No").Take(3))
+        Assert.Equal({"1", "2", "3", "4", "5", "6"}, SylerexSekouMainTests.Column(saved, "No"))
+        Assert.Equal({"(D)～12", "12～14", "14～15"}, SylerexSekouMainTests.Column(saved, "No～No").Take(3))
         Assert.Equal("9.5", saved.Rows(0)("L1"))
     End Sub
 
@@ -112,7 +112,7 @@ Public Class FrmSylerexTopTests
         Using modal As New Modal(DialogResult.Yes), f As New FrmSylerexMain(False, SAMPLE_CODE, SAMPLE_NAME)
             f.Show()
             f.btnDgvReset.PerformClick()
-            FrmSylerexMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
+            SylerexSekouMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
             f.btnRowAdd.PerformClick()
             f.btnDgvReset.PerformClick()
             Assert.Equal({"編集内容の取り消し", "取り消し完了"}, modal.Messages.Select(Function(m) m.Split(":"c)(0)))
@@ -141,7 +141,7 @@ Public Class FrmSylerexTopTests
         Using modal As New Modal(DialogResult.Yes), top As New FrmSylerexTop
             top.Show()
             modal.When(Of FrmSylerexMain)(Sub(f)
-                                                FrmSylerexMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
+                                                SylerexSekouMainTests.Type(f.dgvTettou, "L1(ｍ)", 0, "9.5")
                                                 f.btnPrint.PerformClick()
                                                 f.btnClose.PerformClick()
                                             End Sub)

@@ -1,7 +1,7 @@
 Imports DMSylerexSekou
 
 ''' <summary>The tower count, and the tower and span grids of a new line as FrmSylerexTop opens it.</summary>
-Public Class FrmSylerexMainTests
+Public Class SylerexSekouMainTests
 
     ''' <summary>Types text into a cell and leaves it, as a user would; False when the grid refuses it.</summary>
     Friend Shared Function Type(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer, ByVal text As String) As Boolean

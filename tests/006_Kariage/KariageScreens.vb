@@ -4,7 +4,7 @@ Imports Kariage
 ''' <summary>
 ''' Opens 006's main screen on the shipped line and works its controls as a user would.
 ''' </summary>
-Public Module Screens
+Public Module KariageScreens
 
     Public Const LINE_CODE As String = "2019/04/15 10:30:12+3221225472"
     Public Const LINE_NAME As String = "見本送電線 No.12～No.17"
