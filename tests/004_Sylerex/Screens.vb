@@ -26,19 +26,30 @@ Public Class Screens
 
     ''' <param name="modally">Main is left to be shown modally, as the menu shows it (steps then run in its loop)</param>
     Public Sub New(ByVal modally As Boolean, ParamArray answers As DialogResult())
+        Me.New(modally, Nothing, answers)
+    End Sub
+
+    ''' <param name="addLine">adds a line to the restored database (Main opens the last line)</param>
+    Public Sub New(ByVal addLine As Action, ParamArray answers As DialogResult())
+        Me.New(False, addLine, answers)
+    End Sub
+
+    Private Sub New(ByVal modally As Boolean, ByVal addLine As Action, ByVal answers As DialogResult())
         Databases.Restore()
+        addLine?.Invoke()
         Modal = New Modal(If(answers.Length = 0, {DialogResult.Yes}, answers))
         Modal.When(Of Form)(AddressOf Dispatch)
         Main = OpenMain(Not modally)
         If Not modally Then Ctl(Of RadioButton)(Main, "rdoCgs").PerformClick()
     End Sub
 
-    ''' <summary>FrmSylerexMain on the first line of the works master.</summary>
+    ''' <summary>FrmSylerexMain on the last line of the works master.</summary>
     Public Shared Function OpenMain(Optional ByVal show As Boolean = True) As FrmSylerexMain
         Dim master As New DataTable
         ClsDB.GetDtFromMdb("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ClsDB.SylerexSekouMdbPath, master,
                            "SELECT LineName, ControlCode FROM Master")
-        Dim main As New FrmSylerexMain(master.Rows(0)("ControlCode").ToString, master.Rows(0)("LineName").ToString)
+        Dim line As DataRow = master.Rows(master.Rows.Count - 1)
+        Dim main As New FrmSylerexMain(line("ControlCode").ToString, line("LineName").ToString)
         If show Then main.Show()
         Return main
     End Function
