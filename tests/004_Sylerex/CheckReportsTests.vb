@@ -8,7 +8,7 @@ Imports Sylerex
 Public Class CheckReportsTests
 
     ''' <summary>Adds a line of that many towers and its E-site span, as the last line of the master.</summary>
-    Private Shared Sub AddLine(ByVal towers As Integer)
+    Friend Shared Sub AddLine(ByVal towers As Integer)
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & ClsDB.SylerexSekouMdbPath)
             cn.Open()
             Dim code As String = "TEST" & towers
