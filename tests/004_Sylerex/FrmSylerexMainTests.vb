@@ -157,6 +157,26 @@ Public Class FrmSylerexMainTests
         End Using
     End Sub
 
+    ''' <summary>A rope and a power line added and saved in the masters appear in the kind lists.</summary>
+    <Fact>
+    Public Sub MastersSavedFromTheMenuAreReloaded()
+        Using s As New Screens()
+            For Each maintenance In {(GetType(DMWire.FrmWireMainte), "btnSave"), (GetType(DMPowerLine.FrmPowerLineDataMainte), "btnCsvExprot")}
+                s.At(Of Form)(Sub(f)
+                                  Assert.IsType(maintenance.Item1, f)
+                                  Screens.Ctl(Of Button)(f, "btnRowAdd").PerformClick()
+                                  Screens.Ctl(Of Button)(f, maintenance.Item2).PerformClick()
+                                  Screens.Ctl(Of Button)(f, "btnClose").PerformClick()
+                              End Sub)
+            Next
+            Screens.Item(s.Main, "tspWireMainte").PerformClick()
+            Screens.Item(s.Main, "tspPowerLineMainte").PerformClick()
+            Assert.Equal(8, Screens.Ctl(Of ComboBox)(s.Main, "cmbHikiSelect").Items.Count)
+            Screens.Ctl(Of ComboBox)(s.Main, "cmbHikiWD").SelectedIndex = 1
+            Assert.Equal(9, Screens.Ctl(Of ComboBox)(s.Main, "cmbHikiSelect").Items.Count)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub VersionInformationOpens()
         Using s As New Screens()

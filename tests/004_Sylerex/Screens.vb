@@ -5,8 +5,8 @@ Imports Sylerex
 ''' Drives the 延線 screens as a user does: opens FrmSylerexMain on the line of the shipped database,
 ''' finds controls and menu items by name, types into grid cells, and walks the chain of modal
 ''' screens (計算 → FrmNHT → FrmEHT → FrmESPT → FrmKS → a check), each screen handled once shown.
-''' Message boxes are answered by Modal; a modal form no step expects is disposed (closing it could
-''' ask to quit) and reported.
+''' Message boxes are answered by Modal, which also runs each step from its screen's own loop; a modal
+''' form no step expects is disposed (closing it could ask to quit) and reported.
 ''' </summary>
 Public Class Screens
     Implements IDisposable
@@ -15,8 +15,8 @@ Public Class Screens
     Public ReadOnly Main As FrmSylerexMain
     ''' <summary>Each modal form shown, by type name, in order.</summary>
     Public ReadOnly Shown As New List(Of String)
-    Private ReadOnly _steps As New List(Of Func(Of Form, Boolean))
-    ''' <summary>Failures inside a step, raised again by Dispose.</summary>
+    Private ReadOnly _steps As New List(Of (Fits As Func(Of Form, Boolean), Run As Action(Of Form)))
+    ''' <summary>Screens left open or not expected, raised by Dispose.</summary>
     Private ReadOnly _errors As New List(Of Exception)
 
     ''' <param name="answers">the answers to the message boxes, in turn (the last one repeats)</param>
@@ -145,41 +145,32 @@ Public Class Screens
     ''' 前へ if the step left it open (neither hidden nor closing).
     ''' </summary>
     Public Function [At](Of T As Form)(ByVal [step] As Action(Of T)) As Screens
-        _steps.Add(Function(f)
-                       If TypeOf f IsNot T Then Return False
-                       f.BeginInvoke(Sub()
-                                         Try
-                                             [step](DirectCast(f, T))
-                                             If f.Visible AndAlso f.DialogResult = DialogResult.None Then Ctl(Of Button)(f, "btnPre").PerformClick()
-                                         Catch ex As Exception
-                                             _errors.Add(ex)
-                                             f.Dispose()
-                                         End Try
-                                     End Sub)
-                       Return True
-                   End Function)
+        _steps.Add((Function(f) TypeOf f Is T,
+                    Sub(f)
+                        [step](DirectCast(f, T))
+                        If f.Visible AndAlso f.DialogResult = DialogResult.None Then Ctl(Of Button)(f, "btnPre").PerformClick()
+                    End Sub))
         Return Me
     End Function
 
     ''' <summary>Expects screen T to close by itself once its pending messages are handled.</summary>
     Public Function Closes(Of T As Form)() As Screens
-        _steps.Add(Function(f)
-                       If TypeOf f IsNot T Then Return False
-                       Dim tries = 0
-                       Dim check As MethodInvoker = Nothing
-                       check = Sub()
-                                   If Not f.Visible Then Return
-                                   tries += 1
-                                   If tries < 20 Then
-                                       f.BeginInvoke(check)
-                                   Else
-                                       _errors.Add(New InvalidOperationException(f.GetType().Name & " stayed open"))
-                                       f.Dispose()
-                                   End If
-                               End Sub
-                       f.BeginInvoke(check)
-                       Return True
-                   End Function)
+        _steps.Add((Function(f) TypeOf f Is T,
+                    Sub(f)
+                        Dim tries = 0
+                        Dim check As MethodInvoker = Nothing
+                        check = Sub()
+                                    If Not f.Visible Then Return
+                                    tries += 1
+                                    If tries < 20 Then
+                                        f.BeginInvoke(check)
+                                    Else
+                                        _errors.Add(New InvalidOperationException(f.GetType().Name & " stayed open"))
+                                        f.Dispose()
+                                    End If
+                                End Sub
+                        f.BeginInvoke(check)
+                    End Sub))
         Return Me
     End Function
 
@@ -219,25 +210,24 @@ Public Class Screens
 
     ''' <summary>Answers the next file dialog with that path.</summary>
     Public Function File(ByVal path As String) As Screens
-        _steps.Add(Function(f)
-                       If f.GetType().Name <> "DialogForm" Then Return False
-                       f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                       f.AcceptButton.PerformClick()
-                       Return True
-                   End Function)
+        _steps.Add((Function(f) f.GetType().Name = "DialogForm",
+                    Sub(f)
+                        f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                        f.AcceptButton.PerformClick()
+                    End Sub))
         Return Me
     End Function
 
     Private Sub Dispatch(ByVal f As Form)
         Shown.Add(f.GetType().Name)
-        For Each [step] In _steps
-            If [step](f) Then
-                _steps.Remove([step])
-                Return
-            End If
-        Next
-        _errors.Add(New InvalidOperationException("unexpected " & f.GetType().Name))
-        f.Dispose()
+        Dim [step] = _steps.FirstOrDefault(Function(s) s.Fits(f))
+        If [step].Run Is Nothing Then
+            _errors.Add(New InvalidOperationException("unexpected " & f.GetType().Name))
+            f.Dispose()
+        Else
+            _steps.Remove([step])
+            [step].Run(f)
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
