@@ -15,15 +15,15 @@ Public Class ARptETTests
     Private Shared Function Print(ByVal s As Screens, Optional ByVal pdf As String = Nothing) As ILookup(Of String, String)
         Dim texts As ILookup(Of String, String) = Nothing
         s.Through(Of FrmNHT)().Through(Of FrmEHT)()
-        s.At(Of FrmESPT)(Sub(f) Screens.Ctl(Of Button)(f, "btnPrint").PerformClick())
+        s.At(Of FrmESPT)(Sub(f) Find(Of Button)(f, "btnPrint").PerformClick())
         s.At(Of FrmReport)(Sub(r)
-                               Dim viewer = Screens.Ctl(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer")
+                               Dim viewer = Find(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer")
                                texts = viewer.Document.Pages.SelectMany(Function(p) p.Items).ToLookup(Function(i) i.Name, Function(i) i.Text)
                                If pdf IsNot Nothing Then viewer.Toolbar.Items.OfType(Of DataDynamics.ActiveReports.Toolbar.Tool)().Single(Function(t) t.Id = 1000).PerformClick()
                                r.Close()
                            End Sub)
         If pdf IsNot Nothing Then s.File(pdf)
-        Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+        Find(Of Button)(s.Main, "btnCalc").PerformClick()
         Return texts
     End Function
 
@@ -63,13 +63,13 @@ Public Class ARptETTests
         Dim texts As ILookup(Of String, String)
         Using s As New Screens(Sub() CheckReportsTests.AddLine(25))
             s.FillConditions()
-            Screens.Ctl(Of ComboBox)(s.Main, "cmbSylerexHouhou").SelectedIndex = 1
-            Screens.Ctl(Of ComboBox)(s.Main, "cmbTsuke2WD").SelectedIndex = 1
-            Screens.Choose(Screens.Ctl(Of ComboBox)(s.Main, "cmbTsuke2Select"), "ACSR 160")
-            Screens.Ctl(Of ComboBox)(s.Main, "cmbTsuke2Arm").SelectedIndex = 2
+            Find(Of ComboBox)(s.Main, "cmbSylerexHouhou").SelectedIndex = 1
+            Find(Of ComboBox)(s.Main, "cmbTsuke2WD").SelectedIndex = 1
+            Screens.Choose(Find(Of ComboBox)(s.Main, "cmbTsuke2Select"), "ACSR 160")
+            Find(Of ComboBox)(s.Main, "cmbTsuke2Arm").SelectedIndex = 2
             ' two lines paid out at 2200 kgf over 25 towers leave the pulling rope a safety factor of
             ' 0.87: 0.50 is asked, so that 印刷 stays enabled
-            Screens.Ctl(Of TextBox)(s.Main, "txtSylerexWireAnzenRitsu").Text = "0.50"
+            Find(Of TextBox)(s.Main, "txtSylerexWireAnzenRitsu").Text = "0.50"
             texts = Print(s)
         End Using
         Assert.Equal({"19", "20", "20", "(E)"}, {"txtTNo20", "txtTNo21", "txtTNo22", "txtTNo28"}.Select(Function(n) texts(n).First()))

@@ -28,10 +28,10 @@ Public Class ChainTests
                                 Screens.PayOut(f, "10000")
                                 refused = Screens.Cell(f, "dgvDHikidashiT", "D場引出口張力", 0)
                                 Screens.PayOut(f, "2141.73")
-                                Screens.Ctl(Of Button)(f, "btnNext").PerformClick()
+                                Find(Of Button)(f, "btnNext").PerformClick()
                             End Sub)
             s.At(Of FrmEHT)(Sub(f) shown = f.Text)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
             Assert.Equal(2, s.Modal.Messages.Count)
         End Using
         Assert.Equal({"2211.23", "2141.73", "ｶｳﾝﾀｳｪｲﾄ", ""}, {toh, tdh, kind, refused})
@@ -43,11 +43,11 @@ Public Class ChainTests
     Public Sub ATensionBeyondTheDisplayGoesBackToTheConditions()
         Using s As New Screens(DialogResult.OK)
             s.FillConditions()
-            Dim grid = Screens.Ctl(Of DataGridView)(s.Main, "dgvSekkei01")
+            Dim grid = Find(Of DataGridView)(s.Main, "dgvSekkei01")
             Screens.Type(grid, "δ", 2, "5.1")
             Screens.Type(grid, "c", 2, "5.2")
             s.Closes(Of FrmNHT)()
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
             Assert.Equal({"水平張力計算エラー: 水平張力が表示上限値（99.99kN）を超えています。" & vbCrLf & "設計条件を見直してください。"}, s.Modal.Messages)
             Assert.True(s.Main.Visible)
         End Using
@@ -64,17 +64,17 @@ Public Class ChainTests
         Using s As New Screens()
             s.FillConditions()
             s.At(Of FrmNHT)(Sub(f)
-                                Screens.PayOut(f, Screens.Ctl(Of Label)(f, "lblTd1Max").Text)
-                                Screens.Ctl(Of Button)(f, "btnNext").PerformClick()
+                                Screens.PayOut(f, Find(Of Label)(f, "lblTd1Max").Text)
+                                Find(Of Button)(f, "btnNext").PerformClick()
                             End Sub)
             s.At(Of FrmEHT)(Sub(f)
-                                Dim grid = Screens.Ctl(Of DataGridView)(f, "dgvSylerexTyoryoku")
+                                Dim grid = Find(Of DataGridView)(f, "dgvSylerexTyoryoku")
                                 mark = grid("＊", 2).Value.ToString
                                 red = grid.Rows(2).DefaultCellStyle.ForeColor
                                 first = Screens.Cell(f, "dgvSylerexTyoryoku", "Toh1", 0)
-                                nextEnabled = Screens.Ctl(Of Button)(f, "btnNext").Enabled
+                                nextEnabled = Find(Of Button)(f, "btnNext").Enabled
                             End Sub)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
         End Using
         Assert.Equal({"≦", "2130.14"}, {mark, first})
         Assert.Equal(Color.Red, red)
@@ -91,15 +91,15 @@ Public Class ChainTests
         Dim ts = "", twMax = "", verdict = "", buttons As Boolean() = Nothing
         Using s As New Screens()
             s.FillConditions()
-            Screens.Ctl(Of TextBox)(s.Main, "txtSylerexWireAnzenRitsu").Text = "8.00"
+            Find(Of TextBox)(s.Main, "txtSylerexWireAnzenRitsu").Text = "8.00"
             s.Through(Of FrmNHT)().Through(Of FrmEHT)()
             s.At(Of FrmESPT)(Sub(f)
                                  ts = Screens.Cell(f, "dgvSylerexShijiTyoryoku", "Ts1", 0) & " " & Screens.Cell(f, "dgvSylerexShijiTyoryoku", "Ts1", 1)
-                                 twMax = Screens.Ctl(Of Label)(f, "lblTwMaxValue").Text
-                                 verdict = Screens.Ctl(Of Label)(f, "lblHikiHasseiAnritsu2").Text
-                                 buttons = {Screens.Ctl(Of Button)(f, "btnNext").Enabled, Screens.Ctl(Of Button)(f, "btnPrint").Enabled}
+                                 twMax = Find(Of Label)(f, "lblTwMaxValue").Text
+                                 verdict = Find(Of Label)(f, "lblHikiHasseiAnritsu2").Text
+                                 buttons = {Find(Of Button)(f, "btnNext").Enabled, Find(Of Button)(f, "btnPrint").Enabled}
                              End Sub)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
         End Using
         Assert.Equal("2200.00 2244.19", ts)
         Assert.Equal("TwMax = 2396.76 (kgf)", twMax)
@@ -117,23 +117,23 @@ Public Class ChainTests
         Dim toh = "", twMax = "", verdict = ""
         Using s As New Screens()
             s.FillConditions()
-            Screens.Ctl(Of RadioButton)(s.Main, "rdoSi").PerformClick()
-            Screens.Ctl(Of ComboBox)(s.Main, "cmbHikiWD").SelectedIndex = 1
-            Screens.Choose(Screens.Ctl(Of ComboBox)(s.Main, "cmbHikiSelect"), "ACSR 610")
-            Screens.Ctl(Of ComboBox)(s.Main, "cmbTsuke1WD").SelectedIndex = 0
-            Screens.Choose(Screens.Ctl(Of ComboBox)(s.Main, "cmbTsuke1Select"), "6×24 A種 20[mm]")
+            Find(Of RadioButton)(s.Main, "rdoSi").PerformClick()
+            Find(Of ComboBox)(s.Main, "cmbHikiWD").SelectedIndex = 1
+            Screens.Choose(Find(Of ComboBox)(s.Main, "cmbHikiSelect"), "ACSR 610")
+            Find(Of ComboBox)(s.Main, "cmbTsuke1WD").SelectedIndex = 0
+            Screens.Choose(Find(Of ComboBox)(s.Main, "cmbTsuke1Select"), "6×24 A種 20[mm]")
             s.At(Of FrmNHT)(Sub(f)
                                 toh = Screens.Cell(f, "dgvNeedTyoryoku", "Toh", 2)
-                                Screens.PayOut(f, (CDec(Screens.Ctl(Of Label)(f, "lblTd1Max").Text) + 1D).ToString)
-                                Screens.Ctl(Of Button)(f, "btnNext").PerformClick()
+                                Screens.PayOut(f, (CDec(Find(Of Label)(f, "lblTd1Max").Text) + 1D).ToString)
+                                Find(Of Button)(f, "btnNext").PerformClick()
                             End Sub)
             s.Through(Of FrmEHT)()
             s.At(Of FrmESPT)(Sub(f)
-                                 twMax = Screens.Ctl(Of Label)(f, "lblTwMaxValue").Text
-                                 verdict = Screens.Ctl(Of Label)(f, "lblHikiHasseiAnritsu2").Text
+                                 twMax = Find(Of Label)(f, "lblTwMaxValue").Text
+                                 verdict = Find(Of Label)(f, "lblHikiHasseiAnritsu2").Text
                              End Sub)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
-            Screens.Ctl(Of RadioButton)(s.Main, "rdoCgs").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of RadioButton)(s.Main, "rdoCgs").PerformClick()
         End Using
         Assert.Equal("32.1478", toh)
         Dim factor = Math.Round(174.1D / CDec(twMax.Split(" "c)(2)), 2, MidpointRounding.AwayFromZero)
@@ -147,18 +147,18 @@ Public Class ChainTests
         Using s As New Screens()
             s.FillConditions()
             s.Through(Of FrmNHT)().Through(Of FrmEHT)()
-            s.At(Of FrmESPT)(Sub(f) Screens.Ctl(Of Button)(f, "btnSave").PerformClick()).File(path)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            s.At(Of FrmESPT)(Sub(f) Find(Of Button)(f, "btnSave").PerformClick()).File(path)
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
             Assert.EndsWith("延線保存.ens】", s.Main.Text)
 
-            Screens.Item(s.Main, "tspAllClear").PerformClick()
+            MenuItem(s.Main, "tspAllClear").PerformClick()
             s.File(path)
-            Screens.Ctl(Of Button)(s.Main, "btnFileOpen").PerformClick()
-            Assert.Equal("20.0", Screens.Ctl(Of DataGridView)(s.Main, "dgvSekkei01")("c", 2).FormattedValue)
-            Assert.Equal("試験工程", Screens.Ctl(Of TextBox)(s.Main, "txtKentouKouteiName").Text)
-            Assert.Equal("電力線", Screens.Ctl(Of ComboBox)(s.Main, "cmbTsuke1WD").Text)
-            Assert.Contains("ACSR 160", Screens.Ctl(Of ComboBox)(s.Main, "cmbTsuke1Select").Text)
-            Assert.Equal("1.015", Screens.Ctl(Of TextBox)(s.Main, "txtKinsyaTeikouPL").Text)
+            Find(Of Button)(s.Main, "btnFileOpen").PerformClick()
+            Assert.Equal("20.0", Find(Of DataGridView)(s.Main, "dgvSekkei01")("c", 2).FormattedValue)
+            Assert.Equal("試験工程", Find(Of TextBox)(s.Main, "txtKentouKouteiName").Text)
+            Assert.Equal("電力線", Find(Of ComboBox)(s.Main, "cmbTsuke1WD").Text)
+            Assert.Contains("ACSR 160", Find(Of ComboBox)(s.Main, "cmbTsuke1Select").Text)
+            Assert.Equal("1.015", Find(Of TextBox)(s.Main, "txtKinsyaTeikouPL").Text)
             Assert.Equal("読み込み完了: 線路情報の読み込みが完了しました。", s.Modal.Messages.Last())
         End Using
     End Sub
@@ -170,13 +170,13 @@ Public Class ChainTests
         IO.File.Delete(path)
         Using s As New Screens()
             s.FillConditions()
-            s.ToKS(Sub(f) Screens.Ctl(Of Button)(f, "btnSave").PerformClick()).File(path)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            s.ToKS(Sub(f) Find(Of Button)(f, "btnSave").PerformClick()).File(path)
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
             s.File(path)
-            Screens.Ctl(Of Button)(s.Main, "btnFileOpen").PerformClick()
-            Screens.Ctl(Of TextBox)(s.Main, "txtKentouKouteiName").Text = "上書き工程"
-            s.ToKS(Sub(f) Screens.Item(f, "tspFileOverWrite").PerformClick())
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnFileOpen").PerformClick()
+            Find(Of TextBox)(s.Main, "txtKentouKouteiName").Text = "上書き工程"
+            s.ToKS(Sub(f) MenuItem(f, "tspFileOverWrite").PerformClick())
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
             Assert.True(s.Modal.Messages.Contains("上書き保存: " & path & "に上書き保存しました。"), String.Join(",", s.Shown))
         End Using
         Using dlg As New OpenFileDialog With {.FileName = path}
@@ -191,15 +191,15 @@ Public Class ChainTests
         Using s As New Screens()
             s.FillConditions()
             s.ToKS(Sub(f)
-                       Screens.Ctl(Of RadioButton)(f, "rdo5").Checked = True
-                       Screens.Ctl(Of Button)(f, "btnKentou").PerformClick()
+                       Find(Of RadioButton)(f, "rdo5").Checked = True
+                       Find(Of Button)(f, "btnKentou").PerformClick()
                        Screens.Check(f, 1)
-                       marked = Screens.Ctl(Of Label)(f, "lblSelect1").ForeColor
-                       printable = Screens.Ctl(Of Button)(f, "btnKentouIchiranPrint").Enabled
+                       marked = Find(Of Label)(f, "lblSelect1").ForeColor
+                       printable = Find(Of Button)(f, "btnKentouIchiranPrint").Enabled
                    End Sub)
             s.At(Of FrmK_ETUSK)(Sub(f)
                                 End Sub)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
             Assert.Equal("風速の未入力: 風速を入力してください。", s.Modal.Messages(0))
             Assert.Equal({"FrmNHT", "FrmEHT", "FrmESPT", "FrmKS", "FrmK_ETUSK"}, s.Shown)
         End Using
@@ -217,23 +217,23 @@ Public Class ChainTests
         Using s As New Screens(True)
             s.At(Of FrmSylerexMain)(
                 Sub(main)
-                    Screens.Ctl(Of RadioButton)(main, "rdoCgs").PerformClick()
+                    Find(Of RadioButton)(main, "rdoCgs").PerformClick()
                     s.FillConditions()
-                    Dim calc = Screens.Ctl(Of Button)(main, "btnCalc")
-                    s.ToKS(Sub(f) Screens.Ctl(Of Button)(f, "btnReSetting").PerformClick())
+                    Dim calc = Find(Of Button)(main, "btnCalc")
+                    s.ToKS(Sub(f) Find(Of Button)(f, "btnReSetting").PerformClick())
                     calc.PerformClick()
                     conditionsAgain = main.Visible AndAlso main.Enabled
 
                     s.At(Of FrmNHT)(Sub(f)
                                         Screens.PayOut(f, "2200")
-                                        Screens.Ctl(Of Button)(f, "btnNext").PerformClick()
+                                        Find(Of Button)(f, "btnNext").PerformClick()
                                         nhtAgain = f.Visible AndAlso f.Enabled
                                     End Sub)
                     s.Through(Of FrmEHT)().Through(Of FrmESPT)()
-                    s.At(Of FrmKS)(Sub(f) Screens.Ctl(Of Button)(f, "btnTdChange").PerformClick())
+                    s.At(Of FrmKS)(Sub(f) Find(Of Button)(f, "btnTdChange").PerformClick())
                     calc.PerformClick()
 
-                    s.ToKS(Sub(f) Screens.Ctl(Of Button)(f, "btntspGoBackToMainMenu").PerformClick())
+                    s.ToKS(Sub(f) Find(Of Button)(f, "btntspGoBackToMainMenu").PerformClick())
                     calc.PerformClick()
                 End Sub)
             Assert.Equal(DialogResult.Cancel, s.Main.ShowDialog())

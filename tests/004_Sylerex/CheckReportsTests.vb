@@ -58,7 +58,7 @@ Public Class CheckReportsTests
     Private Shared Function Read(ByVal shown As Dictionary(Of String, Shown), Optional ByVal pdf As Boolean = False) As Action(Of FrmReport)
         Return Sub(r)
                    Dim seen As New Shown
-                   Dim viewer = Screens.Ctl(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer")
+                   Dim viewer = Find(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer")
                    For Each item In viewer.Document.Pages(0).Items
                        If Not seen.Texts.ContainsKey(item.Name) Then seen.Texts.Add(item.Name, If(item.Text, "").Trim())
                    Next
@@ -115,7 +115,7 @@ Public Class CheckReportsTests
     End Sub
 
     Private Shared Sub Print(ByVal check As Form)
-        Screens.Ctl(Of Button)(check, "btnPrint").PerformClick()
+        Find(Of Button)(check, "btnPrint").PerformClick()
     End Sub
 
     ''' <summary>The shipped line of 7 towers (one band of columns), and lines of 25 (two bands) and 45 (three).</summary>
@@ -137,7 +137,7 @@ Public Class CheckReportsTests
             For n = 1 To 5
                 s.At(Of FrmReport)(Read(shown))
             Next
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
         End Using
         Dim titles As New Dictionary(Of String, String) From {
             {"FrmK_ETUSK", "腕金垂直荷重の検討"}, {"FrmK_EKDRT", "延線金車台付けロープ張力の検討"}, {"FrmK_EKYK", "延線金車横振れ角の検討"},
@@ -159,14 +159,14 @@ Public Class CheckReportsTests
             s.ToKS(Sub(f)
                        Screens.Check(f, 1)
                        Screens.Check(f, 4)
-                       Screens.Ctl(Of Button)(f, "btnKentouIchiranPrint").PerformClick()
+                       Find(Of Button)(f, "btnKentouIchiranPrint").PerformClick()
                    End Sub)
             ' each check goes back to FrmKS with its 前へ
             s.At(Of FrmK_ETUSK)(Sub(f)
                                 End Sub).At(Of FrmK_EKKKSK)(Sub(f)
                                                            End Sub)
             s.At(Of FrmReport)(Read(shown, True)).File(pdf)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
             Assert.Contains(s.Modal.Messages, Function(m) m.StartsWith("PDFの保存完了"))
         End Using
         AssertShown(shown("FrmKS"), "検討結果一覧")

@@ -9,7 +9,7 @@ Public Class CheckTests
     ''' <summary>Runs check n from FrmKS and hands its screen to read.</summary>
     Private Shared Function RunCheck(Of T As Form)(ByVal s As Screens, ByVal n As Integer, ByVal read As Action(Of T)) As Screens
         s.ToKS(Sub(f) Screens.Check(f, n)).At(Of T)(read)
-        Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+        Find(Of Button)(s.Main, "btnCalc").PerformClick()
         Return s
     End Function
 
@@ -23,11 +23,11 @@ Public Class CheckTests
         Using s As New Screens()
             s.FillConditions()
             RunCheck(Of FrmK_ETUSK)(s, 1, Sub(f)
-                                              Dim grid = Screens.Ctl(Of DataGridView)(f, "dgvTettouUdegane")
+                                              Dim grid = Find(Of DataGridView)(f, "dgvTettouUdegane")
                                               For r = 1 To grid.RowCount - 2
                                                   rows.Add({CDec(grid("Vw1", r).Value), CDec(grid("Vt1", r).Value), CDec(grid("V1", r).Value)})
                                               Next
-                                              tower = Screens.Ctl(Of Label)(f, "lblMaxSK1Tettou").Text
+                                              tower = Find(Of Label)(f, "lblMaxSK1Tettou").Text
                                           End Sub)
         End Using
         Assert.Equal(6, rows.Count)
@@ -46,21 +46,21 @@ Public Class CheckTests
         Dim g1 = "", ok = "", notOk = "", print = True, marked = Color.Empty
         Using s As New Screens()
             s.FillConditions()
-            Screens.Ctl(Of TextBox)(s.Main, "txtKinsyaCodeAnzenritsu").Text = "5.00"
+            Find(Of TextBox)(s.Main, "txtKinsyaCodeAnzenritsu").Text = "5.00"
             s.ToKS(Sub(f)
                        Screens.Check(f, 2)
-                       marked = Screens.Ctl(Of Label)(f, "lblSelect2").ForeColor
+                       marked = Find(Of Label)(f, "lblSelect2").ForeColor
                    End Sub)
             s.At(Of FrmK_EKDRT)(Sub(f)
                                     g1 = Screens.Cell(f, "dgvDRopeTension", "G1", 3)
-                                    Dim rope = Screens.Ctl(Of ComboBox)(f, "cmbWire")
+                                    Dim rope = Find(Of ComboBox)(f, "cmbWire")
                                     Screens.Choose(rope, "6×19 G種 10[mm]")
-                                    ok = Screens.Ctl(Of Label)(f, "lblResult").Text
+                                    ok = Find(Of Label)(f, "lblResult").Text
                                     Screens.Choose(rope, "6×24 A種 10[mm]")
-                                    notOk = Screens.Ctl(Of Label)(f, "lblResult").Text
-                                    print = Screens.Ctl(Of Button)(f, "btnPrint").Enabled
+                                    notOk = Find(Of Label)(f, "lblResult").Text
+                                    print = Find(Of Button)(f, "btnPrint").Enabled
                                 End Sub)
-            Screens.Ctl(Of Button)(s.Main, "btnCalc").PerformClick()
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
         End Using
         Assert.Equal("971.89", g1)
         Assert.Equal("sf = 5.01 ≧ 5.00 ・・・OK", ok)
@@ -77,7 +77,7 @@ Public Class CheckTests
             s.FillConditions()
             RunCheck(Of FrmK_EKYK)(s, 3, Sub(f)
                                              eta = Screens.Cell(f, "dgvKinsyaYHureKaku", "I1", 3)
-                                             tower = Screens.Ctl(Of Label)(f, "lblMaxKYK1Tettou").Text
+                                             tower = Find(Of Label)(f, "lblMaxKYK1Tettou").Text
                                          End Sub)
         End Using
         Assert.Equal("39.10", eta)
@@ -111,7 +111,7 @@ Public Class CheckTests
         Using s As New Screens()
             s.FillConditions()
             RunCheck(Of FrmK_ECYK)(s, 5, Sub(f)
-                                             th = CDec(Screens.Ctl(Of DataGridView)(f, "dgvChido")("Th", 2).Value)
+                                             th = CDec(Find(Of DataGridView)(f, "dgvChido")("Th", 2).Value)
                                              dh = Screens.Cell(f, "dgvChido", "dh", 2)
                                              swing = Screens.Cell(f, "dgvChido", "Shitah", 2)
                                              width = Screens.Cell(f, "dgvChido", "Lh", 2)

@@ -40,7 +40,7 @@ Public Class Screens
         Modal = New Modal(If(answers.Length = 0, {DialogResult.Yes}, answers))
         Modal.When(Of Form)(AddressOf Dispatch)
         Main = OpenMain(Not modally)
-        If Not modally Then Ctl(Of RadioButton)(Main, "rdoCgs").PerformClick()
+        If Not modally Then Find(Of RadioButton)(Main, "rdoCgs").PerformClick()
     End Sub
 
     ''' <summary>FrmSylerexMain on the last line of the works master.</summary>
@@ -52,39 +52,6 @@ Public Class Screens
         Dim main As New FrmSylerexMain(line("ControlCode").ToString, line("LineName").ToString)
         If show Then main.Show()
         Return main
-    End Function
-
-    Public Shared Function Ctl(Of T As Control)(ByVal form As Control, ByVal name As String) As T
-        Return DirectCast(form.Controls.Find(name, True).Single(), T)
-    End Function
-
-    ''' <summary>The menu or tool-strip item of that name.</summary>
-    Public Shared Function Item(ByVal form As Control, ByVal name As String) As ToolStripItem
-        Return Items(form.Controls.Cast(Of Control)()).First(Function(i) i.Name = name)
-    End Function
-
-    Private Shared Iterator Function Items(ByVal controls As IEnumerable(Of Control)) As IEnumerable(Of ToolStripItem)
-        For Each c In controls
-            If TypeOf c Is ToolStrip Then
-                For Each i In Items(DirectCast(c, ToolStrip).Items)
-                    Yield i
-                Next
-            End If
-            For Each i In Items(c.Controls.Cast(Of Control)())
-                Yield i
-            Next
-        Next
-    End Function
-
-    Private Shared Iterator Function Items(ByVal list As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        For Each i As ToolStripItem In list
-            Yield i
-            If TypeOf i Is ToolStripDropDownItem Then
-                For Each d In Items(DirectCast(i, ToolStripDropDownItem).DropDownItems)
-                    Yield d
-                Next
-            End If
-        Next
     End Function
 
     ''' <summary>Types text into a cell and leaves it, as the user does (the grid then ends its row's edit).</summary>
@@ -111,7 +78,7 @@ Public Class Screens
 
     ''' <summary>The formatted cell of a grid, as shown.</summary>
     Public Shared Function Cell(ByVal form As Form, ByVal grid As String, ByVal column As String, ByVal row As Integer) As String
-        Return Ctl(Of DataGridView)(form, grid)(column, row).FormattedValue.ToString()
+        Return Find(Of DataGridView)(form, grid)(column, row).FormattedValue.ToString()
     End Function
 
     ''' <summary>
@@ -121,22 +88,22 @@ Public Class Screens
     ''' sheave coefficients 1.015 (power line) and 1.005 (rope), safety factors 4.00 and 4.00.
     ''' </summary>
     Public Sub FillConditions()
-        Ctl(Of TextBox)(Main, "txtKentouKouteiName").Text = "試験工程"
-        Dim grid = Ctl(Of DataGridView)(Main, "dgvSekkei01")
+        Find(Of TextBox)(Main, "txtKentouKouteiName").Text = "試験工程"
+        Dim grid = Find(Of DataGridView)(Main, "dgvSekkei01")
         Type(grid, "δ", 2, "5")
         Type(grid, "c", 2, "20")
-        Ctl(Of ComboBox)(Main, "cmbSylerexHouhou").SelectedIndex = 0
-        Ctl(Of ComboBox)(Main, "cmbHikiWD").SelectedIndex = 0
-        Choose(Ctl(Of ComboBox)(Main, "cmbHikiSelect"), "6×24 A種 20[mm]")
-        Ctl(Of ComboBox)(Main, "cmbHikiArm").SelectedIndex = 3
-        Ctl(Of ComboBox)(Main, "cmbTsuke1WD").SelectedIndex = 1
-        Choose(Ctl(Of ComboBox)(Main, "cmbTsuke1Select"), "ACSR 160")
-        Ctl(Of ComboBox)(Main, "cmbTsuke1Arm").SelectedIndex = 3
-        Ctl(Of ComboBox)(Main, "cmbShijitenKouteisa").SelectedIndex = 0
+        Find(Of ComboBox)(Main, "cmbSylerexHouhou").SelectedIndex = 0
+        Find(Of ComboBox)(Main, "cmbHikiWD").SelectedIndex = 0
+        Choose(Find(Of ComboBox)(Main, "cmbHikiSelect"), "6×24 A種 20[mm]")
+        Find(Of ComboBox)(Main, "cmbHikiArm").SelectedIndex = 3
+        Find(Of ComboBox)(Main, "cmbTsuke1WD").SelectedIndex = 1
+        Choose(Find(Of ComboBox)(Main, "cmbTsuke1Select"), "ACSR 160")
+        Find(Of ComboBox)(Main, "cmbTsuke1Arm").SelectedIndex = 3
+        Find(Of ComboBox)(Main, "cmbShijitenKouteisa").SelectedIndex = 0
         For Each pair In {("txtCounterWeightPlus", "100"), ("txtKinsyaWeight", "50"), ("txtSagyouinWeight", "80"),
                           ("txtKinsyaTeikouPL", "1.015"), ("txtKinsyaTeikouWR", "1.005"),
                           ("txtSylerexWireAnzenRitsu", "4.00"), ("txtKinsyaCodeAnzenritsu", "4.00")}
-            Ctl(Of TextBox)(Main, pair.Item1).Text = pair.Item2
+            Find(Of TextBox)(Main, pair.Item1).Text = pair.Item2
         Next
     End Sub
 
@@ -148,7 +115,7 @@ Public Class Screens
         _steps.Add((Function(f) TypeOf f Is T,
                     Sub(f)
                         [step](DirectCast(f, T))
-                        If f.Visible AndAlso f.DialogResult = DialogResult.None Then Ctl(Of Button)(f, "btnPre").PerformClick()
+                        If f.Visible AndAlso f.DialogResult = DialogResult.None Then Find(Of Button)(f, "btnPre").PerformClick()
                     End Sub))
         Return Me
     End Function
@@ -178,7 +145,7 @@ Public Class Screens
     Public Function Through(Of T As Form)() As Screens
         Return [At](Of T)(Sub(f)
                               If TypeOf f Is FrmNHT Then PayOut(f, "2200")
-                              Ctl(Of Button)(f, "btnNext").PerformClick()
+                              Find(Of Button)(f, "btnNext").PerformClick()
                           End Sub)
     End Function
 
@@ -188,21 +155,21 @@ Public Class Screens
             Sub(f)
                 [step](f)
                 If f.Visible Then
-                    Ctl(Of Button)(f, "btnReSetting").PerformClick()
+                    Find(Of Button)(f, "btnReSetting").PerformClick()
                 End If
             End Sub)
     End Function
 
     ''' <summary>Runs check number n (1 to 5, check 5 at wind speed 15 m/s) from FrmKS.</summary>
     Public Shared Sub Check(ByVal ks As Form, ByVal n As Integer)
-        Ctl(Of RadioButton)(ks, "rdo" & n).Checked = True
-        If n = 5 Then Ctl(Of TextBox)(ks, "txtWindVelocity").Text = "15"
-        Ctl(Of Button)(ks, "btnKentou").PerformClick()
+        Find(Of RadioButton)(ks, "rdo" & n).Checked = True
+        If n = 5 Then Find(Of TextBox)(ks, "txtWindVelocity").Text = "15"
+        Find(Of Button)(ks, "btnKentou").PerformClick()
     End Sub
 
     ''' <summary>Enters the D-site payout tension of each attached rope.</summary>
     Public Shared Sub PayOut(ByVal nht As Form, ByVal tension As String)
-        Dim grid = Ctl(Of DataGridView)(nht, "dgvDHikidashiT")
+        Dim grid = Find(Of DataGridView)(nht, "dgvDHikidashiT")
         For i = 0 To grid.RowCount - 1
             Type(grid, "D場引出口張力", i, tension)
         Next

@@ -184,7 +184,7 @@ Public Class FrmKariageMainTests
 
         MenuItem(frm, "tspAutoSaveSetting").PerformClick()
         Dim again As New FrmKariageMain(LINE_CODE, LINE_NAME)
-        Assert.False(MenuItem(again, "tspAutoSaveSetting").Checked)
+        Assert.False(DirectCast(MenuItem(again, "tspAutoSaveSetting"), ToolStripMenuItem).Checked)
         MenuItem(again, "tspAutoSaveSetting").PerformClick()
         again.Dispose()
 
@@ -193,9 +193,9 @@ Public Class FrmKariageMainTests
         Assert.Contains("観測温度", Find(Of RichTextBox)(frm, "rtxtHelp").Text)
         temp.Text = "-15"
         temp.SelectAll()
-        MenuItem(frm, "tsmEdit").DropDownItems("tspCut").PerformClick()
+        MenuItem(frm, "tspCut").PerformClick()
         Assert.Equal("", temp.Text)
-        MenuItem(frm, "tsmEdit").DropDownItems("tspPaste").PerformClick()
+        MenuItem(frm, "tspPaste").PerformClick()
         Assert.Equal("-15", temp.Text)
         CloseMain(frm)
     End Sub

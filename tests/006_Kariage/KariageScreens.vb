@@ -56,16 +56,6 @@ Public Module KariageScreens
         frm.Dispose()
     End Sub
 
-    Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
-        Return DirectCast(parent.Controls.Find(name, True)(0), T)
-    End Function
-
-    ''' <summary>The menu item of that name in the form's menu strip "msp".</summary>
-    Public Function MenuItem(ByVal frm As Form, ByVal name As String) As ToolStripMenuItem
-        Dim items = Find(Of MenuStrip)(frm, "msp").Items.OfType(Of ToolStripMenuItem)()
-        Return items.Concat(items.SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripMenuItem)())).First(Function(m) m.Name = name)
-    End Function
-
     ''' <summary>The texts the report window shows, page after page.</summary>
     Public Function ReportText(ByVal report As Form) As String
         Dim viewer = Find(Of Viewer)(report, "Viewer")
