@@ -84,11 +84,11 @@ Partial Public Class ARptET_Sub_HRope_S1_4
                 ' Each suffix up to N + 1 must exist as a control.
                 nameNum = String.Format("{0:00}", i + 1)
 
-                ' Tower numbers go into the group footer on the first record only, because they
+                ' Tower numbers go into the group header on the first record only, because they
                 ' are the same for every state.
                 If _fetchCount = 0 Then
 
-                    CType(GroupFooter1.Controls("txtTNo" + nameNum), DataDynamics.ActiveReports.TextBox).Text = _AryTettouNo(i).ToString
+                    CType(GroupHeader1.Controls("txtTNo" + nameNum), DataDynamics.ActiveReports.TextBox).Text = _AryTettouNo(i).ToString
                 End If
 
                 ' Right-aligns values to a fixed width, e.g. "{0,5}" turns "123" into "  123".
@@ -166,7 +166,7 @@ Partial Public Class ARptET_Sub_HRope_S1_4
         txtNum = String.Format("{0:00}", iend)
         ' The last header box's X position becomes the position label's width. The label then
         ' spans up to the last tower column.
-        loc = CType(GroupFooter1.Controls("txtTNo" + txtNum), DataDynamics.ActiveReports.TextBox).Location.X
+        loc = CType(GroupHeader1.Controls("txtTNo" + txtNum), DataDynamics.ActiveReports.TextBox).Location.X
 
         txtPosition.Width = loc
 
