@@ -14,6 +14,10 @@ Public Class ARptET_Sub_NHT
         MyBase.New(FrmNHT.IstFrmNHTension(FrmESPT.IstFrmESPTension.PrintTani))
         _printTani = FrmESPT.IstFrmESPTension.PrintTani
         _dtDHikidashiT = FrmNHT.IstFrmNHTension.DtDHikidashiT(_printTani)
+        'ロープ名（"Td1 (kgf)" など）は FrmNHT の表示の単位なので、印字単位に書き換える
+        For Each dr As DataRow In _dtDHikidashiT.Rows
+            dr(0) = CStr(dr(0)).Split(" "c)(0) & ClsMy.MyIIF(_printTani, " (kN)", " (kgf)")
+        Next
     End Sub
 
     Private Sub ARptET_Sub_NHT_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart

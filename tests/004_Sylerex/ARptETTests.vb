@@ -12,10 +12,13 @@ Public Class ARptETTests
     ''' Calculates to FrmESPT, presses 印刷 and returns the report's texts by control name, in page
     ''' order (saved to pdf when given).
     ''' </summary>
-    Private Shared Function Print(ByVal s As Screens, Optional ByVal pdf As String = Nothing) As ILookup(Of String, String)
+    Private Shared Function Print(ByVal s As Screens, Optional ByVal pdf As String = Nothing, Optional ByVal si As Boolean = False) As ILookup(Of String, String)
         Dim texts As ILookup(Of String, String) = Nothing
         s.Through(Of FrmNHT)().Through(Of FrmEHT)()
-        s.At(Of FrmESPT)(Sub(f) Find(Of Button)(f, "btnPrint").PerformClick())
+        s.At(Of FrmESPT)(Sub(f)
+                             If si Then Find(Of RadioButton)(f, "rdoSi").PerformClick()
+                             Find(Of Button)(f, "btnPrint").PerformClick()
+                         End Sub)
         s.At(Of FrmReport)(Sub(r)
                                Dim viewer = Find(Of DataDynamics.ActiveReports.Viewer.Viewer)(r, "Viewer")
                                texts = viewer.Document.Pages.SelectMany(Function(p) p.Items).ToLookup(Function(i) i.Name, Function(i) i.Text)
@@ -52,6 +55,17 @@ Public Class ARptETTests
         Assert.Equal(Enumerable.Range(1, 8).Select(Function(i) "(" & i & ")"), texts("txtJyoutaiNo"))
         Assert.Equal(" 2200", texts("txtT1Tsd01").First())
         Assert.Equal("%PDF", File.ReadAllText(pdf).Substring(0, 4))
+    End Sub
+
+    ''' <summary>Entered in kgf and printed in kN: the D-site payout tension of 2200 kgf prints as kN, under a kN label.</summary>
+    <Fact>
+    Public Sub PrintedInTheOtherUnitThePayoutTensionCarriesThatUnit()
+        Dim texts As ILookup(Of String, String)
+        Using s As New Screens()
+            s.FillConditions()
+            texts = Print(s, si:=True)
+        End Using
+        Assert.Equal({"Td1 (kN)", "21.5746"}, {texts("txtDHikidashiT1_0").Single(), texts("txtDHikidashiT1_1").Single()})
     End Sub
 
     ''' <summary>
