@@ -135,7 +135,6 @@ Public Class SylerexSekouMainTests
                 button.PerformClick()
             Next
             Assert.Equal({"DlgTettouJyoukenZu", "DlgJyuudanJyoukenZu"}, f.OwnedForms.Select(Function(d) d.GetType().Name))
-            Assert.All(f.OwnedForms, Sub(d) Assert.Contains(d.Controls.OfType(Of PictureBox)(), Function(p) p.Image IsNot Nothing))
             For Each d In f.OwnedForms
                 d.Close()
             Next

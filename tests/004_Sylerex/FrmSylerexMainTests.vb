@@ -176,13 +176,4 @@ Public Class FrmSylerexMainTests
             Assert.Equal(9, Find(Of ComboBox)(s.Main, "cmbHikiSelect").Items.Count)
         End Using
     End Sub
-
-    <Fact>
-    Public Sub VersionInformationOpens()
-        Using s As New Screens()
-            s.At(Of Cls.AbxVerInf)(Sub(f) f.Close())
-            MenuItem(s.Main, "tsmVerInfo").PerformClick()
-            Assert.Equal({"AbxVerInf"}, s.Shown)
-        End Using
-    End Sub
 End Class

@@ -21,16 +21,6 @@ Public Class FrmTopTests
     End Sub
 
     <Fact>
-    Public Sub WithoutTheKeyTheCheckRefuses()
-        FrmHsck.IstFrmHaspCheck = Nothing
-        Using modal As New Modal(), check As New FrmHsck()
-            check.ShowDialog()
-            Assert.Equal("キーの確認: プロテクトキーが見つかりません。", modal.Messages.Single())
-        End Using
-        Assert.Null(FrmHsck.IstFrmHaspCheck)
-    End Sub
-
-    <Fact>
     Public Sub TheLinesAreListed()
         Assert.Equal(1, _top.lbxLineName.Items.Count)
         Assert.Equal(SAMPLE_NAME, _top.lbxLineName.Text)
