@@ -94,6 +94,8 @@ Public Class FrmTop
                 MessageBoxCust.Show("アプリケーションを終了します。", "アプリケーションの終了", _
                                     MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Application.Exit()
+            Else
+                ReadMasterTable(lbxLineName)
             End If
         End If
 

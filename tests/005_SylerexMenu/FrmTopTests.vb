@@ -30,25 +30,40 @@ Public Class FrmTopTests
         Assert.Null(FrmHsck.IstFrmHaspCheck)
     End Sub
 
+    ''' <summary>A works database gone missing is restored from ./backup/ and its lines listed at once.</summary>
     <Fact>
-    Public Sub TheLinesAreListed()
-        Assert.Equal(1, _top.lbxLineName.Items.Count)
-        Assert.Equal(SAMPLE_NAME, _top.lbxLineName.Text)
-        Assert.True(_top.btnSylerex.Enabled AndAlso _top.tspKariage.Enabled)
+    Public Sub TheLinesAreListedAlsoFromARestoredDatabase()
+        Dim listed = Sub(top As FrmTop)
+                         Assert.Equal(1, top.lbxLineName.Items.Count)
+                         Assert.Equal(SAMPLE_NAME, top.lbxLineName.Text)
+                         Assert.True(top.btnSylerex.Enabled AndAlso top.tspKariage.Enabled)
+                     End Sub
+        listed(_top)
+        IO.File.Delete(Databases.PLCDATA_DIR & "SylerexSekou.mdb")
+        Using modal As New Modal(DialogResult.OK, DialogResult.Yes), restored As New FrmTop()
+            restored.Show()
+            Assert.Contains("バックアップから復元しますか？", modal.Messages(1))
+            listed(restored)
+        End Using
     End Sub
 
     <Fact>
-    Public Sub StringingAndLiftingOpenForTheSelectedLineWhileTheMenuHides()
+    Public Sub StringingAndLiftingOpenForTheSelectedLineWithTheMastersWhileTheMenuHides()
         Dim opened As New List(Of String)
+        Dim kinds As New List(Of Integer)
         Using modal As New Modal(DialogResult.Yes)
             modal.When(Of Sylerex.FrmSylerexMain)(Sub(f)
                                                      Assert.False(_top.Visible)
                                                      opened.Add(Find(Of TextBox)(f, "txtLineName").Text)
+                                                     Find(Of ComboBox)(f, "cmbTsuke1WD").SelectedIndex = 1
+                                                     kinds.Add(Find(Of ComboBox)(f, "cmbHikiSelect").Items.Count)
+                                                     kinds.Add(Find(Of ComboBox)(f, "cmbTsuke1Select").Items.Count)
                                                      Find(Of Button)(f, "btnClose").PerformClick()
                                                  End Sub)
             modal.When(Of Kariage.FrmKariageMain)(Sub(f)
                                                      Assert.False(_top.Visible)
                                                      opened.Add(Find(Of TextBox)(f, "txtLineName").Text)
+                                                     kinds.Add(Find(Of ComboBox)(f, "cmbPowerLine").Items.Count)
                                                      Find(Of Button)(f, "btnClose").PerformClick()
                                                  End Sub)
             _top.btnSylerex.PerformClick()
@@ -57,6 +72,7 @@ Public Class FrmTopTests
             Assert.True(_top.Visible)
         End Using
         Assert.Equal({SAMPLE_NAME, SAMPLE_NAME}, opened)
+        Assert.Equal({7, 8, 8}, kinds)
     End Sub
 
     <Fact>
