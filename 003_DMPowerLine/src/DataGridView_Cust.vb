@@ -99,6 +99,15 @@ Public Class DataGridView_Cust
             _inCellValidating = False
         End Try
     End Sub
+    ''' <summary>
+    ''' Leaving the grid commits its current row to the data source, as the grid does on .NET. Mono's
+    ''' keeps the row it was bound on in edit until another row is chosen, and the forms read their
+    ''' tables when a button is clicked.
+    ''' </summary>
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        MyBase.OnLeave(e)
+        If DataSource IsNot Nothing Then BindingContext(DataSource, DataMember).EndCurrentEdit()
+    End Sub
     Protected Overrides Function ProcessDataGridViewKey(ByVal e As System.Windows.Forms.KeyEventArgs) As Boolean
         If EnterFocus = EnterMode_Type.UpDown Then
             If e.KeyCode = Keys.Enter Then

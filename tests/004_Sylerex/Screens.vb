@@ -54,14 +54,20 @@ Public Class Screens
         Return main
     End Function
 
-    ''' <summary>Types text into a cell and leaves it, as the user does (the grid then ends its row's edit).</summary>
+    ''' <summary>Types text into a cell and ends its edit, as the user does; the row's edit is left to the grid.</summary>
     Public Shared Sub Type(ByVal grid As DataGridView, ByVal column As String, ByVal row As Integer, ByVal text As String)
         grid.Focus()
         grid.CurrentCell = grid(column, row)
         grid.BeginEdit(True)
         grid.EditingControl.Text = text
         grid.EndEdit()
-        grid.BindingContext(grid.DataSource).EndCurrentEdit()
+    End Sub
+
+    ''' <summary>Clicks a button as the user does, focus going to it first.</summary>
+    Public Shared Sub Click(ByVal form As Form, ByVal name As String)
+        Dim button = Find(Of Button)(form, name)
+        button.Focus()
+        button.PerformClick()
     End Sub
 
     ''' <summary>Types text into a text box and leaves it for the next one.</summary>
@@ -120,23 +126,24 @@ Public Class Screens
         Return Me
     End Function
 
-    ''' <summary>Expects screen T to close by itself once its pending messages are handled.</summary>
+    ''' <summary>
+    ''' Expects screen T to close by itself once its pending messages are handled: a screen may be
+    ''' handed over while its Load still shows a message, so it is given 20 ticks of 30 ms.
+    ''' </summary>
     Public Function Closes(Of T As Form)() As Screens
         _steps.Add((Function(f) TypeOf f Is T,
                     Sub(f)
                         Dim tries = 0
-                        Dim check As MethodInvoker = Nothing
-                        check = Sub()
-                                    If Not f.Visible Then Return
-                                    tries += 1
-                                    If tries < 20 Then
-                                        f.BeginInvoke(check)
-                                    Else
-                                        _errors.Add(New InvalidOperationException(f.GetType().Name & " stayed open"))
-                                        f.Dispose()
-                                    End If
-                                End Sub
-                        f.BeginInvoke(check)
+                        Dim wait As New Timer With {.Interval = 30}
+                        AddHandler wait.Tick, Sub()
+                                                  tries += 1
+                                                  If f.Visible AndAlso tries < 20 Then Return
+                                                  wait.Dispose()
+                                                  If Not f.Visible Then Return
+                                                  _errors.Add(New InvalidOperationException(f.GetType().Name & " stayed open"))
+                                                  f.Dispose()
+                                              End Sub
+                        wait.Start()
                     End Sub))
         Return Me
     End Function
@@ -145,7 +152,7 @@ Public Class Screens
     Public Function Through(Of T As Form)() As Screens
         Return [At](Of T)(Sub(f)
                               If TypeOf f Is FrmNHT Then PayOut(f, "2200")
-                              Find(Of Button)(f, "btnNext").PerformClick()
+                              Click(f, "btnNext")
                           End Sub)
     End Function
 
