@@ -26,6 +26,14 @@ Public Class PowerLineTests
         _form.btnCsvExprot.Select()
     End Sub
 
+    ''' <summary>Clicks 保存 and confirms it.</summary>
+    Private Sub Save()
+        Using modal As New Modal(DialogResult.Yes, DialogResult.OK)
+            _form.btnCsvExprot.PerformClick()
+            Assert.Equal("更新成功: 更新が完了しました。", modal.Messages.Last())
+        End Using
+    End Sub
+
     Private Function Cell(ByVal column As String, ByVal row As Integer) As Object
         Return _form.dgvPowerLineData.Item(column, row).Value
     End Function
@@ -86,21 +94,25 @@ Public Class PowerLineTests
         Assert.Equal(18.2, Cell("直径", 0))
     End Sub
 
+    ''' <summary>
+    ''' A cell of the row the screen opens on is saved with no other row chosen; then a row deleted
+    ''' and one added are saved too, and the reopened screen reads all of it back.
+    ''' </summary>
     <Fact>
     Public Sub SaveWritesEveryChangeAndShowsItAgain()
+        Type("サイズ", 0, "200")
+        Save()
         _form.dgvPowerLineData.CurrentCell = _form.dgvPowerLineData.Item("種別", 7)
         Using New Modal(DialogResult.Yes)
             _form.btnRowDelete.PerformClick()
         End Using
-        Type("サイズ", 0, "200")
         _form.btnRowAdd.PerformClick()
-        Using modal As New Modal(DialogResult.Yes, DialogResult.OK)
-            _form.btnCsvExprot.PerformClick()
-            Assert.Equal("更新成功: 更新が完了しました。", modal.Messages.Last())
+        Save()
+        Using reopened As New FrmPowerLineDataMainte
+            reopened.Show()
+            Assert.Equal({"ACSR 200", "ACSR 240", "ACSR 330", "ACSR 410", "ACSR 610", "ACSR 810", "PowerLine 1", "TACSR 410"},
+                         From r As DataRow In reopened.DtPowerLine.Rows Select r("種別").ToString & " " & r("サイズ").ToString)
         End Using
-        Dim saved = Cls.ClsDB.GetDtPowerLine()
-        Assert.Equal({"ACSR 200", "ACSR 240", "ACSR 330", "ACSR 410", "ACSR 610", "ACSR 810", "PowerLine 1", "TACSR 410"},
-                     From r As DataRow In saved.Rows Select r("種別").ToString & " " & r("サイズ").ToString)
         With _form.dgvPowerLineData
             Assert.Equal(8, .Rows.Count)
             Assert.Equal("PowerLine", Cell("種別", 6))
