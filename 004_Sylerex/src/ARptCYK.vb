@@ -13,14 +13,7 @@ Partial Public Class ARptCYK
     ''' 鉄塔数に合う列数（21、42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptCYK_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Select Case FrmSylerexMain.IstFrmSylerexMain.DtSylerex.Rows.Count
-            Case Is <= 20
-                Me.ARptS_Kentou.Report = New ARptCYK_Sub1()
-            Case Is <= 40
-                Me.ARptS_Kentou.Report = New ARptCYK_Sub2()
-            Case Else
-                Me.ARptS_Kentou.Report = New ARptCYK_Sub3()
-        End Select
+        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptCYK_Sub1, ARptCYK_Sub2, ARptCYK_Sub3)()
     End Sub
 
 End Class

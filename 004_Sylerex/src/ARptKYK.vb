@@ -13,14 +13,7 @@ Partial Public Class ARptKYK
     ''' 鉄塔数に合う列数（21、42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptKYK_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Select Case FrmSylerexMain.IstFrmSylerexMain.DtSylerex.Rows.Count
-            Case Is <= 20
-                Me.ARptS_Kentou.Report = New ARptKYK_Sub1()
-            Case Is <= 40
-                Me.ARptS_Kentou.Report = New ARptKYK_Sub2()
-            Case Else
-                Me.ARptS_Kentou.Report = New ARptKYK_Sub3()
-        End Select
+        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptKYK_Sub1, ARptKYK_Sub2, ARptKYK_Sub3)()
     End Sub
 
 End Class

@@ -13,12 +13,7 @@ Partial Public Class ARptTUSK
     ''' 鉄塔数に合う列数（42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptTUSK_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Select Case FrmSylerexMain.IstFrmSylerexMain.DtSylerex.Rows.Count
-            Case Is <= 40
-                Me.ARptS_Kentou.Report = New ARptTUSK_Sub2()
-            Case Else
-                Me.ARptS_Kentou.Report = New ARptTUSK_Sub3()
-        End Select
+        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptTUSK_Sub2, ARptTUSK_Sub2, ARptTUSK_Sub3)()
     End Sub
 
 End Class

@@ -67,6 +67,22 @@ Public Class FrmReport
         Return Nothing
     End Function
 
+    ''' <summary>
+    ''' 検討の帳票の本文サブレポート：鉄塔数に合う列数（21、42、63）のもの
+    ''' </summary>
+    Friend Shared Function KentouSub(Of S21 As {DataDynamics.ActiveReports.ActiveReport3, New}, _
+                                        S42 As {DataDynamics.ActiveReports.ActiveReport3, New}, _
+                                        S63 As {DataDynamics.ActiveReports.ActiveReport3, New})() As DataDynamics.ActiveReports.ActiveReport3
+        Select Case FrmSylerexMain.IstFrmSylerexMain.DtSylerex.Rows.Count
+            Case Is <= 20
+                Return New S21
+            Case Is <= 40
+                Return New S42
+            Case Else
+                Return New S63
+        End Select
+    End Function
+
     Private Sub AReport()
         Dim R As DataDynamics.ActiveReports.ActiveReport3 = NewReport()   '帳票オブジェクト
 
