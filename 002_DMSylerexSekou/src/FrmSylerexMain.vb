@@ -521,8 +521,8 @@ Public Class FrmSylerexMain
             Exit Sub
         End If
         Dim dgv As DataGridView_Cust = CType(sender, DataGridView_Cust)
-        ' Mono raises RowEnter after setting CurrentCell, so while binding, the span grid may not
-        ' hold the row yet.
+        ' Mono では CurrentCell の設定の後で RowEnter が発生するため、バインド中は縦断DGVに
+        ' まだその行がないことがある
         If dgv.CurrentCell Is Nothing OrElse dgvJyuudan.RowCount <= e.RowIndex Then
             Exit Sub
         End If
@@ -1012,7 +1012,7 @@ Public Class FrmSylerexMain
         InsertRow(dt, lRIndex)
         GyouNo(cRIndex, dgvTettou, False)
         TettouDecide2(cRIndex)
-        ' Mono keeps a row's visibility at its index, so the new row would take the end row's.
+        ' Mono では行の表示・非表示がインデックスに残るため、新しい行が最終行の表示を引き継いでしまう
         DgvVisibleChange()
 
         ' RowCount − 2 is the new tower, now the last visible one.
@@ -1966,7 +1966,7 @@ Public Class FrmSylerexMain
     ''' </summary>
     Private Sub DataReload()
         _dtSylerex.Clear()
-        ' Mono's grids do not show a column added to the bound table (Key), so they are bound anew.
+        ' Mono のグリッドはバインド済みのテーブルに追加した列（Key）を表示しないため、バインドし直す
         dgvTettou.DataSource = Nothing : dgvJyuudan.DataSource = Nothing
         SelectDataRead()
         ' SelectDataRead hides Key only when _NewData is False. _NewData is still True during the

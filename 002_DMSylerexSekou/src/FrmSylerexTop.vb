@@ -20,7 +20,7 @@ Public Class FrmSylerexTop
 
     Public Sub New()
         InitializeComponent()
-        ' Stays No until a child form reports a save (Yes) or a delete succeeds.
+        ' 子画面から保存（Yes）が返るか、削除が成功するまでは No のまま
         _renew = DialogResult.No
     End Sub
 

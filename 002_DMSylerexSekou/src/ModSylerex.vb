@@ -119,8 +119,8 @@ ByVal lParam As Integer) As Integer
             lbx.DataSource = _dtMaster
             lbx.DisplayMember = SYLEREX_LINENAME
             lbx.ValueMember = SYLEREX_CONTROLCODE
-            ' .NET selects the first line of the bound list, which the callers' buttons read; Mono
-            ' does not.
+            ' .NET はバインドしたリストの先頭行を選択し、呼出し側のボタンはそれを読む。Mono は
+            ' 選択しない
             If _dtMaster.Rows.Count > 0 Then lbx.SelectedIndex = 0
 
         Catch ex As Exception

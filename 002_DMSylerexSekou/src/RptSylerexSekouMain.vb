@@ -1,14 +1,14 @@
 Imports DataDynamics.ActiveReports
 
 ''' <summary>
-''' 延線施工データの印刷: the line name and its tower count, then one line per row of the works
-''' data in No order, the tower conditions (鉄塔番号, L1–L3, θ) beside the span that ends at that
-''' tower (鉄塔～鉄塔, H, S, a, b); the last row, "―(E)―", holds only the span to the engine site.
+''' 延線施工データの印刷: 線路名と鉄塔数、続いて施工データを No 順に 1 行ずつ。鉄塔の条件
+''' （鉄塔番号, L1～L3, θ）の横に、その鉄塔で終わる鉄塔間（鉄塔～鉄塔, H, S, a, b）を印刷する。
+''' 最終行「―(E)―」はエンジン場までの鉄塔間のみ。
 ''' </summary>
 Public Class RptSylerexSekouMain
     Inherits ActiveReport3
 
-    ' The printed columns of the works table, and their widths in inches.
+    ' 印刷する施工データの列と、その幅（インチ）
     Private Shared ReadOnly PrintColumns As String() = {SYLEREX1_CN_NO, SYLEREX1_CN_TNO, SYLEREX1_CN_L1, SYLEREX1_CN_L2, SYLEREX1_CN_L3,
         SYLEREX1_CN_SHITA1, SYLEREX1_CN_SHITA2, SYLEREX2_CN_NONO, SYLEREX2_CN_H, SYLEREX2_CN_S, SYLEREX2_CN_A, SYLEREX2_CN_B}
     Private Shared ReadOnly PrintWidths As Single() = {0.4!, 0.7!, 0.5!, 0.5!, 0.5!, 0.4!, 0.4!, 1.0!, 0.55!, 0.55!, 0.55!, 0.55!}

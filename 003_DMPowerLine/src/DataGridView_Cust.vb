@@ -86,8 +86,8 @@ Public Class DataGridView_Cust
         Return MyBase.ProcessDialogKey(keyData)
     End Function
     ''' <summary>
-    ''' A CellValidating handler may call EndEdit (FrmPowerLineDataMainte does), which under Mono
-    ''' validates the same cell again without end: the nested validation is skipped.
+    ''' CellValidating のハンドラが EndEdit を呼ぶと（FrmPowerLineDataMainte）、Mono では同じセルの
+    ''' 検証が際限なく繰り返されるため、入れ子になった検証は行わない。
     ''' </summary>
     Private _inCellValidating As Boolean
     Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
@@ -100,9 +100,9 @@ Public Class DataGridView_Cust
         End Try
     End Sub
     ''' <summary>
-    ''' Leaving the grid commits its current row to the data source, as the grid does on .NET. Mono's
-    ''' keeps the row it was bound on in edit until another row is chosen, and the forms read their
-    ''' tables when a button is clicked.
+    ''' グリッドを離れるとき、現在の行をデータソースに確定する（.NET のグリッドと同じ）。Mono の
+    ''' グリッドはバインドした時の行を別の行が選ばれるまで編集中のままにし、各画面はボタンの
+    ''' クリックでテーブルを読むため。
     ''' </summary>
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
         MyBase.OnLeave(e)

@@ -356,7 +356,7 @@ Module ModIO
         cmd.Transaction = tsc
 
         Try
-            ' An item is the SQL text, or an Object() of the SQL text and the values of its ? in order.
+            ' 各項目は SQL 文、または SQL 文とその ? の値（順に）を並べた Object()
             For Each item As Object In sqlArray
                 Dim sql() As Object = If(TypeOf item Is Object(), CType(item, Object()), New Object() {item})
                 If CStr(sql(0)) <> "" Then

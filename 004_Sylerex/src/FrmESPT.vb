@@ -756,8 +756,8 @@ Public Class FrmESPT
 
 
 
-        ' A modal screen closes through its DialogResult: Mono ignores a Close while another modal
-        ' screen is active (FrmKS going back).
+        ' モーダル画面は DialogResult で閉じる: Mono は別のモーダル画面が表示中の Close を
+        ' 無視する（FrmKS から戻るとき）
         Me.DialogResult = DialogResult.Cancel
 
     End Sub

@@ -342,8 +342,8 @@ Public Class FrmNHT
     End Sub
 
     Private Sub FrmNeedHorizontalTension_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' Mono shows a form that went back (closed) while loading all the same: it closes from the
-        ' message loop.
+        ' Mono は読込中に戻った（閉じた）画面もそのまま表示するため、メッセージループから
+        ' 閉じる
         If _Pref Then
             BeginInvoke(New MethodInvoker(AddressOf Close))
             Exit Sub
@@ -617,8 +617,8 @@ Public Class FrmNHT
 
         End If
 
-        ' A modal screen closes through its DialogResult: Mono ignores a Close while another modal
-        ' screen is active (FrmKS going back).
+        ' モーダル画面は DialogResult で閉じる: Mono は別のモーダル画面が表示中の Close を
+        ' 無視する（FrmKS から戻るとき）
         DialogResult = DialogResult.Cancel
     End Sub
 

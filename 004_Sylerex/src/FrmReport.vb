@@ -14,7 +14,7 @@ Public Class FrmReport
     End Sub
 
     Private Sub FrmReport_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        ' AddExportMenu must run before ChangeMenu: the indices there count the button inserted at 3.
+        ' AddExportMenu は ChangeMenu より先に呼ぶ: ChangeMenu のインデックスは 3 に挿入したボタンを含めて数える
         Call Setting()
         Call AddExportMenu()
         Call ChangeMenu()

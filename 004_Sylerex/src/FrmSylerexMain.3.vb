@@ -469,8 +469,8 @@ Partial Public Class FrmSylerexMain
         ' This has the same role as _flagClose. Setting it before Close stops FormClosing from
         ' asking whether to quit.
         _Pref = True
-        ' Shown modally by the menu, it closes through its DialogResult: Mono ignores a Close while
-        ' another modal screen is active (FrmKS going back to the menu).
+        ' メニューからモーダルで表示されるため DialogResult で閉じる: Mono は別のモーダル画面が
+        ' 表示中の Close を無視する（FrmKS からメニューに戻るとき）
         Me.DialogResult = DialogResult.Cancel
     End Sub
     ' 独自の閉じる処理
@@ -538,8 +538,8 @@ Partial Public Class FrmSylerexMain
             End If
             cancel = Not ClsMy.CheckValueScope(ClsMy.NumHalfConvert(e.FormattedValue.ToString), minStr, maxStr, False)
         End If
-        ' An out-of-range entry is discarded and the cell goes back to its previous value; the
-        ' validation is cancelled too, or Mono commits the entry all the same.
+        ' 範囲外の入力は破棄してセルを元の値に戻す。検証もキャンセルしないと、Mono は
+        ' 入力をそのまま確定してしまう
         If cancel Then
             dgv.CancelEdit()
             e.Cancel = True

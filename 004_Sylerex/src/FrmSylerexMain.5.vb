@@ -195,8 +195,8 @@ Partial Public Class FrmSylerexMain
                     Dim arm As String
 
                     '[W/D]と[種別]をセットする
-                    ' W/D is cleared first so that setting it rebinds the kind list: Mono moves a bound
-                    ' list whose selection is cleared back to its first row, unless it is already there.
+                    ' 設定で種別のリストがバインドし直されるよう、W/D を先にクリアする: Mono は選択をクリアした
+                    ' バインド済みのリストを先頭行に戻す（既に先頭行のときを除く）
                     CType(_aryS02WD(i), ComboBox).SelectedIndex = -1
                     If data.S02DtWD_Arm.Rows(i).Item("clmWD").ToString = "ロープ" Then
                         CType(_aryS02WD(i), ComboBox).SelectedIndex = 0

@@ -11,7 +11,7 @@ Namespace My
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
-        ''' <summary>The key check runs first; FrmTop refuses to start without it.</summary>
+        ''' <summary>最初にキーチェックを行う。キーチェックがなければ FrmTop は起動しない</summary>
         Protected Overrides Sub OnCreateMainForm()
             Using check As New Global.gshsck.FrmHsck
                 check.ShowDialog()
