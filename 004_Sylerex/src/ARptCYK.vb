@@ -13,7 +13,7 @@ Partial Public Class ARptCYK
     ''' 鉄塔数に合う列数（21、42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptCYK_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptCYK_Sub1, ARptCYK_Sub2, ARptCYK_Sub3)()
+        Me.ARptS_Kentou.Report = FrmReport.SubByTowerCount(Of ARptCYK_Sub1, ARptCYK_Sub2, ARptCYK_Sub3)()
     End Sub
 
 End Class

@@ -11,33 +11,13 @@ Partial Public Class ARptET_Sub_HRope
     End Sub
 
     Private Sub ARptET_Sub_HRope_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
-        Dim main As FrmSylerexMain = FrmSylerexMain.IstFrmSylerexMain
-        Dim towers As Integer = main.DtSylerex.Rows.Count
-        Dim ropes As Integer = main.DtSekkeiJyouken02.Rows.Count - 1
-
-        '鉄塔番号の列は (D)、鉄塔、(E) の towers + 1 列。S2 は 20 列目、S3 は 20・40 列目を繰り返す
-        If towers <= 20 Then
-            Select Case ropes
-                Case 1 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_1()
-                Case 2 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_2()
-                Case 3 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_3()
-                Case 4 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S1_4()
-            End Select
-        ElseIf towers <= 40 Then
-            Select Case ropes
-                Case 1 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_1()
-                Case 2 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_2()
-                Case 3 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_3()
-                Case 4 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S2_4()
-            End Select
-        Else
-            Select Case ropes
-                Case 1 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_1()
-                Case 2 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_2()
-                Case 3 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_3()
-                Case 4 : Me.ARptS_HRope_S.Report = New ARptET_Sub_HRope_S3_4()
-            End Select
-        End If
+        '鉄塔番号の列は (D)、鉄塔、(E) の鉄塔数 + 1 列。S2 は 20 列目、S3 は 20・40 列目を繰り返す
+        Select Case FrmSylerexMain.IstFrmSylerexMain.DtSekkeiJyouken02.Rows.Count - 1
+            Case 1 : Me.ARptS_HRope_S.Report = FrmReport.SubByTowerCount(Of ARptET_Sub_HRope_S1_1, ARptET_Sub_HRope_S2_1, ARptET_Sub_HRope_S3_1)()
+            Case 2 : Me.ARptS_HRope_S.Report = FrmReport.SubByTowerCount(Of ARptET_Sub_HRope_S1_2, ARptET_Sub_HRope_S2_2, ARptET_Sub_HRope_S3_2)()
+            Case 3 : Me.ARptS_HRope_S.Report = FrmReport.SubByTowerCount(Of ARptET_Sub_HRope_S1_3, ARptET_Sub_HRope_S2_3, ARptET_Sub_HRope_S3_3)()
+            Case 4 : Me.ARptS_HRope_S.Report = FrmReport.SubByTowerCount(Of ARptET_Sub_HRope_S1_4, ARptET_Sub_HRope_S2_4, ARptET_Sub_HRope_S3_4)()
+        End Select
     End Sub
 
 End Class

@@ -13,7 +13,7 @@ Partial Public Class ARptKDRT
     ''' 鉄塔数に合う列数（21、42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptKDRT_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptKDRT_Sub1, ARptKDRT_Sub2, ARptKDRT_Sub3)()
+        Me.ARptS_Kentou.Report = FrmReport.SubByTowerCount(Of ARptKDRT_Sub1, ARptKDRT_Sub2, ARptKDRT_Sub3)()
     End Sub
 
 End Class

@@ -13,7 +13,7 @@ Partial Public Class ARptKKKSK
     ''' 鉄塔数に合う列数（21、42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptKKKSK_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptKKKSK_Sub1, ARptKKKSK_Sub2, ARptKKKSK_Sub3)()
+        Me.ARptS_Kentou.Report = FrmReport.SubByTowerCount(Of ARptKKKSK_Sub1, ARptKKKSK_Sub2, ARptKKKSK_Sub3)()
     End Sub
 
 End Class

@@ -13,7 +13,7 @@ Partial Public Class ARptKS
     ''' 鉄塔数に合う列数（21、42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptKS_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptKS_Sub1, ARptKS_Sub2, ArptKS_Sub3)()
+        Me.ARptS_Kentou.Report = FrmReport.SubByTowerCount(Of ARptKS_Sub1, ARptKS_Sub2, ArptKS_Sub3)()
     End Sub
 
 End Class

@@ -13,7 +13,7 @@ Partial Public Class ARptKYK
     ''' 鉄塔数に合う列数（21、42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptKYK_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptKYK_Sub1, ARptKYK_Sub2, ARptKYK_Sub3)()
+        Me.ARptS_Kentou.Report = FrmReport.SubByTowerCount(Of ARptKYK_Sub1, ARptKYK_Sub2, ARptKYK_Sub3)()
     End Sub
 
 End Class

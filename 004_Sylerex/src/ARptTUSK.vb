@@ -13,7 +13,7 @@ Partial Public Class ARptTUSK
     ''' 鉄塔数に合う列数（42、63）の本文サブレポートをセットする
     ''' </summary>
     Private Sub ARptTUSK_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
-        Me.ARptS_Kentou.Report = FrmReport.KentouSub(Of ARptTUSK_Sub2, ARptTUSK_Sub2, ARptTUSK_Sub3)()
+        Me.ARptS_Kentou.Report = FrmReport.SubByTowerCount(Of ARptTUSK_Sub2, ARptTUSK_Sub2, ARptTUSK_Sub3)()
     End Sub
 
 End Class

@@ -68,11 +68,11 @@ Public Class FrmReport
     End Function
 
     ''' <summary>
-    ''' 検討の帳票の本文サブレポート：鉄塔数に合う列数（21、42、63）のもの
+    ''' 帳票の本文サブレポート：鉄塔数に合う列数（21、42、63）のもの
     ''' </summary>
-    Friend Shared Function KentouSub(Of S21 As {DataDynamics.ActiveReports.ActiveReport3, New}, _
-                                        S42 As {DataDynamics.ActiveReports.ActiveReport3, New}, _
-                                        S63 As {DataDynamics.ActiveReports.ActiveReport3, New})() As DataDynamics.ActiveReports.ActiveReport3
+    Friend Shared Function SubByTowerCount(Of S21 As {DataDynamics.ActiveReports.ActiveReport3, New}, _
+                                              S42 As {DataDynamics.ActiveReports.ActiveReport3, New}, _
+                                              S63 As {DataDynamics.ActiveReports.ActiveReport3, New})() As DataDynamics.ActiveReports.ActiveReport3
         Select Case FrmSylerexMain.IstFrmSylerexMain.DtSylerex.Rows.Count
             Case Is <= 20
                 Return New S21
