@@ -64,8 +64,7 @@ Public Class CheckReportsTests
                    Next
                    Expect(r.Owner, seen)
                    shown.Add(r.Owner.GetType().Name, seen)
-                   If pdf Then viewer.Toolbar.Items.OfType(Of DataDynamics.ActiveReports.Toolbar.Tool)().Single(Function(t) t.Id = 1000).PerformClick()
-                   r.Close()
+                   If pdf Then SavePdf(r) Else r.Close()
                End Sub
     End Function
 

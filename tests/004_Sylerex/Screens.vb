@@ -185,10 +185,7 @@ Public Class Screens
     ''' <summary>Answers the next file dialog with that path.</summary>
     Public Function File(ByVal path As String) As Screens
         _steps.Add((Function(f) f.GetType().Name = "DialogForm",
-                    Sub(f)
-                        f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                        f.AcceptButton.PerformClick()
-                    End Sub))
+                    Sub(f) AnswerFile(f, path)))
         Return Me
     End Function
 

@@ -76,7 +76,7 @@ Public Class FrmKSAftTests
                                         End Sub)
             modal.When(Of FrmReport)(Sub(r)
                                            seen(r.Text.Split("("c, ")"c)(1)) = ReportText(r)
-                                           If r.Owner Is FrmK_KKDRT.IstFrmK_KKDRT Then SavePdf(r, pdf) Else r.Close()
+                                           If r.Owner Is FrmK_KKDRT.IstFrmK_KKDRT Then SavePdf(r) Else r.Close()
                                        End Sub)
             modal.When(Of Form)(Sub(f) AnswerFile(f, pdf))
             Find(Of Button)(frm, "btnKentou").PerformClick()

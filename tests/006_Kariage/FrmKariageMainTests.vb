@@ -84,7 +84,7 @@ Public Class FrmKariageMainTests
         Using modal As New Modal(DialogResult.OK)
             modal.When(Of FrmReport)(Sub(r)
                                            text = r.Text & "|" & ReportText(r)
-                                           SavePdf(r, pdf)
+                                           SavePdf(r)
                                        End Sub).When(Of Form)(Sub(f) AnswerFile(f, pdf))
             Find(Of Button)(frm, "btnPrint").PerformClick()
             Assert.Contains("PDFの保存完了", modal.Messages.Last())

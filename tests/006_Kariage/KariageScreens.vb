@@ -61,18 +61,4 @@ Public Module KariageScreens
         Dim viewer = Find(Of Viewer)(report, "Viewer")
         Return String.Join("|", viewer.Document.Pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text).Where(Function(t) t <> ""))
     End Function
-
-    ''' <summary>Answers a file dialog with path.</summary>
-    Public Sub AnswerFile(ByVal dialog As Form, ByVal path As String)
-        Dim fileName = dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First()
-        fileName.Text = path
-        DirectCast(dialog.AcceptButton, Button).PerformClick()
-    End Sub
-
-    ''' <summary>Closes the report window, having saved it as PDF through its tool (Id 1000).</summary>
-    Public Sub SavePdf(ByVal report As Form, ByVal path As String)
-        Dim tools = Find(Of Viewer)(report, "Viewer").Toolbar.Items.OfType(Of DataDynamics.ActiveReports.Toolbar.Tool)()
-        tools.First(Function(t) t.Id = 1000).PerformClick()
-        report.Close()
-    End Sub
 End Module

@@ -1,4 +1,4 @@
-''' <summary>Reaches a form's controls by name, as the tests of every part do.</summary>
+''' <summary>Reaches a form's controls by name, and answers file dialogs and saves reports, as the tests of every part do.</summary>
 Public Module FormControls
 
     ''' <summary>The one control of that name inside parent, at any depth.</summary>
@@ -10,6 +10,19 @@ Public Module FormControls
     Public Function MenuItem(ByVal form As Control, ByVal name As String) As ToolStripItem
         Return Items(form.Controls.Cast(Of Control)()).First(Function(i) i.Name = name)
     End Function
+
+    ''' <summary>Answers a file dialog with path.</summary>
+    Public Sub AnswerFile(ByVal dialog As Form, ByVal path As String)
+        Dim fileName = dialog.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox)).OrderBy(Function(c) c.Top).First()
+        fileName.Text = path
+        dialog.AcceptButton.PerformClick()
+    End Sub
+
+    ''' <summary>Closes the report window, having saved it as PDF through its tool (Id 1000); the file dialog is answered apart.</summary>
+    Public Sub SavePdf(ByVal report As Form)
+        Find(Of DataDynamics.ActiveReports.Viewer.Viewer)(report, "Viewer").Toolbar.Items.OfType(Of DataDynamics.ActiveReports.Toolbar.Tool)().Single(Function(t) t.Id = 1000).PerformClick()
+        report.Close()
+    End Sub
 
     Private Iterator Function Items(ByVal controls As IEnumerable(Of Control)) As IEnumerable(Of ToolStripItem)
         For Each c In controls
