@@ -106,7 +106,7 @@ Partial Public Class ClsCalc
 
         dtVh.Rows(i).Item(j) = Ah1 + Ah2 + W1
 
-        dtHh.Rows(i).Item(j) = Cgs1 * Math.Sin(theta / 2) + Cgs2 * Math.Sin(theta / 2)
+        dtHh.Rows(i).Item(j) = Ns * (Cgs1 * Math.Sin(theta / 2) + Cgs2 * Math.Sin(theta / 2))
 
         ' This is the resultant of the vertical and horizontal load. For example, V = 300 and H =
         ' 40 give √91600 ≈ 302.65. The ^ operator works in Double, so the result has Double
