@@ -617,10 +617,10 @@ Partial Public Class ClsCalc
                     Dim b As Decimal = Convert.ToDecimal(dtSylerex.Rows(i)("b"))
                     Dim c As Decimal = Convert.ToDecimal(dtSylerex.Rows(i)("c"))
                     Dim d As Decimal = Convert.ToDecimal(dtSylerex.Rows(i)("δ"))
-                    ' A row with both a and b zero is written as "－" with zeros and gets no
+                    ' A row with a or b zero is written as "－" with zeros and gets no
                     ' further calculation, which keeps a + b out of the divisor. Every other
                     ' row needs c different from δ, or the Decimal division throws.
-                    If a <> 0 OrElse b <> 0 Then
+                    If a <> 0 AndAlso b <> 0 Then
                         ' When the threshold does not exceed b, only grlw is used. Example: a
                         ' = 100, b = 200, grlw = 2, c − δ = 5 gives 100 × 200 × 2 / 2 / 5 =
                         ' 4000.
