@@ -436,7 +436,7 @@ Partial Public Class ClsCalc
         ' call's tables are always the ones held.
         _dtTsh_Cgs.Clear()
         _dtTsh_Cgs = dtTsh.Copy()
-        dtToh.Dispose()
+        dtTsh.Dispose()
 
         _dtTsx_Cgs.Clear()
         _dtTsx_Cgs = dtTsx.Copy()
