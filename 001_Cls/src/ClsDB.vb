@@ -292,7 +292,7 @@ Public Class ClsDB
         'SqlOrderby
         sql += " ORDER BY [No]"
 
-        retDt = GetDtFromMdb(_CnSylerexName, _dtSylerex, sql).Copy
+        retDt = If(GetDtFromMdb(_CnSylerexName, _dtSylerex, sql), _dtSylerex.Clone()).Copy
         '延線時
         If sylerex Then
             retDt.Columns.Add("c", GetType(Decimal))
