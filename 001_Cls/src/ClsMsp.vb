@@ -160,9 +160,10 @@ Public Class ClsMsp
             End If
 
             If TypeOf ctrl Is ComboBox Then
-                ' Setting index 0 on a ComboBox with no items throws, which stops the loop before
-                ' the remaining controls are reset.
-                DirectCast(ctrl, ComboBox).SelectedIndex = 0
+                ' A ComboBox with no items has no index 0, so it is left as it is.
+                If DirectCast(ctrl, ComboBox).Items.Count > 0 Then
+                    DirectCast(ctrl, ComboBox).SelectedIndex = 0
+                End If
                 Continue For
             End If
 
@@ -186,7 +187,9 @@ Public Class ClsMsp
                     End If
 
                     If TypeOf ctrlSub Is ComboBox Then
-                        DirectCast(ctrlSub, ComboBox).SelectedIndex = 0
+                        If DirectCast(ctrlSub, ComboBox).Items.Count > 0 Then
+                            DirectCast(ctrlSub, ComboBox).SelectedIndex = 0
+                        End If
                         Continue For
                     End If
 
