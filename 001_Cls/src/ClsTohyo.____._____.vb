@@ -137,7 +137,7 @@ Partial Public Class ClsCalc
                 End If
 
             Catch ex As Exception
-
+                Throw
             End Try
 
             Return dtTdhHoseiH
