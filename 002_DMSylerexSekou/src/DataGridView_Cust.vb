@@ -121,7 +121,11 @@ Public Class DataGridView_Cust
             ' Tab is taken over here whatever EnterFocus and RightLeftFocus say, so Tab also skips
             ' read-only columns.
             If ((keyData And Keys.KeyCode) = Keys.Tab) Then
-                NextCell()
+                If (keyData And Keys.Modifiers) = Keys.Shift Then
+                    PreviousCell()
+                Else
+                    NextCell()
+                End If
                 Return False
             End If
 
@@ -191,16 +195,18 @@ Public Class DataGridView_Cust
                             ' When no editable cell remains in that direction, focus is handed to
                             ' another control on the form, searched from the active control with
                             ' wrapping.
-                            Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
-                        End If
-                        ' This branch does not return. With e.Handled set, execution runs on to
-                        ' the base call at the end.
-                        e.Handled = True
-                    Else
-                        If PreviousCell() = False Then
                             Me.TopLevelControl.SelectNextControl(F.ActiveControl, True, True, True, True)
                         End If
+                        ' This branch returns here, so the base call at the end does not handle
+                        ' the same Enter again.
                         e.Handled = True
+                        Return True
+                    Else
+                        If PreviousCell() = False Then
+                            Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
+                        End If
+                        e.Handled = True
+                        Return True
                     End If
 
                 End If
@@ -209,12 +215,12 @@ Public Class DataGridView_Cust
                 If e.KeyCode = Keys.Enter Then
                     If e.Modifiers <> Keys.Shift Then
                         If NextCell() = False Then
-                            Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
+                            Me.TopLevelControl.SelectNextControl(F.ActiveControl, True, True, True, True)
                         End If
                         Return False
                     Else
                         If PreviousCell() = False Then
-                            Me.TopLevelControl.SelectNextControl(F.ActiveControl, True, True, True, True)
+                            Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
                         End If
                         Return False
                     End If
@@ -224,12 +230,12 @@ Public Class DataGridView_Cust
             If e.KeyCode = Keys.Tab Then
                 If e.Modifiers <> Keys.Shift Then
                     If NextCell() = False Then
-                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
+                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, True, True, True, True)
                     End If
                     Return False
                 Else
                     If PreviousCell() = False Then
-                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, True, True, True, True)
+                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
                     End If
                     Return False
                 End If
@@ -239,12 +245,12 @@ Public Class DataGridView_Cust
 
                 If Keys.Right = e.KeyCode Then
                     If NextCell() = False Then
-                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
+                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, True, True, True, True)
                     End If
                     Return False
                 ElseIf Keys.Left = e.KeyCode Then
                     If PreviousCell() = False Then
-                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, True, True, True, True)
+                        Me.TopLevelControl.SelectNextControl(F.ActiveControl, False, True, True, True)
                     End If
                     Return False
                 End If
@@ -446,7 +452,10 @@ Public Class DataGridView_Cust
         Dim crCIndex, crRIndex As Integer
         Dim NextCIndex, NextRIndex As Integer
 
-        ' CurrentCell must be set, since both indexes come from it.
+        ' Both indexes come from CurrentCell, so without one there is no cell to move to.
+        If Me.CurrentCell Is Nothing Then
+            Return False
+        End If
         crCIndex = Me.CurrentCell.ColumnIndex
         NextCIndex = NextColumnIndex(crCIndex)
 
@@ -454,9 +463,9 @@ Public Class DataGridView_Cust
         NextRIndex = NextRowIndex(crRIndex)
 
 
-        ' False in three cases: no editable column exists, the current column is the only editable
-        ' one, or a move to the next row is needed while on the last visible row. Callers then
-        ' move focus off the grid.
+        ' False in these cases: no current cell, no editable column exists, the current column is
+        ' the only editable one, or a move to the next row is needed while on the last visible
+        ' row. Callers then move focus off the grid.
         If NextCIndex = -1 Then
             Return False
         End If
@@ -492,6 +501,9 @@ Public Class DataGridView_Cust
         Dim crCIndex, crRIndex As Integer
         Dim PreCIndex, PreRIndex As Integer
 
+        If Me.CurrentCell Is Nothing Then
+            Return False
+        End If
         crCIndex = Me.CurrentCell.ColumnIndex
         PreCIndex = PreColumnIndex(crCIndex)
 
