@@ -278,9 +278,13 @@ Public Class DataGridView_Cust2
     ''' <summary>
     ''' Searches forward from the current cell: first the rest of the current row to the right, then
     ''' each later row from column 0. Returns Nothing past the last row, with no wrap to the top.
-    ''' CurrentRow and CurrentCell must be set.
+    ''' Returns Nothing when CurrentRow or CurrentCell is not set.
     ''' </summary>
     Private Function NextCell() As DataGridViewCell
+
+        If CurrentRow Is Nothing OrElse CurrentCell Is Nothing Then
+            Return Nothing
+        End If
 
         For R As Integer = CurrentRow.Index To Rows.Count - 1
             If CurrentRow.Index = R Then
@@ -309,6 +313,10 @@ Public Class DataGridView_Cust2
     ''' returned before the first row.
     ''' </summary>
     Private Function PreviousCell() As DataGridViewCell
+
+        If CurrentRow Is Nothing OrElse CurrentCell Is Nothing Then
+            Return Nothing
+        End If
 
         For R As Integer = CurrentRow.Index To 0 Step -1
             If CurrentRow.Index = R Then
