@@ -117,6 +117,7 @@ Public Class FrmSylerexMain
         Else
             If Not SelectDataRead() Then
                 Application.Exit()
+                Exit Sub
             End If
         End If
 
@@ -1876,6 +1877,10 @@ Public Class FrmSylerexMain
 
             '1.SylerexSekouの処理
             If Not DataUpdate2(cmd, dlgMsg) Then
+                cn.Close()
+                cn.Dispose()
+                cmd.Dispose()
+                tran.Dispose()
                 Return False
             Else
 
