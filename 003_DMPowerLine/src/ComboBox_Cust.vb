@@ -17,10 +17,11 @@ Public Class ComboBox_Cust
             Return _ReadOnly
         End Get
         Set(ByVal value As Boolean)
+            Dim wasReadOnly As Boolean = _ReadOnly
             _ReadOnly = value
             If value = True Then
                 ' Keeps the colour in use before read-only, so clearing read-only restores it.
-                m_DefaultBackColor = Me.BackColor
+                If Not wasReadOnly Then m_DefaultBackColor = Me.BackColor
                 Me.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
                 ' An empty menu replaces the default edit menu, so right-click cut and paste are
                 ' unavailable.
