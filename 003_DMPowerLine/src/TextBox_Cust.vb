@@ -227,12 +227,12 @@ Public Class TextBox_Cust
             Dim str As String '貼り付ける文字列を格納する変数
 
             '貼り付ける文字列の長さをチェックする
-            If (Clipboard.GetDataObject().GetData(DataFormats.Text).ToString.Length > Me.MaxLength) Then
+            If (Convert.ToString(Clipboard.GetDataObject().GetData(DataFormats.Text)).Length > Me.MaxLength) Then
                 '設定している長さ(MaxLength)を超える場合、設定している長さ分の文字列で置き換える
-                str = Clipboard.GetDataObject().GetData(DataFormats.Text).ToString.Substring(0, Me.MaxLength)
+                str = Convert.ToString(Clipboard.GetDataObject().GetData(DataFormats.Text)).Substring(0, Me.MaxLength)
             Else
                 '貼り付ける文字列の長さが設定している長さ以内の場合、クリップボードの文字列をそのまま入れる
-                str = Clipboard.GetDataObject().GetData(DataFormats.Text).ToString
+                str = Convert.ToString(Clipboard.GetDataObject().GetData(DataFormats.Text))
             End If
 
             Dim c As Char '貼り付ける文字列から切り出す文字一文字
