@@ -25,8 +25,8 @@ Module ModIO
                             Environment.NewLine & _
                             "アプリケーションを終了します。"
         Dim msgTitle As String = "復元の失敗"
-        ' Returns True when the file exists or restoration was attempted, and False when the user
-        ' declined or no backup was found.
+        ' Returns True when the file exists or restoration succeeded, and False when the user
+        ' declined, no backup was found or the copy failed.
         Return MdbExistent(filePath, fileName, msg, msgTitle)
     End Function
 
@@ -81,6 +81,11 @@ Module ModIO
                         File.Copy(strBackupPath, strCopyPath)
 
                     Catch ex As Exception
+                        Gslsn08.Win.Forms.MessageBoxCust.Show("「" & FileName & "」の復元に失敗しました。" & _
+                            Environment.NewLine & Environment.NewLine & ex.Message, _
+                            ErrorMsgTitle, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                        _AppError = True    ' 復元できない為、システムエラーフラグをON
+                        Return False
                     End Try
 
                     ' 復元の完成を伝える
@@ -165,7 +170,11 @@ Module ModIO
                 Loop
             Catch ex As Exception
                 ' A row that cannot be read ends the load. The rows read so far are returned
-                ' without AcceptChanges and without setting AppError.
+                ' without AcceptChanges and AppError is set.
+                Gslsn08.Win.Forms.MessageBoxCust.Show(FileName & "の読込に失敗しました。" & Environment.NewLine & _
+                    Environment.NewLine & ex.Message, _
+                    "CSV LoadError", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+                _AppError = True    ' 読込失敗の為、システムエラーフラグをON
                 Return dt
             Finally
                 tfp.Dispose()
