@@ -252,7 +252,7 @@ Partial Public Class ARptET_Sub_HRope_S1_3
 
                         'L型金具より線で取付までの長さ
                         _dtTse3Source.Rows(i)(j) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _
-                            _dtTsxh.Rows(i).Item("Tsh3")) & ")"
+                            _dtTsxh.Rows(j).Item("Tsh3")) & ")"
                 End Select
 
                 ' Offset and sag columns stop at N-1, so the last length column ends this pass.
