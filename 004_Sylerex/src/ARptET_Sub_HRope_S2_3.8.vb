@@ -348,7 +348,7 @@ Partial Public Class ARptET_Sub_HRope_S2_3
                                         '仰角
                                         _dtTse3Source.Rows(Bx).Item(Cx) =
                                             "(" &
-                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Bx).Item("Tsh3")) & ")"
+                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Cx).Item("Tsh3")) & ")"
 
                                     Case 20
                                         _dtTsd2Source.Rows(Bx).Item(Cx) =
@@ -366,7 +366,7 @@ Partial Public Class ARptET_Sub_HRope_S2_3
                                         '仰角
                                         _dtTse3Source.Rows(Bx).Item(Cx) =
                                             "(" &
-                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Bx).Item("Tsh3")) & ")"
+                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Cx).Item("Tsh3")) & ")"
 
                                         _dtTsd2Source.Rows(Bx).Item(Cx + 1) =
                                             String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Cx).Item("Tsx2"))
@@ -383,7 +383,7 @@ Partial Public Class ARptET_Sub_HRope_S2_3
                                         '仰角
                                         _dtTse3Source.Rows(Bx).Item(Cx + 1) =
                                             "(" &
-                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Bx).Item("Tsh3")) & ")"
+                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Cx).Item("Tsh3")) & ")"
 
                                     Case Else
 
@@ -402,7 +402,7 @@ Partial Public Class ARptET_Sub_HRope_S2_3
                                         '仰角
                                         _dtTse3Source.Rows(Bx).Item(Cx + 1) =
                                             "(" &
-                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Bx).Item("Tsh3")) & ")"
+                                                String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(Cx).Item("Tsh3")) & ")"
                                 End Select
                         End Select
                         ' The tension and sag tables have one column per Cx below N and no
