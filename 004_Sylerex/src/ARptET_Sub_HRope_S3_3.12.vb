@@ -245,37 +245,37 @@ Partial Public Class ARptET_Sub_HRope_S3_3
                                     _dtTsd2Source.Rows(para).Item(hnedan) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx2"))  'Sde(n)
                                     _dtTse2Source.Rows(para).Item(hnedan) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh2")) & ")"   'Sde(n)
                                     _dtTsd3Source.Rows(para).Item(hnedan) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx3"))  'Sde(n-1)
-                                    _dtTse3Source.Rows(para).Item(hnedan) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(para).Item("Tsh3")) & ")"   'Sde(n-1)
+                                    _dtTse3Source.Rows(para).Item(hnedan) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh3")) & ")"   'Sde(n-1)
                                 Case 20
                                     _dtTsd2Source.Rows(para).Item(hnedan) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx2"))  'Sde(n)
                                     _dtTse2Source.Rows(para).Item(hnedan) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh2")) & ")"   'Sde(n)
                                     _dtTsd3Source.Rows(para).Item(hnedan) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx3"))  'Sde(n-1)
-                                    _dtTse3Source.Rows(para).Item(hnedan) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(para).Item("Tsh3")) & ")"   'Sde(n-1)
+                                    _dtTse3Source.Rows(para).Item(hnedan) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh3")) & ")"   'Sde(n-1)
 
                                     _dtTsd2Source.Rows(para).Item(hnedan + 1) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx2"))  'Sde(n)
                                     _dtTse2Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh2")) & ")"   'Sde(n)
                                     _dtTsd3Source.Rows(para).Item(hnedan + 1) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx3"))  'Sde(n-1)
-                                    _dtTse3Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(para).Item("Tsh3")) & ")"   'Sde(n-1)
+                                    _dtTse3Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh3")) & ")"   'Sde(n-1)
                                 Case 21 To 39
                                     _dtTsd2Source.Rows(para).Item(hnedan + 1) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx2"))  'Sde(n)
                                     _dtTse2Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh2")) & ")"   'Sde(n)
                                     _dtTsd3Source.Rows(para).Item(hnedan + 1) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx3"))  'Sde(n-1)
-                                    _dtTse3Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(para).Item("Tsh3")) & ")"   'Sde(n-1)
+                                    _dtTse3Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh3")) & ")"   'Sde(n-1)
                                 Case 40
                                     _dtTsd2Source.Rows(para).Item(hnedan + 1) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx2"))  'Sde(n)
                                     _dtTse2Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh2")) & ")"   'Sde(n)
                                     _dtTsd3Source.Rows(para).Item(hnedan + 1) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx3"))  'Sde(n-1)
-                                    _dtTse3Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(para).Item("Tsh3")) & ")"   'Sde(n-1)
+                                    _dtTse3Source.Rows(para).Item(hnedan + 1) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh3")) & ")"   'Sde(n-1)
 
                                     _dtTsd2Source.Rows(para).Item(hnedan + 2) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx2"))  'Sde(n)
                                     _dtTse2Source.Rows(para).Item(hnedan + 2) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh2")) & ")"   'Sde(n)
                                     _dtTsd3Source.Rows(para).Item(hnedan + 2) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx3"))  'Sde(n-1)
-                                    _dtTse3Source.Rows(para).Item(hnedan + 2) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(para).Item("Tsh3")) & ")"   'Sde(n-1)
+                                    _dtTse3Source.Rows(para).Item(hnedan + 2) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh3")) & ")"   'Sde(n-1)
                                 Case Else
                                     _dtTsd2Source.Rows(para).Item(hnedan + 2) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx2"))  'Sde(n)
                                     _dtTse2Source.Rows(para).Item(hnedan + 2) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh2")) & ")"   'Sde(n)
                                     _dtTsd3Source.Rows(para).Item(hnedan + 2) = String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsx3"))  'Sde(n-1)
-                                    _dtTse3Source.Rows(para).Item(hnedan + 2) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(para).Item("Tsh3")) & ")"   'Sde(n-1)
+                                    _dtTse3Source.Rows(para).Item(hnedan + 2) = "(" & String.Format(ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(hnedan).Item("Tsh3")) & ")"   'Sde(n-1)
                             End Select
                         End If
 
