@@ -276,7 +276,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh2")) & ")"
                                         _dtTsd3Source.Rows(j)(i) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx3"))
                                         _dtTse3Source.Rows(j)(i) = "(" & _
-                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(j)("Tsh3")) & ")"
+                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh3")) & ")"
                                         _dtTsd4Source.Rows(j)(i) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx4"))
                                         _dtTse4Source.Rows(j)(i) = "(" & _
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh4")) & ")"
@@ -286,7 +286,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh2")) & ")"
                                         _dtTsd3Source.Rows(j)(i) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx3"))
                                         _dtTse3Source.Rows(j)(i) = "(" & _
-                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(j)("Tsh3")) & ")"
+                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh3")) & ")"
                                         _dtTsd4Source.Rows(j)(i) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx4"))
                                         _dtTse4Source.Rows(j)(i) = "(" & _
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh4")) & ")"
@@ -295,7 +295,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh2")) & ")"
                                         _dtTsd3Source.Rows(j)(i + 1) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx3"))
                                         _dtTse3Source.Rows(j)(i + 1) = "(" & _
-                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(j)("Tsh3")) & ")"
+                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh3")) & ")"
                                         _dtTsd4Source.Rows(j)(i + 1) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx4"))
                                         _dtTse4Source.Rows(j)(i + 1) = "(" & _
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh4")) & ")"
@@ -305,7 +305,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh2")) & ")"
                                         _dtTsd3Source.Rows(j)(i + 1) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx3"))
                                         _dtTse3Source.Rows(j)(i + 1) = "(" & _
-                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(j)("Tsh3")) & ")"
+                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh3")) & ")"
                                         _dtTsd4Source.Rows(j)(i + 1) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx4"))
                                         _dtTse4Source.Rows(j)(i + 1) = "(" & _
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh4")) & ")"
@@ -315,7 +315,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh2")) & ")"
                                         _dtTsd3Source.Rows(j)(i + 1) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx3"))
                                         _dtTse3Source.Rows(j)(i + 1) = "(" & _
-                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(j)("Tsh3")) & ")"
+                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh3")) & ")"
                                         _dtTsd4Source.Rows(j)(i + 1) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx4"))
                                         _dtTse4Source.Rows(j)(i + 1) = "(" & _
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh4")) & ")"
@@ -324,7 +324,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh2")) & ")"
                                         _dtTsd3Source.Rows(j)(i + 2) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx3"))
                                         _dtTse3Source.Rows(j)(i + 2) = "(" & _
-                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(j)("Tsh3")) & ")"
+                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh3")) & ")"
                                         _dtTsd4Source.Rows(j)(i + 2) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx4"))
                                         _dtTse4Source.Rows(j)(i + 2) = "(" & _
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh4")) & ")"
@@ -334,7 +334,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh2")) & ")"
                                         _dtTsd3Source.Rows(j)(i + 2) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx3"))
                                         _dtTse3Source.Rows(j)(i + 2) = "(" & _
-                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(j)("Tsh3")) & ")"
+                                        String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh3")) & ")"
                                         _dtTsd4Source.Rows(j)(i + 2) = String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsx4"))
                                         _dtTse4Source.Rows(j)(i + 2) = "(" & _
                                         String.Format(Cls.ClsMy.MyIIF(_printTani, "{0:0.00}", "{0:0}"), _dtTsxh.Rows(i)("Tsh4")) & ")"
