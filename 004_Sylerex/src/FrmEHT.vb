@@ -131,6 +131,10 @@ Public Class FrmEHT
             ' ShowDialog does not dispose the form, so Finally disposes it whatever the outcome.
             frm.ShowDialog(Me)
         Catch ex As Exception
+            Gslsn08.Win.Forms.MessageBoxCust.Show(ex.Message, _
+                                          "エラー", _
+                                          MessageBoxButtons.OK, _
+                                          MessageBoxIcon.Error)
         Finally
             frm.Dispose()
         End Try
@@ -378,23 +382,23 @@ Public Class FrmEHT
                 ' Keeps the span row that is current and moves only to the rope's column. Row 0 is
                 ' used when no cell is current.
                 dgvSylerexTyoryoku.CurrentCell = dgvSylerexTyoryoku(dgvSylerexTyoryoku.Columns("Toh0").Index, _
-                                                    MyIIF(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
+                                                    If(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
                                                     dgvSylerexTyoryoku.CurrentRow.Index))
             ElseIf e.RowIndex = 1 Then
                 dgvSylerexTyoryoku.CurrentCell = dgvSylerexTyoryoku(dgvSylerexTyoryoku.Columns("Toh1").Index, _
-                                                    MyIIF(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
+                                                    If(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
                                                     dgvSylerexTyoryoku.CurrentRow.Index))
             ElseIf e.RowIndex = 2 Then
                 dgvSylerexTyoryoku.CurrentCell = dgvSylerexTyoryoku(dgvSylerexTyoryoku.Columns("Toh2").Index, _
-                                                    MyIIF(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
+                                                    If(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
                                                     dgvSylerexTyoryoku.CurrentRow.Index))
             ElseIf e.RowIndex = 3 Then
                 dgvSylerexTyoryoku.CurrentCell = dgvSylerexTyoryoku(dgvSylerexTyoryoku.Columns("Toh3").Index, _
-                                                    MyIIF(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
+                                                    If(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
                                                     dgvSylerexTyoryoku.CurrentRow.Index))
             ElseIf e.RowIndex = 4 Then
                 dgvSylerexTyoryoku.CurrentCell = dgvSylerexTyoryoku(dgvSylerexTyoryoku.Columns("Toh4").Index, _
-                                                    MyIIF(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
+                                                    If(dgvSylerexTyoryoku.CurrentCell Is Nothing, 0, _
                                                     dgvSylerexTyoryoku.CurrentRow.Index))
             End If
         End If
