@@ -703,24 +703,24 @@ Public Class FrmESPT
                 ' current tower row.
                 If e.RowIndex = 0 Then
 
-                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Te").Index, Cls.ClsMy.MyIIF(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
+                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Te").Index, If(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
 
                 ElseIf e.RowIndex = 1 Then
 
-                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts1").Index, Cls.ClsMy.MyIIF(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
+                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts1").Index, If(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
 
 
                 ElseIf e.RowIndex = 2 Then
-                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts2").Index, Cls.ClsMy.MyIIF(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
+                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts2").Index, If(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
 
 
                 ElseIf e.RowIndex = 3 Then
 
-                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts3").Index, Cls.ClsMy.MyIIF(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
+                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts3").Index, If(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
 
                 ElseIf e.RowIndex = 4 Then
 
-                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts4").Index, Cls.ClsMy.MyIIF(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
+                    dgvSylerexShijiTyoryoku.CurrentCell = dgvSylerexShijiTyoryoku(dgvSylerexShijiTyoryoku.Columns("Ts4").Index, If(dgvSylerexShijiTyoryoku.CurrentCell Is Nothing, 0, dgvSylerexShijiTyoryoku.CurrentRow.Index))
 
 
                 End If
@@ -772,6 +772,11 @@ Public Class FrmESPT
             frmKS.ShowDialog(Me)
 
         Catch ex As Exception
+            MessageBoxCust.Show(
+                ex.Message,
+                "エラー",
+                MessageBoxButtons.OK,
+                MessageBoxIcon.Error)
 
         Finally
             frmKS.Dispose()
@@ -790,6 +795,11 @@ Public Class FrmESPT
             frmReport.ShowDialog(Me)
 
         Catch ex As Exception
+            MessageBoxCust.Show(
+                "印刷に失敗しました。" & Environment.NewLine & ex.Message,
+                "印刷",
+                MessageBoxButtons.OK,
+                MessageBoxIcon.Error)
 
         Finally
             frmReport.Dispose()
