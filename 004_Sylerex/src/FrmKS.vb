@@ -189,8 +189,8 @@ Public Class FrmKS
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub btnKentou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKentou.Click
-        ' If ShowDialog throws, the exception is caught and discarded. The check is then not
-        ' marked, and the print button is left as it was.
+        ' If ShowDialog throws, the exception is caught and shown in a message. The check is then
+        ' not marked, and the print button is left as it was.
         If rdo1.Checked Then            '①延線時の鉄塔腕金に加わる垂直荷重の検討
             Using dlgEtusk As New FrmK_ETUSK
                 Try
@@ -199,6 +199,7 @@ Public Class FrmKS
                     Call KentouJyoutai(0, True)
                     btnKentouIchiranPrint.Enabled = True
                 Catch ex As Exception
+                    MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
 
                 End Try
@@ -220,6 +221,7 @@ Public Class FrmKS
                         End If
                     End If
                 Catch ex As Exception
+                    MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
 
                 End Try
@@ -231,6 +233,7 @@ Public Class FrmKS
                     Call KentouJyoutai(2, True)
                     btnKentouIchiranPrint.Enabled = True
                 Catch ex As Exception
+                    MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
 
                 End Try
@@ -242,6 +245,7 @@ Public Class FrmKS
                     Call KentouJyoutai(3, True)
                     btnKentouIchiranPrint.Enabled = True
                 Catch ex As Exception
+                    MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
 
                 End Try
@@ -261,6 +265,7 @@ Public Class FrmKS
                     Call KentouJyoutai(4, True)
                     btnKentouIchiranPrint.Enabled = True
                 Catch ex As Exception
+                    MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
 
                 End Try
@@ -340,6 +345,7 @@ Public Class FrmKS
         lblSelect2.ForeColor = Color.Black
         lblSelect3.ForeColor = Color.Black
         lblSelect4.ForeColor = Color.Black
+        lblSelect5.ForeColor = Color.Black
         ' The loop clears every flag whatever the array length.
         For i As Integer = 0 To _kentouEnd.Length - 1
             _kentouEnd(i) = False
@@ -438,6 +444,7 @@ Public Class FrmKS
             Try
                 frmRep.ShowDialog(Me)
             Catch ex As Exception
+                MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
             End Try
         End Using
