@@ -350,6 +350,11 @@ Public Class FrmK_ECYK
         Try
             report.ShowDialog(Me)
         Catch ex As Exception
+            Gslsn08.Win.Forms.MessageBoxCust.Show( _
+                "印刷に失敗しました。" & Environment.NewLine & ex.Message, _
+                "印刷", _
+                MessageBoxButtons.OK, _
+                MessageBoxIcon.Error)
         Finally
             ' Runs in Finally, so the report form is released however ShowDialog ends.
             report.Dispose()
