@@ -426,6 +426,7 @@ Public Class FrmK_EKDRT
             Try
                 report.ShowDialog(Me)
             Catch ex As Exception
+                Gslsn08.Win.Forms.MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
         End Using
