@@ -251,6 +251,11 @@ Public Class FrmK_EKKKSK
         Try
             aaa.ShowDialog(Me)
         Catch ex As Exception
+            Gslsn08.Win.Forms.MessageBoxCust.Show _
+                ("印刷に失敗しました。" & Environment.NewLine & ex.Message, _
+                 "印刷", _
+                 MessageBoxButtons.OK, _
+                 MessageBoxIcon.Error)
             Exit Sub
         Finally
             ' A form shown with ShowDialog is not disposed when it closes, so it is released here.
