@@ -308,6 +308,7 @@ Public Class FrmK_ETUSK
       FrmReport.ShowDialog(Me)
 
     Catch ex As Exception
+      Gslsn08.Win.Forms.MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
     Finally
       ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
