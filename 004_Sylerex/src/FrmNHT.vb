@@ -648,14 +648,14 @@ Public Class FrmNHT
         End If
 
         ' Both unit tables are complete from here on, so the next screen can read either. An
-        ' exception from the next screen is caught and dropped, and the form is disposed either
-        ' way.
+        ' exception from the next screen is caught and shown in a message, and the form is
+        ' disposed either way.
         Dim frm As New FrmEHT
         Try
             frm.ShowDialog(Me)
 
         Catch ex As Exception
-
+            MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             frm.Dispose()
         End Try
