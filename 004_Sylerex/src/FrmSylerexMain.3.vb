@@ -247,6 +247,10 @@ Partial Public Class FrmSylerexMain
         MakeControlAry()
         ' 初期設定処理
         Setting()
+        If _flagClose Then
+            _flagLoad = False
+            Exit Sub
+        End If
         ' dgv01の設定
         SettingDgv01()
 
@@ -309,6 +313,7 @@ Partial Public Class FrmSylerexMain
                                                   , "ワイヤ・ロープの読み込みエラー" _
                                                   , System.Windows.Forms.MessageBoxButtons.OK _
                                                   , System.Windows.Forms.MessageBoxIcon.Information)
+            _flagClose = True
             Me.Close()
             Exit Sub
         End If
@@ -319,6 +324,7 @@ Partial Public Class FrmSylerexMain
                                                   , "電力線の読み込みエラー" _
                                                   , System.Windows.Forms.MessageBoxButtons.OK _
                                                   , System.Windows.Forms.MessageBoxIcon.Error)
+            _flagClose = True
             Me.Close()
             Exit Sub
         End If
