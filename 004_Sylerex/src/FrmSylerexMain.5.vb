@@ -150,8 +150,8 @@ Partial Public Class FrmSylerexMain
 
             '[設計条件1]　[区間内最高導体温度における各支持点高低差を求めるための設計条件]
             Dim i As Integer
-            ' Iterates over the current table's rows and reads the saved table at the same index.
-            For i = 0 To _dtSylerex.Rows.Count - 1
+            ' Iterates over the rows present in both tables and reads the saved table at the same index.
+            For i = 0 To Math.Min(_dtSylerex.Rows.Count, data.S01DtSylerexData.Rows.Count) - 1
                 '入力されていたかどうかを判断する 何も書かれていなかったら書き込まない
                 '[c]が0以外で空白部以外であることをチェック
                 If String.IsNullOrEmpty(data.S01DtSylerexData.Rows(i).Item("c").ToString()) = False AndAlso _
