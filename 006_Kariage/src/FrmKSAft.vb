@@ -421,6 +421,7 @@ Public Class FrmKSAft
             Catch ex As Exception
                 ' 通常呼び出しの制限を解除
                 Me.Visible = True
+                MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Finally
                 ' Forms shown with ShowDialog are not disposed on close, so they are disposed
@@ -453,6 +454,7 @@ Public Class FrmKSAft
             Catch ex As Exception
                 ' 通常呼び出しの制限を解除
                 Me.Visible = True
+                MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Finally
                 kariageK.Dispose()
@@ -547,9 +549,11 @@ Public Class FrmKSAft
         Dim rpt As New FrmReport()
 
         Try
-            ' Exceptions from the report dialog are swallowed. The dialog is always disposed.
+            ' Exceptions from the report dialog are shown to the user. The dialog is always disposed.
             rpt.ShowDialog(Me)
         Catch ex As Exception
+
+            MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
             rpt.Dispose()
