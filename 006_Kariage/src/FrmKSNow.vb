@@ -303,6 +303,7 @@ Public Class FrmKSNow
                 ' An exception leaves the completion state unchanged and makes this form visible
                 ' again.
                 Me.Visible = True
+                MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 fKtu.Dispose()
             End Try
@@ -326,6 +327,7 @@ Public Class FrmKSNow
                 End If
             Catch ex As Exception
                 Me.Visible = True
+                MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 fKkD.Dispose()
             End Try
@@ -339,6 +341,7 @@ Public Class FrmKSNow
 
             Catch ex As Exception
                 Me.Visible = True
+                MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 fKkYk.Dispose()
             End Try
@@ -351,6 +354,7 @@ Public Class FrmKSNow
                 btnKentouIchiranPrint.Enabled = True
             Catch ex As Exception
                 Me.Visible = True
+                MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
                 fKkKksk.Dispose()
             End Try
@@ -416,6 +420,8 @@ Public Class FrmKSNow
         Try
             frm.ShowDialog(Me)
         Catch ex As Exception
+            MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", _
+                                MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The report form is disposed whether or not showing it threw.
             frm.Dispose()
