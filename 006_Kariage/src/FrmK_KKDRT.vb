@@ -150,7 +150,11 @@ Public Class FrmK_KKDRT
             Call Report.ShowDialog(Me)
 
         Catch ex As Exception
-
+            Gslsn08.Win.Forms.MessageBoxCust.Show( _
+                "印刷に失敗しました。" & Environment.NewLine & ex.Message, _
+                "印刷", _
+                System.Windows.Forms.MessageBoxButtons.OK, _
+                System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             ' A form shown with ShowDialog is not disposed when closed, so it is disposed here.
             Report.Dispose()
@@ -221,8 +225,8 @@ Public Class FrmK_KKDRT
         _dtKKDRT_Si = _dtKKDRT_Cgs.Copy()
 
         Dim intI As Integer
-        ' Only rows 1 through Count-2 are converted to kN, so the first and last rows keep their
-        ' kgf values in the SI table. With fewer than three rows nothing is converted.
+        ' Only rows 1 through Count-2 are converted to kN: the first and last rows are the (D) and
+        ' (E) label rows, which hold no V, H or G.
         For intI = 1 To _dtKKDRT_Si.Rows.Count - 2
             _dtKKDRT_Si.Rows(intI)("V") = Cls.ClsMy.TaniTrans(Convert.ToDecimal(_dtKKDRT_Si.Rows(intI)("V")), Cls.ClsMy.TaniTrans_Type.KtoK)
             _dtKKDRT_Si.Rows(intI)("H") = Cls.ClsMy.TaniTrans(Convert.ToDecimal(_dtKKDRT_Si.Rows(intI)("H")), Cls.ClsMy.TaniTrans_Type.KtoK)
