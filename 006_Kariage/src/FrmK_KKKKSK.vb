@@ -231,6 +231,7 @@ Public Class FrmK_KKKKSK
         Try
             ist.ShowDialog(Me)                  '帳票用フォームをモーダルで起動
         Catch ex As Exception
+            MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' A form shown with ShowDialog is not disposed on close, so it is disposed here.
             ist.Dispose()                       '帳票用フォーム、リソースの解放
