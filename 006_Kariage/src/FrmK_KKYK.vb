@@ -166,7 +166,10 @@ Public Class FrmK_KKYK
         Try
             ReportFrm.ShowDialog(Me)
         Catch ex As Exception
-
+            Gslsn08.Win.Forms.MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, _
+                                                  "印刷", _
+                                                  MessageBoxButtons.OK, _
+                                                  MessageBoxIcon.Error)
         Finally
             ' Disposing in Finally releases the report form even if ShowDialog throws.
             ReportFrm.Dispose()
