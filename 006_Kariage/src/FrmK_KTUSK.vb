@@ -270,6 +270,8 @@ Public Class FrmK_KTUSK
         Try
             FRmFr.ShowDialog(Me)
         Catch ex As Exception
+            Gslsn08.Win.Forms.MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", _
+                                                  MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' A form shown with ShowDialog is not disposed on close, so it is disposed here.
             FRmFr.Dispose()
