@@ -165,7 +165,9 @@ Partial Public Class FrmKariageMain
                 Me.Cursor = Cursors.AppStarting
                 ' The dialog overload reports Cancel, OK or Err. Cancel returns without any
                 ' message and leaves the form title unchanged.
-                Select Case ClsFIO.SaveToBinaryFile(data, sfd)
+                Dim result As FileSOResult = ClsFIO.SaveToBinaryFile(data, sfd)
+                Me.Cursor = Cursors.Default
+                Select Case result
                     Case FileSOResult.Cancel
                         Exit Sub
                     Case FileSOResult.OK
