@@ -318,7 +318,7 @@ Partial Public Class ClsCalc
 
         '鉄塔荷重水平成分(dtHh)
         '1分目は上向き角を利用
-        dtHh.Rows(i).Item(j) = Hh1 * Sin(BetaT3 / 2) + Hh2 * Sin(BetaT3 / 2)
+        dtHh.Rows(i).Item(j) = jikanNum * (Hh1 * Sin(BetaT3 / 2) + Hh2 * Sin(BetaT3 / 2))
         '鉄塔荷重角度(dtIh)
         dtIh.Rows(i).Item(j) = Atan(Convert.ToDecimal(dtHh.Rows(i).Item(j)) / Convert.ToDecimal(dtVh.Rows(i).Item(j))) * 180 / PI
         '帳票用
