@@ -112,6 +112,30 @@ Public Class ClsTests
         Assert.Equal(2091.99D, ts.Rows(3)("Ts2"))
     End Sub
 
+    ''' <summary>
+    ''' Two wires pulled together (2条) on the example line: at tower 14 (15°30′) the pulling rope
+    ''' passes with tensions 2243.22 and 2265.26, and each wire pulls sin 7.75° of both: H2 =
+    ''' 2·4508.48·0.13485 = 1215.95 beside V2 = 1510.41, so G2 = 1939.04 and the sheave swings by
+    ''' atan(H2/V2) = 38.84°.
+    ''' </summary>
+    <Fact>
+    Public Sub TwoWiresPulledTogetherDoubleTheSheaveLoads()
+        Dim tie As String() = Nothing, swing As String() = Nothing
+        Using s As New Screens()
+            s.FillConditions()
+            Find(Of ComboBox)(s.Main, "cmbDoujiSylerexJyousuu").SelectedIndex = 1
+            s.ToKS(Sub(f)
+                       Screens.Check(f, 2)
+                       Screens.Check(f, 3)
+                   End Sub)
+            s.At(Of Sylerex.FrmK_EKDRT)(Sub(f) tie = {"V2", "H2", "G2"}.Select(Function(c) Screens.Cell(f, "dgvDRopeTension", c, 3)).ToArray())
+            s.At(Of Sylerex.FrmK_EKYK)(Sub(f) swing = {"H2", "I2"}.Select(Function(c) Screens.Cell(f, "dgvKinsyaYHureKaku", c, 3)).ToArray())
+            Find(Of Button)(s.Main, "btnCalc").PerformClick()
+        End Using
+        Assert.Equal({"1510.41", "1215.95", "1939.04"}, tie)
+        Assert.Equal({"1215.95", "38.84"}, swing)
+    End Sub
+
     Private Shared Function Row(ByVal dt As DataTable, ByVal kind As String, ByVal size As Decimal) As DataRow
         Dim sizeColumn = If(dt.Columns.Contains("サイズ"), "サイズ", "径")
         Return dt.Rows.Cast(Of DataRow)().First(Function(r) r("種別").ToString = kind AndAlso Convert.ToDecimal(r(sizeColumn)) = size)
