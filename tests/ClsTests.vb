@@ -136,6 +136,25 @@ Public Class ClsTests
         Assert.Equal({"1215.95", "38.84"}, swing)
     End Sub
 
+    ''' <summary>With every power line deleted, 全クリア still clears the inputs after the empty power-line list.</summary>
+    <Fact>
+    Public Sub ClearingAllWithNoPowerLines()
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & ClsDB.PowerLineMdbPath),
+              cmd As New Mono.Data.Sqlite.SqliteCommand("DELETE FROM PowerLineData", cn)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim frm As New Kariage.FrmKariageMain(KariageScreens.LINE_CODE, KariageScreens.LINE_NAME)
+        frm.Show()
+        Dim weight = Find(Of TextBox)(frm, "txtKinsyaWeight")
+        weight.Text = "100"
+        Using New Modal(DialogResult.Yes)
+            MenuItem(frm, "tspAllClear").PerformClick()
+        End Using
+        Assert.Equal("", weight.Text)
+        KariageScreens.CloseMain(frm)
+    End Sub
+
     Private Shared Function Row(ByVal dt As DataTable, ByVal kind As String, ByVal size As Decimal) As DataRow
         Dim sizeColumn = If(dt.Columns.Contains("サイズ"), "サイズ", "径")
         Return dt.Rows.Cast(Of DataRow)().First(Function(r) r("種別").ToString = kind AndAlso Convert.ToDecimal(r(sizeColumn)) = size)
