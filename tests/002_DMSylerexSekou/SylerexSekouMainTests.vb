@@ -65,6 +65,43 @@ Public Class SylerexSekouMainTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Presses keys on the focused control as the keyboard does. Mono's SendKeys finds no active
+    ''' window under Xvfb, so the same key events go to the form through XplatUI.SendInput.
+    ''' </summary>
+    Private Shared Sub Press(ByVal form As Form, ByVal keys As String)
+        Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static
+        GetType(SendKeys).GetMethod("Parse", flags).Invoke(Nothing, {keys})
+        Dim queue = DirectCast(GetType(SendKeys).GetField("keys", flags).GetValue(Nothing), Collections.Queue)
+        GetType(SendKeys).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SendInput", flags).Invoke(Nothing, {form.Handle, queue})
+        queue.Clear()
+    End Sub
+
+    ''' <summary>Shift+Tab in a cell being typed into keeps the value and goes back one editable cell.</summary>
+    <Fact>
+    Public Sub ShiftTabGoesBackACell()
+        FrmSylerexMain.TettouCountNew = 2
+        Using modal As New Modal(), f As New FrmSylerexMain(True, "test", "")
+            modal.When(Of FrmSylerexMain)(Sub(m)
+                                              m.dgvTettou.Focus()
+                                              m.dgvTettou.CurrentCell = m.dgvTettou.Item("L2(ｍ)", 0)
+                                              Dim keys As New Queue(Of String)({"5", "+{TAB}"})
+                                              Dim wait As New Timer With {.Interval = 100, .Enabled = True}
+                                              AddHandler wait.Tick, Sub()
+                                                                        If keys.Count > 0 Then
+                                                                            Press(m, keys.Dequeue())
+                                                                        Else
+                                                                            wait.Dispose()
+                                                                            m.Hide()
+                                                                        End If
+                                                                    End Sub
+                                          End Sub)
+            f.ShowDialog()
+            Assert.Equal("L1(ｍ)", f.dgvTettou.CurrentCell.OwningColumn.Name)
+            Assert.Equal("5.0", f.dgvTettou.Item("L2(ｍ)", 0).Value.ToString())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TowersAreAddedInsertedAndDeletedBetweenTwoAnd58()
         Using modal As New Modal(DialogResult.Yes), f = NewLine(2)
