@@ -89,4 +89,33 @@ Public Class ARptETTests
         Assert.Equal(27, texts("txtJyoutaiNo").Count())
         Assert.Equal(" 2200", texts("txtT2Tsd01").First())
     End Sub
+
+    ''' <summary>
+    ''' 3 and 4 ropes over one, two and three bands of columns (S1_3, S2_3, S3_3, S2_4, S3_4): in every
+    ''' state the third rope's bracketed length under the first span is that span's Tsh3.
+    ''' </summary>
+    <Theory>
+    <InlineData(0, 3)>
+    <InlineData(25, 3)>
+    <InlineData(45, 3)>
+    <InlineData(25, 4)>
+    <InlineData(45, 4)>
+    Public Sub TheThirdRopesLengthsShowTheirOwnSpanInEveryState(ByVal towers As Integer, ByVal ropes As Integer)
+        Dim texts As ILookup(Of String, String)
+        Dim tsh3 As String
+        Using s As New Screens(Sub() If towers > 0 Then CheckReportsTests.AddLine(towers))
+            s.FillConditions()
+            Find(Of ComboBox)(s.Main, "cmbSylerexHouhou").SelectedIndex = ropes - 1
+            For k = 2 To ropes
+                Find(Of ComboBox)(s.Main, "cmbTsuke" & k & "WD").SelectedIndex = 1
+                Screens.Choose(Find(Of ComboBox)(s.Main, "cmbTsuke" & k & "Select"), "ACSR 160")
+                Find(Of ComboBox)(s.Main, "cmbTsuke" & k & "Arm").SelectedIndex = 2
+            Next
+            ' three or four lines leave the pulling rope less than 0.50: 0.10 is asked, so that 印刷 stays enabled
+            Find(Of TextBox)(s.Main, "txtSylerexWireAnzenRitsu").Text = "0.10"
+            texts = Print(s)
+            tsh3 = String.Format("{0,7}", "(" & String.Format("{0:0}", ClsCalc.DtTsxh(False).Rows(0)("Tsh3")) & ")")
+        End Using
+        Assert.Equal(Enumerable.Repeat(tsh3, texts("txtJyoutaiNo").Count()), texts("txtT3Tse01"))
+    End Sub
 End Class
