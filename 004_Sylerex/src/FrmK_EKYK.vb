@@ -309,6 +309,10 @@ Public Class FrmK_EKYK
             frmRpt.ShowDialog(Me)
 
         Catch ex As Exception
+            Gslsn08.Win.Forms.MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, _
+                                                  "印刷", _
+                                                  MessageBoxButtons.OK, _
+                                                  MessageBoxIcon.Error)
         Finally
             ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
             frmRpt.Dispose()
