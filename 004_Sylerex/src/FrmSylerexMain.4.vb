@@ -527,7 +527,7 @@ Partial Public Class FrmSylerexMain
                     AndAlso DlgS02Zu.IstDlgS02Zu.IsDisposed = False Then DlgS02Zu.IstDlgS02Zu.Close()
                 dlg.ShowDialog(Me)
             Catch ex As Exception
-
+                MessageBoxCust.Show(ex.Message, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End Using
 
