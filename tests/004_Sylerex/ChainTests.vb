@@ -140,6 +140,7 @@ Public Class ChainTests
         Assert.StartsWith("SFw = " & factor.ToString("0.00") & " ≧ 4.00", verdict)
     End Sub
 
+    ''' <summary>Saved work opens again, also once tower 18 has been added to the line.</summary>
     <Fact>
     Public Sub SavedWorkOpensAgainInTheConditions()
         Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "延線保存.ens")
@@ -159,6 +160,23 @@ Public Class ChainTests
             Assert.Equal("電力線", Find(Of ComboBox)(s.Main, "cmbTsuke1WD").Text)
             Assert.Contains("ACSR 160", Find(Of ComboBox)(s.Main, "cmbTsuke1Select").Text)
             Assert.Equal("1.015", Find(Of TextBox)(s.Main, "txtKinsyaTeikouPL").Text)
+            Assert.Equal("読み込み完了: 線路情報の読み込みが完了しました。", s.Modal.Messages.Last())
+        End Using
+        Using s As New Screens(Sub()
+                                   Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & ClsDB.SylerexSekouMdbPath)
+                                       cn.Open()
+                                       Using cmd As New Mono.Data.Sqlite.SqliteCommand(
+                                           "UPDATE SylerexSekou SET No = 8, NoToNo = '18～(E)' WHERE No = 7; " &
+                                           "INSERT INTO SylerexSekou (No, TettouNo, L1, L2, L3, Shita1, Shita2, NoToNo, H, S, a, b, ControlCode) " &
+                                           "SELECT 7, '18', L1, L2, L3, Shita1, Shita2, '17～18', H, S, a, b, ControlCode FROM SylerexSekou WHERE No = 6", cn)
+                                           cmd.ExecuteNonQuery()
+                                       End Using
+                                   End Using
+                               End Sub)
+            s.File(path)
+            Find(Of Button)(s.Main, "btnFileOpen").PerformClick()
+            Assert.Equal(8, Find(Of DataGridView)(s.Main, "dgvSekkei01").RowCount)
+            Assert.Equal("20.0", Find(Of DataGridView)(s.Main, "dgvSekkei01")("c", 2).FormattedValue)
             Assert.Equal("読み込み完了: 線路情報の読み込みが完了しました。", s.Modal.Messages.Last())
         End Using
     End Sub

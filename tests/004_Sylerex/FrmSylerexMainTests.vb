@@ -17,6 +17,22 @@ Public Class FrmSylerexMainTests
         End Using
     End Sub
 
+    ''' <summary>With no power line in the master the conditions say so and close, without asking to quit.</summary>
+    <Fact>
+    Public Sub AnEmptyPowerLineMasterClosesTheConditions()
+        Databases.Restore()
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Cls.ClsDB.PowerLineMdbPath)
+            cn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand("DELETE FROM PowerLineData", cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Using modal As New Modal(DialogResult.OK, DialogResult.No), main = Screens.OpenMain()
+            Assert.Equal({"電力線の読み込みエラー"}, modal.Messages.Select(Function(m) m.Split(":"c)(0)))
+            Assert.False(main.Visible)
+        End Using
+    End Sub
+
     ''' <summary>c runs from δ + 0.1 to 1000.0 and δ from 0.1 to c − 0.1, with one decimal kept.</summary>
     <Fact>
     Public Sub ObstacleHeightAndVariationKeepTheirRanges()
