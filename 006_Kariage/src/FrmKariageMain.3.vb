@@ -446,7 +446,7 @@ Partial Public Class FrmKariageMain
             Try
                 frmValidPrint.ShowDialog(Me)
             Catch ex As Exception
-
+                MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End Using
     End Sub
