@@ -108,6 +108,7 @@ Public Class FrmKariageMainTests
         Using modal As New Modal(DialogResult.OK, DialogResult.Yes, DialogResult.Yes, DialogResult.OK, DialogResult.No)
             modal.When(Of Form)(Sub(f) AnswerFile(f, kar))
             Find(Of Button)(frm, "btnFileSave").PerformClick()
+            Assert.Equal(Cursors.Default, frm.Cursor)
             Find(Of Button)(frm, "btnChangeInput").PerformClick()
             MenuItem(frm, "tspAllClear").PerformClick()
             Assert.Equal("", Find(Of TextBox)(frm, "txtKansokuKeikanKinsenT").Text)
