@@ -127,7 +127,7 @@ Public Class DataGridView_Cust2
     ''' Runs after each row paints, so the number is drawn over the finished row header.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub DataGridView_Cust_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles MyBase.RowPostPaint
+    Private Sub DataGridView_Cust2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles MyBase.RowPostPaint
 
         Call RowNoView(e)
 

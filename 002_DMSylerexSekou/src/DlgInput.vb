@@ -40,7 +40,7 @@ Public Class DlgInput
     ''' <param name="sender">呼び出し元のオブジェクト</param>
     ''' <param name="e">イベント情報</param>
     ''' <remarks></remarks>
-    Private Sub DlgTettouDelete_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub DlgInput_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         'アイコンをPictureBoxに表示
         Dim b As New Bitmap(32, 32)
         Dim g As Graphics = Graphics.FromImage(b)

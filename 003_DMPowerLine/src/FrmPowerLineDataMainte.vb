@@ -129,7 +129,7 @@ Public Class FrmPowerLineDataMainte
     End Sub
     Private Sub btnCsvExprot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCsvExprot.Click
         '//更新するテーブルがあるか
-        Dim isUnchanged As Boolean = Check_dtLinerPlate()
+        Dim isUnchanged As Boolean = Check_dtPowerLineData()
         ' isUnchanged is True when no row is Added, Modified or Deleted.
         If isUnchanged = False Then
             Dim ret As DialogResult = MessageBoxCust.Show("更新してもよろしいですか？", "電力線のデータ更新", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
@@ -360,7 +360,7 @@ Public Class FrmPowerLineDataMainte
         ' InsertAt puts the new row before index cRow. The default 0 puts it at the top.
         tb.Rows.InsertAt(dtRow, cRow)
     End Sub
-    Private Sub dgvLinerPlateMainte_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvPowerLineData.DataError
+    Private Sub dgvPowerLineData_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvPowerLineData.DataError
         '//値の形式が違います　エラー
         '例外情報の取得
         If TypeOf e.Exception Is System.FormatException Then
@@ -372,7 +372,7 @@ Public Class FrmPowerLineDataMainte
             e.Cancel = False
         End If
     End Sub
-    Private Sub dgvLinerPlateMainte_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvPowerLineData.KeyDown
+    Private Sub dgvPowerLineData_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvPowerLineData.KeyDown
         '//DataGridView上においてKey_Delが押されたとき
         If e.KeyCode = Keys.Delete Then
             If dgvPowerLineData.SelectedRows.Count > 1 Then
@@ -390,9 +390,9 @@ Public Class FrmPowerLineDataMainte
     End Sub
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         '//終了処理
-        If Check_dtLinerPlate() Then
+        If Check_dtPowerLineData() Then
             Me.Close()
-        ElseIf Check_dtLinerPlate() = False Then
+        ElseIf Check_dtPowerLineData() = False Then
             '//もし更新していないものがあれば
             Dim ret As DialogResult = MessageBoxCust.Show("更新されていないレコードが存在しますが終了してもよろしいですか？", "終了処理", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If ret = DialogResult.Yes Then
@@ -403,7 +403,7 @@ Public Class FrmPowerLineDataMainte
     ''' <summary>
     ''' Returns True only when every row is Unchanged. An empty table also returns True.
     ''' </summary>
-    Private Function Check_dtLinerPlate() As Boolean
+    Private Function Check_dtPowerLineData() As Boolean
         For i As Integer = 0 To _dtPowerLineData.Rows.Count - 1
             '//編集用データのrowの状態を検査
             Dim dRowL As DataRow = _dtPowerLineData.Rows(i)

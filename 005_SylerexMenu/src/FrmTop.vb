@@ -47,7 +47,7 @@ Public Class FrmTop
 
 
     'フォームロード
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmTop_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Setting()
     End Sub
 
