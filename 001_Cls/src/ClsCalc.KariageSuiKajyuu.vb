@@ -73,7 +73,7 @@ Partial Public Class ClsCalc
         ' range never includes the rows zeroed above, and Tko inside it must be non-zero. With
         ' start 0 and direction "1", ss and ee stay 0, so only the first span is computed.
         For i = ss To ee
-            dtSTC.Rows(i)("d") = ClsMy.MyRound(dwt * Math.Pow(Convert.ToDecimal(Convert.ToDecimal(dtKariage.Rows(i)("S"))), 2) / 8 / Convert.ToDecimal(dtSTC.Rows(i)("Tko")), 2, False, "")
+            dtSTC.Rows(i)("d") = ClsMy.MyRound(dwt * Math.Pow(Convert.ToDecimal(dtKariage.Rows(i)("S")), 2) / 8 / Convert.ToDecimal(dtSTC.Rows(i)("Tko")), 2, False, "")
         Next i
     End Sub
     '―――――――――――――――――――――――――――――――――――――――――――

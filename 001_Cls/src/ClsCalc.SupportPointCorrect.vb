@@ -79,8 +79,8 @@ Partial Public Class ClsCalc
                         decL0_1 = Convert.ToDecimal(dtSylerex.Rows(0)("H"))
                         decL2_1 = Convert.ToDecimal(dtSylerex.Rows(dtSylerex.Rows.Count - 1)("H"))
                     End If
-                    dtTdhHoseiH.Rows(0)("TdhHoseiH") = CDec(decL0_1)
-                    dtTdhHoseiH.Rows(dtSylerex.Rows.Count - 1)("TdhHoseiH") = CDec(decL2_1)
+                    dtTdhHoseiH.Rows(0)("TdhHoseiH") = decL0_1
+                    dtTdhHoseiH.Rows(dtSylerex.Rows.Count - 1)("TdhHoseiH") = decL2_1
 
                 ElseIf drS03("支持点高低差条件").ToString = "1" Then
 

@@ -107,11 +107,11 @@ Partial Public Class ClsCalc
             sData(0, 0) = "・引きロープ発生安全率 (SFw)"
             ' Example: 20000 kgf over twMax = 5000 gives 4.00, shown as T = 20 tf. A twMax of 0
             ' throws a divide-by-zero.
-            dblCgs = ClsMy.MyRound(CDec(drn("切断荷重_CGS")) / CDec(twMax), 2, False, "")
+            dblCgs = ClsMy.MyRound(CDec(drn("切断荷重_CGS")) / twMax, 2, False, "")
             sData(0, 2) = "(" & drn("径").ToString & "[mm]ロープ 切断荷重 T)"
             sData(0, 3) = "T = " & (CDec(drn("切断荷重_CGS")) / 1000D).ToString & " [tf]"
             sData(0, 4) = dblCgs.ToString
-            sData(0, 5) = CDec(CDec(drn("切断荷重_CGS")) / 1000D).ToString & " (tf)"
+            sData(0, 5) = (CDec(drn("切断荷重_CGS")) / 1000D).ToString & " (tf)"
 
             '引き及びロープ側牽引ロープの安全率 SI
             sData(1, 0) = sData(0, 0)
@@ -124,7 +124,7 @@ Partial Public Class ClsCalc
 
         ElseIf dtS02.Rows(0)("ワイヤOR電力線の選択").ToString = "電力線" Then
             sData(0, 0) = "・引き電力線発生安全率 (SFw)"
-            dblCgs = ClsMy.MyRound(CDec(drn("張力_CGS")) / CDec(twMax), 2, False, "")
+            dblCgs = ClsMy.MyRound(CDec(drn("張力_CGS")) / twMax, 2, False, "")
             sData(0, 2) = "(" & drn("サイズ").ToString & "[mm²]電力線 切断荷重 T)"
             sData(0, 3) = "T = " & drn("張力_CGS").ToString & " [kgf]"
             sData(0, 4) = dblCgs.ToString

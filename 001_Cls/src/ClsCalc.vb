@@ -644,11 +644,11 @@ Partial Public Class ClsCalc
                     ElseIf cwFlag = True Then
                         ' Only three values are given here, so Tdh and Td1–Td4 stay DBNull
                         ' until CalcNeedTyoRyokuDist fills them.
-                        .Rows.Add(dtSylerex.Rows(i)("No～No").ToString, "ｶｳﾝﾀｳｪｲﾄ", ClsMy.MyRound(Convert.ToDecimal(tdh), 2, False, ""))
+                        .Rows.Add(dtSylerex.Rows(i)("No～No").ToString, "ｶｳﾝﾀｳｪｲﾄ", ClsMy.MyRound(tdh, 2, False, ""))
                     ElseIf cwFlag = False AndAlso halfhetaCw = True Then
-                        .Rows.Add(dtSylerex.Rows(i)("No～No").ToString, "付けﾛｰﾌﾟ", ClsMy.MyRound(Convert.ToDecimal(tdh), 2, False, ""))
+                        .Rows.Add(dtSylerex.Rows(i)("No～No").ToString, "付けﾛｰﾌﾟ", ClsMy.MyRound(tdh, 2, False, ""))
                     Else
-                        .Rows.Add(dtSylerex.Rows(i)("No～No").ToString, "引きﾛｰﾌﾟ", ClsMy.MyRound(Convert.ToDecimal(tdh), 2, False, ""))
+                        .Rows.Add(dtSylerex.Rows(i)("No～No").ToString, "引きﾛｰﾌﾟ", ClsMy.MyRound(tdh, 2, False, ""))
                     End If
 
                     If jumpFlag = False Then
@@ -691,7 +691,7 @@ Partial Public Class ClsCalc
             ' gives 2 × 10000 / 8 / 1000 = 2.5. Math.Pow returns Double, so this is worked in
             ' Double and converted back to Decimal. tyoryoku of zero gives a non-finite Double
             ' that cannot become a Decimal.
-            Td = CDec(lw) * Math.Pow(Convert.ToDecimal(dtSylerex.Rows(loopCount)("S")), 2) / 8 / tyoryoku
+            Td = lw * Math.Pow(Convert.ToDecimal(dtSylerex.Rows(loopCount)("S")), 2) / 8 / tyoryoku
             ' This is T + D·(1 − h/(4D))²·w, with h the TdhHoseiH value of this span; D must
             ' not be zero. Example: T = 1000, D = 2.5, h = 0, w = 2 gives 1000 + 2.5 × 1 × 2 =
             ' 1005. The ^ operator also works in Double.
@@ -699,7 +699,7 @@ Partial Public Class ClsCalc
         Else
             ' This is the same formula with twWeightSum, used when flag2 (the caller's cwFlag)
             ' is True.
-            Td = CDec(twWeightSum) * Math.Pow(Convert.ToDecimal(dtSylerex.Rows(loopCount)("S")), 2) / 8 / tyoryoku
+            Td = twWeightSum * Math.Pow(Convert.ToDecimal(dtSylerex.Rows(loopCount)("S")), 2) / 8 / tyoryoku
             tdh = tyoryoku + Td * (1 - Convert.ToDecimal(dtHoseiH.Rows(loopCount)("TdhHoseiH")) / 4 / Td) ^ 2 * twWeightSum
         End If
 
@@ -768,10 +768,10 @@ Partial Public Class ClsCalc
         End If
 
         'Tdh代表値のセット
-        drTyoryoku("Tdh") = ClsMy.MyRound(CDec(tmpTdh), 2, False, "")
+        drTyoryoku("Tdh") = ClsMy.MyRound(tmpTdh, 2, False, "")
 
         'その他の項目のセット
-        drTyoryoku("Td1") = ClsMy.MyRound(CDec(tmpTdh), 2, False, "")
+        drTyoryoku("Td1") = ClsMy.MyRound(tmpTdh, 2, False, "")
         ' With two rows in dtS02 only Td1 is filled, so Td2 to Td4 are zero.
         drTyoryoku("Td2") = 0D
         drTyoryoku("Td3") = 0D
