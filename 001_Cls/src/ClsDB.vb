@@ -54,8 +54,7 @@ Public Class ClsDB
 
     Public Shared ReadOnly Property DtSylerex() As DataTable
         Get
-            Dim dt As DataTable = _dtSylerex.Copy()
-            Return dt
+            Return _dtSylerex.Copy()
         End Get
     End Property
 #End Region
@@ -76,8 +75,7 @@ Public Class ClsDB
 
     Public Shared ReadOnly Property DtWire() As DataTable
         Get
-            Dim dt As DataTable = _dtWire.Copy()
-            Return dt
+            Return _dtWire.Copy()
         End Get
     End Property
 #End Region
@@ -98,8 +96,7 @@ Public Class ClsDB
 
     Public Shared ReadOnly Property DtPowerLine() As DataTable
         Get
-            Dim dt As DataTable = _dtPowerLine.Copy()
-            Return dt
+            Return _dtPowerLine.Copy()
         End Get
     End Property
 #End Region

@@ -91,8 +91,7 @@ Public Class ClsFIO
             Dim bf As New BinaryFormatter()
 
             Try
-                Dim obj As Object = bf.Deserialize(fs)
-                Return obj
+                Return bf.Deserialize(fs)
             Catch ex As Exception
                 Return Nothing
             End Try
@@ -187,8 +186,7 @@ Public Class ClsFIO
                 Dim settings As New System.Xml.XmlReaderSettings()
                 settings.DtdProcessing = System.Xml.DtdProcessing.Prohibit
                 settings.XmlResolver = Nothing
-                Dim obj As Object = xs.Deserialize(System.Xml.XmlReader.Create(fs, settings))
-                Return obj
+                Return xs.Deserialize(System.Xml.XmlReader.Create(fs, settings))
             Catch ex As Exception
                 Return Nothing
             Finally

@@ -486,8 +486,7 @@ ByVal lParam As Integer) As Integer
         cul.DateTimeFormat.Calendar = New JapaneseCalendar()
         ' "gg" writes the era name and "yy" the era year padded to two digits. Month and day are
         ' not padded.
-        Dim str As String = DateTime.Now.ToString("ggyy年M月d日", cul)
-        Return str
+        Return DateTime.Now.ToString("ggyy年M月d日", cul)
     End Function
 
     Public Function DateTimeJpn(ByVal dateTime As DateTime) As String
@@ -496,8 +495,7 @@ ByVal lParam As Integer) As Integer
         '日付の表イメージ(DateTimeFormat)を
         '和暦(Calendar=JapaneseCalendar)に設定
         cul.DateTimeFormat.Calendar = New JapaneseCalendar()
-        Dim str As String = dateTime.ToString("ggyy年M月d日", cul)
-        Return str
+        Return dateTime.ToString("ggyy年M月d日", cul)
     End Function
 
     Public Sub ChangeFormSize(ByRef frm As Form, ByVal primary As Boolean, ByVal maxHeight As Integer, ByVal maxWidth As Integer, Optional ByVal MarginTopBottom As Integer = 0, Optional ByVal MarginLeftRight As Integer = 0)

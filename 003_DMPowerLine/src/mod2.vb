@@ -19,8 +19,7 @@ Module mod2
         Get
             ' A copy is returned, so callers can edit the result without changing the shared table
             ' loaded from the database.
-            Dim tmpDt As DataTable = _dtPowerLineData.Copy
-            Return tmpDt
+            Return _dtPowerLineData.Copy
         End Get
     End Property
 
@@ -29,22 +28,19 @@ Module mod2
     ''' </summary>
     Public ReadOnly Property DtWireData() As DataTable
         Get
-            Dim tmpDt As DataTable = _dtWireData.Copy
-            Return tmpDt
+            Return _dtWireData.Copy
         End Get
     End Property
 
     Public ReadOnly Property DtSylerexSekouDataMain() As DataTable
         Get
-            Dim tmpDt As DataTable = _dtSylerexSekouDataMain.Copy
-            Return tmpDt
+            Return _dtSylerexSekouDataMain.Copy
         End Get
     End Property
 
     Public ReadOnly Property DtSylerexSekouDataSub() As DataTable
         Get
-            Dim tmpDt As DataTable = _dtSylerexSekouDataSub.Copy
-            Return tmpDt
+            Return _dtSylerexSekouDataSub.Copy
         End Get
     End Property
 
@@ -128,8 +124,7 @@ Module mod2
     ''' </summary>
     Public ReadOnly Property PLMdbPath() As String
         Get
-            Dim str As String = PLCDATA_DIR & PLINE_MDBNAME
-            Return str
+            Return PLCDATA_DIR & PLINE_MDBNAME
         End Get
     End Property
 
@@ -163,8 +158,7 @@ Module mod2
     ''' </summary>
     Public ReadOnly Property WireMdbPath() As String
         Get
-            Dim str As String = PLCDATA_DIR & WIRE_MDBNAME
-            Return str
+            Return PLCDATA_DIR & WIRE_MDBNAME
         End Get
     End Property
 
