@@ -247,9 +247,9 @@ Public Class FrmK_EKKKSK
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrint.Click
-        Dim aaa As New FrmReport
+        Dim frmRpt As New FrmReport
         Try
-            aaa.ShowDialog(Me)
+            frmRpt.ShowDialog(Me)
         Catch ex As Exception
             Gslsn08.Win.Forms.MessageBoxCust.Show _
                 ("印刷に失敗しました。" & Environment.NewLine & ex.Message, _
@@ -259,7 +259,7 @@ Public Class FrmK_EKKKSK
             Exit Sub
         Finally
             ' A form shown with ShowDialog is not disposed when it closes, so it is released here.
-            aaa.Dispose()
+            frmRpt.Dispose()
         End Try
     End Sub
 #End Region

@@ -153,7 +153,7 @@ Public Class FrmReport
     ''' </summary>
     Private Sub Export()
         Dim pdfDialog As New SaveFileDialog
-        Dim e As New PdfExport
+        Dim pdf As New PdfExport
         Dim R As DataDynamics.ActiveReports.ActiveReport3 = NewReport()
 
         Try
@@ -165,7 +165,7 @@ Public Class FrmReport
 
                 If .ShowDialog() = DialogResult.OK Then
                     R.Run(False)
-                    e.Export(R.Document, .FileName)
+                    pdf.Export(R.Document, .FileName)
                 Else
                     Exit Sub
                 End If
@@ -177,7 +177,7 @@ Public Class FrmReport
         Finally
             pdfDialog.Dispose()
             R.Dispose()
-            e.Dispose()
+            pdf.Dispose()
         End Try
 
         MessageBoxCust.Show(pdfDialog.FileName & ControlChars.NewLine & "に保存しました。", "PDFの保存完了", MessageBoxButtons.OK, MessageBoxIcon.Information)

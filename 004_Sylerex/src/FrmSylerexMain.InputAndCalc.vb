@@ -205,9 +205,9 @@ Partial Public Class FrmSylerexMain
     ''' <remarks></remarks>
     Private Sub cmbWD_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHikiWD.SelectedIndexChanged, cmbTsuke1WD.SelectedIndexChanged, cmbTsuke2WD.SelectedIndexChanged, cmbTsuke3WD.SelectedIndexChanged, cmbTsuke4WD.SelectedIndexChanged
 
-        Dim cmbtime As DMPowerLine.ComboBox_Cust = DirectCast(sender, DMPowerLine.ComboBox_Cust)
+        Dim cmb As DMPowerLine.ComboBox_Cust = DirectCast(sender, DMPowerLine.ComboBox_Cust)
 
-        S02DataSourceChanged(cmbtime)
+        S02DataSourceChanged(cmb)
 
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class FrmSylerexMain
 
         ' Index 0 is rope and 1 is power line; -1 leaves the Select list's binding unchanged.
         Select Case cmb.SelectedIndex
-            Case 0          'cmbtimeがロープ選択
+            Case 0          'cmbがロープ選択
                 If cmb Is Me.cmbHikiWD Then
                     ' Each slot gets its own copy of the table; Select combos bound to one shared
                     ' table would share a binding position and change selection together.
@@ -242,7 +242,7 @@ Partial Public Class FrmSylerexMain
                     Me.cmbTsuke4Select.DataSource = _aryS02SourceDt(4)
                 End If
 
-            Case 1          'cmbtimeが電力線選択
+            Case 1          'cmbが電力線選択
                 If cmb Is Me.cmbHikiWD Then
                     _aryS02SourceDt(0) = _dtPowerLine.Copy
                     Me.cmbHikiSelect.DisplayMember = "合成種別名"                                          '使用電力線データテーブルにバインド
@@ -303,15 +303,15 @@ Partial Public Class FrmSylerexMain
     ''' <remarks></remarks>
     Private Sub cmbSelect_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbHikiSelect.SelectedIndexChanged, cmbTsuke1Select.SelectedIndexChanged, cmbTsuke2Select.SelectedIndexChanged, cmbTsuke3Select.SelectedIndexChanged, cmbTsuke4Select.SelectedIndexChanged
 
-        Dim cmbtime As DMPowerLine.ComboBox_Cust = DirectCast(sender, DMPowerLine.ComboBox_Cust)
+        Dim cmb As DMPowerLine.ComboBox_Cust = DirectCast(sender, DMPowerLine.ComboBox_Cust)
         ' With no selection the combo becomes DropDown and is tinted pale yellow (FF, FB, DF); any
         ' selection returns it to DropDownList on white.
-        If cmbtime.SelectedIndex = -1 Then
-            cmbtime.DropDownStyle = ComboBoxStyle.DropDown
-            cmbtime.BackColor = Color.FromArgb(&HFF, &HFB, &HDF)
+        If cmb.SelectedIndex = -1 Then
+            cmb.DropDownStyle = ComboBoxStyle.DropDown
+            cmb.BackColor = Color.FromArgb(&HFF, &HFB, &HDF)
         Else
-            cmbtime.DropDownStyle = ComboBoxStyle.DropDownList
-            cmbtime.BackColor = Color.White
+            cmb.DropDownStyle = ComboBoxStyle.DropDownList
+            cmb.BackColor = Color.White
         End If
 
     End Sub
