@@ -197,7 +197,7 @@ Partial Public Class FrmSylerexMain
                     '[W/D]と[種別]をセットする
                     ' 設定で種別のリストがバインドし直されるよう、W/D を先にクリアする: Mono は選択をクリアした
                     ' バインド済みのリストを先頭行に戻す（既に先頭行のときを除く）
-                    CType(_aryS02WD(i), ComboBox).SelectedIndex = -1
+                    _aryS02WD(i).SelectedIndex = -1
                     If data.S02DtWD_Arm.Rows(i).Item("clmWD").ToString = "ロープ" Then
                         CType(_aryS02WD(i), ComboBox).SelectedIndex = 0
                         _aryS02OpenFileDr(i) = data.S02DtWire.Rows(i)
@@ -324,7 +324,7 @@ Partial Public Class FrmSylerexMain
             ' RenewS02DtAry must run first so that each W/D combo is rebound against the new
             ' tables.
             For i = 0 To _aryS02WD.Length - 1
-                Call S02DataSourceChanged(CType(_aryS02WD(i), DMPowerLine.ComboBox_Cust))
+                Call S02DataSourceChanged(_aryS02WD(i))
             Next
         End If
 
@@ -371,7 +371,7 @@ Partial Public Class FrmSylerexMain
             Dim i As Integer
 
             For i = 0 To _aryS02WD.Length - 1
-                Call S02DataSourceChanged(CType(_aryS02WD(i), DMPowerLine.ComboBox_Cust))
+                Call S02DataSourceChanged(_aryS02WD(i))
             Next
 
         End If

@@ -276,7 +276,7 @@ Partial Public Class FrmSylerexMain
             ' uses all five.
             For i As Integer = 0 To Me.cmbSylerexHouhou.SelectedIndex + 1
                 ' This matches on the displayed text; any other item leaves the slot as it was.
-                Select Case DirectCast(_aryS02WD(i), DMPowerLine.ComboBox_Cust).SelectedItem.ToString
+                Select Case _aryS02WD(i).SelectedItem.ToString
                     Case "ロープ"
                         _aryS02SourceDt(i) = _dtWire.Copy
                     Case "電力線"
@@ -286,8 +286,8 @@ Partial Public Class FrmSylerexMain
 
             ' Unused slots are reset to wire copies. For example, method 1 fills slots 0 to 2 from
             ' their WD choice and sets slots 3 and 4 to wire. With method 3 every slot is in use.
-            If DirectCast(cmbSylerexHouhou, DMPowerLine.ComboBox_Cust).SelectedIndex <> 3 Then
-                For i As Integer = DirectCast(cmbSylerexHouhou, DMPowerLine.ComboBox_Cust).SelectedIndex + 2 To _aryS02SourceDt.Length - 1
+            If cmbSylerexHouhou.SelectedIndex <> 3 Then
+                For i As Integer = cmbSylerexHouhou.SelectedIndex + 2 To _aryS02SourceDt.Length - 1
                     _aryS02SourceDt(i) = _dtWire.Copy
                 Next
             End If
@@ -586,7 +586,7 @@ Partial Public Class FrmSylerexMain
                     If ctl.Text = "" AndAlso ctl.Enabled = True Then
                         ' Adding 1 to TabIndex keeps the order, so sorting picks the empty box
                         ' that comes first in tab order.
-                        dt.Rows.Add(Convert.ToDecimal((ctl.TabIndex + 1).ToString), DirectCast(ctl, DMPowerLine.TextBox_Cust).Name)
+                        dt.Rows.Add(Convert.ToDecimal((ctl.TabIndex + 1).ToString), ctl.Name)
                     End If
                 End If
             Next
@@ -665,9 +665,9 @@ Partial Public Class FrmSylerexMain
         ' gives four rows. WD and Arm of every slot in use need a selected item.
         For i As Integer = 0 To Me.cmbSylerexHouhou.SelectedIndex + 1
             ' The DataRow column is left Nothing here and filled in the next loop.
-            dt.Rows.Add(_aryS02Directions(i).Text, DirectCast(_aryS02WD(i), DMPowerLine.ComboBox_Cust).SelectedItem.ToString, _
+            dt.Rows.Add(_aryS02Directions(i).Text, _aryS02WD(i).SelectedItem.ToString, _
                         Nothing, _
-                        DirectCast(_aryS02Arm(i), DMPowerLine.ComboBox_Cust).SelectedItem.ToString)
+                        _aryS02Arm(i).SelectedItem.ToString)
         Next
 
         'S02Setは各工程毎に延線方向を異にする
@@ -677,20 +677,20 @@ Partial Public Class FrmSylerexMain
             If dt.Rows(i).Item("ワイヤOR電力線の選択").ToString = "ロープ" Then
                 ' With no selection in the slot's list, the DataRow kept in _aryS02OpenFileDr for
                 ' that slot is used instead.
-                If DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex = -1 Then
+                If _aryS02SyubetsuPL_Wire(i).SelectedIndex = -1 Then
                     dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = DirectCast(_aryS02OpenFileDr(i), DataRow)
                 Else
                     ' The list is bound to an unsorted copy of _dtWire, so its SelectedIndex is
                     ' also the row index in _dtWire; the stored row comes from _dtWire itself, not
                     ' from the copy.
-                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtWire.Rows(DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex)
+                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtWire.Rows(_aryS02SyubetsuPL_Wire(i).SelectedIndex)
                 End If
             ElseIf dt.Rows(i).Item("ワイヤOR電力線の選択").ToString = "電力線" Then
-                If DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex = -1 Then
+                If _aryS02SyubetsuPL_Wire(i).SelectedIndex = -1 Then
                     dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = DirectCast(_aryS02OpenFileDr(i), DataRow)
                 Else
                     ' Same index rule, against _dtPowerLine.
-                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtPowerLine.Rows(DirectCast(_aryS02SyubetsuPL_Wire(i), DMPowerLine.ComboBox_Cust).SelectedIndex)
+                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtPowerLine.Rows(_aryS02SyubetsuPL_Wire(i).SelectedIndex)
                 End If
             End If
         Next
