@@ -199,11 +199,11 @@ Partial Public Class FrmSylerexMain
                     ' バインド済みのリストを先頭行に戻す（既に先頭行のときを除く）
                     _aryS02WD(i).SelectedIndex = -1
                     If data.S02DtWD_Arm.Rows(i).Item("clmWD").ToString = "ロープ" Then
-                        CType(_aryS02WD(i), ComboBox).SelectedIndex = 0
+                        _aryS02WD(i).SelectedIndex = 0
                         _aryS02OpenFileDr(i) = data.S02DtWire.Rows(i)
 
                         '一回更新がかからないとセットできないため
-                        CType(_aryS02SyubetsuPL_Wire(i), ComboBox).SelectedIndex = -1
+                        _aryS02SyubetsuPL_Wire(i).SelectedIndex = -1
 
                         Dim cmbS02TmpS As DMPowerLine.ComboBox_Cust = _aryS02SyubetsuPL_Wire(i)
                         ' Builds "種別 線種 径[mm]". Each digit of 線種 is replaced in turn: 0 is
@@ -216,14 +216,14 @@ Partial Public Class FrmSylerexMain
                             data.S02DtWire.Rows(i).Item("径").ToString & "[mm]"
 
                     Else
-                        CType(_aryS02WD(i), ComboBox).SelectedIndex = 1
+                        _aryS02WD(i).SelectedIndex = 1
                         _aryS02OpenFileDr(i) = data.S02DtPL.Rows(i)
 
                         '一回更新がかからないとセットできないため
-                        CType(_aryS02SyubetsuPL_Wire(i), ComboBox).SelectedIndex = -1
+                        _aryS02SyubetsuPL_Wire(i).SelectedIndex = -1
 
                         ' ChrW(178) is the superscript two, so the size shows as "[mm²]".
-                        CType(_aryS02SyubetsuPL_Wire(i), ComboBox).Text = _
+                        _aryS02SyubetsuPL_Wire(i).Text = _
                             data.S02DtPL.Rows(i).Item("種別").ToString & " " & _
                             data.S02DtPL.Rows(i).Item("サイズ").ToString & "[mm" & ChrW(178) & "]"
                     End If
@@ -232,13 +232,13 @@ Partial Public Class FrmSylerexMain
                     '[通過アーム]をセット
                     Select Case arm
                         Case "GW"
-                            CType(Me._aryS02Arm(i), ComboBox).SelectedIndex = 0
+                            Me._aryS02Arm(i).SelectedIndex = 0
                         Case "C1"
-                            CType(Me._aryS02Arm(i), ComboBox).SelectedIndex = 1
+                            Me._aryS02Arm(i).SelectedIndex = 1
                         Case "C2"
-                            CType(Me._aryS02Arm(i), ComboBox).SelectedIndex = 2
+                            Me._aryS02Arm(i).SelectedIndex = 2
                         Case "C3"
-                            CType(Me._aryS02Arm(i), ComboBox).SelectedIndex = 3
+                            Me._aryS02Arm(i).SelectedIndex = 3
                     End Select
 
                 Next
@@ -470,9 +470,9 @@ Partial Public Class FrmSylerexMain
             ' SelectedIndex is read after ControlValueClear, so the number of rows reset follows
             ' whatever index the clear leaves. Index 0 on the W/D combo is rope.
             For i = 0 To cmbSylerexHouhou.SelectedIndex + 1
-                CType(Me._aryS02WD(i), ComboBox).SelectedIndex = 0
-                CType(Me._aryS02SyubetsuPL_Wire(i), ComboBox).SelectedIndex = 0
-                CType(Me._aryS02Arm(i), ComboBox).SelectedIndex = 0
+                Me._aryS02WD(i).SelectedIndex = 0
+                Me._aryS02SyubetsuPL_Wire(i).SelectedIndex = 0
+                Me._aryS02Arm(i).SelectedIndex = 0
             Next
 
         End If

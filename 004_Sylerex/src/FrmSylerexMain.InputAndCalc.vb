@@ -678,7 +678,7 @@ Partial Public Class FrmSylerexMain
                 ' With no selection in the slot's list, the DataRow kept in _aryS02OpenFileDr for
                 ' that slot is used instead.
                 If _aryS02SyubetsuPL_Wire(i).SelectedIndex = -1 Then
-                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = DirectCast(_aryS02OpenFileDr(i), DataRow)
+                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _aryS02OpenFileDr(i)
                 Else
                     ' The list is bound to an unsorted copy of _dtWire, so its SelectedIndex is
                     ' also the row index in _dtWire; the stored row comes from _dtWire itself, not
@@ -687,7 +687,7 @@ Partial Public Class FrmSylerexMain
                 End If
             ElseIf dt.Rows(i).Item("ワイヤOR電力線の選択").ToString = "電力線" Then
                 If _aryS02SyubetsuPL_Wire(i).SelectedIndex = -1 Then
-                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = DirectCast(_aryS02OpenFileDr(i), DataRow)
+                    dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _aryS02OpenFileDr(i)
                 Else
                     ' Same index rule, against _dtPowerLine.
                     dt.Rows(i).Item("ワイヤOR電力線の種別の選択DataRow") = _dtPowerLine.Rows(_aryS02SyubetsuPL_Wire(i).SelectedIndex)
