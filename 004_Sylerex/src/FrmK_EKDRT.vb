@@ -214,8 +214,8 @@ Public Class FrmK_EKDRT
 
         ' For example, 5000 / 1235 = 4.048..., kept to 2 digits. If Gmax is zero, Decimal division
         ' throws DivideByZeroException.
-        sf = MyRound(Convert.ToDecimal(DRTCutT / _gMax_Cgs), 2, False, "")
-        sfSi = MyRound(Convert.ToDecimal(DRTCutTSi / _gMax_Si), 2, False, "")
+        sf = MyRound(DRTCutT / _gMax_Cgs, 2, False, "")
+        sfSi = MyRound(DRTCutTSi / _gMax_Si, 2, False, "")
 
         ' Both factors are always computed, but only the one for the display unit sets _safety and
         ' enables printing.

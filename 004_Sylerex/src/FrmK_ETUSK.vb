@@ -118,7 +118,7 @@ Public Class FrmK_ETUSK
 
     ' The V2 caption says attached line (付け線) when row 1 of the wire data is heavier than row 0,
     ' or when 金車種別 is 1 with 3 or 4 design-condition rows. Otherwise it says pulling line (引き線).
-    If CDec(UseWeightKinsya) > CDec(UseWeightWirePl) Then
+    If UseWeightKinsya > UseWeightWirePl Then
       lblHTsuukaji.Text = "V2、VW2、Vt2：付け線通過時"
 
     ElseIf FrmSylerexMain.DtSekkeiJyouken02.Rows.Count = 3 AndAlso Kinsyasyubetu = 1 Then

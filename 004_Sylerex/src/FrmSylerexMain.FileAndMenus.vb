@@ -31,14 +31,14 @@ Partial Public Class FrmSylerexMain
             ' The simultaneous-strand count is stored as SelectedIndex + 1, so the first item
             ' gives 1. The other two combos are stored as raw indexes, which are -1 when nothing
             ' is selected.
-            .Rows.Add(CType(cmbShijitenKouteisa.SelectedIndex, Int32), _
+            .Rows.Add(cmbShijitenKouteisa.SelectedIndex, _
                       Decimal.Parse(txtCounterWeightPlus.Text), _
                       Decimal.Parse(txtKinsyaWeight.Text), _
                       Decimal.Parse(txtSagyouinWeight.Text), _
                       Decimal.Parse(txtKinsyaTeikouPL.Text), _
                       Decimal.Parse(txtKinsyaTeikouWR.Text), _
-                      CType(cmbKinsyaSyubetsu.SelectedIndex, Int32), _
-                      CType(cmbDoujiSylerexJyousuu.SelectedIndex + 1, Int32), _
+                      cmbKinsyaSyubetsu.SelectedIndex, _
+                      cmbDoujiSylerexJyousuu.SelectedIndex + 1, _
                       Decimal.Parse(txtSylerexWireAnzenRitsu.Text), _
                       Decimal.Parse(txtKinsyaCodeAnzenritsu.Text))
 
