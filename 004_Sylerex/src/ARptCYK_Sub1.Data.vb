@@ -31,7 +31,7 @@ Partial Public Class ARptCYK_Sub1
     End Sub
 
     '簡易フェッチイベント
-    Private Sub ARptKYK_Sub1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptCYK_Sub1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
         ' The detail fills only while EOF is cleared here. Once no row is supplied, the report
         ' ends and the wait dialog closes below.
         If _fetchCount >= _AryTettouNo.Count Then
@@ -84,7 +84,7 @@ Partial Public Class ARptCYK_Sub1
     ''' Runs before the first fetch. MakeSourceDt must come before Setting, because Setting sizes
     ''' the position column from the label count that MakeSourceDt builds.
     ''' </summary>
-    Private Sub ARptKYK_Sub1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptCYK_Sub1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         'ソースデータテーブルの生成
         MakeSourceDt()
         Setting()

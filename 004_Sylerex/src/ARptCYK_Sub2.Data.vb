@@ -25,7 +25,7 @@ Partial Public Class ARptCYK_Sub2
     ''' nothing here resets it.
     ''' </summary>
     Private _fetchCount As Integer = 0
-    Private Sub ARptKYK_Sub2_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptCYK_Sub2_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
         ' Each pass fills one working state; when the test fails, EOF is left as the event gave it
         ' and no fields are written.
         If _fetchCount < _AryTettouNo.Count - 1 Then
@@ -87,7 +87,7 @@ Partial Public Class ARptCYK_Sub2
             dlgWait.IstDialogWait.CloseDlg()
         End If
     End Sub
-    Private Sub ARptKYK_Sub2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptCYK_Sub2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' Setting reads _AryTettouNo.Count, so it runs after the source data is built.
         Call MakeSourceDt()
         Call Setting()

@@ -36,7 +36,7 @@ Partial Public Class ARptCYK_Sub3
 
 #Region "イベント"
 
-    Private Sub ARptKYK_Sub3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptCYK_Sub3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
 
 
         ' Each call fills one state row. The number of rows is bounded by the label count minus 2,
@@ -119,7 +119,7 @@ Partial Public Class ARptCYK_Sub3
         End If
     End Sub
 
-    Private Sub ARptKYK_Sub3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptCYK_Sub3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         'データ作成
         MakeSourceDt()
         ' Must run after MakeSourceDt, because the label count it measures is built there.

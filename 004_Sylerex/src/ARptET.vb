@@ -50,7 +50,7 @@ Public Class ARptET
         Me._dtSylerex.Rows.InsertAt(dr, 0)
     End Sub
 
-    Private Sub ARptCalcET_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub ARptET_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         txtCoverTitle1.Text = "『工程 ― " & Me._IstFrmMain.KouteiName & "』"
         SubReportAdd()
         ' The row count already includes the (D) row.

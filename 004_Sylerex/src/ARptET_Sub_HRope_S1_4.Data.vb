@@ -67,7 +67,7 @@ Partial Public Class ARptET_Sub_HRope_S1_4
     End Sub
 
 
-    Private Sub ARptET_Sub_HRope_S2_4_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles MyBase.FetchData
+    Private Sub ARptET_Sub_HRope_S1_4_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles MyBase.FetchData
 
 
         ' Emits N + 1 detail records, one per state (_fetchCount 0..N). Past that, EOF is not set
@@ -142,7 +142,7 @@ Partial Public Class ARptET_Sub_HRope_S1_4
     End Sub
 
 
-    Private Sub ARptET_Sub_HRope_S2_4_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub ARptET_Sub_HRope_S1_4_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
 
         ' Setting reads _AryTettouNo, which MakeSourceDt fills, so this order must stay.
         MakeSourceDt()                       'データテーブルへのデータ格納

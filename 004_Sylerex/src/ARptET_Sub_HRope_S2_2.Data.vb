@@ -48,7 +48,7 @@ Partial Public Class ARptET_Sub_HRope_S2_2
 
     End Sub
 
-    Private Sub ARptET_Sub_HRope_S2_3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptET_Sub_HRope_S2_2_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
         Dim strNum As String
 
         ' One detail record per load state, Count + 1 in all; source tables need that many rows.
@@ -113,7 +113,7 @@ Partial Public Class ARptET_Sub_HRope_S2_2
         End If
     End Sub
 
-    Private Sub ARptET_Sub_HRope_S2_3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptET_Sub_HRope_S2_2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' Setting reads _AryTettouNo.Count, so it runs after MakeSourceDt and before the first
         ' fetch.
         MakeSourceDt()

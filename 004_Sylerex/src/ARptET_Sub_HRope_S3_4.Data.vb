@@ -30,7 +30,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
     ''' Each call fills one state. _fetchCount runs from 0 to _dtSylerex.Rows.Count, giving Rows.Count
     ''' + 1 states, which matches MaxJyoutaiCount set in ReportStart.
     ''' </summary>
-    Private Sub ARptET_Sub_HRope_S3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptET_Sub_HRope_S3_4_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
         ' On this branch EOF is not set to False, so this call returns no record and the report
         ' ends.
         If _fetchCount >= _dtSylerex.Rows.Count + 1 Then
@@ -196,7 +196,7 @@ Partial Public Class ARptET_Sub_HRope_S3_4
 
     End Sub
 
-    Private Sub ARptET_Sub_HRope_S3_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptET_Sub_HRope_S3_4_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         '築造時、現在のデータテーブル設定
         MakeSourceDt()
 

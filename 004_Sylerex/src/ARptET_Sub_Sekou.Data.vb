@@ -20,7 +20,7 @@ Partial Public Class ARptET_Sub_Sekou
         _printTani = _IstFrmESPT.PrintTani
     End Sub
 
-    Private Sub ARptS_ET_Sekou_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptET_Sub_Sekou_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         '■表示用DataTableの仮設定
         Dim MyTableRows As Integer = _IstFrmMain.DtSekkeiJyouken02.Rows.Count
 

@@ -21,7 +21,7 @@ Partial Public Class ARptKDRT_Sub1
     End Sub
 
     'フェッチイベント
-    Private Sub ARptTUSK_Sub1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptKDRT_Sub1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
 
         ' Row 0 is the header, so fetches run once per state and read row _fetchCount + 1. Once
         ' all states are fetched EOF is left untouched, which ends the report.

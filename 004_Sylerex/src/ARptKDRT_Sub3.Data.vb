@@ -118,7 +118,7 @@ Partial Public Class ARptKDRT_Sub3
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ARptKDRT_Sub2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptKDRT_Sub3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         ' MakeSourceDt has to run before setting, because setting reads the column count of
         ' _dtVSource.

@@ -46,7 +46,7 @@ Partial Public Class ARptKKKSK_Sub1
   ''' <param name="sender">イベントを起こしたオブジェクト</param>
   ''' <param name="eArgs">イベントデータを格納しているオブジェクト</param>
   ''' <remarks></remarks>
-  Private Sub ARptKYK_Sub1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+  Private Sub ARptKKKSK_Sub1_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
     ' One detail per source row after the header row, so _fetchCount runs from zero to Rows.Count
     ' - 2. EOF is set to False only while rows remain. Otherwise it is left as the event supplied
     ' it.
@@ -85,7 +85,7 @@ Partial Public Class ARptKKKSK_Sub1
   ''' <param name="sender">イベントを起こしたオブジェクト</param>
   ''' <param name="e">イベントデータを格納しているオブジェクト</param>
   ''' <remarks></remarks>
-  Private Sub ARptKYK_Sub1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+  Private Sub ARptKKKSK_Sub1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
     ' MakeSourceDt must run first, because Setting reads the column count of _dtAdSource.
     MakeSourceDt()
     Setting()

@@ -40,7 +40,7 @@ Partial Public Class ARptKKKSK_Sub2
     ''' <param name="sender"></param>
     ''' <param name="eArgs"></param>
     ''' <remarks></remarks>
-    Private Sub ARptKYK_Sub2_FetchData(ByVal sender As Object, _
+    Private Sub ARptKKKSK_Sub2_FetchData(ByVal sender As Object, _
                                        ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) _
                                        Handles Me.FetchData
 
@@ -102,7 +102,7 @@ Partial Public Class ARptKKKSK_Sub2
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub ARptKYK_Sub1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptKKKSK_Sub2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         '出力用データテーブル生成
         Me.MakeSourceDt()

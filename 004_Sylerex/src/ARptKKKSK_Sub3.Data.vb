@@ -37,7 +37,7 @@ Partial Public Class ARptKKKSK_Sub3
     ''' Each call emits one detail record for one stringing state, read from source row _fetchCount
     ''' + 1 because row 0 holds the tower-number header.
     ''' </summary>
-    Private Sub ARptKYK_Sub3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
+    Private Sub ARptKKKSK_Sub3_FetchData(ByVal sender As Object, ByVal eArgs As DataDynamics.ActiveReports.ActiveReport3.FetchEventArgs) Handles Me.FetchData
 
         ' Once every state row has been shown, EOF is never set to False here, so the report ends
         ' on this call.
@@ -97,7 +97,7 @@ Partial Public Class ARptKKKSK_Sub3
 
     End Sub
 
-    Private Sub ARptKYK_Sub3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub ARptKKKSK_Sub3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         '「データベースから情報を取得しています」ダイアログ表示　開始
         MakeSourceDt()
         ' Setting reads the source column count, so MakeSourceDt must run first.

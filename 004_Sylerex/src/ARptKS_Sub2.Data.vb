@@ -113,7 +113,7 @@ Partial Public Class ARptKS_Sub2
 	''' <summary>
 	''' Setting reads _AryTettouNo.Count, so it has to run after MakeSourceDt.
 	''' </summary>
-	Private Sub ARptKS_Sub1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+	Private Sub ARptKS_Sub2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 		'ソースデータテーブルの作成
 		MakeSourceDt()
 		'書式設定
