@@ -90,9 +90,9 @@ Partial Public Class ARptCYK_Sub1
         Setting()
         ' The dialog size matches the label count: one per tower row, plus one, because "(D)" and
         ' "(E)" are added.
-        Dim Dw As New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
         dlgWait.IstDialogWait.FreeText = "延線時弛度、横振れ角、横振れ巾のレポートを生成中"
-        Dw.Show()
+        dlg.Show()
     End Sub
 
     ''' <summary>

@@ -79,9 +79,9 @@ Partial Public Class ARptKDRT_Sub1
         Setting()
 
         'レポート生成中のダイアログ（プログレスバー表示）を表示
-        Dim idlgWait As dlgWait = New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As dlgWait = New dlgWait(_dtSylerex.Rows.Count + 1)
         dlgWait.IstDialogWait.FreeText = "金車台付けロープ張力のレポートを生成中"
-        idlgWait.Show()
+        dlg.Show()
 
     End Sub
 

@@ -80,9 +80,9 @@ Partial Public Class ARptKDRT_Sub2
         MakeSourceDt()
         setting()
 
-        Dim w As New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
         dlgWait.IstDialogWait.FreeText = "金車台付けロープ張力のレポートを生成中"
-        w.Show()
+        dlg.Show()
     End Sub
 
     Private Sub setting()

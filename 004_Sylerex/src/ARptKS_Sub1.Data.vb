@@ -202,10 +202,10 @@ Partial Public Class ARptKS_Sub1
         Call Setting()
 
         ' The dialog total N+1 matches the number of records FetchData produces.
-        Dim dlgWait As New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
 
         dlgWait.IstDialogWait.FreeText = "検討結果一覧を生成中"
-        dlgWait.Show()
+        dlg.Show()
 
     End Sub
 

@@ -119,9 +119,9 @@ Partial Public Class ARptKS_Sub2
 		'書式設定
 		Call Setting()
 		'帳票作成待ち画面表示
-		Dim ldlgWait As New dlgWait(_dtSylerex.Rows.Count + 1)
+		Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
 		dlgWait.IstDialogWait.FreeText = "検討結果一覧を生成中"
-		ldlgWait.Show()
+		dlg.Show()
 	End Sub
 
 	''' <summary>

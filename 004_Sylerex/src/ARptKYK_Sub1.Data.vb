@@ -98,9 +98,9 @@ Partial Public Class ARptKYK_Sub1
         Setting()           'レポート用の設定
 
         'ステータス表示ダイアログを表示
-        Dim dm As New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
         dlgWait.IstDialogWait.FreeText = "金車横振れ角のレポートを生成中"
-        dm.Show()
+        dlg.Show()
 
     End Sub
 

@@ -82,9 +82,9 @@ Partial Public Class ARptKYK_Sub2
         ' MakeSourceDt must run before Setting, which reads the column count of _dtVSource.
         MakeSourceDt()
         Setting()
-        Dim dlgWait As New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
         dlgWait.IstDialogWait.FreeText = "金車横振れ角のレポートを生成中"
-        dlgWait.Show()
+        dlg.Show()
     End Sub
 
     Private Sub Setting()

@@ -79,9 +79,9 @@ Partial Public Class ARptTUSK_Sub2
         MakeSourceDt()
         Setting()
 
-        Dim dlg_wait As New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
         dlgWait.IstDialogWait.FreeText = "鉄塔腕金垂直荷重のレポートを生成中"
-        dlg_wait.Show()
+        dlg.Show()
     End Sub
 
     Private Sub Setting()

@@ -62,9 +62,9 @@ Partial Public Class ARptTUSK_Sub3
         '数量欄の幅を設定
         Setting()
 
-        Dim Dg1 As New dlgWait(_dtSylerex.Rows.Count + 1)
+        Dim dlg As New dlgWait(_dtSylerex.Rows.Count + 1)
         dlgWait.IstDialogWait.FreeText = "鉄塔腕金垂直荷重のレポートを生成中"
-        Dg1.Show()
+        dlg.Show()
 
     End Sub
 
