@@ -135,15 +135,14 @@ Partial Public Class ARptCYK_Sub3
     Private Sub Setting()
 
         '17列目に表示するテキストボックスの横幅を自動で測るようにする
-        Dim tNo16 As Integer = _AryTettouNo.Count
-        Dim tNo17 As Integer = tNo16
+        Dim tettouCount As Integer = _AryTettouNo.Count
 
         ' Control number N is the last tower label, so txtPosition3 spans up to that label's left
         ' edge. This needs MakeSourceDt to have filled _AryTettouNo, and a txtTNo control with
         ' that number must exist.
-        Dim ctlNumber As String = String.Format("{0:00}", tNo17)
-        Dim FirstColumnWidth As Single = CType(Me.Detail.Controls("txtTNo" & ctlNumber), DataDynamics.ActiveReports.TextBox).Location.X
-        Me.txtPosition3.Width = FirstColumnWidth
+        Dim ctlNumber As String = String.Format("{0:00}", tettouCount)
+        Dim posX As Single = CType(Me.Detail.Controls("txtTNo" & ctlNumber), DataDynamics.ActiveReports.TextBox).Location.X
+        Me.txtPosition3.Width = posX
 
     End Sub
 

@@ -143,16 +143,16 @@ Partial Public Class ARptET_Sub_HRope_S1_1
     ''' </summary>
     Private Sub Setting()
 
-        Dim strPlu As String
+        Dim strNo As String
         Dim intDetailCnt As Integer
-        Dim cRange As Single
+        Dim posX As Single
 
         ' The count names the last tower label, e.g. 5 entries give "txtTNo05". The position text
         ' is stretched up to that label's left edge.
         intDetailCnt = _AryTettouNo.Count
-        strPlu = String.Format("{0:00}", intDetailCnt)
-        cRange = DirectCast(DirectCast(Me.GroupHeader1, DataDynamics.ActiveReports.Section).Controls("txtTNo" & strPlu), DataDynamics.ActiveReports.TextBox).Location.X
-        txtPosition.Width = cRange
+        strNo = String.Format("{0:00}", intDetailCnt)
+        posX = DirectCast(DirectCast(Me.GroupHeader1, DataDynamics.ActiveReports.Section).Controls("txtTNo" & strNo), DataDynamics.ActiveReports.TextBox).Location.X
+        txtPosition.Width = posX
     End Sub
     ''' <summary>
     ''' 【取得】データソースの生成

@@ -112,7 +112,7 @@ Partial Public Class ARptET_Sub_HRope_S1_3
     Private Sub Setting()
 
         Dim suffix As String
-        Dim points As Single
+        Dim posX As Single
 
         Dim point As PointF
 
@@ -122,12 +122,12 @@ Partial Public Class ARptET_Sub_HRope_S1_3
 
         ' The group header must contain a txtTNo control with this suffix.
         point = CType(GroupHeader1.Controls("txtTNo" & suffix), DataDynamics.ActiveReports.TextBox).Location
-        points = point.X
+        posX = point.X
 
 
         ' The X position of the right-most tower label is used as the width. The position text
         ' then reaches the start of that column when it begins at the left edge.
-        txtPosition.Width = points
+        txtPosition.Width = posX
 
     End Sub
 

@@ -157,16 +157,16 @@ Partial Public Class ARptET_Sub_HRope_S1_4
 
 
     Private Sub Setting()
-        Dim txtNum As String      '文字列宣言
+        Dim strNo As String      '文字列宣言
         Dim loc As Single
 
 
         Dim iend As Integer = _AryTettouNo.Count               '配列要素数格納用
 
-        txtNum = String.Format("{0:00}", iend)
+        strNo = String.Format("{0:00}", iend)
         ' The last header box's X position becomes the position label's width. The label then
         ' spans up to the last tower column.
-        loc = CType(GroupHeader1.Controls("txtTNo" + txtNum), DataDynamics.ActiveReports.TextBox).Location.X
+        loc = CType(GroupHeader1.Controls("txtTNo" + strNo), DataDynamics.ActiveReports.TextBox).Location.X
 
         txtPosition.Width = loc
 

@@ -107,11 +107,11 @@ Partial Public Class ARptET_Sub_HRope_S2_3
 
         ' The label count is the number of the last tower-number box, so 27 labels select
         ' txtTNo27.
-        Dim P50 = _AryTettouNo.Count
-        Dim StrP50 = String.Format("{0:00}", P50)
+        Dim tettouCount = _AryTettouNo.Count
+        Dim strNo = String.Format("{0:00}", tettouCount)
         Dim x As Single
 
-        x = CType(Detail.Controls("txtTNo" & StrP50), DataDynamics.ActiveReports.TextBox).Location.X
+        x = CType(Detail.Controls("txtTNo" & strNo), DataDynamics.ActiveReports.TextBox).Location.X
 
 
         ' The second position box is made as wide as the X offset of the last tower-number box.

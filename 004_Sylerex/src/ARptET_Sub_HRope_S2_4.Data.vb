@@ -167,10 +167,10 @@ Partial Public Class ARptET_Sub_HRope_S2_4
     Private Sub Setting()
 
         Dim tettouCount As Integer = _AryTettouNo.Count
-        Dim jyoutaiNo As String = String.Format("{0:00}", tettouCount)
+        Dim strNo As String = String.Format("{0:00}", tettouCount)
         ' The width matches the left edge of the last tower number box, which is txtTNo12 with 12
         ' towers. An empty list looks for txtTNo00.
-        Dim positionX As Single = (Me.Detail.Controls("txtTNo" & jyoutaiNo).Location.X)
+        Dim positionX As Single = (Me.Detail.Controls("txtTNo" & strNo).Location.X)
         txtPosition2.Width = positionX
 
     End Sub

@@ -214,11 +214,11 @@ Partial Public Class ARptET_Sub_HRope_S3_4
         Dim str As String = String.Format("{0:00}", i)
 
         ' The count selects the last tower-number box, e.g. 12 entries give "txtTNo12".
-        Dim siFrom As Single = CType(Me.Detail.Controls("txtTNo" & str), DataDynamics.ActiveReports.TextBox).Location.X
+        Dim posX As Single = CType(Me.Detail.Controls("txtTNo" & str), DataDynamics.ActiveReports.TextBox).Location.X
 
         ' txtPosition3 is made as wide as that box's X position, so its width follows the number
         ' of towers.
-        Me.txtPosition3.Width = siFrom
+        Me.txtPosition3.Width = posX
 
     End Sub
 

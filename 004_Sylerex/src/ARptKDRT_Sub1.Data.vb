@@ -90,9 +90,9 @@ Partial Public Class ARptKDRT_Sub1
         '最後階下のコントロール名を取得
         Dim strF As String = String.Format("{0:00}", _dtVSource.Columns.Count)
         ' The width is the left edge of the last column control, which depends on the tower count.
-        Dim int2 As Single = DirectCast(Me.Detail.Controls("txtV" & strF), DataDynamics.ActiveReports.TextBox).Location.X
+        Dim posX As Single = DirectCast(Me.Detail.Controls("txtV" & strF), DataDynamics.ActiveReports.TextBox).Location.X
         'txtポジション（金具位置）幅を塔数のサイズに修正
-        Me.txtPosition.Width = int2
+        Me.txtPosition.Width = posX
 
     End Sub
 

@@ -106,7 +106,7 @@ Partial Public Class ARptKYK_Sub1
 
     Private Sub Setting()
 
-        Dim key As String, W1 As Single, pf As PointF
+        Dim key As String, posX As Single, pf As PointF
 
         Dim i As Integer = _dtVSource.Columns.Count
 
@@ -114,10 +114,10 @@ Partial Public Class ARptKYK_Sub1
 
         pf = CType(Detail.Controls("txtV" & key), DataDynamics.ActiveReports.TextBox).Location
 
-        W1 = pf.X
+        posX = pf.X
 
         ' Widens the position text up to the left edge of the last V value column.
-        txtPosition.Width = W1
+        txtPosition.Width = posX
 
     End Sub
 

@@ -90,9 +90,9 @@ Partial Public Class ARptKYK_Sub2
     Private Sub Setting()
         ' With 12 columns this finds txtV12, the last value column, and txtPosition2 is widened up
         ' to its left edge.
-        Dim data As String = String.Format("{0:00}", _dtVSource.Columns.Count)
-        Dim ptAry As PointF = CType(Me.Detail.Controls("txtV" & data), DataDynamics.ActiveReports.TextBox).Location
-        Dim ptX As Single = ptAry.X
+        Dim strNo As String = String.Format("{0:00}", _dtVSource.Columns.Count)
+        Dim pt As PointF = CType(Me.Detail.Controls("txtV" & strNo), DataDynamics.ActiveReports.TextBox).Location
+        Dim ptX As Single = pt.X
         Me.txtPosition2.Width = ptX
     End Sub
 
