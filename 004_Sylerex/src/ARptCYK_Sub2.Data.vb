@@ -106,7 +106,7 @@ Partial Public Class ARptCYK_Sub2
         ' txtPosition2 is made as wide as the X position of the last tower's number box, e.g. 5
         ' towers use "txtTNo05"; with no towers the name "txtTNo00" is looked up.
         Dim strNo As String = String.Format("{0:00}", Lmax)
-        L_right = CType(CType(Me.Detail.Controls("txtTNo" & strNo), DataDynamics.ActiveReports.TextBox).Location, System.Drawing.PointF).X
-        Me.txtPosition2.Width = CType(L_right, Single)
+        L_right = CType(Me.Detail.Controls("txtTNo" & strNo), DataDynamics.ActiveReports.TextBox).Location.X
+        Me.txtPosition2.Width = L_right
     End Sub
 End Class

@@ -90,19 +90,19 @@ Partial Public Class ARptET_Sub_HRope_S1_1
                 If _fetchCount = 0 Then
                     ' The tower numbers are the same for every state, so the header is filled only
                     ' on the first record.
-                    DirectCast(DirectCast(Me.GroupHeader1, DataDynamics.ActiveReports.Section).Controls("txtTNo" & strPlu), DataDynamics.ActiveReports.TextBox).Text = _AryTettouNo(i).ToString
+                    DirectCast(Me.GroupHeader1.Controls("txtTNo" & strPlu), DataDynamics.ActiveReports.TextBox).Text = _AryTettouNo(i).ToString
                 End If
                 ' Right-aligned to 5 characters, e.g. "1.23" becomes " 1.23". The Tse value
                 ' already carries brackets, hence the width of 7.
-                DirectCast(DirectCast(Me.Detail, DataDynamics.ActiveReports.Section).Controls("txtT1Tsd" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTsd1Source.Rows(_fetchCount)(i).ToString)
-                DirectCast(DirectCast(Me.Detail, DataDynamics.ActiveReports.Section).Controls("txtT1Tse" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtTse1Source.Rows(_fetchCount)(i).ToString)
+                DirectCast(Me.Detail.Controls("txtT1Tsd" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTsd1Source.Rows(_fetchCount)(i).ToString)
+                DirectCast(Me.Detail.Controls("txtT1Tse" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,7}", _dtTse1Source.Rows(_fetchCount)(i).ToString)
 
                 Select Case i
                     ' To and Dip have only N columns, one per span between adjacent points. Index
                     ' N exists only in Tsd and Tse and must be skipped here.
                     Case 0 To _dtSylerex.Rows.Count - 1
-                        DirectCast(DirectCast(Me.Detail, DataDynamics.ActiveReports.Section).Controls("txtT1To" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTo1Source.Rows(_fetchCount)(i).ToString)
-                        DirectCast(DirectCast(Me.Detail, DataDynamics.ActiveReports.Section).Controls("txtT1Dip" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtDip1Source.Rows(_fetchCount)(i).ToString)
+                        DirectCast(Me.Detail.Controls("txtT1To" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtTo1Source.Rows(_fetchCount)(i).ToString)
+                        DirectCast(Me.Detail.Controls("txtT1Dip" & strPlu), DataDynamics.ActiveReports.TextBox).Text = String.Format("{0,5}", _dtDip1Source.Rows(_fetchCount)(i).ToString)
                 End Select
                 ' Prints the one-based state as "(3)" for index 2. The value does not depend on i.
                 txtJyoutaiNo.Text = "(" & CStr(_fetchCount + 1) & ")"
@@ -151,7 +151,7 @@ Partial Public Class ARptET_Sub_HRope_S1_1
         ' is stretched up to that label's left edge.
         intDetailCnt = _AryTettouNo.Count
         strNo = String.Format("{0:00}", intDetailCnt)
-        posX = DirectCast(DirectCast(Me.GroupHeader1, DataDynamics.ActiveReports.Section).Controls("txtTNo" & strNo), DataDynamics.ActiveReports.TextBox).Location.X
+        posX = DirectCast(Me.GroupHeader1.Controls("txtTNo" & strNo), DataDynamics.ActiveReports.TextBox).Location.X
         txtPosition.Width = posX
     End Sub
     ''' <summary>

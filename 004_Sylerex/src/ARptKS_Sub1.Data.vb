@@ -221,7 +221,7 @@ Partial Public Class ARptKS_Sub1
         wLocation = CType(Me.GroupHeader1.Controls("txtTNo" & cr), DataDynamics.ActiveReports.TextBox).Location.X
 
         ' The position label is sized to end where the last tower column begins.
-        CType(Me.txtPosition, DataDynamics.ActiveReports.ARControl).Width = wLocation
+        Me.txtPosition.Width = wLocation
 
     End Sub
 

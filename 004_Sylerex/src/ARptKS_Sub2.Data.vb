@@ -133,7 +133,7 @@ Partial Public Class ARptKS_Sub2
 		Dim vLeft As Single
 		Dim col As Integer = _AryTettouNo.Count
 		Dim Num As String = String.Format("{0:00}", col)
-		vLeft = CType(CType(Me.Detail.Controls("txtTNo" & Num), DataDynamics.ActiveReports.TextBox).Location, System.Drawing.PointF).X
+		vLeft = CType(Me.Detail.Controls("txtTNo" & Num), DataDynamics.ActiveReports.TextBox).Location.X
 		txtPosition2.Width = vLeft
 	End Sub
 End Class
