@@ -124,7 +124,7 @@ Public Class PowerLineTests
     <Fact>
     Public Sub ClosingSaysYesOnlyAfterASave()
         _form.btnRowAdd.PerformClick()
-        Using modal As New Modal(DialogResult.No)
+        Using New Modal(DialogResult.No)
             _form.btnClose.PerformClick()
             Assert.True(_form.Visible)
         End Using
