@@ -76,11 +76,12 @@ Public Class FrmKSNowTests
         Dim frm = Calculated(anzen:="5.00")
         Dim results As New List(Of String)
         Dim marks As New List(Of Color)
+        Dim chosenWire As Integer
         Using modal As New Modal(DialogResult.Yes)
             modal.When(Of FrmKSNow)(Sub(k)
                                           Find(Of RadioButton)(k, "rdo2").Checked = True
                                           For Each wire In {0, 2}
-                                              Find(Of Button)(k, "btnKentou").Tag = wire
+                                              chosenWire = wire
                                               Find(Of Button)(k, "btnKentou").PerformClick()
                                               marks.Add(Find(Of Label)(k, "lblSelect2").ForeColor)
                                               results.Add(Find(Of Button)(k, "btnKentouIchiranPrint").Enabled.ToString)
@@ -88,7 +89,7 @@ Public Class FrmKSNowTests
                                           Find(Of Button)(k, "btnPref").PerformClick()
                                       End Sub)
             modal.When(Of FrmK_KKDRT)(Sub(f)
-                                            Find(Of ComboBox)(f, "cmbWire").SelectedIndex = CInt(FrmKSNow.IstFrmKSNow.Controls.Find("btnKentou", True)(0).Tag)
+                                            Find(Of ComboBox)(f, "cmbWire").SelectedIndex = chosenWire
                                             results.Add(Find(Of Label)(f, "lblResult").Text & " " & Find(Of Button)(f, "btnPrint").Enabled)
                                             Find(Of Button)(f, "btnPre").PerformClick()
                                         End Sub)
