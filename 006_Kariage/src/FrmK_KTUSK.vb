@@ -266,15 +266,15 @@ Public Class FrmK_KTUSK
 
     '印刷ボタン
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim FRmFr As New FrmReport
+        Dim frm As New FrmReport
         Try
-            FRmFr.ShowDialog(Me)
+            frm.ShowDialog(Me)
         Catch ex As Exception
             Gslsn08.Win.Forms.MessageBoxCust.Show("印刷に失敗しました。" & Environment.NewLine & ex.Message, "印刷", _
                                                   MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' A form shown with ShowDialog is not disposed on close, so it is disposed here.
-            FRmFr.Dispose()
+            frm.Dispose()
         End Try
     End Sub
 

@@ -257,12 +257,12 @@ Partial Public Class FrmKariageMain
 
 #Region "ToolStripMenu"
     Private Sub tspPowerLineMainte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tspPowerLineMainte.Click
-        Dim dgow As DialogResult
+        Dim result As DialogResult
 
-        Dim dialog10 As New FrmPowerLineDataMainte
-        dgow = ClsMsp.PowerLinewDataMainte(dialog10)
+        Dim frm As New FrmPowerLineDataMainte
+        result = ClsMsp.PowerLinewDataMainte(frm)
 
-        If dgow = DialogResult.Yes Then
+        If result = DialogResult.Yes Then
 
             ' The old table instance is emptied before the reference is replaced, so anything
             ' still holding the old instance sees no rows. SaveObject reads the row at
@@ -275,12 +275,12 @@ Partial Public Class FrmKariageMain
     End Sub
 
     Private Sub tspWireMainte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tspWireMainte.Click
-        Dim dgow As DialogResult
+        Dim result As DialogResult
 
-        Dim dialog10 As New FrmWireMainte
-        dgow = ClsMsp.WireDataMainte(dialog10)
+        Dim frm As New FrmWireMainte
+        result = ClsMsp.WireDataMainte(frm)
 
-        If dgow = DialogResult.Yes Then
+        If result = DialogResult.Yes Then
 
             ' The table is reloaded only when the editor returns Yes. The old instance is emptied
             ' before the reference is replaced.
@@ -305,11 +305,11 @@ Partial Public Class FrmKariageMain
     End Sub
 
     Private Sub tspSaveSetting_Click(sender As System.Object, e As System.EventArgs) Handles tspSaveSetting.Click, tspAutoSaveSetting.Click
-        Dim testMI As System.Windows.Forms.ToolStripMenuItem
-        testMI = CType(sender, System.Windows.Forms.ToolStripMenuItem)
+        Dim tsmnu As System.Windows.Forms.ToolStripMenuItem
+        tsmnu = CType(sender, System.Windows.Forms.ToolStripMenuItem)
 
         ' Both menu items save settings, but only the auto-save item writes AutoSave first.
-        If testMI Is tspAutoSaveSetting Then
+        If tsmnu Is tspAutoSaveSetting Then
             My.Settings.AutoSave = tspAutoSaveSetting.Checked
         End If
         My.Settings.Save()
