@@ -149,11 +149,9 @@ Public Class FrmK_KTUSK
             ' This cell holds a DataRow for the power line, not a plain value.
             Dim dr As DataRow = _IstMain.DtS01.Rows(0).Item("電力線")
             If My.Settings.tani Then
-                Dim gx As String = dr.Item("弾性係数_SI").ToString
-                lblPLDanseiKeisuuValue.Text = gx & " kN/mm²"
+                lblPLDanseiKeisuuValue.Text = dr.Item("弾性係数_SI").ToString & " kN/mm²"
             Else
-                Dim gx As String = dr.Item("弾性係数_CGS").ToString
-                lblPLDanseiKeisuuValue.Text = gx & " × 10³ kgf/mm²"
+                lblPLDanseiKeisuuValue.Text = dr.Item("弾性係数_CGS").ToString & " × 10³ kgf/mm²"
             End If
         End If
 
