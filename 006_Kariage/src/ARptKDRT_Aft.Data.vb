@@ -57,7 +57,7 @@ Partial Public Class ARptKDRT_Aft
         Dim rowS02 As DataRow = _IstFrmMain.DtS02.Rows(0)
 
         '仮上げ作業時の風速
-        txtWindValue.Text = CStr(FrmKSAft.IstFrmAft.WindPre.ToString) & Space(1) & "[m/sec]"
+        txtWindValue.Text = FrmKSAft.IstFrmAft.WindPre.ToString & Space(1) & "[m/sec]"
 
         '電力線仕様
         Dim rowPL As DataRow = CType(_IstFrmMain.DtS01.Rows(0)("電力線"), DataRow)
