@@ -188,7 +188,7 @@ Public Class FrmReport
 
 	Private Sub Export()
 		Dim pdfDialog As New SaveFileDialog
-		Dim e As New PdfExport
+		Dim pdf As New PdfExport
 		Dim R As DataDynamics.ActiveReports.ActiveReport3	'帳票オブジェクト
 
 		' This must pick the same report class as AReport for each owner and state. Otherwise the
@@ -231,7 +231,7 @@ Public Class FrmReport
 
 				If .ShowDialog() = DialogResult.OK Then
 					R.Run(False)
-					e.Export(R.Document, .FileName)
+					pdf.Export(R.Document, .FileName)
 				Else
 					Exit Sub
 				End If
@@ -243,7 +243,7 @@ Public Class FrmReport
 		Finally
 			pdfDialog.Dispose()
 			R.Dispose()															'レポートオブジェクトを破棄
-			e.Dispose()
+			pdf.Dispose()
 		End Try
 
 		' This is reached only after a successful save; cancel and failure both leave earlier.
