@@ -1876,21 +1876,13 @@ Public Class FrmSylerexMain
 
 
             '1.SylerexSekouの処理
-            If Not DataUpdate2(cmd, dlgMsg) Then
-                cn.Close()
-                cn.Dispose()
-                cmd.Dispose()
-                tran.Dispose()
-                Return False
-            Else
-
-                cn.Close()
-                cn.Dispose()
-                cmd.Dispose()
-                tran.Dispose()
-                Return True
-
-            End If
+            ' 成否にかかわらず接続・コマンド・トランザクションを解放してから結果を返す
+            Dim saved As Boolean = DataUpdate2(cmd, dlgMsg)
+            cn.Close()
+            cn.Dispose()
+            cmd.Dispose()
+            tran.Dispose()
+            Return saved
 
         End If
 
