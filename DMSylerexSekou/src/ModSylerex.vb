@@ -164,9 +164,8 @@ ByVal lParam As Integer) As Integer
                 MessageBoxDefaultButton.Button1)
 
             If result = DialogResult.No Then
-                ' Application.Exit does not end this method, so it still falls through and returns
-                ' True.
                 Application.Exit()
+                Return False
             ElseIf result = DialogResult.Yes Then
                 ' This is relative to the current working directory, not to the executable's
                 ' folder.

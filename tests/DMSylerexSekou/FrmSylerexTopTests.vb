@@ -43,6 +43,12 @@ Public Class FrmSylerexTopTests
             Assert.True(top.btnChange.Enabled)
             Assert.Contains("バックアップから復元しますか？", modal.Messages(1))
         End Using
+        File.Delete(Databases.PLCDATA_DIR & "SylerexSekou.mdb")
+        Using New Modal(DialogResult.No)
+            Assert.False(MdbExistent(Databases.PLCDATA_DIR, "SylerexSekou.mdb", "", ""))
+        End Using
+        ' The answer No ends the program: its quit message is not left for the next test.
+        Application.DoEvents()
     End Sub
 
     <Fact>
