@@ -218,8 +218,9 @@ ByVal lParam As Integer) As Integer
                 '数字変換不可
                 Return False
             End If
-            '数字に変換可能,範囲外の場合
-            If Decimal.Parse(scpStart) > Decimal.Parse(textBox.Text) _
+            '数字に変換不可、または範囲外の場合
+            If Decimal.TryParse(textBox.Text, Nothing) = False OrElse _
+             Decimal.Parse(scpStart) > Decimal.Parse(textBox.Text) _
              OrElse Decimal.Parse(textBox.Text) > Decimal.Parse(scpEnd) Then
 
                 MessageBoxCust.Show("入力値が範囲外です。範囲:" & _

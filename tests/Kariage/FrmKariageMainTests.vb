@@ -71,6 +71,13 @@ Public Class FrmKariageMainTests
             Assert.Equal("1.000", factor.Text)
             Assert.Contains("仮上げ後", Find(Of Label)(frm, "lblKariageKinsyaTeikou").Text)
             Assert.Equal(2, modal.Messages.Count)
+
+            Dim temperature = Find(Of TextBox)(frm, "txtKansokuTemp")
+            temperature.Focus()
+            temperature.Text = "-"
+            factor.Focus()
+            Assert.Equal("", temperature.Text)
+            Assert.Contains("範囲:-40.00～40.00", modal.Messages.Last())
         End Using
         CloseMain(frm)
     End Sub
