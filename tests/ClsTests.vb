@@ -51,6 +51,9 @@ Public Class ClsTests
             Assert.Equal(2, openedSylerex.S03DoujiSylerexSuu)
             Assert.True(ClsFIO.SaveToBinaryFile(kariage, path))
             Assert.Equal("試験線", DirectCast(ClsFIO.OpenFromBinaryFile(dlg), PreserveDataKariage).LineName)
+            ' A file that holds any other kind of object is not restored.
+            Assert.True(ClsFIO.SaveToBinaryFile(New List(Of String) From {"試験線"}, path))
+            Assert.Null(ClsFIO.OpenFromBinaryFile(dlg))
         End Using
         File.Delete(path)
     End Sub

@@ -87,8 +87,9 @@ Public Class ClsFIO
     Public Overloads Shared Function OpenFromBinaryFile(ByRef ofdlg As OpenFileDialog) As Object
         'オブジェクトをバイナリファイルから読み込んで復元する
         Using fs As New FileStream(ofdlg.FileName, FileMode.Open, FileAccess.Read)
-            'BinaryFormatterの作成
+            'BinaryFormatterの作成（保存ファイルに書かれる型だけを復元する）
             Dim bf As New BinaryFormatter()
+            bf.Binder = New PreserveDataBinder()
 
             Try
                 Return bf.Deserialize(fs)
@@ -98,6 +99,20 @@ Public Class ClsFIO
 
         End Using
     End Function
+
+    ''' <summary>
+    ''' 保存データ（PreserveDataSylerex、PreserveDataKariage）とその DataTable（DataTable が書く Version を含む）以外の型は復元しない
+    ''' </summary>
+    Private NotInheritable Class PreserveDataBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            For Each t As Type In {GetType(PreserveDataSylerex), GetType(PreserveDataKariage), GetType(DataTable), GetType(Version)}
+                If t.FullName = typeName Then Return t
+            Next
+            Throw New System.Runtime.Serialization.SerializationException(typeName & " は復元できません。")
+        End Function
+    End Class
 
 #End Region
 
